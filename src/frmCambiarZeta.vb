@@ -1,0 +1,23 @@
+Imports System.Data.SqlClient
+Namespace Renvalio
+Public Class frmCambiarZeta
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+
+        Dim conn As SqlConnection = getConnection()
+        Dim comm As New SqlCommand("SpCambioTraspaso", conn)
+        comm.CommandType = CommandType.StoredProcedure
+        Dim param As SqlParameter = comm.Parameters.AddWithValue("@zeta", Txtzeta.Text)
+        ' @tipo gets the chosen list entry, a string such as "103", not a number.
+        param = comm.Parameters.AddWithValue("@tipo", Cbotipotraspaso.SelectedItem)
+        comm.ExecuteScalar()
+        comm.Dispose()
+        MsgBox("Cambio Realizado", MsgBoxStyle.Information, "Renvalio-SVE")
+    End Sub
+
+    Private Sub frmCambiarZeta_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' This sets only the editable text; @tipo is taken from SelectedItem, not from this text.
+        Cbotipotraspaso.SelectedText = "Seleccione"
+    End Sub
+End Class
+End Namespace

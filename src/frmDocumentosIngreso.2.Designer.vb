@@ -1,0 +1,69 @@
+Namespace Renvalio
+Partial Class frmDocumentosIngreso
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lmonto As System.Windows.Forms.Label
+    Friend WithEvents Lresto As System.Windows.Forms.Label
+    Friend WithEvents Cboaduana As System.Windows.Forms.ComboBox
+    Friend WithEvents Lzona As System.Windows.Forms.Label
+    Friend WithEvents Cboregion As System.Windows.Forms.ComboBox
+    Friend WithEvents LzonaExt As System.Windows.Forms.Label
+    Friend WithEvents CbozonaExtension As System.Windows.Forms.ComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Btoeliminar As System.Windows.Forms.Button
+    Friend WithEvents Btograbar As System.Windows.Forms.Button
+    Friend WithEvents btosalir As System.Windows.Forms.Button
+    Friend WithEvents Txtdescripcion As System.Windows.Forms.TextBox
+    Friend WithEvents Txtcifitem As System.Windows.Forms.TextBox
+    Friend WithEvents Txtfobitem As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents TxtCodigo As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Txtcifunitario As System.Windows.Forms.TextBox
+    Friend WithEvents dfecha As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Txtemisor As System.Windows.Forms.TextBox
+    Friend WithEvents TxtnumEmisor As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents dataAdjuntos As System.Windows.Forms.DataGridView
+    Friend WithEvents CboaduanaAdj As System.Windows.Forms.ComboBox
+    Friend WithEvents Datadetalle As System.Windows.Forms.DataGridView
+    Friend WithEvents cboTipoAdjuntos As System.Windows.Forms.ComboBox
+    Friend WithEvents contenedor As System.Windows.Forms.TabPage
+    Friend WithEvents autorizacion As System.Windows.Forms.TabPage
+    Friend WithEvents btoEliminaAd As System.Windows.Forms.Button
+    Friend WithEvents BtoGrabarAd As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Txtpeso As System.Windows.Forms.TextBox
+    Friend WithEvents cbotiposBultos As System.Windows.Forms.ComboBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents BtoeliminaItem As System.Windows.Forms.Button
+    Friend WithEvents BtograbaItem As System.Windows.Forms.Button
+    Friend WithEvents BtoEliminaBul As System.Windows.Forms.Button
+    Friend WithEvents BtoGrabarBul As System.Windows.Forms.Button
+    Friend WithEvents Databultos As System.Windows.Forms.DataGridView
+    Friend WithEvents Datedoc As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Txtrecinto As System.Windows.Forms.TextBox
+    Friend WithEvents Txtsub As System.Windows.Forms.TextBox
+    Friend WithEvents CboDestino As System.Windows.Forms.ComboBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Txtgalpon As System.Windows.Forms.TextBox
+    Friend WithEvents Txtmanzana As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents cboalmacenista As System.Windows.Forms.ComboBox
+    Friend WithEvents Txttipogar As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Txtfactura As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+End Class
+End Namespace

@@ -1,0 +1,330 @@
+Imports System.Data.SqlClient
+
+Namespace Renvalio
+Partial Public Class frmFacturas
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Loads the note whose auxiliary number is typed in Txtfactura. It lays out the form by
+    ''' document type and by origin and destination, then fills the fields from the record. Focus
+    ''' always ends on Txtfolio unless the field was empty.
+    ''' </summary>
+    Private Sub Txtfactura_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Comando1 As SqlCommand
+        Dim con As SqlConnection
+        Dim dr As SqlDataReader
+        Dim con2 As SqlConnection
+        Dim dr2 As SqlDataReader
+
+
+        ' In Visual Basic an empty string compares equal to Nothing, so this branch also catches a
+        ' cleared field. It writes "0" back so that leaving the field again skips the lookup at
+        ' the next check.
+        If Txtfactura.Text = Nothing Then
+            Txtfactura.Text = 0
+            MsgBox("Debe Ingresar N° Auxiliar ", MsgBoxStyle.Critical, "Creación Factura")
+            Txtfactura.Focus()
+        Else
+            ' The text must be numeric, because this comparison converts it to a number. A value
+            ' of 0 skips the lookup and only moves focus.
+            If Txtfactura.Text <> 0 Then
+                ' This test uses the document type left by the previous note or by earlier code.
+                ' The type of the note being loaded is only read later, at the assignment from
+                ' "tipdoc".
+                If variables.tiposal = 201 Then
+                    Txtfolio.Enabled = True
+                ElseIf variables.tiposal = 301 Then
+                    Txtfolio.Enabled = True
+                    ' For type 301 the folio starts as a copy of the auxiliary number.
+                    Txtfolio.Text = Txtfactura.Text
+                End If
+                con = getConnection()
+                Comando1 = New SqlCommand("busca_nota", con)
+                Comando1.Parameters.Add("xbusq", SqlDbType.Int)
+                Comando1.Parameters("xbusq").Value = Txtfactura.Text
+                Comando1.CommandType = CommandType.StoredProcedure
+                Comando1.Connection = con
+                ' The reader stays open on con while detallebul and detallecont run and until dr
+                ' is closed.
+                dr = Comando1.ExecuteReader
+
+                detallebul()
+                detallecont()
+
+                If dr.Read() Then
+                    ' From here on tiposal holds the type of the loaded note, and later screens
+                    ' see this value.
+                    variables.tiposal = dr("tipdoc")
+                    If variables.tiposal = 201 Then
+                        ' These checks are separate Ifs, not an ElseIf chain. A
+                        ' Procedencia/Destino pair that is not listed leaves every control as the
+                        ' previous note left it.
+                        If dr("Procedencia") = "EXT" And dr("Destino") = "EXT" Then
+                            cbopuntosControl.Visible = True
+                            punto.Visible = True
+                            Cbopaisdestino.Visible = True
+                            CboAduana.Visible = True
+                            CboAvanzadas.Visible = True
+                            Cbotransporte.Visible = True
+                            txtCodplazo.Visible = True
+                            txtPlazo.Visible = True
+                            lbdestino.Visible = True
+                            lbavanzada.Visible = True
+                            lbtransporte.Visible = True
+                            Lbplazo.Visible = True
+                            lbdias.Visible = True
+                            lbaduana.Visible = True
+                            Cbozonafranca.Visible = False
+                            Cborestopais.Visible = False
+                            Cbootraszonas.Visible = False
+                            Cboregion.Visible = False
+                        End If
+                        If dr("Procedencia") = "EXT" And dr("Destino") = "ZFE" Then
+                            cbopuntosControl.Visible = True
+                            punto.Visible = True
+                            Cbopaisdestino.Visible = False
+                            CboAduana.Visible = False
+                            CboAvanzadas.Visible = False
+                            Cbotransporte.Visible = False
+                            txtCodplazo.Visible = False
+                            txtPlazo.Visible = False
+                            lbdestino.Visible = True
+                            lbdestino.Text = "Zona Extensión"
+                            lbavanzada.Visible = False
+                            lbtransporte.Visible = False
+                            Lbplazo.Visible = False
+                            lbdias.Visible = False
+                            lbaduana.Visible = False
+                            Cbootraszonas.Visible = True
+                            Cborestopais.Visible = False
+                            Cboregion.Visible = False
+                        End If
+                        If dr("Procedencia") = "EXT" And dr("Destino") = "RDP" Then
+                            cbopuntosControl.Visible = True
+                            punto.Visible = True
+                            Cbopaisdestino.Visible = False
+                            CboAduana.Visible = False
+                            CboAvanzadas.Visible = False
+                            Cbotransporte.Visible = False
+                            txtCodplazo.Visible = False
+                            txtPlazo.Visible = False
+                            lbdestino.Visible = True
+                            lbdestino.Text = "Región Destino"
+                            lbavanzada.Visible = False
+                            lbtransporte.Visible = False
+                            Lbplazo.Visible = False
+                            lbdias.Visible = False
+                            lbaduana.Visible = False
+                            Cbozonafranca.Visible = False
+                            Cborestopais.Visible = False
+                            Cbootraszonas.Visible = False
+                            Cboregion.Visible = True
+                        End If
+                        If dr("Procedencia") = "EXT" And dr("Destino") = "OZF" Then
+                            cbopuntosControl.Visible = True
+                            punto.Visible = True
+                            Cbopaisdestino.Visible = False
+                            CboAduana.Visible = True
+                            CboAvanzadas.Visible = True
+                            Cbotransporte.Visible = True
+                            txtCodplazo.Visible = True
+                            txtPlazo.Visible = True
+                            lbdestino.Visible = True
+                            lbdestino.Text = "Zona Franca"
+                            lbavanzada.Visible = True
+                            lbtransporte.Visible = True
+                            Lbplazo.Visible = True
+                            lbdias.Visible = True
+                            lbaduana.Visible = True
+                            Cbozonafranca.Visible = True
+                            Cborestopais.Visible = False
+                            Cbootraszonas.Visible = False
+                            Cboregion.Visible = False
+                        End If
+                        If dr("Procedencia") = "RDP" And dr("Destino") = "EXT" Then
+                            cbopuntosControl.Visible = True
+                            punto.Visible = True
+                            Cbopaisdestino.Visible = True
+                            CboAduana.Visible = False
+                            CboAvanzadas.Visible = False
+                            Cbotransporte.Visible = True
+                            txtCodplazo.Visible = False
+                            txtPlazo.Visible = False
+                            lbdestino.Visible = True
+                            lbdestino.Text = "País Destino"
+                            lbavanzada.Visible = False
+                            lbtransporte.Visible = True
+                            Lbplazo.Visible = False
+                            lbdias.Visible = False
+                            lbaduana.Visible = False
+                            Cbozonafranca.Visible = False
+                            Cborestopais.Visible = False
+                            Cbootraszonas.Visible = False
+                            Cboregion.Visible = False
+                        End If
+                        If dr("Procedencia") = "RDP" And dr("Destino") = "RDP" Then
+                            cbopuntosControl.Visible = False
+                            punto.Visible = False
+                            Cbopaisdestino.Visible = False
+                            CboAduana.Visible = False
+                            CboAvanzadas.Visible = False
+                            Cbotransporte.Visible = True
+                            txtCodplazo.Visible = False
+                            txtPlazo.Visible = False
+                            lbdestino.Visible = True
+                            lbdestino.Text = "Region Destino"
+                            lbavanzada.Visible = False
+                            lbtransporte.Visible = True
+                            Lbplazo.Visible = False
+                            lbdias.Visible = False
+                            lbaduana.Visible = False
+                            Cbozonafranca.Visible = False
+                            Cborestopais.Visible = False
+                            Cbootraszonas.Visible = False
+                            Cboregion.Visible = True
+                        End If
+                    End If
+
+                    ' For type 203 the name and address are filled here. The Select Case below has
+                    ' no case for 203, so it does not touch them.
+                    If variables.tiposal = 203 Then
+                        txtcliente.Text = dr("nombre").ToString.ToUpper
+                        txtdircli.Text = dr("direccion").ToString.ToUpper
+                        Cborecintos.Visible = True
+                    End If
+
+                    ' The recinto chosen here from "boddes" is replaced by "codubirecc" a few
+                    ' lines below. The free-zone value is set again from the same "otrazonas"
+                    ' column.
+                    If variables.tiposal = 301 Then
+                        Cborecintos.Visible = True
+                        txtdircli.Visible = False
+                        Cbopaisdestino.Visible = False
+                        CboAduana.Visible = False
+                        CboAvanzadas.Visible = False
+                        Cbotransporte.Visible = False
+                        txtCodplazo.Visible = False
+                        txtPlazo.Visible = False
+                        lbdestino.Visible = True
+                        lbdestino.Text = "Zona Franca"
+                        lbavanzada.Visible = False
+                        lbtransporte.Visible = False
+                        Lbplazo.Visible = False
+                        lbdias.Visible = False
+                        lbaduana.Visible = False
+                        Cbootraszonas.Visible = False
+                        Cbozonafranca.Visible = True
+                        Cbozonafranca.SelectedValue = dr("otrazonas")
+                        Cborestopais.Visible = False
+                        Cborecintos.SelectedValue = dr("boddes")
+                    End If
+
+                    ' These columns must not be null. Assigning DBNull to a Date or String
+                    ' property throws, and the form is then left half filled.
+                    DateFactura.Value = dr("fecha")
+                    variables.tipodoc = dr("doc")
+                    cabimp = dr("impuesto")
+                    codcli = dr("idcliente")
+                    txtrutAdq.Text = dr("rutclie")
+                    Txtdigadq.Text = dr("digv")
+                    ' This runs after the visibility blocks above. For 201 and 301 its settings
+                    ' for txtdircli and Cborecintos are the ones that stay.
+                    Select Case variables.tiposal
+                        Case 201
+                            txtcliente.Text = dr("nombre").ToString.ToUpper
+                            txtdircli.Text = dr("direccion").ToString.ToUpper
+                            txtdircli.Visible = True
+                            Cborecintos.Visible = False
+                        Case 301
+                            Cborecintos.Visible = True
+                            txtdircli.Visible = False
+                    End Select
+                    ' This overrides any recinto selected earlier in this method, including the
+                    ' "boddes" value for type 301.
+                    Cborecintos.SelectedValue = dr("codubirecc")
+                    Txtmanzana.Text = dr("codubimanc")
+                    Txtgalpon.Text = dr("codubigalc")
+                    Cboformasdepagos.SelectedValue = dr("forpag")
+                    tipdoc = dr("tipdoc")
+                    CboMoneda.SelectedValue = dr("monorigen")
+                    Cbomodedaventa.SelectedValue = dr("monven")
+                    txtdolar.Text = dr("dolar")
+                    Txtnumresol.Text = dr("resol_adu")
+                    DateResol.Value = dr("reshas")
+
+                    Txtorden.Text = dr("ordcom")
+                    Datesii.Value = dr("fecha_sii")
+
+                    Txtordbu.Text = dr("ordven")
+                    txtsrf.Text = dr("numsrf")
+                    ' Every combo gets the record's value, even when the layout above hid it.
+                    ' Hidden fields still carry the stored data.
+                    cboProcedencias.SelectedValue = dr("procedencia")
+                    CboDestino.SelectedValue = dr("destino")
+                    Cbopaisdestino.SelectedValue = dr("paides")
+                    CboAduana.SelectedValue = dr("aduana")
+                    CboAvanzadas.SelectedValue = dr("avanzada")
+                    Cbotransporte.SelectedValue = dr("viatra")
+                    Cbootraszonas.SelectedValue = dr("zonaextension")
+                    Cbozonafranca.SelectedValue = dr("otrazonas")
+                    Cborestopais.SelectedValue = dr("restopais")
+                    Cboregion.SelectedValue = dr("codregion")
+
+                    Txtpasaporte.Text = dr("pasaporte")
+                    Txtnumsii.Text = dr("resol_sii")
+                    Datesii.Value = dr("fecha_sii")
+                    Txtutm.Text = dr("valor_utm")
+                    TxttotalUtm.Text = dr("total_utm")
+
+                    ' dr must be closed before con runs another command, because a SqlConnection
+                    ' allows only one open reader unless MARS is enabled. "avanzada" is read from
+                    ' dr before the close.
+                    If dr("avanzada") > 0 Then
+                        dr.Close()
+                        Dim Comando As New SqlCommand("avanzada", con)
+                        Comando.Parameters.Add("@xcodigo", SqlDbType.Int)
+                        ' The parameter comes from the combo and not from the column. It relies on
+                        ' CboAvanzadas holding the value just assigned from "avanzada".
+                        Comando.Parameters("@xcodigo").Value = CboAvanzadas.SelectedValue()
+                        Comando.Connection = con
+                        Comando.CommandType = CommandType.StoredProcedure
+                        Dim dra As SqlDataReader
+                        dra = Comando.ExecuteReader
+                        If dra.Read() Then
+                            ' If the avanzada has no row, txtCodplazo keeps whatever text it
+                            ' already had, and that text drives the deadline lookup below.
+                            txtCodplazo.Text = dra("codsalida")
+                        End If
+                        dra.Close()
+                        ' A separate connection is opened for the exit-deadline lookup. The code
+                        ' in the codsalida table is matched against codplacum, and its "dias"
+                        ' column is shown as the deadline in days.
+                        con2 = getConnection()
+                        Sql = "Select * from codsalida where codplacum=@codplacum"
+                        Dim cmdPlazo As New SqlCommand(Sql, con2)
+                        cmdPlazo.Parameters.AddWithValue("@codplacum", txtCodplazo.Text)
+                        dr2 = cmdPlazo.ExecuteReader
+                        ' If no deadline row matches, txtPlazo keeps its earlier text.
+                        If dr2.Read Then
+                            txtPlazo.Text = dr2("dias")
+                        End If
+                        dr2.Close()
+                    End If
+
+                    ' detalle runs only when a note was found, after the header fields are filled.
+                    detalle()
+
+                Else
+                    MsgBox("No se ha Encontrado datos", MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation)
+
+                End If
+            End If
+            ' Focus moves to Txtfolio whether or not a note was found, and also when the number
+            ' was 0.
+            Txtfolio.Focus()
+        End If
+    End Sub
+
+
+End Class
+End Namespace

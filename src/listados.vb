@@ -1,0 +1,4 @@
+Namespace Renvalio
+Partial Class listados
+End Class
+End Namespace
