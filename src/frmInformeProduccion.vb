@@ -423,7 +423,7 @@ Public Class frmInformeProduccion
         dt.Load(cmd.ExecuteReader)
         DataInsumos.DataSource = dt
         Dim dt1 As New DataTable
-        dt1 = BuscaCifItem(Txtnum.Text, mitem)
+        dt1 = Buscadatos.BuscaCifItem(Txtnum.Text, mitem)
         'Total Cif  Unitario y Pesos
         For Each fila In dt1.Rows
             ' Values are per finished unit of the selected item: acif and itotal are each divided

@@ -10,7 +10,7 @@ Public Class frmModificaDolar
 
         Dim _existedolar As Decimal
         p = Datedolar.Value
-        _existedolar = mBuscarDolar(p)
+        _existedolar = BuscarDolar(p)
 
         ' Otherwise the box keeps its previous text.
         If mdolar <> 0 Then

@@ -1,0 +1,153 @@
+Imports System.Data.SqlClient
+Namespace Renvalio
+''' <summary>
+''' Funciones comunes que llaman las pantallas: sesion en SVE, limpieza de controles y busquedas
+''' de valores en la base de datos.
+''' </summary>
+Module funciones
+
+    ''' <summary>
+    ''' Inicia sesion en SVE y deja el token en mtoken. Un agente de aduana firma con su rut.
+    ''' </summary>
+    Public Sub obtenerToken(ByVal usuario As String, ByVal rut As Long, ByVal digito As String, ByVal clave As String, Optional ByVal rutAgente As Long = 0, Optional ByVal digitoAgente As String = "")
+        Dim cliente As New WsAutentifica.SesionClient
+        Dim datos As New WsAutentifica.login
+        Dim respuesta As WsAutentifica.loginResponse = Nothing
+        Dim token As String = ""
+        datos.usuario = usuario
+        datos.clave = clave
+        datos.rutEmpresa = New WsAutentifica.RutEO With {.Nro = rut, .Dv = digito}
+        If rutAgente <> 0 Then datos.rutAgencia = New WsAutentifica.RutEO With {.Nro = rutAgente, .Dv = digitoAgente}
+        Dim res As WsAutentifica.Respuesta = cliente.login(token, datos, respuesta)
+        cliente.Close()
+        mtoken = token
+        If mtoken = "" AndAlso res IsNot Nothing Then
+            MsgBox("Error de Autentificación SVE: " & res.resMensaje, MsgBoxStyle.Critical, "Renvalio-SVE")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Deja en blanco las cajas de texto del formulario y de sus contenedores.
+    ''' </summary>
+    Public Sub clearControls(ByVal contenedor As Control)
+        For Each c As Control In contenedor.Controls
+            If TypeOf c Is TextBox Then
+                c.Text = ""
+            ElseIf c.HasChildren Then
+                clearControls(c)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Pasa el foco al control siguiente, para que se dispare LostFocus del que lo tenia.
+    ''' </summary>
+    Public Sub moverEnfoque()
+        SendKeys.Send("{TAB}")
+    End Sub
+
+    ''' <summary>
+    ''' Consulta en SVE el numero de legalizacion del documento y lo deja en numeroLegal.
+    ''' </summary>
+    Public Sub BuscarNumeroLegalizacion(ByVal tipoDoc As Integer, ByVal codigoAduanero As String)
+        Dim cliente As New WSResultadoLegalizacion.ConsultasResultadosVisacionClient
+        Dim consulta As New WSResultadoLegalizacion.obtenerResultadoProcesoVisacion
+        Dim respuesta As WSResultadoLegalizacion.obtenerResultadoProcesoVisacionResponse = Nothing
+        numeroLegal = Nothing
+        obtenerToken(musuario, rutusuario, digusuario, passsve, rutAgente, digAgente)
+        consulta.fechaIngresoDesde = #1/1/1900#
+        consulta.fechaIngresoHasta = #1/1/1900#
+        consulta.numeroAtencion = New Long?() {}
+        consulta.numeroProvisorio = New Long?() {}
+        consulta.numeroComercial = New Long?() {CLng(codigoAduanero)}
+        consulta.viaIngreso = New String() {CStr(tipoDoc)}
+        cliente.obtenerResultadoProcesoVisacion(mtoken, consulta, respuesta)
+        cliente.Close()
+        If respuesta Is Nothing OrElse respuesta.return = "" Then Exit Sub
+        Dim ds As New DataSet
+        ds.ReadXml(New System.IO.StringReader(respuesta.return))
+        If ds.Tables.Contains("row") AndAlso ds.Tables("row").Columns.Contains("NRO_LEGALIZACION") AndAlso ds.Tables("row").Rows.Count > 0 Then
+            numeroLegal = ds.Tables("row").Rows(0)("NRO_LEGALIZACION").ToString.Trim
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Deja en mdolar_aduana el dolar aduanero del mes en curso (0 si no esta ingresado).
+    ''' </summary>
+    Public Sub buscarDolarAduanero()
+        Dim cn As SqlConnection = getConnection()
+        Dim cmd As New SqlCommand("SpDatosIndicadores", cn)
+        cmd.CommandType = CommandType.StoredProcedure
+        cmd.Parameters.AddWithValue("@mes", Month(Date.Now))
+        cmd.Parameters.AddWithValue("@anio", Year(Date.Now))
+        Dim dr As SqlDataReader = cmd.ExecuteReader
+        mdolar_aduana = 0
+        If dr.Read Then mdolar_aduana = dr("daduana")
+        dr.Close()
+        cn.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Cuenta los informes de ventas al detalle cuyo periodo se cruza con el rango dado.
+    ''' </summary>
+    Public Function VerificarFecha(ByVal desde As Date, ByVal hasta As Date) As Integer
+        Dim cn As SqlConnection = getConnection()
+        Dim cmd As New SqlCommand("Select count(*) From cab_detalle_vta where fecha_inicio <= @hasta and fecha_termino >= @desde", cn)
+        cmd.Parameters.AddWithValue("@desde", desde.Date)
+        cmd.Parameters.AddWithValue("@hasta", hasta.Date)
+        VerificarFecha = CInt(cmd.ExecuteScalar())
+        cn.Close()
+    End Function
+
+    ''' <summary>
+    ''' Ultimo numero interno usado en los informes de ventas al detalle (0 si no hay).
+    ''' </summary>
+    Public Function ObtenerNumeroVentasalDetalle() As Integer
+        Dim cn As SqlConnection = getConnection()
+        Dim cmd As New SqlCommand("Select max(numero_interno) From cab_detalle_vta", cn)
+        Dim valor As Object = cmd.ExecuteScalar()
+        cn.Close()
+        If IsDBNull(valor) Then Return 0
+        Return CInt(valor)
+    End Function
+
+    ''' <summary>
+    ''' Imagen del producto guardada en la base de datos, o Nothing si no tiene.
+    ''' </summary>
+    Public Function ObtenerBitmapdeBDD(ByVal codigo As String) As Image
+        Dim cn As SqlConnection = getConnection()
+        Dim cmd As New SqlCommand("Select imagen From productos where codigo = @codigo", cn)
+        cmd.Parameters.AddWithValue("@codigo", codigo)
+        Dim valor As Object = cmd.ExecuteScalar()
+        cn.Close()
+        If valor Is Nothing OrElse IsDBNull(valor) Then Return Nothing
+        Return New Bitmap(New System.IO.MemoryStream(CType(valor, Byte())))
+    End Function
+
+    ''' <summary>
+    ''' Tipo de la bodega: 1 recinto de zona franca, 2 modulo de venta.
+    ''' </summary>
+    Public Function FtipoBodega(ByVal bodega As Integer) As Integer
+        Dim cn As SqlConnection = getConnection()
+        Dim cmd As New SqlCommand("Select tipo From modulo where bodega = @bodega", cn)
+        cmd.Parameters.AddWithValue("@bodega", bodega)
+        Dim valor As Object = cmd.ExecuteScalar()
+        cn.Close()
+        If valor Is Nothing OrElse IsDBNull(valor) Then Return 0
+        Return CInt(valor)
+    End Function
+
+    ''' <summary>
+    ''' Codigo del descriptor cuyo nombre es la etiqueta dada (0 si no existe).
+    ''' </summary>
+    Public Function BuscarValorDescriptor(ByVal etiqueta As String) As Integer
+        Dim cn As SqlConnection = getConnection()
+        Dim cmd As New SqlCommand("Select codigo From descriptor where upper(descrip) = @descrip", cn)
+        cmd.Parameters.AddWithValue("@descrip", etiqueta.ToUpper)
+        Dim valor As Object = cmd.ExecuteScalar()
+        cn.Close()
+        If valor Is Nothing OrElse IsDBNull(valor) Then Return 0
+        Return CInt(valor)
+    End Function
+End Module
+End Namespace
