@@ -1,0 +1,16 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, starts the services they need (scripts/services.sh) and runs
+# the xunit tests under Mono and Xvfb. Prints "N passed, N failed, N skipped" at the end.
+set -uo pipefail
+cd "$(dirname "$0")/.."
+bash scripts/services.sh || exit 1
+dotnet build tests/Tests.vbproj -v q -nologo -clp:ErrorsOnly || exit 1
+runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+export MONO_IOMAP=all
+cd tests/bin/Debug
+mkdir -p "C:/XML"
+xvfb-run -a mono "$runner" Renvalio.Tests.dll -noshadow -parallel none 2>&1 | tee xunit.out
+rc=${PIPESTATUS[0]}
+sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' xunit.out | tail -1 |
+  { read -r total errors failed skipped || exit 1; echo "$((total - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"; }
+exit "$rc"
