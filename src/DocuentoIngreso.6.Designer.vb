@@ -498,7 +498,7 @@ Partial Public Class DocuentoIngreso
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AdddetalleRow(ByVal row As detalleRow)
+        Public Overloads Sub AdddetalleRow(ByVal row As detalleRow)
             Me.Rows.Add(row)
         End Sub
         
