@@ -89,4 +89,20 @@ End Class
 Public Class ProductosProveedor
     Inherits ReportClass
 End Class
+
+' The documents that ClImprimir prints; their drafts are ZetaBorrador and rptInformeProdBorrador.
+''' <summary>An entry declaration (zeta), from DocuentoIngreso.</summary>
+Public Class rptZeta
+    Inherits ReportClass
+End Class
+
+''' <summary>A production report.</summary>
+Public Class rptInformeProd
+    Inherits ReportClass
+End Class
+
+''' <summary>An exit or transfer document, from Imprimirdoc.</summary>
+Public Class rptDocSalida
+    Inherits ReportClass
+End Class
 End Namespace
