@@ -1,0 +1,5 @@
+-- Customs advance posts (avan)
+CREATE TABLE IF NOT EXISTS avanzadas (
+  codigo INT NOT NULL PRIMARY KEY,
+  descrip VARCHAR(100) NOT NULL DEFAULT ''
+);

@@ -1,0 +1,5 @@
+-- Master table kept through frmMantenedor
+CREATE TABLE IF NOT EXISTS marcas (
+  codigo INT NOT NULL PRIMARY KEY,
+  descrip VARCHAR(100) NOT NULL DEFAULT ''
+);

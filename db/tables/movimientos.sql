@@ -1,0 +1,18 @@
+-- Every change of a physical balance in saldos, written by the triggers of saldos (kardex)
+CREATE TABLE IF NOT EXISTS movimientos (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  fecha DATETIME NOT NULL,
+  tipo VARCHAR(20) NOT NULL,
+  folio INT NOT NULL DEFAULT 0,
+  item DECIMAL(10,0) NOT NULL DEFAULT 0,
+  documento VARCHAR(30) NOT NULL DEFAULT '',
+  descrip VARCHAR(200) NOT NULL DEFAULT '',
+  costo DECIMAL(18,2) NOT NULL DEFAULT 0,
+  codigo VARCHAR(16) NOT NULL,
+  zeta VARCHAR(17) NOT NULL,
+  bodega INT NOT NULL,
+  cantidad DECIMAL(18,2) NOT NULL,
+  saldo DECIMAL(18,2) NOT NULL,
+  KEY (zeta, bodega),
+  KEY (codigo, bodega)
+);
