@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE SpComunas()
+BEGIN
+  SELECT codigo, descrip FROM comunas ORDER BY descrip;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE adunas()
+BEGIN
+  SELECT codigo, descrip FROM aduanas ORDER BY codigo;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE aran()
+BEGIN
+  SELECT codigo, descrip FROM aran ORDER BY codigo;
+END //
+DELIMITER ;

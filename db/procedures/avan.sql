@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE avan()
+BEGIN
+  SELECT codigo, descrip FROM avanzadas ORDER BY descrip;
+END //
+DELIMITER ;

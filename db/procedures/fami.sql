@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE fami()
+BEGIN
+  SELECT codigo, descrip FROM familias ORDER BY descrip;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE marca()
+BEGIN
+  SELECT codigo, descrip FROM marcas ORDER BY descrip;
+END //
+DELIMITER ;

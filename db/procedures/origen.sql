@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE origen()
+BEGIN
+  SELECT sigla, Nombre FROM procedencias ORDER BY Nombre;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE paises()
+BEGIN
+  SELECT codigo, descrip FROM pais ORDER BY descrip;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE puerto()
+BEGIN
+  SELECT codigo, descrip FROM puertos ORDER BY descrip;
+END //
+DELIMITER ;

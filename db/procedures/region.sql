@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE region()
+BEGIN
+  SELECT idregion, Nombre FROM regiones ORDER BY idregion;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE tramite()
+BEGIN
+  SELECT codigo, descrip FROM tramites ORDER BY codigo;
+END //
+DELIMITER ;

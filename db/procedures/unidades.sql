@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE unidades()
+BEGIN
+  SELECT codigo, descrip, sigla FROM unidades ORDER BY descrip;
+END //
+DELIMITER ;
