@@ -1,0 +1,17 @@
+-- Accounting entries sent to the DBS ledger (Sp_ContabiliazarDBS), one line a debit or credit
+CREATE TABLE IF NOT EXISTS contabilizacion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  cTipCompCtble VARCHAR(10) NOT NULL DEFAULT '',
+  iNumDocVenta INT NOT NULL DEFAULT 0,
+  cEle1_CtaCble VARCHAR(20) NOT NULL DEFAULT '',
+  cEle2_Sucursal VARCHAR(20) NOT NULL DEFAULT '',
+  cEle3_CodMU_DBS VARCHAR(20) NOT NULL DEFAULT '',
+  cEle4_Marca VARCHAR(100) NOT NULL DEFAULT '',
+  cCargaDebCre CHAR(1) NOT NULL DEFAULT '',
+  mMonto DECIMAL(18,2) NOT NULL DEFAULT 0,
+  cCodMonedaDBS VARCHAR(10) NOT NULL DEFAULT '',
+  mValorMoneda DECIMAL(18,2) NOT NULL DEFAULT 0,
+  iFecha INT NOT NULL DEFAULT 0,
+  numdoc INT NOT NULL DEFAULT 0,
+  fecha DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
+);
