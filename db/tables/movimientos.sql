@@ -1,4 +1,6 @@
--- Every change of a physical balance in saldos, written by the triggers of saldos (kardex)
+-- Every change of a balance in saldos, written by the triggers of saldos (kardex): cantidad and
+-- saldo are the physical quantity moved and left, cantdoc and disponible the uncommitted ones.
+-- A procedure may name the document behind a change in @mov_tipo, @mov_folio, @mov_doc, @mov_descrip.
 CREATE TABLE IF NOT EXISTS movimientos (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   fecha DATETIME NOT NULL,
@@ -13,6 +15,8 @@ CREATE TABLE IF NOT EXISTS movimientos (
   bodega INT NOT NULL,
   cantidad DECIMAL(18,2) NOT NULL,
   saldo DECIMAL(18,2) NOT NULL,
+  cantdoc DECIMAL(18,2) NOT NULL DEFAULT 0,
+  disponible DECIMAL(18,2) NOT NULL DEFAULT 0,
   KEY (zeta, bodega),
   KEY (codigo, bodega)
 );
