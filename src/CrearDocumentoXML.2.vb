@@ -105,18 +105,18 @@ Partial Public Class CrearDocumentoXML
                 ' mark. If C:\xml does not exist it throws, and control goes to the Catch with no
                 ' file written. Re-running for the same number replaces the earlier file.
                 Dim tw As New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
-                Dim doc As New clDecIngresoV2.Document
-                Dim cont As New clDecIngresoV2.Content
-                Dim dec As New clDecIngresoV2.documento
-                Dim auth As New clDecIngresoV2.autorizaciones_organismos_externos
-                Dim sinp As New clDecIngresoV2.Signers
-                Dim sve As New clDecIngresoV2.sve
-                Dim sig As New clDecIngresoV2.Signer
-                Dim pi As New clDecIngresoV2.PI
-                Dim Cab As New clDecIngresoV2.cabecera
-                Dim uri As New clDecIngresoV2.URI
-                Dim TmstF As New clDecIngresoV2.TmstFirma
-                Dim xsi As New System.Xml.Serialization.XmlSerializer(GetType(clDecIngresoV2.Document))
+                Dim doc As New CIDocIngreso.Document
+                Dim cont As New CIDocIngreso.Content
+                Dim dec As New CIDocIngreso.documento
+                Dim auth As New CIDocIngreso.autorizaciones_organismos_externos
+                Dim sinp As New CIDocIngreso.Signers
+                Dim sve As New CIDocIngreso.sve
+                Dim sig As New CIDocIngreso.Signer
+                Dim pi As New CIDocIngreso.PI
+                Dim Cab As New CIDocIngreso.cabecera
+                Dim uri As New CIDocIngreso.URI
+                Dim TmstF As New CIDocIngreso.TmstFirma
+                Dim xsi As New System.Xml.Serialization.XmlSerializer(GetType(CIDocIngreso.Document))
 
                 'Mediante xmlTextWriter creamos la estructura
                 tw.WriteStartDocument(True)
@@ -234,9 +234,9 @@ Partial Public Class CrearDocumentoXML
                     ' slots. The loop fills slots 0 to Count - 1 and the last slot stays Nothing.
                     ' The same sizing is used for every array built from a row count or a Select
                     ' result in this method.
-                    Dim documentosadjuntos(ds.Tables("Adjuntos").Rows.Count) As clDecIngresoV2.documentoadjunto
+                    Dim documentosadjuntos(ds.Tables("Adjuntos").Rows.Count) As CIDocIngreso.documentoadjunto
                     For Each dradju As DataRow In ds.Tables("Adjuntos").Rows
-                        Dim Adjunto As New clDecIngresoV2.documentoadjunto
+                        Dim Adjunto As New CIDocIngreso.documentoadjunto
                         Adjunto.tipo_codigo = CStr(dradju("codigo"))
                         ' An aduana of 0 means no origin customs code is sent for this attachment.
                         If dradju("aduana") = 0 Then
@@ -286,9 +286,9 @@ Partial Public Class CrearDocumentoXML
                     ' DataSet table lookup ignores case when only one table matches, so "bultos"
                     ' finds the table filled as "Bultos". Adding a second table whose name differs
                     ' only by case would make this lookup fail.
-                    Dim bultos(ds.Tables("bultos").Rows.Count) As clDecIngresoV2.bulto
+                    Dim bultos(ds.Tables("bultos").Rows.Count) As CIDocIngreso.bulto
                     For Each dr2 As DataRow In ds.Tables("Bultos").Rows
-                        Dim bulto As New clDecIngresoV2.bulto
+                        Dim bulto As New CIDocIngreso.bulto
                         bulto.tipo_bulto_codigo = dr2("idbultos").ToString.Trim
                         bulto.cantidad_bulto = CStr(dr2("cantidad"))
                         bulto.descripcion_bulto = dr2("descrip").ToString.Trim
@@ -302,9 +302,9 @@ Partial Public Class CrearDocumentoXML
                     'Contenedores
                     If Not ds.Tables("contenedor").Rows.Count = 0 Then
                         Dim ixcont As Integer = 0
-                        Dim cont_xdec(ds.Tables("contenedor").Rows.Count) As clDecIngresoV2.contenedor
+                        Dim cont_xdec(ds.Tables("contenedor").Rows.Count) As CIDocIngreso.contenedor
                         For Each drc2 As DataRow In ds.Tables("contenedor").Rows
-                            Dim cont_dec As New clDecIngresoV2.contenedor
+                            Dim cont_dec As New CIDocIngreso.contenedor
                             cont_dec.contenedor_numero = drc2("nrocont").ToString.Trim
                             cont_dec.contenedor_tipo_codigo = CStr(drc2("idcontenedor"))
 
@@ -317,9 +317,9 @@ Partial Public Class CrearDocumentoXML
 
                     ' Seccion Detalle
                     Dim xi_item As Integer = 0
-                    Dim itemx(ds.Tables("detalle").Rows.Count) As clDecIngresoV2.item
+                    Dim itemx(ds.Tables("detalle").Rows.Count) As CIDocIngreso.item
                     For Each dr3 As DataRow In ds.Tables("detalle").Rows
-                        Dim det As New clDecIngresoV2.item
+                        Dim det As New CIDocIngreso.item
                         det.nro_item = Val(dr3("numite"))
                         det.codigo_arancelario = CStr(dr3("codara"))
                         ' The tariff-unit quantity applies only to EXT entries.
@@ -354,7 +354,7 @@ Partial Public Class CrearDocumentoXML
                         ' The filter is built by concatenating numite into "Item = ", so numite
                         ' has to be numeric for DataTable.Select to parse it. If no rows match,
                         ' Select returns an empty array and this array has a single slot.
-                        Dim autorizaciones(ds.Tables("organismos").Select("Item = " & dr3("numite")).Length) As clDecIngresoV2.autorizacion_organismos_externos
+                        Dim autorizaciones(ds.Tables("organismos").Select("Item = " & dr3("numite")).Length) As CIDocIngreso.autorizacion_organismos_externos
 
                         ' The block is skipped when an item has no external-agency rows, and then
                         ' the item's autorizaciones_organismos_externos is never assigned.
@@ -365,7 +365,7 @@ Partial Public Class CrearDocumentoXML
 
                                 Dim drrx As DataRow = iteraux(x)
 
-                                Dim auth201 As New clDecIngresoV2.autorizacion_organismos_externos
+                                Dim auth201 As New CIDocIngreso.autorizacion_organismos_externos
                                 Dim codigoxi As String = CStr(drrx("codigo"))
                                 auth201.declara_certificado = CStr(drrx("declara"))
                                 auth201.fecha = CDate(drrx("fecha"))
@@ -386,12 +386,12 @@ Partial Public Class CrearDocumentoXML
                         'Seccion Diferente de producción
                         Dim xi_desc As Integer = 0
                         cod = Val(dr3("numite"))
-                        Dim descr(ds.Tables("descriptor").Select("Item = " & dr3("numite")).Length) As clDecIngresoV2.descriptor
+                        Dim descr(ds.Tables("descriptor").Select("Item = " & dr3("numite")).Length) As CIDocIngreso.descriptor
                         Dim sqlchain As String = "item = " & Val(dr3("numite"))
                         For Each drr2 As DataRow In ds.Tables("descriptor").Select(sqlchain)
 
                             Dim drx As DataRow = drr2
-                            Dim descriptor_de_detalle_de_ingreso As New clDecIngresoV2.descriptor
+                            Dim descriptor_de_detalle_de_ingreso As New CIDocIngreso.descriptor
                             descriptor_de_detalle_de_ingreso.descriptor_codigo = Val(drx("descriptor"))
                             descriptor_de_detalle_de_ingreso.descriptor_valor = drx("descrip").ToString.Trim
                             descr(xi_desc) = descriptor_de_detalle_de_ingreso
@@ -407,18 +407,18 @@ Partial Public Class CrearDocumentoXML
                     Next
 
                     'Seccion Flimasr
-                    Dim fIrm(0) As clDecIngresoV2.Signature
-                    Dim firma As New clDecIngresoV2.Signature
-                    Dim sinf(0) As clDecIngresoV2.SignedInfo
-                    Dim si As New clDecIngresoV2.SignedInfo
-                    Dim Can As New clDecIngresoV2.CanonicalizationMethod
-                    Dim siM As New clDecIngresoV2.SignatureMethod
-                    Dim Ref As New clDecIngresoV2.Reference
-                    Dim DM As New clDecIngresoV2.DigestMethod
-                    Dim kif As New clDecIngresoV2.KeyInfo
-                    Dim Kv As New clDecIngresoV2.KeyValue
-                    Dim X509 As New clDecIngresoV2.X509Data
-                    Dim rsa As New clDecIngresoV2.RSAKeyValue
+                    Dim fIrm(0) As CIDocIngreso.Signature
+                    Dim firma As New CIDocIngreso.Signature
+                    Dim sinf(0) As CIDocIngreso.SignedInfo
+                    Dim si As New CIDocIngreso.SignedInfo
+                    Dim Can As New CIDocIngreso.CanonicalizationMethod
+                    Dim siM As New CIDocIngreso.SignatureMethod
+                    Dim Ref As New CIDocIngreso.Reference
+                    Dim DM As New CIDocIngreso.DigestMethod
+                    Dim kif As New CIDocIngreso.KeyInfo
+                    Dim Kv As New CIDocIngreso.KeyValue
+                    Dim X509 As New CIDocIngreso.X509Data
+                    Dim rsa As New CIDocIngreso.RSAKeyValue
 
                     With si
                         .CanonicalizationMethod = Can

@@ -133,7 +133,7 @@ Public Class item
     End Property
     
     ''' <summary>
-    ''' Not nullable and has no Specified flag, so the element is always written; an unset item
+    ''' Not nullable, so cantidadSpecified alone decides whether it is written; an unset item
     ''' writes 0.
     ''' </summary>
     Public Property cantidad() As Decimal
@@ -144,6 +144,9 @@ Public Class item
             Me.cantidadField = value
         End Set
     End Property
+    
+    <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+    Public Property cantidadSpecified() As Boolean
     
     ''' <summary>
     ''' Same Specified rule: both the flag and the value must be set for a number to appear.

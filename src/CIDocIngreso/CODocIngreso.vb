@@ -400,6 +400,7 @@ Public Class cabecera
     Private clausulaField As String
     Private transbordo_nacionalField As String
     Private transbordo_extranjeroField As String
+    Private ingreso_documentalField As String
     Private almacenistaField As String
     Private ubicacion_zona_primariaField As String
 
@@ -762,6 +763,15 @@ Public Class cabecera
         End Get
         Set(ByVal value As String)
             Me.transbordo_extranjeroField = value
+        End Set
+    End Property
+
+    Public Property ingreso_documental() As String
+        Get
+            Return Me.ingreso_documentalField
+        End Get
+        Set(ByVal value As String)
+            Me.ingreso_documentalField = value
         End Set
     End Property
 

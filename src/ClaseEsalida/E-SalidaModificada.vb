@@ -1112,7 +1112,7 @@ Inherits Object
     
     Private valor_cifField As Object
     
-    Private descriptoresField() As documentoItemDescriptor
+    Private descriptoresField() As ClaseEDocingreso.documentoItemDescriptor
     
     Public Property nro_item() As Byte
         Get
@@ -1324,7 +1324,7 @@ Inherits Object
     ''' out the wrapper, and Nothing entries are not written as nil.
     ''' </summary>
     <XmlArrayItemAttribute("descriptor", IsNullable:=false)>  _
-    Public Property descriptores() As documentoItemDescriptor()
+    Public Property descriptores() As ClaseEDocingreso.documentoItemDescriptor()
         Get
             Return Me.descriptoresField
         End Get
