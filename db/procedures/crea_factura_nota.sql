@@ -1,0 +1,28 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE crea_factura_nota(IN p_num INT, IN p_folio INT, IN p_estado VARCHAR(30), IN p_fecha DATETIME,
+  IN p_rutusu INT, IN p_digusu CHAR(1), IN p_ley DECIMAL(10,2), IN p_doc INT, IN p_iva DECIMAL(10,2))
+BEGIN
+  -- invoice p_folio made of sales note p_num: its header, its lines, and the totals and taxes
+  INSERT INTO factura (numdoc, numint, fecha, fechadoc, estado, doc, tipdoc, impuesto, vendedor, rutusu, digver,
+    procedencia, destino, idcliente, iso, rutadq, digveradq, pasaporte, nombre, direccion, venta, modven, monorigen, dolar,
+    codadu, codava, codpaides, codvia, codplacum, puntoControl, otrazonas, zonaextencion, codregion, restopais,
+    codubirecc, codubimanc, codubigalc, boddes, resol_sii, fecha_sii, resadu, fecha_resol, valor_utm, total_utm,
+    ordcom, ordven, numsrf, glosa, obser, ley, iva)
+  SELECT p_folio, n.numint, n.fecha, IFNULL(p_fecha, NOW()), IFNULL(p_estado, 'EN FACTURACION'), n.tipdoc,
+    IF(IFNULL(p_doc, 0) = 0, n.doc, p_doc), n.impuesto, n.vendedor, IFNULL(p_rutusu, 0), IFNULL(p_digusu, ''),
+    n.procedencia, n.destino, n.idcliente, n.iso, n.rutclie, n.digv, n.pasaporte, n.nombre, n.direccion, n.forpag,
+    n.monven, n.monorigen, n.dolar, n.aduana, n.avanzada, n.paides, n.viatra, n.placum, n.puntoControl, n.otrazonas,
+    n.zonaextension, n.codregion, n.restopais, n.codubirecc, n.codubimanc, n.codubigalc, n.boddes, n.resol_sii,
+    n.fecha_sii, n.resol_adu, n.reshas, n.valor_utm, n.total_utm, n.ordcom, n.ordven, n.numsrf, n.Glosa,
+    NULLIF(n.observacion, ''), IFNULL(p_ley, 0), IFNULL(p_iva, 0)
+  FROM nota n WHERE n.numint = p_num;
+  INSERT INTO detfactura (numdoc, numite, numint, cliitem, codigo, npart, descrip, umed, cumed, uset, cantidad, cifuni,
+    costo, vtauni, vtatot, valfob, valfle, valseg, zeta, tipdocing, anodocing, numdocing, itedocing, nrovis, fechavis, ano,
+    item, moneda, bodega, codara, mercon, vehiculo, iso, consumo, gal, manz, ubic, pais_proc, tipoproducto, numerolegal)
+  SELECT p_folio, numite, numint, cliitem, codigo, npart, descrip, umed, cumed, uset, cantidad, cifuni, costo, vtauni,
+    vtatot, valfob, valfle, valseg, zeta, tipdocing, anodocing, numdocing, itedocing, nrovis, fechavis, ano, item, moneda,
+    bodega, codara, mercon, vehiculo, iso, consumo, gal, manz, ubic, pais_proc, tipoproducto, numerolegal
+  FROM detnota WHERE numint = p_num;
+  CALL factura_totales(p_folio);
+END //
+DELIMITER ;

@@ -1,0 +1,11 @@
+DELIMITER //
+CREATE OR REPLACE PROCEDURE vista_enviados1(IN p_xfechaenv DATETIME, IN p_xhasta DATETIME, IN p_est VARCHAR(30))
+BEGIN
+  -- documents sent to approval in a date range that are in state p_est
+  SELECT e.numint, e.estado, e.numeroat, e.numeropr, e.numerovis, e.fechavis, e.tipodoc, e.doc, e.fechaenv, e.numlegal,
+    d.nombre, e.salida
+  FROM enviados e LEFT JOIN documentos d ON d.documentos = e.tipodoc
+  WHERE DATE(e.fechaenv) BETWEEN DATE(p_xfechaenv) AND DATE(p_xhasta) AND e.estado = p_est
+  ORDER BY e.fechaenv, e.numint;
+END //
+DELIMITER ;
