@@ -10,11 +10,12 @@ BEGIN
     ordcom, ordven, numsrf, glosa, obser, ley, iva)
   SELECT p_folio, n.numint, n.fecha, IFNULL(p_fecha, NOW()), IFNULL(p_estado, 'EN FACTURACION'), n.tipdoc,
     IF(IFNULL(p_doc, 0) = 0, n.doc, p_doc), n.impuesto, n.vendedor, IFNULL(p_rutusu, 0), IFNULL(p_digusu, ''),
-    n.procedencia, n.destino, n.idcliente, n.iso, n.rutclie, n.digv, n.pasaporte, n.nombre, n.direccion, n.forpag,
+    n.procedencia, n.destino, n.idcliente, n.iso, n.rutclie, n.digv, n.pasaporte, LEFT(n.nombre, 60), LEFT(n.direccion, 60),
+    n.forpag,
     n.monven, n.monorigen, n.dolar, n.aduana, n.avanzada, n.paides, n.viatra, n.placum, n.puntoControl, n.otrazonas,
     n.zonaextension, n.codregion, n.restopais, n.codubirecc, n.codubimanc, n.codubigalc, n.boddes, n.resol_sii,
-    n.fecha_sii, n.resol_adu, n.reshas, n.valor_utm, n.total_utm, n.ordcom, n.ordven, n.numsrf, n.Glosa,
-    NULLIF(n.observacion, ''), IFNULL(p_ley, 0), IFNULL(p_iva, 0)
+    n.fecha_sii, n.resol_adu, n.reshas, n.valor_utm, n.total_utm, n.ordcom, n.ordven, n.numsrf, LEFT(n.Glosa, 40),
+    NULLIF(LEFT(n.observacion, 50), ''), IFNULL(p_ley, 0), IFNULL(p_iva, 0)
   FROM nota n WHERE n.numint = p_num;
   INSERT INTO detfactura (numdoc, numite, numint, cliitem, codigo, npart, descrip, umed, cumed, uset, cantidad, cifuni,
     costo, vtauni, vtatot, valfob, valfle, valseg, zeta, tipdocing, anodocing, numdocing, itedocing, nrovis, fechavis, ano,

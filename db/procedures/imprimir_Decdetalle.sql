@@ -8,9 +8,9 @@ BEGIN
     IFNULL(NULLIF(d.medmod, 0), p.umed) AS medmod, d.uset, d.descrip, d.cifuni, d.costo, d.vtauni, d.vtatot, d.mercon,
     d.valfob, d.valfle, d.valseg, d.zeta, d.vehiculo, d.iso, d.fac, d.consumo, d.bodega, d.salida,
     IFNULL(NULLIF(d.codara, ''), p.codara) AS codara,
-    IFNULL(NULLIF(d.gal, ''), m.codubimod) AS gal, IFNULL(NULLIF(d.manz, ''), m.codubisecm) AS manz,
-    IFNULL(NULLIF(d.ubic, ''), m.codubimall) AS ubic, d.fechavis, d.nrovis, d.ano, d.item, d.moneda,
-    IF(d.boddes = 0, n.boddes, d.boddes) AS boddes, d.descripcion, IFNULL(NULLIF(d.desmar, ''), ma.descrip) AS desmar,
+    IFNULL(NULLIF(d.gal, ''), LEFT(m.codubimod, 5)) AS gal, IFNULL(NULLIF(d.manz, ''), LEFT(m.codubisecm, 2)) AS manz,
+    IFNULL(NULLIF(d.ubic, ''), LEFT(m.codubimall, 7)) AS ubic, d.fechavis, d.nrovis, d.ano, d.item, d.moneda,
+    IF(d.boddes = 0, n.boddes, d.boddes) AS boddes, d.descripcion, IFNULL(NULLIF(d.desmar, ''), IFNULL(LEFT(ma.descrip, 50), '')) AS desmar,
     IFNULL(NULLIF(d.codmod, ''), p.codmod) AS codmod
   FROM detnota d
   JOIN nota n ON n.numint = d.numint

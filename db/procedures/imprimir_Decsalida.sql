@@ -2,7 +2,7 @@ DELIMITER //
 CREATE OR REPLACE PROCEDURE imprimir_Decsalida(IN p_x_factura INT)
 BEGIN
   -- a sales note's (or other exit document's) header as it is printed and sent to SVE
-  SELECT n.*, t.descrip, mo.descrip AS desmoneda, pd.Nombre AS Ndestino, po.Nombre AS Norigen,
+  SELECT n.*, IFNULL(LEFT(t.descrip, 50), '') AS descrip, mo.descrip AS desmoneda, pd.Nombre AS Ndestino, po.Nombre AS Norigen,
     mb.descrip AS desbodega, mb.codubimall, mb.codubisecm, mb.codubimod
   FROM nota n
   LEFT JOIN tipodoc t ON t.doc = n.doc

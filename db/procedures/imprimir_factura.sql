@@ -6,10 +6,11 @@ BEGIN
     cl.pais AS clipais, f.modven AS moneda, f.totvta + f.valiva AS totvtamasi, f.total_utm AS totutm,
     DAY(f.fechadoc) AS diaven, MONTH(f.fechadoc) AS mesven, YEAR(f.fechadoc) AS anoven,
     DAY(f.fecha_resol) AS diares, MONTH(f.fecha_resol) AS mesres, YEAR(f.fecha_resol) AS anores,
-    DATE_FORMAT(f.fecha_resol, '%d/%m/%Y') AS fecha_resol1, e.rutr1, e.digr1, e.rutr2, e.digr2, e.codubirec, e.codubiman,
-    e.codubigal, e.sub, m.codubimall, m.codubisecm, m.codubimod, pd.Nombre AS Ndestino, po.Nombre AS Norigen,
-    mo.descrip AS nMoneda, r.Nombre AS Nregion, a.descrip AS Navanzada, ad.descrip AS Naduana, pa.descrip AS Npais,
-    v.descrip AS nVia, IFNULL(z.nombre, ze.nombre) AS nZona, t.descrip AS documento
+    DATE_FORMAT(f.fecha_resol, '%d/%m/%Y') AS fecha_resol1, e.rutr1, e.digr1, e.rutr2, e.digr2, e.codubirec, LEFT(e.codubiman, 2) AS codubiman,
+    LEFT(e.codubigal, 7) AS codubigal, LEFT(e.sub, 2) AS sub, m.codubimall, LEFT(m.codubisecm, 2) AS codubisecm,
+    LEFT(m.codubimod, 5) AS codubimod, pd.Nombre AS Ndestino, po.Nombre AS Norigen, IFNULL(LEFT(mo.descrip, 60), '') AS nMoneda,
+    LEFT(r.Nombre, 50) AS Nregion, LEFT(a.descrip, 50) AS Navanzada, LEFT(ad.descrip, 50) AS Naduana,
+    LEFT(pa.descrip, 50) AS Npais, LEFT(v.descrip, 50) AS nVia, LEFT(IFNULL(z.nombre, ze.nombre), 50) AS nZona, t.descrip AS documento
   FROM factura f
   LEFT JOIN clientes cl ON cl.codigo = f.idcliente
   LEFT JOIN datos_emp e ON e.rut = f.rutusu
@@ -17,7 +18,7 @@ BEGIN
   LEFT JOIN procedencias pd ON pd.sigla = f.destino
   LEFT JOIN procedencias po ON po.sigla = f.procedencia
   LEFT JOIN monedas mo ON mo.codigo = f.modven
-  LEFT JOIN regiones r ON r.idregion = NULLIF(f.codregion, '')
+  LEFT JOIN regiones r ON r.idregion = f.codregion
   LEFT JOIN avanzadas a ON a.codigo = f.codava
   LEFT JOIN aduanas ad ON ad.codigo = f.codadu
   LEFT JOIN pais pa ON pa.codigo = f.codpaides
