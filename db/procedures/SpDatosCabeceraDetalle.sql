@@ -1,8 +1,9 @@
 DELIMITER //
 CREATE OR REPLACE PROCEDURE SpDatosCabeceraDetalle(IN p_x_factura INT)
 BEGIN
-  SELECT numeroInterno, bodega, Procedencia, FechaDoc, FechaInicio, FechaTermino, CantidadBoletas, CantidadFacturas,
+  SELECT numero_interno, bodega, Procedencia, FechaDoc, fecha_inicio AS FechaInicio, fecha_termino AS FechaTermino,
+    CantidadBoletas, CantidadFacturas,
     MonedaOrigen, MonedaVenta, Glosa, InfAdicional, Estado, tipodoc, numvis, fechavis
-  FROM cabdetalleventas WHERE numeroInterno = p_x_factura;
+  FROM cab_detalle_vta WHERE numero_interno = p_x_factura;
 END //
 DELIMITER ;

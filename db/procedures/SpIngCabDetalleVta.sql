@@ -5,14 +5,14 @@ CREATE OR REPLACE PROCEDURE SpIngCabDetalleVta(IN p_numeroInterno INT, IN p_Fech
   IN p_CantidadFacturas INT, IN p_bodega INT)
 BEGIN
   -- header of a declaration of the sales modules' sales over a period
-  IF EXISTS (SELECT 1 FROM cabdetalleventas WHERE numeroInterno = p_numeroInterno) THEN
+  IF EXISTS (SELECT 1 FROM cab_detalle_vta WHERE numero_interno = p_numeroInterno) THEN
     SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'N° de declaracion de ventas ya existe';
   END IF;
-  IF EXISTS (SELECT 1 FROM cabdetalleventas WHERE DATE(FechaInicio) <= DATE(p_FechaTermino)
-      AND DATE(FechaTermino) >= DATE(p_FechaInicio) AND bodega = IFNULL(p_bodega, 0)) THEN
+  IF EXISTS (SELECT 1 FROM cab_detalle_vta WHERE DATE(fecha_inicio) <= DATE(p_FechaTermino)
+      AND DATE(fecha_termino) >= DATE(p_FechaInicio) AND bodega = IFNULL(p_bodega, 0)) THEN
     SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Existe rango de fechas ya informado';
   END IF;
-  INSERT INTO cabdetalleventas (numeroInterno, FechaDoc, FechaInicio, FechaTermino, Glosa, InfAdicional, Estado, tipodoc,
+  INSERT INTO cab_detalle_vta (numero_interno, FechaDoc, fecha_inicio, fecha_termino, Glosa, InfAdicional, Estado, tipodoc,
     MonedaOrigen, MonedaVenta, Procedencia, CantidadBoletas, CantidadFacturas, bodega)
   VALUES (p_numeroInterno, IFNULL(p_FechaDoc, NOW()), p_FechaInicio, p_FechaTermino, IFNULL(p_Glosa, ''),
     IFNULL(p_InfAdicional, ''), IFNULL(p_Estado, 'PENDIENTE'), IFNULL(p_tipodoc, 202), IFNULL(p_MonedaOrigen, 13),

@@ -39,8 +39,8 @@ BEGIN
     UPDATE informeprod SET numvis = IFNULL(v_vis, 0), fechavis = IFNULL(p_xfechacum, '1900-01-01'),
       dolar = IFNULL(p_x_dolar, dolar) WHERE idinforme = p_xnroint;
   ELSEIF v_tipo = 202 THEN
-    UPDATE cabdetalleventas SET numvis = IFNULL(v_vis, 0), fechavis = IFNULL(p_xfechacum, '1900-01-01')
-    WHERE numeroInterno = p_xnroint;
+    UPDATE cab_detalle_vta SET numvis = IFNULL(v_vis, 0), fechavis = IFNULL(p_xfechacum, '1900-01-01')
+    WHERE numero_interno = p_xnroint;
   ELSE
     UPDATE nota SET nrovis = IFNULL(v_vis, 0), fechavis = IFNULL(p_xfechacum, '1900-01-01')
     WHERE numint = p_xnroint AND tipdoc = v_tipo;

@@ -12,7 +12,7 @@ BEGIN
   ELSEIF p_tipo = 104 THEN
     UPDATE informeprod SET estado = p_estado WHERE idinforme = p_num;
   ELSEIF p_tipo = 202 THEN
-    UPDATE cabdetalleventas SET Estado = p_estado WHERE numeroInterno = p_num;
+    UPDATE cab_detalle_vta SET Estado = p_estado WHERE numero_interno = p_num;
   ELSE
     UPDATE nota SET estado = p_estado WHERE numint = p_num AND tipdoc = p_tipo;
   END IF;
