@@ -1,9 +1,9 @@
 -- Declarations of the sales modules' sales over a period (SVE type 202): header
-CREATE TABLE IF NOT EXISTS cabdetalleventas (
-  numeroInterno INT NOT NULL PRIMARY KEY,
+CREATE TABLE IF NOT EXISTS cab_detalle_vta (
+  numero_interno INT NOT NULL PRIMARY KEY,
   FechaDoc DATETIME NOT NULL,
-  FechaInicio DATETIME NOT NULL,
-  FechaTermino DATETIME NOT NULL,
+  fecha_inicio DATETIME NOT NULL,
+  fecha_termino DATETIME NOT NULL,
   Glosa VARCHAR(100) NOT NULL DEFAULT '',
   InfAdicional VARCHAR(100) NOT NULL DEFAULT '',
   Estado VARCHAR(30) NOT NULL DEFAULT 'PENDIENTE',
