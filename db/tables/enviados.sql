@@ -25,5 +25,6 @@ CREATE TABLE IF NOT EXISTS enviados (
   ncontrato VARCHAR(30) NOT NULL DEFAULT '',
   fcontrato VARCHAR(30) NOT NULL DEFAULT '',
   rutusuario INT NOT NULL DEFAULT 0,
+  mensaje VARCHAR(255) NOT NULL DEFAULT '',
   PRIMARY KEY (numint, tipodoc)
 );
