@@ -2,7 +2,7 @@ DELIMITER //
 CREATE OR REPLACE PROCEDURE libro_compra(IN p_d DATETIME, IN p_h DATETIME)
 BEGIN
   -- purchase book: every entry (zeta) visaed in a date range, valued from the balances it entered its warehouse with
-  SELECT t.descrip, z.fechavis, IFNULL(p.descrip, '') AS nompro, z.numvis AS nrovis, s.ciftotal,
+  SELECT IFNULL(t.descrip, '') AS descrip, z.fechavis, IFNULL(p.descrip, '') AS nompro, z.numvis AS nrovis, s.ciftotal,
     z.monto_operacion AS compra_tot, s.dolar, s.Ing_total, s.ciftopesos, s.compra_pesos, z.tipdoc, z.doc, z.codmon AS moneda
   FROM zeta z
   JOIN (SELECT nroint, tipdoc, bodega, SUM(ROUND(saldoini * cifuni, 2)) AS ciftotal, MAX(dolar) AS dolar,
