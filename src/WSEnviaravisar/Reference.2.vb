@@ -422,7 +422,7 @@ Namespace Renvalio.WSEnviaravisar
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function legalizarDocumento(ByVal request As Renvalio.WSEnviaravisar.legalizarDocumentoRequest) As Renvalio.WSEnviaravisar.legalizarDocumentoResponse1
+        Public Function legalizarDocumento(ByVal request As Renvalio.WSEnviaravisar.legalizarDocumentoRequest) As Renvalio.WSEnviaravisar.legalizarDocumentoResponse1 Implements Renvalio.WSEnviaravisar.ProcesarDocumento.legalizarDocumento
             Return MyBase.Channel.legalizarDocumento(request)
         End Function
         
@@ -441,7 +441,7 @@ Namespace Renvalio.WSEnviaravisar
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function obtenerDatosLegalizacion(ByVal request As Renvalio.WSEnviaravisar.obtenerDatosLegalizacionRequest) As Renvalio.WSEnviaravisar.obtenerDatosLegalizacionResponse1
+        Public Function obtenerDatosLegalizacion(ByVal request As Renvalio.WSEnviaravisar.obtenerDatosLegalizacionRequest) As Renvalio.WSEnviaravisar.obtenerDatosLegalizacionResponse1 Implements Renvalio.WSEnviaravisar.ProcesarDocumento.obtenerDatosLegalizacion
             Return MyBase.Channel.obtenerDatosLegalizacion(request)
         End Function
         
@@ -460,7 +460,7 @@ Namespace Renvalio.WSEnviaravisar
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function generarDocumentoModificado(ByVal request As Renvalio.WSEnviaravisar.generarDocumentoModificadoRequest) As Renvalio.WSEnviaravisar.generarDocumentoModificadoResponse1
+        Public Function generarDocumentoModificado(ByVal request As Renvalio.WSEnviaravisar.generarDocumentoModificadoRequest) As Renvalio.WSEnviaravisar.generarDocumentoModificadoResponse1 Implements Renvalio.WSEnviaravisar.ProcesarDocumento.generarDocumentoModificado
             Return MyBase.Channel.generarDocumentoModificado(request)
         End Function
         

@@ -179,7 +179,7 @@ Namespace Renvalio.WSLegalizarDocumentos
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Function legalizarDocumento(ByVal request As legalizarDocumentoRequest) As legalizarDocumentoResponse1
+        Function legalizarDocumento(ByVal request As legalizarDocumentoRequest) As legalizarDocumentoResponse1 Implements ProcesarDocumento.legalizarDocumento
             Return MyBase.Channel.legalizarDocumento(request)
         End Function
         
@@ -198,7 +198,7 @@ Namespace Renvalio.WSLegalizarDocumentos
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Function obtenerDatosLegalizacion(ByVal request As obtenerDatosLegalizacionRequest) As obtenerDatosLegalizacionResponse1
+        Function obtenerDatosLegalizacion(ByVal request As obtenerDatosLegalizacionRequest) As obtenerDatosLegalizacionResponse1 Implements ProcesarDocumento.obtenerDatosLegalizacion
             Return MyBase.Channel.obtenerDatosLegalizacion(request)
         End Function
         
@@ -217,7 +217,7 @@ Namespace Renvalio.WSLegalizarDocumentos
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Function generarDocumentoModificado(ByVal request As generarDocumentoModificadoRequest) As generarDocumentoModificadoResponse1
+        Function generarDocumentoModificado(ByVal request As generarDocumentoModificadoRequest) As generarDocumentoModificadoResponse1 Implements ProcesarDocumento.generarDocumentoModificado
             Return MyBase.Channel.generarDocumentoModificado(request)
         End Function
         
