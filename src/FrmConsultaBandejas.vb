@@ -253,7 +253,7 @@ Public Class frmConsultaBandejas
 
 
             If mtoken = Nothing Then
-                obtenerToken(musuario, rutusuario, digusuario, passsve, rutAgente, digAgente)
+                obtenerToken(musuario, rutusuario, digusuario, passsve, rutAgente, variables.digAgente)
             End If
 
             With PmDocControl

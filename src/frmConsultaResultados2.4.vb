@@ -333,7 +333,7 @@ Partial Public Class frmConsultaResultados2
                 ' Every request overwrites the same fixed file. If the folder does not exist,
                 ' File.Open throws and the Catch reports it.
                 Dim binaryReader As BinaryWriter = New BinaryWriter(File.Open(carpeta + "\" + "documento" + ".pdf", FileMode.Create))
-                binaryReader.Write(_solRes.emisionDocumentoResponse.@return)
+                binaryReader.Write(_solRes.emisionDocumentoResponse.[return])
                 binaryReader.Close()
                 binaryReader = Nothing
 
