@@ -84,6 +84,18 @@ Module Module1
     End Sub
 
     ''' <summary>
+    ''' Lineas del documento que salen de la bodega dada y aun no estan en un grupo de registro.
+    ''' </summary>
+    Public Function DetalleGrupo(ByVal numero As Integer, ByVal tipo As Integer, ByVal bodega As Integer) As DataTable
+        Dim cmd As SqlCommand = CrearMetodo.CrearComando()
+        cmd.CommandText = "SpDetalleGrupo"
+        cmd.Parameters.AddWithValue("@numdoc", numero)
+        cmd.Parameters.AddWithValue("@tipodoc", tipo)
+        cmd.Parameters.AddWithValue("@bodega", bodega)
+        Return CrearMetodo.EjecutarComandoSelect(cmd)
+    End Function
+
+    ''' <summary>
     ''' Escribe el archivo de envio al modulo: las lineas de la salida como saldos de bodega,
     ''' para que el modulo las cargue.
     ''' </summary>
