@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Renvalio.Tests")>
 Namespace Renvalio
 Module Module1
     ' Sentencia SQL que arman las pantallas antes de llamar a execQuery
