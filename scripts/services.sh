@@ -25,7 +25,7 @@ fi
 mkdir -p "$DATA/db"
 cat > "$CNF" <<EOF
 [client]
-user=root
+user=$(id -un)
 socket=$DATA/mariadb.sock
 [mariadbd]
 datadir=$DATA/db

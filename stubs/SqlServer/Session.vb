@@ -36,7 +36,7 @@ Namespace SqlServerStandIn
                     Dim type As Byte, status As Byte, msg = Receive(type, status)
                     If msg Is Nothing Then Exit Do
                     Dim w As New Writer
-                    If (status And &H18) <> 0 AndAlso Db IsNot Nothing Then Reset((status And &H8) <> 0)
+                    If (status And &H18) <> 0 AndAlso Db IsNot Nothing Then Reset((status And &H10) <> 0)
                     Select Case type
                         Case &H12 : Prelogin(w)
                         Case &H10 : Login(New Reader(msg), w)
@@ -47,6 +47,8 @@ Namespace SqlServerStandIn
                     Send(w.Ms.ToArray())
                 Loop
             Catch ex As IOException
+            Catch ex As Exception
+                Console.Error.WriteLine(ex)
             Finally
                 Db?.Dispose() : Net.Dispose()
             End Try
@@ -88,10 +90,10 @@ Namespace SqlServerStandIn
 
         ' Prelogin answer: version 12.0.2000, encryption not supported, no instance, no MARS.
         Private Sub Prelogin(w As Writer)
-            Dim opts = {({0}, New Byte() {12, 0, 7, &HD0, 0, 0}), ({1}, New Byte() {2}), ({2}, New Byte() {0}), ({4}, New Byte() {0})}
+            Dim opts = {(0, New Byte() {12, 0, 7, &HD0, 0, 0}), (1, New Byte() {2}), (2, New Byte() {0}), (4, New Byte() {0})}
             Dim at = opts.Length * 5 + 1
             For Each o In opts
-                w.U8(o.Item1(0)) : w.U8(at >> 8) : w.U8(at) : w.U8(0) : w.U8(o.Item2.Length) : at += o.Item2.Length
+                w.U8(o.Item1) : w.U8(at >> 8) : w.U8(at) : w.U8(0) : w.U8(o.Item2.Length) : at += o.Item2.Length
             Next
             w.U8(&HFF)
             For Each o In opts : w.Raw(o.Item2) : Next
@@ -118,10 +120,13 @@ Namespace SqlServerStandIn
             w.Done(&HFD, 0, 0, 0)
         End Sub
 
-        ' A pooled connection handed out again: drop its transaction and go back to the login database.
-        Private Sub Reset(rollback As Boolean)
-            If rollback AndAlso Tx IsNot Nothing Then Tx.Rollback() : Tx = Nothing
-            If Db.Database <> LoginDb AndAlso LoginDb <> "" Then Db.ChangeDatabase(LoginDb)
+        ' A pooled connection handed out again: its transaction (unless the client keeps it), temporary
+        ' tables and variables go, and it is back on the login database.
+        Private Sub Reset(keepTransaction As Boolean)
+            If keepTransaction AndAlso Tx IsNot Nothing Then Return
+            Db.ResetConnectionAsync().GetAwaiter().GetResult()
+            Tx = Nothing
+            If LoginDb <> "" Then Db.ChangeDatabase(LoginDb)
         End Sub
 
         Private Sub Request(type As Byte, r As Reader, w As Writer)
@@ -143,8 +148,8 @@ Namespace SqlServerStandIn
             End Try
         End Sub
 
-        ' Runs sql with the given parameters and writes every result set (DONE token done), then the
-        ' rows that the statements changed.
+        ' Runs sql with the given parameters and writes every result set, each closed by a `done`
+        ' token, then the count of rows that the statements changed.
         Private Sub Execute(sql As String, params As IEnumerable(Of RpcParam), w As Writer, done As Byte)
             Using cmd As New MySqlCommand(Translate(sql), Db, Tx)
                 For Each p In If(params, {})
@@ -188,7 +193,7 @@ Namespace SqlServerStandIn
                 Case t Is GetType(Double) : Return New TdsType(TdsType.FLTN, 8)
                 Case t Is GetType(Decimal)
                     Dim p = Math.Min(38, Math.Max(1, If(c.NumericPrecision, 38)))
-                    Return New TdsType(TdsType.DECIMALN, 17, p, Math.Min(p, If(c.NumericScale, 0)))
+                    Return New TdsType(TdsType.DECIMALN, 17, p, Math.Min(Math.Min(p, 28), If(c.NumericScale, 0)))
                 Case t Is GetType(DateTime) : Return New TdsType(If(name.ToUpperInvariant() = "DATE", TdsType.DATEN, TdsType.DATETIMN), 8)
                 Case t Is GetType(TimeSpan) : Return New TdsType(TdsType.TIMEN, 5, 0, 7)
                 Case t Is GetType(Byte()) : Return New TdsType(TdsType.VARBIN, If(size > 0 AndAlso size <= 8000, size, TdsType.MAX))
@@ -225,12 +230,17 @@ Namespace SqlServerStandIn
         ' same name (p_ + the name without @, or the bare name); those not passed get NULL; OUT and
         ' INOUT ones travel in user variables and go back as output parameters.
         Private Sub CallProcedure(proc As String, ps As List(Of RpcParam), w As Writer)
-            proc = proc.Split("."c).Last().Trim("["c, "]"c)
+            proc = proc.Trim().Split("."c).Last().Trim("["c, "]"c)
             Dim defs As New List(Of (Name As String, Mode As String))
-            Using q As New MySqlCommand("SELECT PARAMETER_NAME, PARAMETER_MODE FROM information_schema.PARAMETERS WHERE SPECIFIC_SCHEMA = DATABASE() AND SPECIFIC_NAME = @n AND ROUTINE_TYPE = 'PROCEDURE' ORDER BY ORDINAL_POSITION", Db, Tx)
+            Using q As New MySqlCommand("SELECT p.PARAMETER_NAME, p.PARAMETER_MODE FROM information_schema.ROUTINES r LEFT JOIN information_schema.PARAMETERS p " &
+                    "ON p.SPECIFIC_SCHEMA = r.ROUTINE_SCHEMA AND p.SPECIFIC_NAME = r.SPECIFIC_NAME AND p.ORDINAL_POSITION > 0 " &
+                    "WHERE r.ROUTINE_SCHEMA = DATABASE() AND r.ROUTINE_NAME = @n AND r.ROUTINE_TYPE = 'PROCEDURE' ORDER BY p.ORDINAL_POSITION", Db, Tx)
                 q.Parameters.AddWithValue("@n", proc)
                 Using rd = q.ExecuteReader()
-                    While rd.Read() : defs.Add((rd.GetString(0), rd.GetString(1))) : End While
+                    If Not rd.HasRows Then Throw New SqlError(2812, "Could not find stored procedure '" & proc & "'.")
+                    While rd.Read()
+                        If Not rd.IsDBNull(0) Then defs.Add((rd.GetString(0), rd.GetString(1)))
+                    End While
                 End Using
             End Using
             Dim args As New List(Of String), sets As New List(Of String), outs As New List(Of (P As RpcParam, Var As String))
@@ -251,16 +261,18 @@ Namespace SqlServerStandIn
             Execute(If(sets.Count > 0, "SET " & String.Join(", ", sets) & "; ", "") & "CALL `" & proc & "`(" & String.Join(", ", args) & ")", bound, w, &HFF)
             w.U8(&H79) : w.I32(0)
             If outs.Count = 0 Then Return
-            Using q As New MySqlCommand("SELECT " & String.Join(", ", outs.Select(Function(o) o.Var)), Db, Tx)
+            Dim o As New Writer
+            Using q As New MySqlCommand("SELECT " & String.Join(", ", outs.Select(Function(x) x.Var)), Db, Tx)
                 Using rd = q.ExecuteReader()
                     rd.Read()
                     For i = 0 To outs.Count - 1
                         Dim p = outs(i).P, t = p.Type.Returned()
-                        w.U8(&HAC) : w.U16(p.Ordinal) : w.BVarchar(p.Name) : w.U8(1) : w.I32(0) : w.U16(1)
-                        w.TypeInfo(t) : w.Value(t, rd.GetValue(i))
+                        o.U8(&HAC) : o.U16(p.Ordinal) : o.BVarchar(p.Name) : o.U8(1) : o.I32(0) : o.U16(1)
+                        o.TypeInfo(t) : o.Value(t, rd.GetValue(i))
                     Next
                 End Using
             End Using
+            w.Raw(o.Ms.ToArray())
         End Sub
 
         Private Shared Function Matches(caller As String, param As String) As Boolean
@@ -280,7 +292,7 @@ Namespace SqlServerStandIn
                     TxId += 1
                     w.EnvChange(8, BitConverter.GetBytes(TxId), {})
                 Case 7, 8
-                    If Tx Is Nothing Then Throw New InvalidOperationException("No transaction is active.")
+                    If Tx Is Nothing Then Throw New SqlError(3902, "The request has no corresponding BEGIN TRANSACTION.")
                     If kind = 7 Then Tx.Commit() Else Tx.Rollback()
                     Tx = Nothing
                     w.EnvChange(CByte(kind + 2), {}, BitConverter.GetBytes(TxId))

@@ -42,7 +42,7 @@ Namespace SqlServerStandIn
         Public Function Returned() As TdsType
             Select Case Code
                 Case INTN, BITN, FLTN, DATETIMN, DATEN, TIMEN : Return New TdsType(Code, If(Code = DATETIMN, 8, Size), 0, Scale)
-                Case DECIMALN, NUMERICN : Return New TdsType(DECIMALN, 17, Prec, Scale)
+                Case DECIMALN, NUMERICN : Return New TdsType(DECIMALN, 17, If(Prec = 0, 38, Prec), Math.Min(CInt(Scale), 28))
                 Case MONEYN : Return New TdsType(DECIMALN, 17, 19, 4)
                 Case DATETIME2N, DTOFFSETN : Return New TdsType(DATETIMN, 8)
                 Case VARBIN, BINARY, IMAGE : Return New TdsType(VARBIN, If(Code = IMAGE, MAX, Size))
