@@ -41,7 +41,7 @@ Namespace SqlServerStandIn
         ' The type an output parameter goes back as: the caller's own, in a form that Writer writes.
         Public Function Returned() As TdsType
             Select Case Code
-                Case INTN, BITN, FLTN, DATETIMN, DATEN, TIMEN : Return New TdsType(Code, If(Code = DATETIMN, 8, Size), 0, Scale)
+                Case INTN, BITN, FLTN, DATETIMN, DATEN, TIMEN : Return New TdsType(Code, If(Code = DATETIMN, 8, Size), 0, If(Code = TIMEN, 7, Scale))
                 Case DECIMALN, NUMERICN : Return New TdsType(DECIMALN, 17, If(Prec = 0, 38, Prec), Math.Min(CInt(Scale), 28))
                 Case MONEYN : Return New TdsType(DECIMALN, 17, 19, 4)
                 Case DATETIME2N, DTOFFSETN : Return New TdsType(DATETIMN, 8)
