@@ -1,6 +1,10 @@
 Imports Renvalio
 
 Public Class Module1Tests
+    Public Sub New()
+        Conexion.Preparar()
+    End Sub
+
     <Fact>
     Public Sub ElDolarDelDiaSeGuardaYSeEncuentra()
         Dim dia As Date = #3/15/2001#

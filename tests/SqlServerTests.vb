@@ -3,11 +3,8 @@ Imports Renvalio
 
 ' Through the program's own Module1 against stubs/SqlServer and MariaDB (scripts/services.sh first).
 Public Class SqlServerTests
-    ' Mono's settings provider reads only the running program's own .config, which a test run has
-    ' not: the connection string comes from the app.config copied beside the tests.
     Public Sub New()
-        Global.My.MySettings.Default("DB_KayserConnectionString") =
-            Configuration.ConfigurationManager.ConnectionStrings("My.MySettings.DB_KayserConnectionString").ConnectionString
+        Conexion.Preparar()
     End Sub
 
     Private Shared Sub Run(cn As SqlConnection, sql As String, Optional tx As SqlTransaction = Nothing)
