@@ -52,8 +52,8 @@ Public Class frmDocumentos
             End If
             ' Close does not end this handler, so the Select below still runs.
             Me.Close()
-            ' 201 and 203 share frmSalidas; 301, 401 and 402 share frmDcSalidaModulo; 103 only
-            ' warns, other codes open nothing.
+            ' 201, 203, 301, 401 and 402 share frmDcSalidaModulo; 103 only warns, other codes
+            ' open nothing.
             Select Case tiposal
                 Case 101
                     Dim ingdoc As New frmDocumentosIngreso()
@@ -66,11 +66,11 @@ Public Class frmDocumentos
                     ingprod.ShowDialog()
                     ingprod.Dispose()
                 Case 201
-                    Dim salidas As New frmSalidas()
+                    Dim salidas As New frmDcSalidaModulo()
                     salidas.ShowDialog()
                     salidas.Dispose()
                 Case 203
-                    Dim salesp As New frmSalidas()
+                    Dim salesp As New frmDcSalidaModulo()
                     salesp.ShowDialog()
                     salesp.Dispose()
                 Case 301

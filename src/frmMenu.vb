@@ -44,7 +44,7 @@ Public Class frmMenu
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         ' mdoc is set before the form is created, as in the other document handlers.
         mdoc = 2
-        Dim nfrm As Form = New frmSalidas
+        Dim nfrm As Form = New frmDocumentos
         nfrm.ShowDialog()
         nfrm.Dispose()
     End Sub
@@ -173,7 +173,7 @@ Public Class frmMenu
     End Sub
 
     Private Sub BandejaDocumentosPendienteFirmaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim nfrm As Form = New frmPendientesfirma
+        Dim nfrm As Form = New frmDocumentosFirmar
         nfrm.ShowDialog()
         nfrm.Dispose()
     End Sub
@@ -421,7 +421,7 @@ Public Class frmMenu
     End Sub
 
     Private Sub PendientesDeFirmaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PendientesDeFirmaToolStripMenuItem.Click
-        Dim nfrm As Form = New frmPendientesfirma
+        Dim nfrm As Form = New frmDocumentosFirmar
         nfrm.ShowDialog()
         nfrm.Dispose()
 
@@ -667,7 +667,11 @@ Public Class frmMenu
     End Sub
 
     Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
-        Dim nfrm As Form = New frmClienteInterno
+        mtitulos = "Ingreso de Parametros Clientes Internos"
+        mtabla = "clientes_internos"
+        procedimiento = "SpClientesInternos"
+        Dim nfrm As Form = New frmMantenedor
+        nfrm.Text = mtitulos
         nfrm.ShowDialog()
         nfrm.Dispose()
     End Sub
@@ -686,7 +690,7 @@ Public Class frmMenu
     End Sub
 
     Private Sub CargaInvenatrioInicialToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CargaInvenatrioInicialToolStripMenuItem.Click
-        Dim nfrm As Form = New frmCargaInventario
+        Dim nfrm As Form = New frmcarga
         nfrm.ShowDialog()
         nfrm.Dispose()
 
@@ -726,7 +730,7 @@ Public Class frmMenu
     End Sub
 
     Private Sub AgrupadosPorMarcasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AgrupadosPorMarcasToolStripMenuItem.Click
-        Dim nfrm As Form = New frmCostoMarcas
+        Dim nfrm As Form = New frmAnalisis
         nfrm.ShowDialog()
         nfrm.Dispose()
 

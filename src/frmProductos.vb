@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Imports System.Data.SqlClient
 Namespace Renvalio
-Public Class frmCargaCodigos
+Public Class frmProductos
 
     ''' <summary>
     ''' Every load fills this same DataSet. The grid and the save loop both read Tables(0).

@@ -1,6 +1,6 @@
 Namespace Renvalio
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmCargaCodigos
+Partial Class frmProductos
     Inherits System.Windows.Forms.Form
 
     'Form reemplaza a Dispose para limpiar la lista de componentes.
@@ -23,7 +23,7 @@ Partial Class frmCargaCodigos
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCargaCodigos))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmProductos))
         Me.Btocarga = New System.Windows.Forms.Button
         Me.Btoingreso = New System.Windows.Forms.Button
         Me.txtPathArchivo = New System.Windows.Forms.TextBox
@@ -69,7 +69,7 @@ Partial Class frmCargaCodigos
         Me.dgvDatos.Size = New System.Drawing.Size(1010, 419)
         Me.dgvDatos.TabIndex = 3
         '
-        'frmCargaCodigos
+        'frmProductos
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -79,7 +79,7 @@ Partial Class frmCargaCodigos
         Me.Controls.Add(Me.Btoingreso)
         Me.Controls.Add(Me.Btocarga)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
-        Me.Name = "frmCargaCodigos"
+        Me.Name = "frmProductos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Carga Masiva de Códigos"
         CType(Me.dgvDatos, System.ComponentModel.ISupportInitialize).EndInit()
