@@ -16,7 +16,7 @@ Public Class frmListaPreciosClientes
 
     Private Sub btoClientes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btoClientes.Click
         Try
-            Dim FrmBusClientes As New frmBuscaproveedores
+            Dim FrmBusClientes As New frmBuscarPartnumber
             FrmBusClientes.ShowDialog()
             FrmBusClientes.Dispose()
 
@@ -50,6 +50,14 @@ Public Class frmListaPreciosClientes
         Txtporcentaje.Text = porcentajecliente
     End Sub
     
+
+    Sub buscaPorcentajePrecio(ByVal idtipo)
+        Dim cmd As New SqlCommand("SpBuscaTiposClientes", getConnection())
+        cmd.CommandType = CommandType.StoredProcedure
+        cmd.Parameters.AddWithValue("@idtipocliente", idtipo)
+        Dim loReader As SqlDataReader = cmd.ExecuteReader
+        If loReader.Read Then porcentajecliente = loReader.Item("porcentaje")
+    End Sub
 
     Sub buscarlistamarcas()
         Dim cn As SqlConnection = getConnection()

@@ -370,7 +370,7 @@ Public Class frmManClientes
     End Sub
 
     Private Sub Btobuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btobuscar.Click
-        Dim frm As New frmBuscaproveedores
+        Dim frm As New frmBuscarPartnumber
         frm.ShowDialog()
         frm.Dispose()
         ' The chosen code is read from variables.idcliente after the search dialog closes. Moving

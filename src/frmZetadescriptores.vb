@@ -10,6 +10,8 @@ Public Class frmZetadescriptores
     ''' Set by Datadescriptor_CellClick. It stays 0 until a row is clicked.
     ''' </summary>
     Dim mcoddescriptor As Integer
+    ''' <summary>The zeta whose descriptors are shown; set by the caller before the form loads.</summary>
+    Public Zetadescriptor As String
 
     Private Sub frmZetadescriptores_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         llenarDatadescriptores()
