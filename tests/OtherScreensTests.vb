@@ -54,11 +54,12 @@ Public Class OtherScreensTests
         Sql("INSERT INTO clientes (nombres, idtipoCliente) VALUES ('CLIENTE PANTALLAS', 901)")
         Using frm As New frmListaPreciosClientes
             frm.Show()
-            Clic(AddressOf frm.btoClientes.PerformClick, Sub(f)
-                                      Dim b = CType(f, frmBuscarPartnumber)
-                                      b.Txtbuscar.Text = "PANTALLAS"
-                                      DobleClic(b.Dgvproveedores, 0)
-                                  End Sub)
+            Clic(AddressOf frm.btoClientes.PerformClick,
+                 Sub(f)
+                     Dim b = CType(f, frmBuscarPartnumber)
+                     b.Txtbuscar.Text = "PANTALLAS"
+                     DobleClic(b.Dgvproveedores, 0)
+                 End Sub)
             Assert.Equal("CLIENTE PANTALLAS", frm.TxtCliente.Text)
             Assert.Equal(12.5D, variables.porcentajecliente)
             Assert.Equal("7,8", variables.MarcasAsociadas)
@@ -72,11 +73,12 @@ Public Class OtherScreensTests
         Sql("INSERT INTO saldos (zeta, bodega, codigo, prove, nrovis, fechavis, saldoini, saldofis, cifuni, costo) VALUES ('ZPANT1', 1, 'PANT-01', 9001, 55, @p0, 10, 4, 2.5, 3)", #5/2/2024#)
         Using frm As New frmConsultaProveedor
             frm.Show()
-            Clic(AddressOf frm.Btobuscar.PerformClick, Sub(f)
-                                    Dim p = CType(f, frmprov)
-                                    p.Txtbuscar.Text = "pantallas"
-                                    DobleClic(p.Dgvproveedores, 0)
-                                End Sub)
+            Clic(AddressOf frm.Btobuscar.PerformClick,
+                 Sub(f)
+                     Dim p = CType(f, frmprov)
+                     p.Txtbuscar.Text = "pantallas"
+                     DobleClic(p.Dgvproveedores, 0)
+                 End Sub)
             Dim r = CType(frm.ClConsultaSaldosProveedorBindingSource.DataSource, List(Of ClConsultaSaldosProveedor)).Single()
             Assert.Equal(9001, frm.CboProveedor.SelectedValue)
             Assert.Equal("ZPANT1", r.zeta)
@@ -91,11 +93,12 @@ Public Class OtherScreensTests
         Sql("INSERT INTO enviados (numint, tipodoc, estado) VALUES (9101, 101, 'TERMINADO'), (9102, 101, 'VISADO')")
         Using frm As New frmTraspasoinventario
             frm.Show()
-            Clic(AddressOf frm.Btobuscar.PerformClick, Sub(f)
-                                    Dim z = CType(f, frmZetasTerminados)
-                                    Assert.Equal(-1, Fila(z.Datazetas, "numint", 9102))
-                                    DobleClic(z.Datazetas, Fila(z.Datazetas, "numint", 9101))
-                                End Sub)
+            Clic(AddressOf frm.Btobuscar.PerformClick,
+                 Sub(f)
+                     Dim z = CType(f, frmZetasTerminados)
+                     Assert.Equal(-1, Fila(z.Datazetas, "numint", 9102))
+                     DobleClic(z.Datazetas, Fila(z.Datazetas, "numint", 9101))
+                 End Sub)
             Assert.Equal("9101", frm.Txtnumint.Text)
         End Using
     End Sub
