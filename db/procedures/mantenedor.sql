@@ -4,7 +4,7 @@ BEGIN
   -- adds a row to one of the master tables that frmMantenedor keeps; Familias takes the next code
   DECLARE v_tabla VARCHAR(30) DEFAULT LOWER(TRIM(p_tabla));
   DECLARE v_cod INT DEFAULT CAST(IFNULL(NULLIF(TRIM(p_xcodigo), ''), '0') AS INT);
-  IF v_tabla NOT IN ('pais', 'puertos', 'aduanas', 'tipo_bulto', 'suprafamilia', 'familias', 'marcas') THEN
+  IF v_tabla NOT IN ('pais', 'puertos', 'aduanas', 'tipo_bulto', 'suprafamilia', 'familias', 'marcas', 'clientes_internos') THEN
     SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Tabla no valida';
   END IF;
   IF v_cod = 0 AND v_tabla = 'familias' THEN
