@@ -10,7 +10,7 @@ Partial Public Class frmFacturas
     ''' every lookup list. All lookups except the company row run on the shared connection conn, one
     ''' reader at a time.
     ''' </summary>
-    Private Sub frmFacturas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmFacturas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Runs before the mdolar_aduana test below. A zero rate there shows the warning and closes
         ' the form.

@@ -9,7 +9,7 @@ Namespace Renvalio
 Partial Public Class frmFacturas
     Inherits System.Windows.Forms.Form
 
-    Private Sub Btonotas_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Btonotas_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btonotas.Click
         ' mnota is read only after the modal dialog has been closed and disposed.
         Dim f As New frm_notaspendientes
         f.ShowDialog()
@@ -342,7 +342,7 @@ Partial Public Class frmFacturas
         End If
 
     End Sub
-    Private Sub Txtfactura_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Txtfactura_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txtfactura.GotFocus
         If Txtfactura.Text = Nothing Then
             Txtfactura.Text = 0
         End If
@@ -352,7 +352,7 @@ Partial Public Class frmFacturas
         detallecont()
     End Sub
 
-    Private Sub Txtfactura_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Txtfactura_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txtfactura.KeyPress
 
         Dim Texto As String
         Dim Contador As Byte
@@ -377,6 +377,7 @@ Partial Public Class frmFacturas
 
     Public Sub detalle()
         Dim cnn As SqlConnection = getConnection()
+        dSDoc = New DataSet : mtotalcif = 0 : mtotalvta = 0
         Dim dtdetalle As New DataTable
         Dim dtdeitem As New DataTable
         Dim dr2 As DataRow
@@ -400,7 +401,7 @@ Partial Public Class frmFacturas
             End If
             Datadetalle.DataSource = dtdetalle
             ' The totals are summed from dSDoc's "detalle" table, not from the grid's dtdetalle.
-            ' Fill adds rows to whatever that table already holds.
+            ' Each call starts from an empty table and totals, so a second search doesn't add twice.
             da.Fill(dSDoc, "detalle")
             For Each dr2 In dSDoc.Tables("detalle").Rows
 
@@ -438,6 +439,161 @@ Partial Public Class frmFacturas
         cnn.Close()
     End Sub
 
+
+    ''' <summary>
+    ''' The packages of the note in Txtfactura for the document type of the note, with the name of
+    ''' each package type.
+    ''' </summary>
+    Public Sub detallebul()
+        Dim cnn As SqlConnection = getConnection()
+        Dim dtbultos As New DataTable
+        Dim cmd As New SqlCommand("Select b.id, t.descrip As nombul, b.idbultos, b.cantidad, b.peso, b.descrip, b.tipodoc, b.numint " &
+            "From notabultos b Left Join tipo_bulto t On t.codigo = b.idbultos Where b.numint = @numint And b.tipodoc = @tipodoc Order By b.id", cnn)
+        cmd.Parameters.AddWithValue("@numint", Val(Txtfactura.Text))
+        cmd.Parameters.AddWithValue("@tipodoc", tiposal)
+        dtbultos.Load(cmd.ExecuteReader())
+        Databultos.DataSource = dtbultos
+        cnn.Close()
+    End Sub
+
+    ''' <summary>The containers of the note in Txtfactura for the document type of the note.</summary>
+    Public Sub detallecont()
+        Dim cnn As SqlConnection = getConnection()
+        Dim dtcont As New DataTable
+        Dim cmd As New SqlCommand("notadetallecont", cnn)
+        cmd.CommandType = CommandType.StoredProcedure
+        cmd.Parameters.Add("@numint", SqlDbType.Int).Value = Val(Txtfactura.Text)
+        cmd.Parameters.Add("@tipodoc", SqlDbType.Int).Value = tiposal
+        dtcont.Load(cmd.ExecuteReader())
+        Datacont.DataSource = dtcont
+        cnn.Close()
+    End Sub
+
+    ''' <summary>A double click takes the package to the boxes above the grid, to be changed or deleted.</summary>
+    Private Sub Databultos_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Databultos.CellContentDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
+        Dim fila As DataGridViewRow = Databultos.Rows(e.RowIndex)
+        modbul = 1
+        modibultos = fila.Cells("id").Value
+        cbotiposBultos.SelectedValue = fila.Cells("idbultos").Value
+        Txtcantidadbul.Text = fila.Cells("canti").Value
+        Txtpeso.Text = fila.Cells("peso").Value
+        txtdesbultos.Text = fila.Cells("des").Value.ToString
+        BtoEliminaBul.Enabled = True
+    End Sub
+
+    ''' <summary>Saves the package in the boxes: a new one, or the one taken from the grid (modbul 1).</summary>
+    Private Sub BtoGrabarBul_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtoGrabarBul.Click
+        If Val(Txtfactura.Text) = 0 Then
+            MsgBox("Debe Ingresar N° Auxiliar ", MsgBoxStyle.Critical, "Bultos")
+            Exit Sub
+        End If
+        Try
+            Dim cnn As SqlConnection = getConnection()
+            Dim cmd As New SqlCommand("Insert Into notabultos (numint, tipodoc, idbultos, cantidad, peso, descrip) Values (@numint, @tipodoc, @idbultos, @cantidad, @peso, @descrip)", cnn)
+            If modbul = 1 Then
+                cmd.CommandText = "Update notabultos Set idbultos = @idbultos, cantidad = @cantidad, peso = @peso, descrip = @descrip Where id = @id"
+                cmd.Parameters.AddWithValue("@id", modibultos)
+            Else
+                cmd.Parameters.AddWithValue("@numint", Val(Txtfactura.Text))
+                cmd.Parameters.AddWithValue("@tipodoc", tiposal)
+            End If
+            cmd.Parameters.AddWithValue("@idbultos", cbotiposBultos.SelectedValue)
+            cmd.Parameters.AddWithValue("@cantidad", Val(Txtcantidadbul.Text))
+            cmd.Parameters.AddWithValue("@peso", CDec(Val(Txtpeso.Text)))
+            cmd.Parameters.AddWithValue("@descrip", txtdesbultos.Text)
+            cmd.ExecuteNonQuery()
+            cnn.Close()
+            Button5_Click(sender, e)
+            detallebul()
+        Catch ex As Exception
+            MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Error")
+        End Try
+    End Sub
+
+    Private Sub BtoEliminaBul_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtoEliminaBul.Click
+        Dim cnn As SqlConnection = getConnection()
+        Dim cmd As New SqlCommand("Delete From notabultos Where id = @id", cnn)
+        cmd.Parameters.AddWithValue("@id", modibultos)
+        cmd.ExecuteNonQuery()
+        cnn.Close()
+        Button5_Click(sender, e)
+        detallebul()
+    End Sub
+
+    ''' <summary>Clears the package boxes for a new package.</summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        modbul = 0
+        modibultos = 0
+        Txtcantidadbul.Text = "0"
+        Txtpeso.Text = "0"
+        txtdesbultos.Text = ""
+        BtoEliminaBul.Enabled = False
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        detallebul()
+    End Sub
+
+    ''' <summary>A double click takes the container to the boxes above the grid, to be changed or deleted.</summary>
+    Private Sub Datacont_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Datacont.CellContentDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
+        Dim fila As DataGridViewRow = Datacont.Rows(e.RowIndex)
+        modicon = 1
+        modicontenedor = fila.Cells("idcont").Value
+        cbotipocontenedor.SelectedValue = fila.Cells("idcontenedor").Value
+        Txtnumerocontenedor.Text = fila.Cells("nrocont").Value.ToString
+        btoeliminacont.Enabled = True
+    End Sub
+
+    ''' <summary>Saves the container in the boxes: a new one, or the one taken from the grid (modicon 1).</summary>
+    Private Sub btograbarcont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btograbarcont.Click
+        If Val(Txtfactura.Text) = 0 Then
+            MsgBox("Debe Ingresar N° Auxiliar ", MsgBoxStyle.Critical, "Contenedores")
+            Exit Sub
+        End If
+        Try
+            Dim cnn As SqlConnection = getConnection()
+            Dim cmd As New SqlCommand("Insert Into notacontenedor (numint, tipodoc, idcontenedor, nrocont) Values (@numint, @tipodoc, @idcontenedor, @nrocont)", cnn)
+            If modicon = 1 Then
+                cmd.CommandText = "Update notacontenedor Set idcontenedor = @idcontenedor, nrocont = @nrocont Where idcont = @idcont"
+                cmd.Parameters.AddWithValue("@idcont", modicontenedor)
+            Else
+                cmd.Parameters.AddWithValue("@numint", Val(Txtfactura.Text))
+                cmd.Parameters.AddWithValue("@tipodoc", tiposal)
+            End If
+            cmd.Parameters.AddWithValue("@idcontenedor", cbotipocontenedor.SelectedValue)
+            cmd.Parameters.AddWithValue("@nrocont", Txtnumerocontenedor.Text)
+            cmd.ExecuteNonQuery()
+            cnn.Close()
+            Button7_Click(sender, e)
+            detallecont()
+        Catch ex As Exception
+            MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Error")
+        End Try
+    End Sub
+
+    Private Sub btoeliminacont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btoeliminacont.Click
+        Dim cnn As SqlConnection = getConnection()
+        Dim cmd As New SqlCommand("Delete From notacontenedor Where idcont = @idcont", cnn)
+        cmd.Parameters.AddWithValue("@idcont", modicontenedor)
+        cmd.ExecuteNonQuery()
+        cnn.Close()
+        Button7_Click(sender, e)
+        detallecont()
+    End Sub
+
+    ''' <summary>Clears the container boxes for a new container.</summary>
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        modicon = 0
+        modicontenedor = 0
+        Txtnumerocontenedor.Text = ""
+        btoeliminacont.Enabled = False
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        detallecont()
+    End Sub
  
 End Class
 End Namespace

@@ -9,7 +9,7 @@ Partial Public Class frmFacturas
     ''' document type and by origin and destination, then fills the fields from the record. Focus
     ''' always ends on Txtfolio unless the field was empty.
     ''' </summary>
-    Private Sub Txtfactura_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Txtfactura_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txtfactura.LostFocus
         Dim Comando1 As SqlCommand
         Dim con As SqlConnection
         Dim dr As SqlDataReader
@@ -325,6 +325,101 @@ Partial Public Class frmFacturas
         End If
     End Sub
 
+
+    Private Sub Txtfolio_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Txtfolio.Validating
+        ' An empty folio becomes 0, which Grabar refuses.
+        If Txtfolio.Text = Nothing Then
+            Txtfolio.Text = 0
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The total in U.T.M follows the CIF total: the dollars at the document's rate, over the
+    ''' month's U.T.M. Without a U.T.M value it is left as the note gave it.
+    ''' </summary>
+    Private Sub Txttotalcif_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txttotalcif.TextChanged
+        If Val(Txtutm.Text) <> 0 And IsNumeric(Txttotalcif.Text) And IsNumeric(txtdolar.Text) Then
+            TxttotalUtm.Text = Math.Round(CDec(Txttotalcif.Text) * CDec(txtdolar.Text) / CDec(Txtutm.Text), 2)
+        End If
+    End Sub
+
+    ''' <summary>The advance point chosen gives the exit code and, through codsalida, its term in days.</summary>
+    Private Sub CboAvanzadas_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboAvanzadas.LostFocus
+        If CboAvanzadas.SelectedValue Is Nothing Then Exit Sub
+        Dim con As SqlConnection = getConnection()
+        Dim Comando As New SqlCommand("avanzada", con)
+        Comando.CommandType = CommandType.StoredProcedure
+        Comando.Parameters.Add("@xcodigo", SqlDbType.Int).Value = CboAvanzadas.SelectedValue
+        Dim dra As SqlDataReader = Comando.ExecuteReader
+        If dra.Read() Then
+            txtCodplazo.Text = dra("codsalida")
+        End If
+        dra.Close()
+        Sql = "Select * from codsalida where codplacum=@codplacum"
+        Dim cmdPlazo As New SqlCommand(Sql, con)
+        cmdPlazo.Parameters.AddWithValue("@codplacum", txtCodplazo.Text)
+        dra = cmdPlazo.ExecuteReader
+        If dra.Read Then
+            txtPlazo.Text = dra("dias")
+        End If
+        dra.Close()
+        con.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Makes the note in Txtfactura the invoice numbered Txtfolio: SpEnviaAuxiliar takes its lines
+    ''' and their stock by zeta and leaves the invoice EN FACTURACION with the law tax and VAT rates
+    ''' of the company. The invoice is then shown as buscarfactura reads it.
+    ''' </summary>
+    Private Sub Btograbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btograbar.Click
+        If Val(Txtfolio.Text) = 0 Then
+            MsgBox("Debe Ingresar N° Factura ", MsgBoxStyle.Critical, "Creación Factura")
+            Txtfolio.Focus()
+            Exit Sub
+        End If
+        Try
+            Dim con As SqlConnection = getConnection()
+            Dim cmd As New SqlCommand("SpEnviaAuxiliar", con)
+            Dim param As SqlParameter
+            cmd.CommandType = CommandType.StoredProcedure
+            param = cmd.Parameters.AddWithValue("@num", Val(Txtfactura.Text))
+            param = cmd.Parameters.AddWithValue("@xestado", "EN FACTURACION")
+            param = cmd.Parameters.AddWithValue("@xfolio", Val(Txtfolio.Text))
+            param = cmd.Parameters.AddWithValue("@xfechafac", Datefolio.Value)
+            param = cmd.Parameters.AddWithValue("@rutusu", variables.rutusuario)
+            param = cmd.Parameters.AddWithValue("@digusu", variables.digusuario & "")
+            param = cmd.Parameters.AddWithValue("@xley", imley18211)
+            param = cmd.Parameters.AddWithValue("@doc", variables.tipodoc)
+            param = cmd.Parameters.AddWithValue("@iva", imiva)
+            param = cmd.Parameters.AddWithValue("@msg", "")
+            param.Direction = ParameterDirection.Output
+            param.Size = 200
+            cmd.ExecuteNonQuery()
+            con.Close()
+            MessageBox.Show(cmd.Parameters("@msg").Value.ToString, "Creación Factura", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            buscarfactura()
+        Catch ex As Exception
+            MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Error")
+        End Try
+    End Sub
+
+    ''' <summary>The search dialog leaves the chosen invoice and its note in mnumerofactura and mnumint.</summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim f As New fmrBuscarFacturas
+        f.ShowDialog()
+        f.Dispose()
+        Txtfolio.Text = mnumerofactura
+        Txtfactura.Text = mnumint
+        buscarfactura()
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        detalle()
+    End Sub
+
+    Private Sub btosalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btosalir.Click
+        Me.Close()
+    End Sub
 
 End Class
 End Namespace
