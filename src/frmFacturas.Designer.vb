@@ -109,6 +109,9 @@ Partial Class frmFacturas
         Me.cbotiposBultos = New ComboBox : Me.cbotipocontenedor = New ComboBox
         Me.DateFactura = New DateTimePicker : Me.Datecontrato = New DateTimePicker : Me.Datefolio = New DateTimePicker
         Me.DateResol = New DateTimePicker : Me.Datesii = New DateTimePicker
+        For Each d As DateTimePicker In New DateTimePicker() {DateFactura, Datecontrato, Datefolio, DateResol, Datesii}
+            d.Format = DateTimePickerFormat.Short
+        Next
         Me.Btonotas = New Button : Me.Button3 = New Button : Me.Btograbar = New Button : Me.Btoeliminar = New Button
         Me.btoimprimir = New Button : Me.BtoVisar = New Button : Me.Btofirmar = New Button : Me.btoSolfirmar = New Button
         Me.Button4 = New Button : Me.btosalir = New Button : Me.BtoGrabarBul = New Button : Me.BtoEliminaBul = New Button
@@ -156,10 +159,10 @@ Partial Class frmFacturas
         Poner(Panel4, lbtitulo, "lbtitulo", 4, 6, 170, "FACTURA")
         Poner(TabPagina1, Panel5, "Panel5", 8, 40, 300, Nothing, 44)
         Poner(Panel5, Label5, "Label5", 4, 4, 200, "Aduana en que se Presenta")
-        Poner(Panel5, Label13, "Label13", 4, 22, 200, "IQUIQUE")
+        Poner(Panel5, Label13, "Label13", 4, 20, 200, "IQUIQUE")
         Poner(TabPagina1, Panel6, "Panel6", 312, 40, 80, Nothing, 44)
         Poner(Panel6, Label6, "Label6", 4, 4, 70, "Código")
-        Poner(Panel6, Label16, "Label16", 4, 22, 70, "07")
+        Poner(Panel6, Label16, "Label16", 4, 20, 70, "07")
         Poner(TabPagina1, Panel7, "Panel7", 396, 40, 150, Nothing, 44)
         Poner(Panel7, Label7, "Label7", 4, 4, 100, "Fecha")
         Poner(Panel7, DateFactura, "DateFactura", 4, 20, 140)
@@ -193,14 +196,14 @@ Partial Class frmFacturas
         Poner(Panel12, CboMoneda, "CboMoneda", 4, 22, 150)
         Poner(Panel12, Label22, "Label22", 160, 4, 150, "Moneda Venta")
         Poner(Panel12, Cbomodedaventa, "Cbomodedaventa", 160, 22, 150)
-        Poner(Panel12, Label24, "Label24", 316, 4, 100, "Dolar Observado")
+        Poner(Panel12, Label24, "Label24", 316, 4, 84, "Dolar Observado")
         Poner(Panel12, txtdolar, "txtdolar", 316, 22, 80)
-        Poner(Panel12, Label25, "Label25", 402, 4, 100, "Orden Compra")
-        Poner(Panel12, Txtorden, "Txtorden", 402, 22, 100)
-        Poner(Panel12, Label26, "Label26", 508, 4, 100, "Orden Venta")
-        Poner(Panel12, Txtordbu, "Txtordbu", 508, 22, 100)
-        Poner(Panel12, Label27, "Label27", 614, 4, 100, "N° SRF")
-        Poner(Panel12, txtsrf, "txtsrf", 614, 22, 100)
+        Poner(Panel12, Label25, "Label25", 420, 4, 100, "Orden Compra")
+        Poner(Panel12, Txtorden, "Txtorden", 420, 22, 100)
+        Poner(Panel12, Label26, "Label26", 526, 4, 100, "Orden Venta")
+        Poner(Panel12, Txtordbu, "Txtordbu", 526, 22, 100)
+        Poner(Panel12, Label27, "Label27", 632, 4, 100, "N° SRF")
+        Poner(Panel12, txtsrf, "txtsrf", 632, 22, 100)
         Poner(TabPagina1, Panel1, "Panel1", 8, 214, 240, Nothing, 48)
         Poner(Panel1, Label2, "Label2", 4, 4, 200, "Procedencia")
         Poner(Panel1, cboProcedencias, "cboProcedencias", 4, 22, 230)
@@ -221,16 +224,16 @@ Partial Class frmFacturas
         Poner(Panel3, Cborestopais, "Cborestopais", 110, 22, 200)
         Poner(Panel3, lbaduana, "lbaduana", 320, 26, 58, "Aduana")
         Poner(Panel3, CboAduana, "CboAduana", 380, 22, 180)
-        Poner(Panel3, lbavanzada, "lbavanzada", 570, 26, 68, "Avanzada")
-        Poner(Panel3, CboAvanzadas, "CboAvanzadas", 640, 22, 180)
+        Poner(Panel3, lbavanzada, "lbavanzada", 570, 26, 86, "Avanzada")
+        Poner(Panel3, CboAvanzadas, "CboAvanzadas", 658, 22, 180)
         Poner(Panel3, lbtransporte, "lbtransporte", 4, 54, 104, "Vía Transporte")
         Poner(Panel3, Cbotransporte, "Cbotransporte", 110, 50, 200)
         Poner(Panel3, Lbplazo, "Lbplazo", 320, 54, 58, "Plazo")
         Poner(Panel3, txtCodplazo, "txtCodplazo", 380, 50, 60)
         Poner(Panel3, txtPlazo, "txtPlazo", 444, 50, 50)
         Poner(Panel3, lbdias, "lbdias", 498, 54, 40, "Días")
-        Poner(Panel3, punto, "punto", 570, 54, 68, "Punto Control")
-        Poner(Panel3, cbopuntosControl, "cbopuntosControl", 640, 50, 180)
+        Poner(Panel3, punto, "punto", 570, 54, 86, "Punto Control")
+        Poner(Panel3, cbopuntosControl, "cbopuntosControl", 658, 50, 180)
         Poner(Panel3, lbresol, "lbresol", 4, 82, 104, "N° Resolución")
         Poner(Panel3, Txtnumresol, "Txtnumresol", 110, 78, 90)
         Poner(Panel3, DateResol, "DateResol", 204, 78, 106)
@@ -355,9 +358,10 @@ Partial Class frmFacturas
         Me.ResumeLayout(False)
     End Sub
 
-    ''' <summary>Adds control c, named nombre, to padre at (x, y), ancho wide and alto high (its own height when 0).</summary>
+    ''' <summary>Adds control c, named nombre, to padre at (x, y), ancho wide and alto high (its own height when 0; a label takes its text's size).</summary>
     Private Sub Poner(ByVal padre As Control, ByVal c As Control, ByVal nombre As String, ByVal x As Integer, ByVal y As Integer, ByVal ancho As Integer, Optional ByVal texto As String = Nothing, Optional ByVal alto As Integer = 0)
         c.Name = nombre
+        c.AutoSize = TypeOf c Is Label
         If ancho > 0 Then c.SetBounds(x, y, ancho, If(alto > 0, alto, c.Height))
         If texto IsNot Nothing Then c.Text = texto
         padre.Controls.Add(c)
