@@ -334,12 +334,13 @@ Partial Public Class frmFacturas
     End Sub
 
     ''' <summary>
-    ''' The total in U.T.M follows the CIF total: the dollars at the document's rate, over the
-    ''' month's U.T.M. Without a U.T.M value it is left as the note gave it.
+    ''' detalle sets the CIF total after summing the lines: the sale total (mtotalvta) in U.T.M
+    ''' follows, in pesos at the document's dollar over the month's U.T.M. Without a U.T.M value it
+    ''' is left as the note gave it.
     ''' </summary>
     Private Sub Txttotalcif_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txttotalcif.TextChanged
-        If Val(Txtutm.Text) <> 0 And IsNumeric(Txttotalcif.Text) And IsNumeric(txtdolar.Text) Then
-            TxttotalUtm.Text = Math.Round(CDec(Txttotalcif.Text) * CDec(txtdolar.Text) / CDec(Txtutm.Text), 2)
+        If Val(Txtutm.Text) <> 0 And IsNumeric(txtdolar.Text) Then
+            TxttotalUtm.Text = Math.Round(mtotalvta * CDec(txtdolar.Text) / CDec(Txtutm.Text), 2)
         End If
     End Sub
 
