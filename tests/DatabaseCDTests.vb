@@ -345,7 +345,8 @@ Public Class DatabaseCDTests
     End Sub
 
     ' frmRegsitroSalidas: a visaed invoice's packages leave its warehouse in a group with its items; the exit registered,
-    ' the goods leave the physical balance and the group can no longer be deleted.
+    ' the goods leave the physical balance and the group can no longer be deleted; annulled then (frmComplementaria.anular)
+    ' the invoice gives them back.
     <Fact>
     Public Sub RegistroDeSalida()
         Nota(770011, 3)
@@ -377,6 +378,8 @@ Public Class DatabaseCDTests
         Assert.Contains("ya fue registrada", Msg(Cmd("SpEliGrupoRegistroSalida", "@mnum", "870011", "@tipodoc", 201)))
         Assert.Contains("no esta visado", Msg(grupo()))
         Assert.Contains("no tiene registro", Msg(Cmd("Act_ventas", "@factura", "870011", "@estado", "TERMINADO")))
+        Uno("devuelve_saldo1", "@mnum", "770011", "@factura", "870011", "@xcodi", 8, "@ma", 3, "@empresa", 76123456)
+        Igual({10D, 10D}, Tabla(Cmd("SELECT saldodoc, saldofis FROM saldos WHERE codigo = 'CD77-770011'")).Rows(0).ItemArray)
     End Sub
 
 
