@@ -622,8 +622,9 @@ Public Class DatabaseCDTests
         Assert.Contains("no existe", Msg(Cmd("SpEli_InformeProd", "@idinforme", id)))
     End Sub
 
-    ' The typed DataSet DatoCambioUbicacion of a change of location (301): its header with who signs it, its items, the
-    ' signer and the company; a note of an invoice (201) is none.
+    ' A change of location (301) sent and visaed (its exit leaving warehouse 7701), in the typed DataSet
+    ' DatoCambioUbicacion: its header with its visa and who signs it, its items, the signer and the company; a note of an
+    ' invoice (201) is none.
     <Fact>
     Public Sub CambioDeUbicacion()
         Nota(770023, 2, 301, 7)
@@ -631,13 +632,17 @@ Public Class DatabaseCDTests
         Uno("INSERT INTO firmas (nombre, rutfirma, digfirma) VALUES ('FIRMA CAMBIO', 7702, '1')")
         Dim firma = Uno("SELECT MAX(idfirma) FROM firmas WHERE rutfirma = 7702")
         Uno("UPDATE nota SET idfirma = @f, destino = 'ZFE' WHERE numint = 770023", "@f", firma)
+        Enviado(770023, 301)
+        Resultado(770023, 301, "VISADO")
+        Igual({"VISADO", 4242}, Tabla(Cmd("SELECT estado, nrovis FROM nota WHERE numint = 770023")).Rows(0).ItemArray)
+        Igual(7701, Tabla(Cmd("SpBodegasSalida", P("@numdoc", SqlDbType.Int, 770023), P("@tipodoc", SqlDbType.Int, 301))).Rows(0)("bodega"))
         Dim ds As New DatoCambioUbicacion
         Llenar(ds, "Sp_CabCambios", Cmd("Sp_CabCambios", "@numint", 770023))
         Llenar(ds, "Sp_DetCabCambios", Cmd("Sp_DetCabCambios", "@numint", 770023))
         Llenar(ds, "SpFirmas", Cmd("SpFirmas", "@xbusq", firma))
         Llenar(ds, "datos_empresa", Cmd("datos_empresa"))
         Dim cab = ds.Tables("Sp_CabCambios").Rows(0)
-        Igual({7702, "ZONA FRANCA DE EXTENSION", "7701-A-01", 301}, {cab("rutfirma"), cab("Nombre"), cab("ubidestino"), cab("tipodoc")})
+        Igual({7702, "ZONA FRANCA DE EXTENSION", "7701-A-01", 301, "4242", "ADU770023"}, {cab("rutfirma"), cab("Nombre"), cab("ubidestino"), cab("tipodoc"), cab("numerovis"), cab("doc")})
         Igual(4D, ds.Tables("Sp_DetCabCambios").Rows(0)("Ciftot"))
         Igual("FIRMA CAMBIO", ds.Tables("SpFirmas").Rows(0)("nombre"))
         Assert.Single(ds.Tables("datos_empresa").Rows)
