@@ -205,7 +205,6 @@ Public Class DatabaseCDTests
         Igual(1070002, Uno("SELECT numdoc FROM nota WHERE numint = 770002"))
         Igual(1L, Uno("SELECT count(*) FROM detfactura WHERE numdoc = 1070002"))
         Assert.Contains("no existe", cambio("1170002", "970002"))
-        Uno("DELETE FROM factura WHERE numdoc = 1070002") : Uno("DELETE FROM detfactura WHERE numdoc = 1070002")
     End Sub
 
     ' frmRebajaFactura: the unit prices (and CIF) of an invoice are left at the percentage sent; a visaed one refuses.
@@ -275,22 +274,24 @@ Public Class DatabaseCDTests
         Igual("MARCA CD", aux.Tables("detalle").Rows(0)("desmar"))
     End Sub
 
-    ' CrearDocumentoXML.create201XML_adu: an invoice's taxes at the customs dollar, its items' descriptors, packages and
-    ' containers.
+    ' CrearDocumentoXML.create201XML_adu: an invoice's taxes at the customs dollar, its items' descriptors (the zeta's
+    ' before the product's), packages and containers.
     <Fact>
     Public Sub DatosDelDocumentoDeSalida()
         Nota(770007, 2)
-        Enviar(770007, 870007)
-        Uno("INSERT INTO prod_descriptor (codigo, descriptor, descrip) VALUES ('CD77-770007', 1, 'NOMBRE CD')")
+        Uno("DELETE FROM tras_descriptor WHERE codigo = @z", "@z", Zeta(770007)) : Uno("DELETE FROM notacontenedor WHERE numint = 770007")
+        Uno("INSERT INTO prod_descriptor (codigo, descriptor, descrip) VALUES ('CD77-770007', 1, 'NOMBRE CD'), ('CD77-770007', 4, 'MARCA PRODUCTO')")
+        Uno("INSERT INTO tras_descriptor (codigo, descriptor, descrip) VALUES (@z, 4, 'MARCA ZETA')", "@z", Zeta(770007))
         Uno("INSERT INTO notabultos (numint, tipodoc, idbultos, cantidad, peso) VALUES (770007, 201, 7701, 2, 15.5)")
+        Uno("INSERT INTO notacontenedor (numint, tipodoc, idcontenedor, nrocont, sello) VALUES (770007, 201, '20', 'CDU7700071', 'S1')")
+        Enviar(770007, 870007)
         Dim imp = Tabla(Cmd("SpCalculaIMpuestos", P("@num", SqlDbType.Int, 870007), P("@mdolar", SqlDbType.Int, 800))).Rows(0)
-        Igual(0.12D, imp("impdolar"))
-        Igual(96D, imp("imppeso"))
+        Igual({0.12D, 96D}, {imp("impdolar"), imp("imppeso")})
         Dim des = Tabla(Cmd("descriptor_factura", P("@numint", SqlDbType.Int, 870007)))
-        Igual("NOMBRE CD", Filas(des, "Item", 1).Single()("descrip"))
-        Igual(2D, Uno("SELECT cantbul FROM factura WHERE numdoc = 870007") + 2D)
+        Igual({"NOMBRE CD", "MARCA ZETA"}, des.Rows.Cast(Of DataRow).Select(Function(r) r("descrip")))
+        Igual(2, Uno("SELECT cantbul FROM factura WHERE numdoc = 870007"))
         Igual(15.5D, Tabla(Cmd("Select * From notabultos Where numint = @numint and tipodoc=201 order by id", "@numint", 770007)).Rows(0)("peso"))
-        Assert.Empty(Tabla(Cmd("notadetallecont", P("@numint", SqlDbType.Int, 770007), P("@tipodoc", SqlDbType.Int, 201))).Rows)
+        Igual("CDU7700071", Tabla(Cmd("notadetallecont", P("@numint", SqlDbType.Int, 770007), P("@tipodoc", SqlDbType.Int, 201))).Rows(0)("nrocont"))
     End Sub
 
     ' Cl_EnviarVisar.Enviar_A_Firmar and frmDocumentosFirmar: an invoice waits for signature in the day's batch; the
