@@ -56,6 +56,8 @@ Public Class SqlServerTests
                 cmd.Parameters.AddWithValue("@codigo", 21)
                 Assert.Equal(21, cmd.ExecuteScalar())
                 Assert.Equal("ñandú-42-nulo", msg.Value)
+                ' A command whose text is only the procedure's name runs it, as frmInformeProduccion's SpFirmas.
+                Assert.True(IsDBNull(New SqlCommand("prueba_salida", cn).ExecuteScalar()))
             Finally
                 Run(cn, "DROP PROCEDURE prueba_salida")
             End Try

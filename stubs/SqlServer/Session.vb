@@ -134,7 +134,10 @@ Namespace SqlServerStandIn
             Try
                 r.SkipHeaders()
                 Select Case type
-                    Case 1 : Execute(Encoding.Unicode.GetString(r.B, r.Pos, r.B.Length - r.Pos), Nothing, w, &HFD)
+                    Case 1
+                        Dim batch = Encoding.Unicode.GetString(r.B, r.Pos, r.B.Length - r.Pos)
+                        ' A batch that is only a name runs that procedure, as SQL Server does.
+                        If Regex.IsMatch(batch, "^\s*[\w.\[\]]+\s*;?\s*$") Then CallProcedure(batch.Trim().TrimEnd(";"c), New List(Of RpcParam), w) Else Execute(batch, Nothing, w, &HFD)
                     Case 3 : Rpc(r, w)
                     Case &HE : Transaction(r, w)
                 End Select
