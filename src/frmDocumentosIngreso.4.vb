@@ -403,7 +403,7 @@ Partial Public Class frmDocumentosIngreso
         End If
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click, Button3.Click
         Pcarga.Visible = False
 
 

@@ -230,7 +230,7 @@ Partial Public Class frmDocumentosIngreso
 
     End Sub
 
-    Private Sub btnSaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveFile.Click
+    Private Sub btnSaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveFile.Click, Button2.Click
         ' Seleccionar el archivo de Excel mediante un OpenFileDialog
         Dim fd As New OpenFileDialog
         Try
@@ -314,7 +314,7 @@ Partial Public Class frmDocumentosIngreso
 
 #Region "Grabar carga listada en documento"
 
-    Private Sub BtoAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtoAgregar.Click
+    Private Sub BtoAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtoAgregar.Click, Button1.Click
 
         Dim cod As String
         Dim x As Integer

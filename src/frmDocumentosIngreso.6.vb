@@ -105,6 +105,21 @@ Partial Public Class frmDocumentosIngreso
 
 
 
+    ''' <summary>
+    ''' Leaving the code shows the product's unit, units per set and tariff, and its descriptors.
+    ''' </summary>
+    Private Sub TxtCodigo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtCodigo.LostFocus
+        If TxtCodigo.Text.Trim = "" Then Exit Sub
+        Dim dt As DataTable = consulta("productos1", "@xbusq", TxtCodigo.Text.Trim.ToUpper)
+        If dt.Rows.Count > 0 Then
+            txtunmedida.Text = dt.Rows(0)("desunidad").ToString.Trim
+            txtuset.Text = dt.Rows(0)("uporset")
+            marancel = dt.Rows(0)("codara").ToString.Trim
+            mdescrip = dt.Rows(0)("descrip").ToString.Trim
+        End If
+        llenardescriptor()
+    End Sub
+
     Private Sub TxtCantidaArancelaria_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
     End Sub
 
