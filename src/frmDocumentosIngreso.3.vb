@@ -22,7 +22,7 @@ Namespace Renvalio
         ''' Runs SQL with its values as @p0, @p1 ... (Nothing goes as NULL); a Select comes back as a
         ''' table. A name without spaces is a stored procedure and takes its values as name, value pairs.
         ''' </summary>
-        Function consulta(ByVal sql As String, ByVal ParamArray v() As Object) As DataTable
+        Shared Function consulta(ByVal sql As String, ByVal ParamArray v() As Object) As DataTable
             Dim cn As SqlClient.SqlConnection = getConnection()
             Dim cmd As New SqlClient.SqlCommand(sql, cn)
             Dim dt As New DataTable
@@ -55,7 +55,7 @@ Namespace Renvalio
             Return If(cbo.SelectedValue, vacio)
         End Function
 
-        Function numero(ByVal caja As TextBox) As Decimal
+        Shared Function numero(ByVal caja As TextBox) As Decimal
             Return If(IsNumeric(caja.Text), CDec(caja.Text), 0D)
         End Function
 
