@@ -123,7 +123,9 @@ Namespace Renvalio
             Next
             lpais.Visible = True
             cbopais.Visible = True
-            TextBox1.Text = 0
+            For Each c As TextBox In New TextBox() {TextBox1, txtfob, Txtflete, Txtseguro, txtcif, Txtfactura, Txtmontooperacion}
+                c.Text = 0
+            Next
         End Sub
 
         Private Sub CboDestino_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboDestino.SelectedIndexChanged, CboDestino.Validating
