@@ -97,8 +97,6 @@ Namespace Renvalio
             CboClausula.SelectedValue = "F"
             cboMoneda.SelectedValue = 13
             cboOrigen.SelectedValue = mprocedencia
-            Label1.Text = mtitulo
-            Label9.Text = mtitulo
             Dim emp As DataTable = consulta("Select * From datos_emp")
             If emp.Rows.Count > 0 Then
                 Dim r As DataRow = emp.Rows(0)
