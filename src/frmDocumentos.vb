@@ -36,19 +36,19 @@ Public Class frmDocumentos
 
     Private Sub Datadetalle_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Datadetalle.DoubleClick
         Try
-            ' Cells are read by position in the designer order: 0 codigo, 1 descrip, 3 origen, 4
-            ' destino, 5 doc, 6 venta.
+            ' Cells are read by position in the designer order: 0 codigo, 1 descrip, 2 impuesto,
+            ' 3 origen, 4 destino, 5 doc, 6 venta.
             Dim reng As Integer = Datadetalle.CurrentCellAddress.Y
             tiposal = Datadetalle(0, reng).Value
             mtitulo = Datadetalle(1, reng).Value
-            tipodoc = Datadetalle(6, reng).Value
-            impuestos = Datadetalle(3, reng).Value
-            mprocedencia = Datadetalle(4, reng).Value
-            ' Only column 5 is checked for DBNull, which becomes an empty string.
-            If IsDBNull(Datadetalle(5, reng).Value) Then
+            tipodoc = Datadetalle(5, reng).Value
+            impuestos = Datadetalle(2, reng).Value
+            mprocedencia = Datadetalle(3, reng).Value
+            ' Only column 4 is checked for DBNull, which becomes an empty string.
+            If IsDBNull(Datadetalle(4, reng).Value) Then
                 mdestino = ""
             Else
-                mdestino = Datadetalle(5, reng).Value
+                mdestino = Datadetalle(4, reng).Value
             End If
             ' Close does not end this handler, so the Select below still runs.
             Me.Close()
