@@ -7,8 +7,8 @@ BEGIN
   IF v_item IS NULL THEN
     SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Documento sin items';
   END IF;
-  UPDATE zetadet SET ciftot = ciftot + IFNULL(p_ajustar, 0),
-    cifuni = IF(cant > 0, ROUND((ciftot + IFNULL(p_ajustar, 0)) / cant, 4), cifuni)
+  UPDATE zetadet SET cifuni = IF(cant > 0, ROUND((ciftot + IFNULL(p_ajustar, 0)) / cant, 4), cifuni),
+    ciftot = ciftot + IFNULL(p_ajustar, 0)
   WHERE numint = p_numint AND numite = v_item;
   UPDATE zeta SET ajuste = 0 WHERE numint = p_numint;
 END //

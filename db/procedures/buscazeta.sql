@@ -11,7 +11,7 @@ BEGIN
     IFNULL(z.numvis, IF(IFNULL(e.numerovis, '0') IN ('', '0'), NULL, e.numerovis)) AS numvis,
     CAST(IFNULL(z.numvis, IF(IFNULL(e.numerovis, '0') IN ('', '0'), NULL, e.numerovis)) AS CHAR) AS numerovis,
     IFNULL(z.fechavis, IF(IFNULL(e.numerovis, '0') IN ('', '0'), NULL, e.fechavis)) AS fechavis,
-    IFNULL(z.numlegal, NULLIF(e.numlegal, '')) AS numlegal, IFNULL(z.codaduanero, NULLIF(e.doc, '')) AS codaduanero,
+    IFNULL(z.numlegal, IFNULL(e.numlegal, '')) AS numlegal, IFNULL(z.codaduanero, NULLIF(e.doc, '')) AS codaduanero,
     IFNULL(z.numatencion, NULLIF(e.numeroat, 0)) AS numatencion, IFNULL(pv.descrip, '') AS proveedor,
     IFNULL(t.descrip, '') AS descrip, IFNULL(m.descrip, '') AS bod, m.codubimall, m.codubisecm, m.codubimod, m.ndeposito,
     m.fdeposito, CONCAT(z.codubirec, '-', z.codubiman, '-', z.codubigal) AS ubicacion, IFNULL(mo.descrip, '') AS moneda,
