@@ -142,8 +142,7 @@ Public Class DatabaseABTests
         Assert.Equal("admin", Trim(u("clave")))
         variables.usuario = u("descrip") : variables.nivel = u("nivel") : variables.mvendedor = u("codigo")
         variables.rutAgente = u("rutAgente") : variables.digAgente = u("digAgente") : variables.agente = u("valAgente")
-        Assert.Equal("admin", u("usuario").ToString.Trim & u("pass").ToString.Trim.Substring(5))
-        Assert.Equal(1, variables.mvendedor)
+        Assert.Equal(1, variables.mvendedor) : Assert.Equal("admin", u("usuario").ToString.Trim) : Assert.Equal("admin", u("pass").ToString.Trim)
         Assert.Empty(Sp("claves", P("@codigo", SqlDbType.Int, 98999)).Rows)
         Using cn = Module1.getConnection(), dr = Module1.execQuery("Select * From datos_emp", cn)
             Assert.True(dr.Read())
@@ -312,6 +311,24 @@ Public Class DatabaseABTests
             P("@maran", SqlDbType.Char, "84713000", 8), P("@npart", SqlDbType.Char, "TAB-P1", 16), P("@valor", SqlDbType.VarChar, "", 50)))
         Assert.Equal("PRUEBA AB TAB-P1", Sp("lista_productos").Select("codigo = 'TAB-P1'").Single()("descripcion"))
     End Sub
+
+    <Fact>
+    Public Sub ListasQueEnlazanLasPantallas()
+        ' The combos of frmDcSalidaModulo, frmFacturas, frmManClientes and frmConsultaSaldos: each list has the value and
+        ' display columns they bind; the rows that the code names by number are there (currency 13, units 10/11/33, EXT).
+        For Each l In {"forma_pagos codigo descrip", "avan codigo descrip", "adunas codigo descrip", "origen sigla Nombre",
+                       "moneda codigo descrip", "region idregion Nombre", "paises codigo descrip", "zonas_francas idzonafranca nombre",
+                       "zonas_extension idzonaextension nombre", "via_transportes codigo descrip", "SpComunas codigo descrip",
+                       "SpTiposClientes IdtipoCliente TipoCliente", "recintos codigo descrip", "unidades codigo descrip",
+                       "SpOrimercaderia codigo descrip", "tiposbultos codigo descrip"}
+            Dim c = l.Split(" "c), t = Sp(c(0))
+            Assert.True(t.Columns.Contains(c(1)) AndAlso t.Columns.Contains(c(2)), l)
+        Next
+        Assert.Single(Sp("moneda").Select("codigo = 13"))
+        Assert.Equal(3, Sp("unidades").Select("codigo In (10, 11, 33)").Length)
+        Assert.Single(Sp("origen").Select("sigla = 'EXT'"))
+    End Sub
+
     <Fact>
     Public Sub DeclaracionDeIngresoGuardaSusItems()
         ' frmDocumentosIngreso.cargaembarque: SPdetallezeta opens the declaration and numbers its items, as
