@@ -186,7 +186,7 @@ Public Class frmProductos
                     Dim cmd1 As New SqlClient.SqlCommand("agrecurdes", cn, mitransaccion)
                     cmd1.CommandType = CommandType.StoredProcedure
                     cmd1.Parameters.AddWithValue("@mcod", dgvDatos.Rows(c).Cells("codigo").Value.ToString.ToUpper)
-                    cmd1.Parameters.AddWithValue("@descriptor", drw("codigo"))
+                    cmd1.Parameters.AddWithValue("@descriptor ", drw("codigo"))
                     cmd1.Parameters.AddWithValue("@maran", Trim(Str(dgvDatos.Rows(c).Cells("codara").Value)))
                     cmd1.Parameters.AddWithValue("@npart", "")
                     ' For codes without a Case, and for code 4 when no brand row is found, no

@@ -215,7 +215,7 @@ Namespace SqlServerStandIn
             r.U16()
             Dim ps As New List(Of RpcParam)
             While r.Pos < r.B.Length AndAlso r.B(r.Pos) <> &HFF AndAlso r.B(r.Pos) <> &H80
-                Dim p As New RpcParam With {.Ordinal = ps.Count, .Name = r.BVarchar(), .Output = (r.U8() And 1) <> 0}
+                Dim p As New RpcParam With {.Ordinal = ps.Count, .Name = r.BVarchar().TrimEnd(), .Output = (r.U8() And 1) <> 0}
                 p.Type = r.TypeInfo() : p.Value = r.Value(p.Type)
                 ps.Add(p)
             End While
