@@ -12,7 +12,7 @@ INSERT IGNORE INTO tipodoc (doc, codigo, descrip, impuesto, origen, destino, ven
  (10, 203, 'SALIDA ESPECIAL', 0, 'EXT', 'OZF', 0, 2),
  (7, 301, 'SALIDA A MODULO', 0, 'EXT', 'ZFE', 0, 3),
  (5, 401, 'TRASPASO DE MODULO A RECINTO', 0, 'ZFE', 'EXT', 0, 3),
- (11, 402, 'AJUSTE', 0, 'EXT', 'EXT', 0, 3);
+ (16, 402, 'AJUSTE', 0, 'EXT', 'EXT', 0, 3);
 INSERT IGNORE INTO documentos (documentos, nombre) VALUES
  (101, 'DECLARACION DE INGRESO'), (104, 'INFORME DE PRODUCCION'), (201, 'DECLARACION DE SALIDA'),
  (202, 'SALIDA POR VENTA'), (203, 'SALIDA ESPECIAL'), (301, 'SALIDA A MODULO'), (401, 'TRASPASO'), (402, 'AJUSTE');
@@ -21,5 +21,6 @@ INSERT IGNORE INTO procedencias (sigla, Nombre) VALUES
 INSERT IGNORE INTO monedas (codigo, descrip, sigla) VALUES (13, 'DOLAR USA', 'USD');
 INSERT IGNORE INTO unidades (codigo, descrip, sigla) VALUES (10, 'UNIDAD', 'U'), (11, 'DOCENA', 'DOC'), (33, 'SET', 'SET');
 INSERT IGNORE INTO pais (codigo, descrip) VALUES (997, 'CHILE');
+INSERT IGNORE INTO aduanas (codigo, descrip) VALUES (7, 'IQUIQUE');
 INSERT IGNORE INTO descriptor (codigo, descrip, tipo) VALUES
  (1, 'NOMBRE', 'M'), (2, 'MODELO', 'M'), (3, 'TIPO', 'M'), (4, 'MARCA', 'M'), (23, 'COD.PROD', 'M'), (24, 'INF.ADIC.', 'M');
