@@ -581,8 +581,8 @@ Public Class frmInformeProduccion
         rowindex = DataInsumos.CurrentCellAddress.Y
 
         'Asigna Valores a Variable
-        midinsumos = CInt(DataInsumos(1, rowindex).Value)
-        mitem_insumos = CInt(DataInsumos(3, rowindex).Value)
+        midinsumos = CInt(DataInsumos(0, rowindex).Value)
+        mitem_insumos = CInt(DataInsumos(1, rowindex).Value)
 
         ' Delete stays disabled until an input row is picked.
         Bto_Einsumos.Enabled = True
