@@ -44,10 +44,10 @@ Public Class frmBuscaClientes
                 ' Indexes are positions in the designer's column list, not field names, so adding
                 ' or reordering columns changes what gets stored.
                 codcli = Dgvproveedores.Item(0, Frow).Value
-                mrut = Dgvproveedores.Item(6, Frow).Value()
-                mdig = Dgvproveedores.Item(7, Frow).Value()
-                mnombre = Dgvproveedores.Item(1, Frow).Value()
-                mdir = Dgvproveedores.Item(4, Frow).Value()
+                mrut = Dgvproveedores.Item(1, Frow).Value()
+                mdig = Dgvproveedores.Item(2, Frow).Value()
+                mnombre = Dgvproveedores.Item(3, Frow).Value()
+                mdir = Dgvproveedores.Item(6, Frow).Value()
                 mreadq = Dgvproveedores.Item(9, Frow).Value
                 mmaadq = Dgvproveedores.Item(10, Frow).Value
                 mgaadq = Dgvproveedores.Item(11, Frow).Value

@@ -41,9 +41,9 @@ Public Class frmConsultaEnvios
         Try
 
             r = Dataenvios.CurrentCellAddress.Y
-            ' Column 1 is numeroat in the designer's column order; a null or non-numeric cell
+            ' Column 0 is numint in the designer's column order; a null or non-numeric cell
             ' throws here.
-            variables.mnumint = CInt(Dataenvios.Item(1, r).Value)
+            variables.mnumint = CInt(Dataenvios.Item(0, r).Value)
         Catch ex As Exception
             MsgBox("No existen datos para Busqueda", MsgBoxStyle.Critical, "Error")
         End Try

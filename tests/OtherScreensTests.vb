@@ -12,7 +12,7 @@ Public Class OtherScreensTests
             Configuration.ConfigurationManager.ConnectionStrings("My.MySettings.DB_KayserConnectionString").ConnectionString
     End Sub
 
-    Private Shared Sub Sql(texto As String, ParamArray valores() As Object)
+    Friend Shared Sub Sql(texto As String, ParamArray valores() As Object)
         Using cn = Module1.getConnection(), cmd As New SqlCommand(texto, cn)
             For i = 0 To valores.Length - 1 : cmd.Parameters.AddWithValue("@p" & i, valores(i)) : Next
             cmd.ExecuteNonQuery()
@@ -20,7 +20,7 @@ Public Class OtherScreensTests
     End Sub
 
     ' A user's double-click on a grid row.
-    Private Shared Sub DobleClic(g As DataGridView, fila As Integer)
+    Friend Shared Sub DobleClic(g As DataGridView, fila As Integer)
         g.CurrentCell = g.Rows(fila).Cells(0)
         Dim en = Function(n As String) GetType(DataGridView).GetMethod(n, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {If(n = "OnDoubleClick", GetType(EventArgs), GetType(DataGridViewCellEventArgs))}, Nothing)
         en("OnCellDoubleClick").Invoke(g, {New DataGridViewCellEventArgs(0, fila)})
@@ -28,7 +28,7 @@ Public Class OtherScreensTests
     End Sub
 
     ' Does accion while answering each dialog it opens with responder.
-    Private Shared Sub Clic(accion As Action, responder As Action(Of Form))
+    Friend Shared Sub Clic(accion As Action, responder As Action(Of Form))
         Dim vistos As New HashSet(Of Form), t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                For Each f In Application.OpenForms.Cast(Of Form).ToList()
@@ -43,8 +43,8 @@ Public Class OtherScreensTests
         End Try
     End Sub
 
-    Private Shared Function Fila(g As DataGridView, columna As String, valor As Object) As Integer
-        Return g.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(columna).Value.ToString).ToList().IndexOf(valor.ToString)
+    Friend Shared Function Fila(g As DataGridView, columna As String, valor As Object) As Integer
+        Return g.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(columna).Value)).ToList().IndexOf(valor.ToString)
     End Function
 
     <Fact>
