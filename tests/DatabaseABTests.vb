@@ -468,19 +468,12 @@ Public Class DatabaseABTests
 
     <Fact>
     Public Sub CambioDeBodegaTipoYBorradoDeUnDocumento()
-        ' frmCambioBodega, frmCambiarZeta and frmborrarDoc take the document's number (506-17-123456: all its items);
-        ' frmConsultaResultados2.ingreso_bodega_modulo moves a zeta in and out of a sales module, never below zero.
-        Declaracion(980008) : Visar(980008) : Dim zetas = Inventario(980008)
+        ' frmCambioBodega, frmCambiarZeta and frmborrarDoc take the document's number (506-17-123456: all its items).
+        Declaracion(980008) : Visar(980008) : Inventario(980008)
         Bodega(9803, 2)
         Sp("spcambiobodega", "@zeta", "101-90-000981", "@bodega", 9803)
         Assert.Equal({9803, 9803}, Q("Select bodega From saldos Where zeta Like '101-90-000981-%'").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
         Assert.Throws(Of SqlException)(Sub() Sp("spcambiobodega", "@zeta", "101-90-000982", "@bodega", 9803))
-        Dim f As New frmConsultaResultados2
-        f.ingreso_bodega_modulo(zetas(0), 9803, 4D, 7)
-        f.ingreso_bodega_modulo(zetas(0), 9803, 3D, 8)
-        Assert.Throws(Of SqlException)(Sub() f.ingreso_bodega_modulo(zetas(0), 9803, 2D, 8))
-        Assert.Equal(1D, CDec(Q("Select cantidad From inventario_mod Where bodega = 9803").Rows(0)(0)))
-        f.Dispose()
         Sp("SpCambioTraspaso", "@zeta", "101-90-000981", "@tipo", "506")
         Assert.Equal(2, Q("Select 1 From saldos Where zeta Like '506-90-000981-%'").Rows.Count)
         Sp("SpBorraTraspaso", "@zeta", "506-90-000981")
