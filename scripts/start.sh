@@ -7,7 +7,7 @@ cd "$(dirname "$0")/.."
 bash scripts/services.sh
 bash scripts/cert.sh
 dotnet build src/App.vbproj -v q -nologo -clp:ErrorsOnly
-mkdir -p run/C:/XML
+mkdir -p run/C:/XML/firmados
 ln -sfn C: run/c: && ln -sfn XML run/C:/xml
 cd run
 export MONO_IOMAP=all
