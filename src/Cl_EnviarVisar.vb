@@ -67,7 +67,7 @@ Public Class Cl_EnviarVisar
             Case 401 : nombre = If(firmado = 1, "DocActasDes", "DocActaDes")
             Case 402 : nombre = "DocConsumo"
         End Select
-        Dim carpeta As String = "C:\xml\" & If(firmado = 1, "firmados\", "")
+        Dim carpeta As String = "C:/xml/" & If(firmado = 1, "firmados/", "")
         If (tipo = 101 Or tipo = 201) And Not File.Exists(carpeta & nombre & Documento & ".xml") Then nombre = nombre & "_sve_"
         Return carpeta & nombre & Documento & ".xml"
     End Function

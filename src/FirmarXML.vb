@@ -176,7 +176,7 @@ Namespace Renvalio
             Else
                 ' An existing merged file is removed first, so an earlier output never survives
                 ' alongside the new one.
-                If IO.File.Exists(ArchivoUnido) Then IO.File.Delete(ArchivoUnido)
+                If IO.File.Exists(ArchivoUnido.Replace("\", "/")) Then IO.File.Delete(ArchivoUnido.Replace("\", "/"))
                 Dim objUnir As New Unir
                 objUnir.UnirXML(Doc, ArchivoUnido)
 

@@ -11,9 +11,9 @@ Public Class Unir
     Public Sub UnirXML(ByVal strFile_sve As XmlDocument, ByVal strFile As String)
         Dim strFile2 As String = strFile
         Dim strFuente As String = strFile
-        Dim objDoc As New XmlDocument
+        Dim objDoc As New XmlDocument With {.PreserveWhitespace = True}
         Try
-            If System.IO.File.Exists(strFuente) Then
+            If System.IO.File.Exists(strFuente.Replace("\", "/")) Then
                 objDoc.Load(strFuente)
             Else
                 ' With no file yet, start from an empty Documents root so the first append has a

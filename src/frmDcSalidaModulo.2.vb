@@ -177,7 +177,7 @@ Partial Public Class frmDcSalidaModulo
             frmDocumentosIngreso.consulta("Insert Into detnota (numint, numite, codigo, npart, descrip, umed, uset, cantidad, cifuni, vtauni, vtatot, zeta, tipdocing, anodocing, numdocing, itedocing, nrovis, fechavis, ano, item, bodega, boddes, codara) " &
                      "Values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15, @p16, @p17, @p18, @p19, @p20, @p21, @p22)",
                      Val(Txtfactura.Text), item, TxtCodigo.Text.Trim.ToUpper, xpart, Txtdescripcion.Text, TxtUnidad.Text, frmDocumentosIngreso.numero(Txtuniset), cant, r("cifuni"), precio, Math.Round(cant * precio, 2), r("zeta"),
-                     r("tipdoc"), r("ano").ToString, r("nrovis"), r("item"), r("nrovis"), r("fechavis"), r("ano"), r("item"), CboOrigen.SelectedValue, If(Cborecintos.SelectedValue, 0), r("codara"))
+                     r("tipdoc"), Strings.Right(r("ano").ToString, 2), r("nrovis"), r("item"), r("nrovis"), r("fechavis"), r("ano"), r("item"), CboOrigen.SelectedValue, If(Cborecintos.SelectedValue, 0), r("codara"))
             TxtCodigo.Text = ""
             txtzeta.Text = ""
             txtcant.Text = 0

@@ -32,7 +32,8 @@ Public Class DocumentosIngresoTests
         For Each sql In {"Delete From modulo Where bodega = 9101", "Insert Into modulo (bodega, descrip, codubimall, codubisecm, codubimod, tipo) Values (9101, 'BODEGA PRUEBA', 'R1', 'M2', 'G3', 1)",
                          "Delete From productos Where codigo In ('DI-A', 'DI-B')", "Insert Into productos (codigo, descrip, umed) Values ('DI-A', 'PRODUCTO A', 10), ('DI-B', 'PRODUCTO B', 10)",
                          "Delete From tipo_bulto Where codigo = 91", "Insert Into tipo_bulto (codigo, descrip) Values (91, 'CAJAS')",
-                         "Delete From contenedores Where idcontenedor = 'TC40'", "Insert Into contenedores (idcontenedor, numbre) Values ('TC40', 'CONTENEDOR 40')"}
+                         "Delete From zetadet Where numint Not In (Select numint From zeta)", "Delete From zetabultos Where numint Not In (Select numint From zeta)",
+                         "Delete From zetacont Where numint Not In (Select numint From zeta)", "Delete From contenedores Where idcontenedor = 'TC40'", "Insert Into contenedores (idcontenedor, numbre) Values ('TC40', 'CONTENEDOR 40')"}
             frmDocumentosIngreso.consulta(sql)
         Next
         variables.tiposal = 101

@@ -12,7 +12,6 @@ Imports Renvalio
 <Collection("WinForms")>
 Public Class SigningTests
     Const Firma As String = "CN=Renvalio Firma de Prueba"
-    Const Unido As String = "Unir.UnirXML and Cl_EnviarVisar.Archivo look for the joined file with File.Exists, False under Mono for a backslash path, and UnirXML re-indents the signed parts (no PreserveWhitespace)"
 
     Public Sub New()
         Conexion.Preparar()
@@ -105,8 +104,7 @@ Public Class SigningTests
     End Function
 
     <Theory>
-    <InlineData(101, Skip:=Unido), InlineData(201, Skip:=Unido & "; crea_factura_nota leaves factura.obser NULL, which create201XML_adu reads as a String")>
-    <InlineData(203), InlineData(301), InlineData(401), InlineData(402), InlineData(104)>
+    <InlineData(101), InlineData(201), InlineData(203), InlineData(301), InlineData(401), InlineData(402), InlineData(104)>
     Public Sub DocumentoSeCreaFirmaYRelee(tipo As Integer)
         Dim clases As New Dictionary(Of Integer, Type()) From {
             {101, {GetType(CIDocIngreso.Document), GetType(CIaduDocIngreso.Document)}}, {201, {GetType(CIDocSalida.Document), GetType(clsDocSalidaSva.Document)}},

@@ -15,7 +15,7 @@ BEGIN
     n.monven, n.monorigen, n.dolar, n.aduana, n.avanzada, n.paides, n.viatra, n.placum, n.puntoControl, n.otrazonas,
     n.zonaextension, n.codregion, n.restopais, n.codubirecc, n.codubimanc, n.codubigalc, n.boddes, n.resol_sii,
     n.fecha_sii, n.resol_adu, n.reshas, n.valor_utm, n.total_utm, n.ordcom, n.ordven, n.numsrf, LEFT(n.Glosa, 40),
-    NULLIF(LEFT(n.observacion, 50), ''), IFNULL(p_ley, 0), IFNULL(p_iva, 0)
+    IFNULL(LEFT(n.observacion, 50), ''), IFNULL(p_ley, 0), IFNULL(p_iva, 0)
   FROM nota n WHERE n.numint = p_num;
   INSERT INTO detfactura (numdoc, numite, numint, cliitem, codigo, npart, descrip, umed, cumed, uset, cantidad, cifuni,
     costo, vtauni, vtatot, valfob, valfle, valseg, zeta, tipdocing, anodocing, numdocing, itedocing, nrovis, fechavis, ano,
