@@ -11,7 +11,7 @@ if [ "${1:-}" = stop ]; then
   exit 0
 fi
 curl -s -o /dev/null "$url" && exit 0
-dotnet build stubs/Sve/Sve.vbproj -v q -nologo -clp:ErrorsOnly -o stubs/Sve/bin/out
+dotnet build stubs/Sve/Sve.vbproj -v q -nologo -o stubs/Sve/bin/out >run/sve-build.log || { cat run/sve-build.log >&2; exit 1; }
 nohup dotnet stubs/Sve/bin/out/Sve.dll "$url" >run/sve.log 2>&1 &
 echo $! >run/sve.pid
 for _ in $(seq 60); do
