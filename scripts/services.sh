@@ -1,6 +1,7 @@
 #!/bin/bash
 # Starts what stands in for the program's SQL Server: MariaDB as a plain process with its own data
-# folder (loaded from db/), then stubs/SqlServer on 127.0.0.1:1433. Re-runnable.
+# folder (loaded from db/), then stubs/SqlServer on 127.0.0.1:1433; then the SVE stand-in
+# (scripts/sve.sh). Re-runnable.
 #   scripts/services.sh [start]   start (or reload db/ if already running)
 #   scripts/services.sh stop      stop both
 # Settings: RENVALIO_DATA (default /tmp/renvalio-data), MARIADB_PORT (3306), SQLSERVER_PORT (1433).
@@ -19,6 +20,7 @@ if [ "${1:-start}" = stop ]; then
   alive "$DATA/sqlserver.pid" && kill "$(cat "$DATA/sqlserver.pid")"
   alive "$DATA/mariadb.pid" && mariadb-admin --defaults-file="$CNF" shutdown
   rm -f "$DATA/sqlserver.pid"
+  bash "$ROOT/scripts/sve.sh" stop
   exit 0
 fi
 
@@ -79,4 +81,5 @@ if ! alive "$DATA/sqlserver.pid"; then
 fi
 for _ in $(seq 60); do up "$SPORT" && break; sleep 0.5; done
 up "$SPORT" || { cat "$DATA/sqlserver.log"; exit 1; }
-echo "MariaDB on 127.0.0.1:$MPORT (database $DB), SQL Server stand-in on 127.0.0.1:$SPORT; logs in $DATA"
+bash "$ROOT/scripts/sve.sh" || exit 1
+echo "MariaDB on 127.0.0.1:$MPORT (database $DB), SQL Server stand-in on 127.0.0.1:$SPORT, SVE stand-in on 127.0.0.1:8089; logs in $DATA"

@@ -11,7 +11,7 @@ dotnet build tests/Tests.vbproj -v q -nologo -clp:ErrorsOnly || exit 1
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export MONO_IOMAP=all
 cd tests/bin/Debug
-mkdir -p "C:/XML/firmados" && ln -sfn XML C:/xml
+mkdir -p "C:/XML/firmados" && ln -sfn XML C:/xml && ln -sfn C: c:
 xvfb-run -a mono "$runner" Renvalio.Tests.dll -noshadow -parallel none 2>&1 | tee xunit.out
 rc=${PIPESTATUS[0]}
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' xunit.out | tail -1 |

@@ -47,27 +47,18 @@ Module funciones
     End Sub
 
     ''' <summary>
-    ''' Consulta en SVE el numero de legalizacion del documento y lo deja en numeroLegal.
+    ''' Consulta en SVE los datos de legalizacion del documento de codigo aduanero dado y deja su
+    ''' numero en numeroLegal (Nothing si SVE no lo tiene legalizado).
     ''' </summary>
     Public Sub BuscarNumeroLegalizacion(ByVal tipoDoc As Integer, ByVal codigoAduanero As String)
-        Dim cliente As New WSResultadoLegalizacion.ConsultasResultadosVisacionClient
-        Dim consulta As New WSResultadoLegalizacion.obtenerResultadoProcesoVisacion
-        Dim respuesta As WSResultadoLegalizacion.obtenerResultadoProcesoVisacionResponse = Nothing
+        Dim cliente As New WSLegalizarDocumentos.ProcesarDocumentoClient
+        Dim respuesta As WSLegalizarDocumentos.obtenerDatosLegalizacionResponse = Nothing
         numeroLegal = Nothing
         obtenerToken(musuario, rutusuario, digusuario, passsve, rutAgente, digAgente)
-        consulta.fechaIngresoDesde = #1/1/1900#
-        consulta.fechaIngresoHasta = #1/1/1900#
-        consulta.numeroAtencion = New Long?() {}
-        consulta.numeroProvisorio = New Long?() {}
-        consulta.numeroComercial = New Long?() {CLng(codigoAduanero)}
-        consulta.viaIngreso = New String() {CStr(tipoDoc)}
-        cliente.obtenerResultadoProcesoVisacion(mtoken, consulta, respuesta)
+        cliente.obtenerDatosLegalizacion(mtoken, New WSLegalizarDocumentos.obtenerDatosLegalizacion With {.codigoLegalizacion = codigoAduanero}, respuesta)
         cliente.Close()
-        If respuesta Is Nothing OrElse respuesta.return = "" Then Exit Sub
-        Dim ds As New DataSet
-        ds.ReadXml(New System.IO.StringReader(respuesta.return))
-        If ds.Tables.Contains("row") AndAlso ds.Tables("row").Columns.Contains("NRO_LEGALIZACION") AndAlso ds.Tables("row").Rows.Count > 0 Then
-            numeroLegal = ds.Tables("row").Rows(0)("NRO_LEGALIZACION").ToString.Trim
+        If respuesta IsNot Nothing AndAlso respuesta.return IsNot Nothing AndAlso respuesta.return.NumeroLegalizacion <> "" Then
+            numeroLegal = respuesta.return.NumeroLegalizacion.Trim
         End If
     End Sub
 

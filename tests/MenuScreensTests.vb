@@ -6,8 +6,7 @@ Imports Renvalio
 <Collection("WinForms")>
 Public Class MenuScreensTests
     Public Sub New()
-        Global.My.MySettings.Default("DB_KayserConnectionString") =
-            Configuration.ConfigurationManager.ConnectionStrings("My.MySettings.DB_KayserConnectionString").ConnectionString
+        Conexion.Preparar()
     End Sub
 
     Private Shared Function Control(Of T As Control)(ByVal f As Form, ByVal nombre As String) As T

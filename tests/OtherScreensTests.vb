@@ -8,8 +8,7 @@ Imports Renvalio
 <Collection("WinForms")>
 Public Class OtherScreensTests
     Public Sub New()
-        Global.My.MySettings.Default("DB_KayserConnectionString") =
-            Configuration.ConfigurationManager.ConnectionStrings("My.MySettings.DB_KayserConnectionString").ConnectionString
+        Conexion.Preparar()
     End Sub
 
     Friend Shared Sub Sql(texto As String, ParamArray valores() As Object)

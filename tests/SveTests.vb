@@ -49,6 +49,10 @@ Public Class SveTests
         Assert.Matches("^201-\d\d-\d{6}$", codigo)
         Assert.Equal(Date.Today, Date.Parse(fila("FECHA_VISACION"), New Globalization.CultureInfo("fr-FR")).Date)
         Assert.NotEmpty(CStr(fila("NRO_LEGALIZACION")))
+        ' As Form2 and frmConsultaResultados look up the legalisation number by the customs code.
+        variables.musuario = "PRUEBA"
+        funciones.BuscarNumeroLegalizacion(201, codigo)
+        Assert.Equal(CStr(fila("NRO_LEGALIZACION")), variables.numeroLegal)
 
         ' As FrmConsultaBandejas lists the controlled documents of some types.
         Dim bandeja As New WebBandejasF.obtenerDocumentosControladosResponse

@@ -94,6 +94,7 @@ Namespace Sve
         Public ReadOnly Tabla As New Dictionary(Of String, Func(Of XElement, Sesion, Resultado)) From {
             {"/svePerfilesWSN/Sesion/login", AddressOf Login},
             {"/sveProcesosWSN/ProcesarDocumento/visarDocumento", AddressOf Recibir},
+            {"/sveProcesosWSN/ProcesarDocumento/obtenerDatosLegalizacion", AddressOf Legalizacion},
             {"/sveConsultasWSN/ConsultasResultadosVisacion/obtenerResultadoProcesoVisacion", AddressOf Resultados},
             {"/sveConsultasWSN/ConsultasResultadosVisacion/obtenerCausalesRechazo", AddressOf Causales},
             {"/sveConsultasWSN/ConsultasBandejas/obtenerDocumentosControlados", Function(c, s) Consulta(c, Hallar(c).Select(Function(d) d.Fila))},
@@ -171,6 +172,16 @@ Namespace Sve
             f.SetElementValue("CODIGO", clave & "-" & Visaciones(clave).ToString("000000"))
             f.SetElementValue("NRO_LEGALIZACION", legalizaciones)
         End Sub
+
+        ''' <summary>The legalisation of a kept document by its customs code: its number and date once visaed.</summary>
+        Private Function Legalizacion(c As XElement, s As Sesion) As Resultado
+            Dim codigo = Hijo(c, "codigoLegalizacion")
+            Dim d = Documentos.FirstOrDefault(Function(x) x.Col("CODIGO") = codigo AndAlso codigo <> "")
+            If d Is Nothing Then Return Falla("Documento " & codigo & " no existe")
+            Return Exito({<prd:NumeroLegalizacion><%= d.Col("NRO_LEGALIZACION") %></prd:NumeroLegalizacion>,
+                          <prd:FechaLegalizacion><%= d.Col("FECHA_VISACION") %></prd:FechaLegalizacion>,
+                          <prd:ResCodigo>0</prd:ResCodigo>, <prd:ResMensaje>Documento legalizado</prd:ResMensaje>, <prd:ResSeveridad>INFO</prd:ResSeveridad>})
+        End Function
 
         Private Function Causales(c As XElement, s As Sesion) As Resultado
             Return Consulta(c, From d In Hallar(c), i In Enumerable.Range(0, d.Causas.Count)
