@@ -52,34 +52,57 @@ Public Class MenuScreensTests
             "<descriptor_valor>" & codigo & "</descriptor_valor></descriptor></descriptores></item>"
     End Function
 
-    ' Importa Traspasos desde SVE: the transfer as RDatosDocSalida saves it enters each item into the chosen warehouse
-    ' as its own zeta. The screen's code joins the build with RecuperarDatosXML, hence the late binding.
-    <Fact>
-    Public Sub TraspasoImportadoEntraAInventario()
-        Consulta("Delete From saldos Where zeta Like @0", "506-17-000321%")
+    ' Importa Traspasos desde SVE (506) and Otros Ingresos (103): the document that SVE approved, brought by its customs
+    ' code from the SVE stand-in, enters each item into the chosen warehouse as its own zeta.
+    <Theory, InlineData(506), InlineData(103)>
+    Public Sub DocumentoImportadoDeSveEntraAInventario(tipo As Integer)
+        Consulta("Delete From saldos Where bodega = @0", 97)
         Consulta("Delete From modulo Where bodega = @0", 97)
         Consulta("Insert Into modulo (bodega, descrip, tipo) Values (@0, @1, @2)", 97, "BODEGA PRUEBA", 1)
-        Dim archivo As String = IO.Path.GetTempFileName()
-        Using w As New IO.BinaryWriter(IO.File.Open(archivo, IO.FileMode.Create))
-            w.Write("<documento><encabezado><numero_visacion>321</numero_visacion><fecha_visacion>2017-05-03</fecha_visacion></encabezado><detalle>" &
-                    Item(1, "AB-1", "TALADRO", "4") & Item(2, "AB-2", "SIERRA", "2.5") & "</detalle></documento>")
+        funciones.obtenerToken("PRUEBA", 76123456, "K", "clave")
+        variables.musuario = "PRUEBA"
+        Dim r = SveTests.Enviar("<Document Type=""" & tipo & """><documento><cabecera><numero_interno_usuario>321</numero_interno_usuario><usuario_rut_numero>76123456</usuario_rut_numero>" &
+                                "</cabecera><detalle>" & Item(1, "AB-1", "TALADRO", "4") & Item(2, "AB-2", "SIERRA", "2.5") & "</detalle></documento></Document>")
+        SveTests.Resultado(r.NumeroAtencion)
+        Dim codigo As String = SveTests.Resultado(r.NumeroAtencion)("CODIGO")
+        Using f As frmImportacion = If(tipo = 506, New frmImportacion, New frmOtrosIngresos)
+            f.Show()
+            f.Txtcodigo.Text = codigo
+            f.CboBodega.SelectedValue = 97
+            OtherScreensTests.Clic(AddressOf f.BtoImportar.PerformClick, Sub(d) d.Close())
+            f.Ingresar()
         End Using
-        Dim f As Object = New frmImportacion
-        f.Show()
-        Control(Of TextBox)(f, "Txtcodigo").Text = "506-17-000321"
-        Control(Of ComboBox)(f, "CboBodega").SelectedValue = 97
-        f.Cargar(archivo)
-        f.Ingresar()
-        f.Dispose()
-        IO.File.Delete(archivo)
-        Dim t As DataTable = Consulta("Select zeta, codigo, descrip, saldofis, bodega, tipdoc, nrovis From saldos Where zeta Like @0 Order By zeta", "506-17-000321%")
+        Dim t As DataTable = Consulta("Select zeta, codigo, descrip, saldofis, tipdoc, nrovis, fechavis From saldos Where bodega = @0 Order By zeta", 97)
         Assert.Equal(2, t.Rows.Count)
-        Assert.Equal("506-17-000321-002", t.Rows(1)("zeta"))
+        Assert.Equal(codigo & "-002", t.Rows(1)("zeta"))
         Assert.Equal("AB-2", t.Rows(1)("codigo"))
         Assert.Equal("SIERRA", t.Rows(1)("descrip"))
         Assert.Equal(2.5D, CDec(t.Rows(1)("saldofis")))
-        Assert.Equal(97, CInt(t.Rows(1)("bodega")))
-        Assert.Equal(506, CInt(t.Rows(1)("tipdoc")))
-        Assert.Equal(321, CInt(t.Rows(1)("nrovis")))
+        Assert.Equal(tipo, CInt(t.Rows(1)("tipdoc")))
+        Assert.Equal(CInt(codigo.Substring(7)), CInt(t.Rows(1)("nrovis")))
+        Assert.Equal(Date.Today, CDate(t.Rows(1)("fechavis")).Date)
+    End Sub
+
+    ' Bandejas SVE: a note sent to SVE is in both trays, Ventas Pendientes and Pendientes de Visación, until SVE decides
+    ' it; a transfer only in the second.
+    Private Shared Function Bandeja(f As frmPendientesVentas) As List(Of Long)
+        f.Show()
+        f.Consultar()
+        Return f.Datapendientes.Rows.Cast(Of DataGridViewRow).Select(Function(r) CLng(r.Cells("NRO_ATENCION").Value)).ToList()
+    End Function
+
+    <Fact>
+    Public Sub VentaEnviadaEstaEnLasBandejasDePendientes()
+        funciones.obtenerToken("PRUEBA", 76123456, "K", "clave")
+        Dim venta = SveTests.Enviar(New CIDocSalida.cabecera With {.numero_interno_usuario = "000043", .usuario_rut_numero = "76123456"}, {New CIDocSalida.item With {.nro_item = "1", .cantidad = 1}}).NumeroAtencion
+        Dim traspaso = SveTests.Enviar("<Document Type=""506""/>").NumeroAtencion
+        Using ventas As New frmPendientesVentas, visacion As New frmPendientesdeVisacion
+            Dim v = Bandeja(ventas), p = Bandeja(visacion)
+            Assert.Contains(venta, v) : Assert.DoesNotContain(traspaso, v)
+            Assert.Contains(venta, p) : Assert.Contains(traspaso, p)
+            SveTests.Resultado(venta)
+            Assert.DoesNotContain(venta, Bandeja(ventas))
+            Assert.DoesNotContain(venta, Bandeja(visacion))
+        End Using
     End Sub
 End Class

@@ -140,5 +140,12 @@ Public Class SigningTests
             sx.LoadXml(CType(firmado.SelectSingleNode("*[local-name() = 'Signature']"), XmlElement))
             Assert.True(sx.CheckSignature(cert, True), firmado.LocalName & " " & todo)
         Next
+        ' Issue 8: sent signed to the SVE stand-in, its answer recorded as the document's enviados row.
+        variables.musuario = "PRUEBA"
+        Dim envio As New Cl_EnviarVisar
+        envio.EnviarDocumento(num.ToString, tipo, 1)
+        Dim fila = Q("Select estado, numeroat, numeropr From enviados Where numint = @p0 And tipodoc = @p1", num, tipo).Rows(0)
+        Assert.Equal({"ENVIADO", envio.ValorNumeroAtencion.ToString, envio.ValorNumeroProvisorio.ToString}, {fila(0), fila(1).ToString, fila(2).ToString})
+        Assert.Equal(Format(num, "000000"), SveTests.Resultado(envio.ValorNumeroAtencion)("NRO_COMERCIAL"))
     End Sub
 End Class

@@ -5,21 +5,25 @@ Imports Renvalio
 ' Against the SVE stand-in that scripts/sve.sh started on 127.0.0.1:8089, through the program's own
 ' proxies (configured by app.config) and funciones.obtenerToken, reading each answer as its callers do.
 Public Class SveTests
-    Private Shared Function Enviar(cabecera As CIDocSalida.cabecera, detalle As CIDocSalida.item()) As WSEnviaravisar.RespuestaVisacionEO
+    Friend Shared Function Enviar(cabecera As CIDocSalida.cabecera, detalle As CIDocSalida.item()) As WSEnviaravisar.RespuestaVisacionEO
         Dim doc As New CIDocSalida.Document With {.Domain = "GarsaroSVE", .Type = "201", .Content = New CIDocSalida.Content With {.sve = New CIDocSalida.sve With {.documento = New CIDocSalida.documento With {.ID = "Documento201", .cabecera = cabecera, .detalle = detalle}}}}
         Dim sw As New StringWriter
         Dim xs As New XmlSerializer(GetType(CIDocSalida.Document))
         xs.Serialize(sw, doc)
+        Return Enviar(sw.ToString())
+    End Function
+
+    Friend Shared Function Enviar(xml As String) As WSEnviaravisar.RespuestaVisacionEO
         Dim cliente As New WSEnviaravisar.ProcesarDocumentoClient
         Dim respu As WSEnviaravisar.visarDocumentoResponse = Nothing
-        Assert.Equal("0", cliente.visarDocumento(variables.mtoken, New WSEnviaravisar.visarDocumento With {.documentoXML = sw.ToString()}, respu).resCodigo)
+        Assert.Equal("0", cliente.visarDocumento(variables.mtoken, New WSEnviaravisar.visarDocumento With {.documentoXML = xml}, respu).resCodigo)
         cliente.Close()
         Return respu.return.RespuestasVisacionEO(0)
     End Function
 
     ' The program's callers ask the same through the ASMX client WsResultadosVisacion; under the xunit runner a call
     ' through it leaves Mono's configuration reading the runner's own .config, so later WCF clients find no endpoint.
-    Private Shared Function Resultado(atencion As Long) As DataRow
+    Friend Shared Function Resultado(atencion As Long) As DataRow
         Dim cliente As New WebResultadoVisacion.ConsultasResultadosVisacionClient
         Dim respuesta As WebResultadoVisacion.obtenerResultadoProcesoVisacionResponse = Nothing
         cliente.obtenerResultadoProcesoVisacion(variables.mtoken, New WebResultadoVisacion.obtenerResultadoProcesoVisacion With {.fechaIngresoDesde = #1/1/1900#, .fechaIngresoHasta = #1/1/1900#, .numeroAtencion = {atencion}, .numeroProvisorio = {}, .numeroComercial = {}, .viaIngreso = {""}}, respuesta)

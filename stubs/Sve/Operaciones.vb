@@ -8,13 +8,16 @@
 '   customs code tipo-aa-nnnnnn (nnnnnn counting per type and year) and a legalisation number, when
 '   its cabecera names numero_interno_usuario and usuario_rut_numero and some part with content
 '   follows the cabecera; RECHAZADO, with one cause for each that is missing, otherwise;
-' - obtenerCausalesRechazo lists those causes; obtenerDocumentosControlados lists the kept documents;
+' - obtenerCausalesRechazo lists those causes; obtenerDocumentosControlados lists the kept documents,
+'   obtenerDocumentosPendientesVisacion those still PENDIENTE DE VISACIÓN, obtenerVentasPendientes
+'   those of them of a sales type (201, 202);
 '   every query filters on what it asks (empty, 0, 1900-01-01 and 0001-01-01 ask nothing;
 '   ...Desde/...Hasta bound a range);
 ' - registering an entry moves each VISADO document that it names to TERMINADO; an exit is kept per
 '   origin and item, and the same one is refused a second time;
 ' - exportarDocumento returns the kept document as SVE lays it out (encabezado with SVE's numbers,
-'   firmantes, then the rest as sent); emisionDocumento returns a PDF of it.
+'   fecha_visacion as an XML date, firmantes, then the rest as sent); emisionDocumento returns a PDF
+'   of it.
 ' Query answers are an XML text: <sve><respuesta/><consulta><parametro/></consulta><resultado><row/>,
 ' whose "row" table is the fifth that DataSet.ReadXml reads, as the callers read it.
 Imports System.Globalization
@@ -98,11 +101,16 @@ Namespace Sve
             {"/sveConsultasWSN/ConsultasResultadosVisacion/obtenerResultadoProcesoVisacion", AddressOf Resultados},
             {"/sveConsultasWSN/ConsultasResultadosVisacion/obtenerCausalesRechazo", AddressOf Causales},
             {"/sveConsultasWSN/ConsultasBandejas/obtenerDocumentosControlados", Function(c, s) Consulta(c, Hallar(c).Select(Function(d) d.Fila))},
+            {"/sveConsultasWSN/ConsultasBandejas/obtenerDocumentosPendientesVisacion", Function(c, s) Consulta(c, Pendientes(c, Function(d) True))},
+            {"/sveConsultasWSN/ConsultasBandejas/obtenerVentasPendientes", Function(c, s) Consulta(c, Pendientes(c, Function(d) Ventas.Contains(d.Col("TIPO_DOCUMENTO"))))},
             {"/sveProcesosWSN/OperacionesDocumentos/importarRegistracionEntradaEnUbicacion", AddressOf RegistrarEntrada},
             {"/sveProcesosWSN/OperacionesDocumentos/importarRegistracionSalidaDeUbicacion", AddressOf RegistrarSalida},
             {"/sveProcesosWSN/Emision/exportarDocumento", Function(c, s) Emitir(c, Function(d) Encoding.UTF8.GetBytes(Exportacion(d).ToString()))},
             {"/sveProcesosWSN/Emision/emisionDocumento", Function(c, s) Emitir(c, Function(d) Pdf(d, Hijo(c, "tipoEmision")))}
         }
+
+        ''' <summary>The types of sales documents: note or invoice (201) and sales declaration (202).</summary>
+        Private ReadOnly Ventas As String() = {"201", "202"}
 
         ''' <summary>Query parameters and the row column each one filters.</summary>
         Private ReadOnly Filtros As New Dictionary(Of String, String) From {
@@ -110,7 +118,8 @@ Namespace Sve
             {"numeroProvisorio", "NRO_PROVISORIO"}, {"numeroComercial", "NRO_COMERCIAL"}, {"numeroImportacion", "ID_IMPORTACION"},
             {"fechaIngreso", "FECHA_INGRESO"}, {"fechaVisacion", "FECHA_VISACION"}, {"fechaControlado", "FECHA_VISACION"},
             {"glosaDocumento", "glosa"}, {"nombreComprador", "NOMBRE_COMPRADOR"}, {"procedenciaDocumento", "PROCEDENCIA_MERCANCIA"},
-            {"destinoDocumento", "DESTINO_MERCANCIA"}, {"viaIngreso", "VIA_INGRESO"}, {"rutComprador", "RUT_COMPRADOR"},
+            {"destinoDocumento", "DESTINO_MERCANCIA"}, {"codigoDestinoMercancia", "DESTINO_MERCANCIA"}, {"codigoProcedenciaMercancia", "PROCEDENCIA_MERCANCIA"},
+            {"viaIngreso", "VIA_INGRESO"}, {"codigoViaIngreso", "VIA_INGRESO"}, {"rutComprador", "RUT_COMPRADOR"},
             {"rutEmpresaUsuaria", "RUT_EMPRESA"}, {"rutAgenteAduana", "RUT_AGENTE"}, {"cuentaUsuario", "CUENTA_USUARIO"}}
 
         Private Function Login(c As XElement, s As Sesion) As Resultado
@@ -264,7 +273,7 @@ Namespace Sve
                                  <numero_visacion><%= d.Col("NRO_VISACION") %></numero_visacion>
                                  <numero_atencion><%= d.Col("NRO_ATENCION") %></numero_atencion>
                                  <numero_provisorio><%= d.Col("NRO_PROVISORIO") %></numero_provisorio>
-                                 <fecha_visacion><%= d.Col("FECHA_VISACION") %></fecha_visacion>
+                                 <fecha_visacion><%= Date.ParseExact(d.Col("FECHA_VISACION"), "dd/MM/yyyy HH:mm:ss", CultureInfo.InvariantCulture).ToString("yyyy-MM-dd") %></fecha_visacion>
                                  <estado_nombre><%= d.Col("ESTADO_ACTUAL") %></estado_nombre>
                                  <%= cab.Elements().Where(Function(e) Not e.HasElements).Select(AddressOf SinNs) %>
                              </encabezado>
@@ -316,6 +325,11 @@ Namespace Sve
         ''' <summary>The kept documents that meet every filter that the request's parameters ask.</summary>
         Private Function Hallar(c As XElement) As List(Of Documento)
             Return Documentos.Where(Function(d) c.Elements().All(Function(p) Cumple(d, p))).ToList()
+        End Function
+
+        ''' <summary>The rows of the kept documents still pending approval that meet the filters and the condition.</summary>
+        Private Function Pendientes(c As XElement, es As Func(Of Documento, Boolean)) As IEnumerable(Of XElement)
+            Return Hallar(c).Where(Function(d) d.Col("ESTADO_ACTUAL") = Pendiente AndAlso es(d)).Select(Function(d) d.Fila)
         End Function
 
         Private Function Cumple(d As Documento, p As XElement) As Boolean
