@@ -66,6 +66,7 @@ Namespace Sve
             Dim sobre = <s:Envelope><s:Header><%= cabeceras %></s:Header><s:Body><%= cuerpo %></s:Body></s:Envelope>
             Dim b = New UTF8Encoding(False).GetBytes(sobre.ToString(SaveOptions.DisableFormatting))
             c.Response.StatusCode = estado
+            c.Response.KeepAlive = False
             c.Response.ContentType = "text/xml; charset=utf-8"
             c.Response.OutputStream.Write(b, 0, b.Length)
         End Sub
