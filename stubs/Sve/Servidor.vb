@@ -18,19 +18,31 @@ Namespace Sve
             Console.WriteLine("SVE en " & escucha.Prefixes.First())
             Do
                 Dim c = escucha.GetContext()
-                Try
-                    Atender(c)
-                Catch ex As Exception
-                    Console.WriteLine(ex)
-                    c.Response.StatusCode = 500
-                End Try
-                c.Response.Close()
+                Threading.ThreadPool.QueueUserWorkItem(Sub() Servir(c))
             Loop
+        End Sub
+
+        ' Each request on its own thread, so that a client slow to send its body holds up no other;
+        ' the operations themselves run one at a time.
+        Private Sub Servir(c As HttpListenerContext)
+            Try
+                Atender(c)
+            Catch ex As Exception
+                Console.WriteLine(ex)
+                c.Response.StatusCode = 500
+            End Try
+            c.Response.Close()
         End Sub
 
         Private Sub Atender(c As HttpListenerContext)
             If c.Request.HttpMethod <> "POST" Then c.Response.StatusCode = 405 : Return
             Dim pedido = XDocument.Load(c.Request.InputStream)
+            SyncLock Sesiones
+                Atender(c, pedido)
+            End SyncLock
+        End Sub
+
+        Private Sub Atender(c As HttpListenerContext, pedido As XDocument)
             Dim cuerpo = pedido.Root.<s:Body>.Elements().First()
             Dim op = cuerpo.Name.LocalName
             Dim token = If(pedido.Root.<s:Header>.<sve:token>.Value, "").Trim()
