@@ -51,7 +51,16 @@ Public Class MensajesSve
             Me.interno = interno
         End Sub
 
+        ' Mono's HTTP client may hand the sending on to the caller's synchronization context; on a
+        ' screen's thread, which is waiting for the answer, the call then times out. The context is
+        ' set aside from the request until its reply.
+        <ThreadStatic> Private Shared apartado As Threading.SynchronizationContext
+
         Public Function SerializeRequest(ByVal version As MessageVersion, ByVal parameters() As Object) As Message Implements IClientMessageFormatter.SerializeRequest
+            If enMono AndAlso Threading.SynchronizationContext.Current IsNot Nothing Then
+                apartado = Threading.SynchronizationContext.Current
+                Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+            End If
             Dim msg As Message = interno.SerializeRequest(version, parameters)
             Dim parte = parameters(0).GetType().GetFields().Select(Function(f) CType(Attribute.GetCustomAttribute(f, GetType(MessageBodyMemberAttribute)), MessageBodyMemberAttribute)).FirstOrDefault(Function(a) a IsNot Nothing)
             If Not enMono OrElse parte Is Nothing OrElse msg.IsEmpty Then Return msg
@@ -64,6 +73,7 @@ Public Class MensajesSve
         End Function
 
         Public Function DeserializeReply(ByVal message As Message, ByVal parameters() As Object) As Object Implements IClientMessageFormatter.DeserializeReply
+            If apartado IsNot Nothing Then Threading.SynchronizationContext.SetSynchronizationContext(apartado) : apartado = Nothing
             Dim entrada As Message = message
             ' Every reply of these contracts is unwrapped: its body element is the part itself.
             If enMono AndAlso Not message.IsEmpty Then
@@ -80,6 +90,8 @@ Public Class MensajesSve
                 Dim i As Integer = message.Headers.FindHeader(nombre, h.Namespace)
                 If i >= 0 Then f.SetValue(r, New XmlSerializer(f.FieldType, New XmlRootAttribute(nombre) With {.Namespace = h.Namespace}).Deserialize(message.Headers.GetReaderAtHeader(i)))
             Next
+            ' Closing the reply lets its connection go back to the pool.
+            message.Close()
             Return r
         End Function
 

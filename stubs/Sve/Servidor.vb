@@ -80,6 +80,7 @@ Namespace Sve
             c.Response.StatusCode = estado
             c.Response.KeepAlive = False
             c.Response.ContentType = "text/xml; charset=utf-8"
+            c.Response.ContentLength64 = b.Length
             c.Response.OutputStream.Write(b, 0, b.Length)
         End Sub
     End Module
