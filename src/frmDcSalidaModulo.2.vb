@@ -74,7 +74,7 @@ Partial Public Class frmDcSalidaModulo
     ''' </summary>
     Private Sub TxtCodigo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtCodigo.LostFocus
         If TxtCodigo.Text.Trim = "" Then Exit Sub
-        Dim p As DataTable = frmDocumentosIngreso.consulta("productos1", "@xbusq", TxtCodigo.Text.Trim.ToUpper)
+        Dim p As DataTable = funciones.consulta("productos1", "@xbusq", TxtCodigo.Text.Trim.ToUpper)
         If p.Rows.Count = 0 Then
             MsgBox("Código Producto No Existe", MsgBoxStyle.Exclamation, lbtitulo.Text)
             Exit Sub
@@ -83,7 +83,7 @@ Partial Public Class frmDcSalidaModulo
         TxtUnidad.Text = p.Rows(0)("desunidad").ToString.Trim
         Txtuniset.Text = p.Rows(0)("uporset")
         xpart = p.Rows(0)("npart").ToString.Trim
-        Dim z As DataTable = frmDocumentosIngreso.consulta("codigo_saldos", "@bod", TxtCodigo.Text.Trim.ToUpper, "@xbodega", If(CboOrigen.SelectedValue, 0))
+        Dim z As DataTable = funciones.consulta("codigo_saldos", "@bod", TxtCodigo.Text.Trim.ToUpper, "@xbodega", If(CboOrigen.SelectedValue, 0))
         If z.Rows.Count = 0 Then
             txtzeta.Text = ""
             txtcif.Text = 0
@@ -99,7 +99,7 @@ Partial Public Class frmDcSalidaModulo
     End Sub
 
     Private Sub txtprecio_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtprecio.LostFocus
-        txtprecio.Text = Format(frmDocumentosIngreso.numero(txtprecio), "###,###,##0.00")
+        txtprecio.Text = Format(funciones.numero(txtprecio), "###,###,##0.00")
     End Sub
 
     Private Sub txtprecio_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtprecio.Validating
@@ -110,7 +110,7 @@ Partial Public Class frmDcSalidaModulo
     ''' The destination's location (precinct, block, shed) comes from its warehouse.
     ''' </summary>
     Private Sub Cborecintos_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cborecintos.LostFocus
-        Dim m As DataTable = frmDocumentosIngreso.consulta("Select codubimall, codubisecm, codubimod From modulo Where bodega = @p0", Cborecintos.SelectedValue)
+        Dim m As DataTable = funciones.consulta("Select codubimall, codubisecm, codubimod From modulo Where bodega = @p0", Cborecintos.SelectedValue)
         If m.Rows.Count > 0 Then
             Txtrecinto.Text = m.Rows(0)("codubimall").ToString.Trim
             Txtmanzana.Text = m.Rows(0)("codubisecm").ToString.Trim
@@ -129,12 +129,12 @@ Partial Public Class frmDcSalidaModulo
             Exit Sub
         End If
         Try
-            Dim estado As DataTable = frmDocumentosIngreso.consulta("Select estado From nota Where numint = @p0", Val(Txtfactura.Text))
+            Dim estado As DataTable = funciones.consulta("Select estado From nota Where numint = @p0", Val(Txtfactura.Text))
             If estado.Rows.Count > 0 AndAlso estado.Rows(0)(0).ToString.Trim <> "PENDIENTE" Then
                 MsgBox("Documento Ha sido Enviado a Visar , Verifique", MsgBoxStyle.Exclamation, lbtitulo.Text)
                 Exit Sub
             End If
-            If estado.Rows.Count = 0 Then Txtfactura.Text = frmDocumentosIngreso.consulta("Select coalesce(max(numint), 0) + 1 From nota").Rows(0)(0)
+            If estado.Rows.Count = 0 Then Txtfactura.Text = funciones.consulta("Select coalesce(max(numint), 0) + 1 From nota").Rows(0)(0)
             Dim c() As String = camposNota.Split(","c)
             Dim sql As String
             If estado.Rows.Count = 0 Then
@@ -142,8 +142,8 @@ Partial Public Class frmDcSalidaModulo
             Else
                 sql = "Update nota Set " & String.Join(",", c.Select(Function(x, i) x & "=@p" & i)) & " Where numint=@p" & c.Length
             End If
-            frmDocumentosIngreso.consulta(sql, tiposal, tipodoc, impuestos, DateFactura.Value, If(cboProcedencias.SelectedValue, ""), If(CboDestino.SelectedValue, ""), If(Cboformasdepagos.SelectedValue, 0), If(CboMoneda.SelectedValue, 13),
-                     frmDocumentosIngreso.numero(txtdolar), CboOrigen.SelectedValue, If(Cborecintos.SelectedValue, 0), Txtrecinto.Text, Txtmanzana.Text, Txtgalpon.Text, Txtglosa.Text, Val(Txtrut.Text), Txtdigito.Text, Txtnombreemp.Text, Txtdiremp.Text,
+            funciones.consulta(sql, tiposal, tipodoc, impuestos, DateFactura.Value, If(cboProcedencias.SelectedValue, ""), If(CboDestino.SelectedValue, ""), If(Cboformasdepagos.SelectedValue, 0), If(CboMoneda.SelectedValue, 13),
+                     funciones.numero(txtdolar), CboOrigen.SelectedValue, If(Cborecintos.SelectedValue, 0), Txtrecinto.Text, Txtmanzana.Text, Txtgalpon.Text, Txtglosa.Text, Val(Txtrut.Text), Txtdigito.Text, Txtnombreemp.Text, Txtdiremp.Text,
                      If(Cbopaisdestino.SelectedValue, 0), If(CboAduana.SelectedValue, 0), If(CboAvanzadas.SelectedValue, 0), If(Cbotransporte.SelectedValue, 0), If(Cboregion.SelectedValue, ""), If(Cbootraszonas.SelectedValue, 0), If(Cbozonafranca.SelectedValue, 0), Val(Txtfactura.Text))
             tbpagina2.Enabled = True
             BtoVisar.Enabled = True
@@ -158,25 +158,25 @@ Partial Public Class frmDcSalidaModulo
     ''' than the zeta still holds there.
     ''' </summary>
     Private Sub Btograbaitem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btograbaitem.Click
-        If TxtCodigo.Text.Trim = "" Or txtzeta.Text.Trim = "" Or frmDocumentosIngreso.numero(txtcant) <= 0 Then
+        If TxtCodigo.Text.Trim = "" Or txtzeta.Text.Trim = "" Or funciones.numero(txtcant) <= 0 Then
             MsgBox("Debe Ingresar Código, Zeta y Cantidad", MsgBoxStyle.Exclamation, lbtitulo.Text)
             TxtCodigo.Focus()
             Exit Sub
         End If
         Try
-            Dim s As DataTable = frmDocumentosIngreso.consulta("Select * From saldos Where zeta = @p0 And bodega = @p1", txtzeta.Text.Trim, CboOrigen.SelectedValue)
-            If s.Rows.Count = 0 OrElse s.Rows(0)("saldodoc") < frmDocumentosIngreso.numero(txtcant) Then
+            Dim s As DataTable = funciones.consulta("Select * From saldos Where zeta = @p0 And bodega = @p1", txtzeta.Text.Trim, CboOrigen.SelectedValue)
+            If s.Rows.Count = 0 OrElse s.Rows(0)("saldodoc") < funciones.numero(txtcant) Then
                 MsgBox("Cantidad Mayor al Saldo de la Zeta", MsgBoxStyle.Exclamation, lbtitulo.Text)
                 txtcant.Focus()
                 Exit Sub
             End If
             Dim r As DataRow = s.Rows(0)
-            Dim cant As Decimal = frmDocumentosIngreso.numero(txtcant)
-            Dim precio As Decimal = frmDocumentosIngreso.numero(txtprecio)
-            item = frmDocumentosIngreso.consulta("Select coalesce(max(numite), 0) + 1 From detnota Where numint = @p0", Val(Txtfactura.Text)).Rows(0)(0)
-            frmDocumentosIngreso.consulta("Insert Into detnota (numint, numite, codigo, npart, descrip, umed, uset, cantidad, cifuni, vtauni, vtatot, zeta, tipdocing, anodocing, numdocing, itedocing, nrovis, fechavis, ano, item, bodega, boddes, codara) " &
+            Dim cant As Decimal = funciones.numero(txtcant)
+            Dim precio As Decimal = funciones.numero(txtprecio)
+            item = funciones.consulta("Select coalesce(max(numite), 0) + 1 From detnota Where numint = @p0", Val(Txtfactura.Text)).Rows(0)(0)
+            funciones.consulta("Insert Into detnota (numint, numite, codigo, npart, descrip, umed, uset, cantidad, cifuni, vtauni, vtatot, zeta, tipdocing, anodocing, numdocing, itedocing, nrovis, fechavis, ano, item, bodega, boddes, codara) " &
                      "Values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15, @p16, @p17, @p18, @p19, @p20, @p21, @p22)",
-                     Val(Txtfactura.Text), item, TxtCodigo.Text.Trim.ToUpper, xpart, Txtdescripcion.Text, TxtUnidad.Text, frmDocumentosIngreso.numero(Txtuniset), cant, r("cifuni"), precio, Math.Round(cant * precio, 2), r("zeta"),
+                     Val(Txtfactura.Text), item, TxtCodigo.Text.Trim.ToUpper, xpart, Txtdescripcion.Text, TxtUnidad.Text, funciones.numero(Txtuniset), cant, r("cifuni"), precio, Math.Round(cant * precio, 2), r("zeta"),
                      r("tipdoc"), Strings.Right(r("ano").ToString, 2), r("nrovis"), r("item"), r("nrovis"), r("fechavis"), r("ano"), r("item"), CboOrigen.SelectedValue, If(Cborecintos.SelectedValue, 0), r("codara"))
             TxtCodigo.Text = ""
             txtzeta.Text = ""
@@ -193,7 +193,7 @@ Partial Public Class frmDcSalidaModulo
     ''' The lines of the document and their totals of sale and CIF.
     ''' </summary>
     Sub detalle()
-        Dim dt As DataTable = frmDocumentosIngreso.consulta("Select numite, codigo, descrip, zeta, cifuni, umed, uset, cantidad, vtauni, vtatot, cliitem, valfob, valfle, valseg, bodega, iso From detnota Where numint = @p0 Order By numite", Val(Txtfactura.Text))
+        Dim dt As DataTable = funciones.consulta("Select numite, codigo, descrip, zeta, cifuni, umed, uset, cantidad, vtauni, vtatot, cliitem, valfob, valfle, valseg, bodega, iso From detnota Where numint = @p0 Order By numite", Val(Txtfactura.Text))
         Datadetalle.DataSource = dt
         mtotalvta = 0
         mtotalcif = 0
@@ -209,7 +209,7 @@ Partial Public Class frmDcSalidaModulo
         If e.RowIndex < 0 OrElse Datadetalle.Columns(e.ColumnIndex).Name <> "ele" Then Exit Sub
         eliminaitem = Datadetalle.Rows(e.RowIndex).Cells("numite").Value
         If MsgBox("Elimina Item N° " & eliminaitem, MsgBoxStyle.Question + MsgBoxStyle.YesNo, lbtitulo.Text) = MsgBoxResult.Yes Then
-            frmDocumentosIngreso.consulta("Delete From detnota Where numint = @p0 And numite = @p1", Val(Txtfactura.Text), eliminaitem)
+            funciones.consulta("Delete From detnota Where numint = @p0 And numite = @p1", Val(Txtfactura.Text), eliminaitem)
             detalle()
         End If
     End Sub
@@ -218,7 +218,7 @@ Partial Public Class frmDcSalidaModulo
     ''' Typing the number of a saved document and leaving the box loads it.
     ''' </summary>
     Private Sub Txtfactura_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txtfactura.LostFocus
-        Dim n As DataTable = frmDocumentosIngreso.consulta("Select * From nota Where numint = @p0", Val(Txtfactura.Text))
+        Dim n As DataTable = funciones.consulta("Select * From nota Where numint = @p0", Val(Txtfactura.Text))
         If n.Rows.Count = 0 Then Exit Sub
         Dim r As DataRow = n.Rows(0)
         DateFactura.Value = r("fecha")

@@ -18,33 +18,6 @@ Namespace Renvalio
 
 #Region "Cabecera"
 
-        ''' <summary>
-        ''' Runs SQL with its values as @p0, @p1 ... (Nothing goes as NULL); a Select comes back as a
-        ''' table. A name without spaces is a stored procedure and takes its values as name, value pairs.
-        ''' </summary>
-        Shared Function consulta(ByVal sql As String, ByVal ParamArray v() As Object) As DataTable
-            Dim cn As SqlClient.SqlConnection = getConnection()
-            Dim cmd As New SqlClient.SqlCommand(sql, cn)
-            Dim dt As New DataTable
-            If sql.Contains(" ") Then
-                For i As Integer = 0 To v.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, If(v(i), DBNull.Value))
-                Next
-            Else
-                cmd.CommandType = CommandType.StoredProcedure
-                For i As Integer = 0 To v.Length - 2 Step 2
-                    cmd.Parameters.AddWithValue(v(i), v(i + 1))
-                Next
-            End If
-            If sql.StartsWith("Update") Or sql.StartsWith("Insert") Or sql.StartsWith("Delete") Then
-                cmd.ExecuteNonQuery()
-            Else
-                dt.Load(cmd.ExecuteReader())
-            End If
-            cn.Close()
-            Return dt
-        End Function
-
         Sub llenar(ByVal cbo As ComboBox, ByVal dt As DataTable, ByVal texto As String, ByVal valor As String)
             cbo.DisplayMember = texto
             cbo.ValueMember = valor
@@ -53,10 +26,6 @@ Namespace Renvalio
 
         Function sel(ByVal cbo As ComboBox, ByVal vacio As Object) As Object
             Return If(cbo.SelectedValue, vacio)
-        End Function
-
-        Shared Function numero(ByVal caja As TextBox) As Decimal
-            Return If(IsNumeric(caja.Text), CDec(caja.Text), 0D)
         End Function
 
         ''' <summary>

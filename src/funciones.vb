@@ -140,5 +140,36 @@ Module funciones
         If valor Is Nothing OrElse IsDBNull(valor) Then Return 0
         Return CInt(valor)
     End Function
+
+    ''' <summary>
+    ''' Runs SQL with its values as @p0, @p1 ... (Nothing goes as NULL); a Select comes back as a
+    ''' table. A name without spaces is a stored procedure and takes its values as name, value pairs.
+    ''' </summary>
+    Public Function consulta(ByVal sql As String, ByVal ParamArray v() As Object) As DataTable
+        Dim cn As SqlClient.SqlConnection = getConnection()
+        Dim cmd As New SqlClient.SqlCommand(sql, cn)
+        Dim dt As New DataTable
+        If sql.Contains(" ") Then
+            For i As Integer = 0 To v.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, If(v(i), DBNull.Value))
+            Next
+        Else
+            cmd.CommandType = CommandType.StoredProcedure
+            For i As Integer = 0 To v.Length - 2 Step 2
+                cmd.Parameters.AddWithValue(v(i), v(i + 1))
+            Next
+        End If
+        If sql.StartsWith("Update") Or sql.StartsWith("Insert") Or sql.StartsWith("Delete") Then
+            cmd.ExecuteNonQuery()
+        Else
+            dt.Load(cmd.ExecuteReader())
+        End If
+        cn.Close()
+        Return dt
+    End Function
+
+    Public Function numero(ByVal caja As TextBox) As Decimal
+        Return If(IsNumeric(caja.Text), CDec(caja.Text), 0D)
+    End Function
 End Module
 End Namespace

@@ -34,7 +34,7 @@ Public Class DocumentosIngresoTests
                          "Delete From tipo_bulto Where codigo = 91", "Insert Into tipo_bulto (codigo, descrip) Values (91, 'CAJAS')",
                          "Delete From zetadet Where numint Not In (Select numint From zeta)", "Delete From zetabultos Where numint Not In (Select numint From zeta)",
                          "Delete From zetacont Where numint Not In (Select numint From zeta)", "Delete From contenedores Where idcontenedor = 'TC40'", "Insert Into contenedores (idcontenedor, numbre) Values ('TC40', 'CONTENEDOR 40')"}
-            frmDocumentosIngreso.consulta(sql)
+            funciones.consulta(sql)
         Next
         variables.tiposal = 101
         variables.tipodoc = 1
@@ -95,7 +95,7 @@ Public Class DocumentosIngresoTests
         Using frm = NuevoDocumento()
             Item(frm, "", "5", "100")
             Item(frm, "DI-A", "0", "100")
-            Assert.Equal(0, frmDocumentosIngreso.consulta("Select * From zetadet Where numint = @p0", CInt(frm.TextBox1.Text)).Rows.Count)
+            Assert.Equal(0, funciones.consulta("Select * From zetadet Where numint = @p0", CInt(frm.TextBox1.Text)).Rows.Count)
         End Using
         Assert.Equal(2, avisos.Where(Function(a) a = "Debe Ingresar Código y Cantidad del Item").Count)
     End Sub

@@ -18,7 +18,7 @@ Public Class SigningTests
     End Sub
 
     Private Shared Function Q(sql As String, ParamArray v() As Object) As DataTable
-        Return frmDocumentosIngreso.consulta(sql, v)
+        Return funciones.consulta(sql, v)
     End Function
 
     ' Does accion (OtherScreensTests.Clic), picking the test certificate in the picker and closing each message box;
