@@ -55,6 +55,8 @@ Namespace Renvalio
             llenar(CboaduanaAdj, consulta("adunas"), "descrip", "codigo")
             llenar(cbotiposBultos, consulta("tiposbultos"), "descrip", "codigo")
             llenar(cbotipocontenedor, consulta("Select idcontenedor, numbre From contenedores Order By numbre"), "numbre", "idcontenedor")
+            llenar(cboorganismos, consulta("organismos"), "descrip", "codigo")
+            llenar(cboalmacenista, consulta("almacenistas"), "descrip", "codigo")
             ' The clauses that calcular and the XML of the declaration know: C (CIF), F (FOB), L (C&F).
             Dim cla As New DataTable
             cla.Columns.Add("codigo")
@@ -104,7 +106,7 @@ Namespace Renvalio
             Txtsub.Text = r("subd").ToString.Trim
         End Sub
 
-        Const camposZeta As String = "tipdoc,doc,fecha,origen,glosa,adicional,region_codigo,comuna,paisprocedencia,paisor,pueemb,rutusu,digver,rutr2,tipotram,codubirec,codubiman,codubigal,boddes,codmon,codvia,tipcla,monto_operacion,trasext,traschile,ubic_zonaprimaria"
+        Const camposZeta As String = "tipdoc,doc,fecha,origen,glosa,adicional,region_codigo,comuna,paisprocedencia,paisor,pueemb,rutusu,digver,rutr2,tipotram,codubirec,codubiman,codubigal,boddes,codmon,codvia,tipcla,monto_operacion,trasext,traschile,ubic_zonaprimaria,valfob,valfle,valseg,valcifus,codigo_almacenista,almacenista"
 
         Private Sub Btograbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btograbar.Click
             If CboDestino.SelectedValue Is Nothing Then
@@ -128,7 +130,8 @@ Namespace Renvalio
                 End If
                 consulta(sql, tiposal, tipodoc, Datedoc.Value, sel(cboOrigen, mprocedencia), Txtglosadoc.Text, txtadicional.Text, sel(Cboregion, ""), sel(Cbocomuna, 0), sel(CbopaisProcedencia, 0), sel(cbopais, 0), sel(cbopto, 0),
                          Val(Txtrut.Text), txtdigito.Text, CboProveedor.SelectedValue, sel(cboTramite, ""), Txtrecinto.Text, Txtmanzana.Text, Txtgalpon.Text, CboDestino.SelectedValue, sel(cboMoneda, 13), sel(CboViatrans, 0),
-                         sel(CboClausula, "F"), numero(Txtmontooperacion), If(Chextranjero.Checked, "S", "N"), If(Chnac.Checked, "S", "N"), Txtdescripcion.Text, Val(TextBox1.Text))
+                         sel(CboClausula, "F"), numero(Txtmontooperacion), If(Chextranjero.Checked, "S", "N"), If(Chnac.Checked, "S", "N"), Txtdescripcion.Text,
+                         numero(txtfob), numero(Txtflete), numero(Txtseguro), numero(txtcif), sel(cboalmacenista, 0), cboalmacenista.Text, Val(TextBox1.Text))
                 MsgBox("Documento Grabado N° " & TextBox1.Text, MsgBoxStyle.Information, "Ingreso Documentos")
                 btoimprimir.Enabled = True
                 btoSolfirmar.Enabled = True
@@ -183,6 +186,7 @@ Namespace Renvalio
                 CboDestino.SelectedValue = r("boddes")
                 cboMoneda.SelectedValue = r("codmon")
                 CboViatrans.SelectedValue = r("codvia")
+                cboalmacenista.SelectedValue = r("codigo_almacenista")
                 CboClausula.SelectedValue = r("tipcla").ToString
                 Chextranjero.Checked = r("trasext").ToString = "S"
                 Chnac.Checked = r("traschile").ToString = "S"

@@ -22,8 +22,8 @@ Public Class DocumentosIngresoTests
         reloj.Dispose()
     End Sub
 
-    Private Shared Sub Evento(c As Control, nombre As String)
-        GetType(Control).GetMethod("On" & nombre, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    Private Shared Sub Evento(c As Control, nombre As String, Optional e As EventArgs = Nothing)
+        GetType(Control).GetMethod("On" & nombre, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(e, EventArgs.Empty)})
     End Sub
 
     ' A warehouse, two products, a package type and a container type; a saved header.
@@ -98,5 +98,33 @@ Public Class DocumentosIngresoTests
             Assert.Equal(0, funciones.consulta("Select * From zetadet Where numint = @p0", CInt(frm.TextBox1.Text)).Rows.Count)
         End Using
         Assert.Equal(2, avisos.Where(Function(a) a = "Debe Ingresar Código y Cantidad del Item").Count)
+    End Sub
+
+    <Fact>
+    Public Sub OrganismoDeLaListaAutorizaUnItem()
+        Using frm = NuevoDocumento()
+            Assert.NotEqual(0, frm.cboalmacenista.Items.Count)
+            Item(frm, "DI-A", "10", "150")
+            frm.cboorganismos.SelectedValue = "1"
+            Evento(frm.btograbaorg, "Click")
+            Dim org = CType(frm.Dataorg.DataSource, DataTable).Rows.Cast(Of DataRow).Single()
+            Assert.Equal({"1", "SAG"}, {org("codigo"), org("descrip")})
+        End Using
+        Assert.Equal(1, avisos.Count)
+    End Sub
+
+    <Fact>
+    Public Sub CifCalculadoYAlmacenistaSeGrabanConLaCabecera()
+        Using frm = NuevoDocumento()
+            frm.txtfob.Text = "1000"
+            frm.Chflete.Checked = True
+            Evento(frm.Chflete, "Validating", New System.ComponentModel.CancelEventArgs)
+            frm.Chseguro.Checked = True
+            frm.cboalmacenista.SelectedValue = 2
+            Evento(frm.Btograbar, "Click")
+            Dim r = funciones.consulta("buscazeta", "@xbusq", CInt(frm.TextBox1.Text)).Rows(0)
+            Assert.Equal({1000D, 50D, 20D, 1070D}, {r("valfob"), r("valfle"), r("valseg"), r("valcifus")}.Select(Function(v) CDec(v)))
+            Assert.Equal({"2", "ALMACENISTA ZONA FRANCA"}, {CStr(r("codigo_almacenista")), r("almacenista")})
+        End Using
     End Sub
 End Class
