@@ -2,6 +2,7 @@ Imports System.Data.SqlClient
 Imports Renvalio
 
 ' Through the program's own Module1 against stubs/SqlServer and MariaDB (scripts/services.sh first).
+<Collection("WinForms")>
 Public Class SqlServerTests
     Public Sub New()
         Conexion.Preparar()
@@ -76,5 +77,26 @@ Public Class SqlServerTests
             tx.Rollback()
             Assert.Equal(0L, New SqlCommand("SELECT count(*) FROM prueba_tx", cn).ExecuteScalar())
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ValoresComoLosRecibeUnProcedimiento()
+        ' frmManClientes saves two clients in one window: after the first, clearControls leaves Txtrut and Txtpasaporte
+        ' empty, which ing_clientes takes as 0 for its INT parameters; a mark longer than @mark is cut to its 50.
+        OtherScreensTests.Sql("DELETE FROM clientes WHERE nombres LIKE 'PRUEBA SQL%'")
+        Using f As New frmManClientes
+            f.Show()
+            For Each nombre In {"PRUEBA SQL UNO", "PRUEBA SQL DOS"}
+                f.Txtnombre.Text = nombre : f.TxtDireccion.Text = "CALLE UNO" : f.Txtmark.Text = New String("M"c, 60)
+                OtherScreensTests.Clic(AddressOf f.Btograbar.PerformClick, Sub(m) m.Close())
+            Next
+        End Using
+        Using cn = Module1.getConnection(), dr = Module1.execQuery("SELECT rut, pasaporte, marketunit FROM clientes WHERE nombres LIKE 'PRUEBA SQL%'", cn)
+            For i = 1 To 2
+                Assert.True(dr.Read())
+                Assert.Equal(0, dr("rut")) : Assert.Equal(0, dr("pasaporte")) : Assert.Equal(New String("M"c, 50), dr("marketunit"))
+            Next
+        End Using
+        OtherScreensTests.Sql("DELETE FROM clientes WHERE nombres LIKE 'PRUEBA SQL%'")
     End Sub
 End Class

@@ -234,15 +234,15 @@ Namespace SqlServerStandIn
         ' INOUT ones travel in user variables and go back as output parameters.
         Private Sub CallProcedure(proc As String, ps As List(Of RpcParam), w As Writer)
             proc = proc.Trim().Split("."c).Last().Trim("["c, "]"c)
-            Dim defs As New List(Of (Name As String, Mode As String))
-            Using q As New MySqlCommand("SELECT p.PARAMETER_NAME, p.PARAMETER_MODE FROM information_schema.ROUTINES r LEFT JOIN information_schema.PARAMETERS p " &
+            Dim defs As New List(Of (Name As String, Mode As String, Type As String, Size As Long))
+            Using q As New MySqlCommand("SELECT p.PARAMETER_NAME, p.PARAMETER_MODE, p.DATA_TYPE, IFNULL(p.CHARACTER_MAXIMUM_LENGTH, 0) FROM information_schema.ROUTINES r LEFT JOIN information_schema.PARAMETERS p " &
                     "ON p.SPECIFIC_SCHEMA = r.ROUTINE_SCHEMA AND p.SPECIFIC_NAME = r.SPECIFIC_NAME AND p.ORDINAL_POSITION > 0 " &
                     "WHERE r.ROUTINE_SCHEMA = DATABASE() AND r.ROUTINE_NAME = @n AND r.ROUTINE_TYPE = 'PROCEDURE' ORDER BY p.ORDINAL_POSITION", Db, Tx)
                 q.Parameters.AddWithValue("@n", proc)
                 Using rd = q.ExecuteReader()
                     If Not rd.HasRows Then Throw New SqlError(2812, "Could not find stored procedure '" & proc & "'.")
                     While rd.Read()
-                        If Not rd.IsDBNull(0) Then defs.Add((rd.GetString(0), rd.GetString(1)))
+                        If Not rd.IsDBNull(0) Then defs.Add((rd.GetString(0), rd.GetString(1), rd.GetString(2), Convert.ToInt64(rd.GetValue(3))))
                     End While
                 End Using
             End Using
@@ -250,7 +250,7 @@ Namespace SqlServerStandIn
             Dim bound As New List(Of RpcParam), used As New HashSet(Of RpcParam)
             For i = 0 To defs.Count - 1
                 Dim d = defs(i), p = ps.FirstOrDefault(Function(x) Matches(x.Name, d.Name))
-                If p IsNot Nothing Then used.Add(p) : bound.Add(New RpcParam With {.Name = "@a" & i, .Value = p.Value})
+                If p IsNot Nothing Then used.Add(p) : bound.Add(New RpcParam With {.Name = "@a" & i, .Value = AsParameter(p.Value, d.Type, d.Size)})
                 If d.Mode = "IN" Then
                     args.Add(If(p Is Nothing, "NULL", "@a" & i))
                 Else
@@ -277,6 +277,15 @@ Namespace SqlServerStandIn
             End Using
             w.Raw(o.Ms.ToArray())
         End Sub
+
+        ' A caller's text as SQL Server hands it to a procedure parameter: blank text is 0 for an integer,
+        ' float or bit parameter, and text longer than a character parameter is cut to its size.
+        Private Shared Function AsParameter(value As Object, type As String, size As Long) As Object
+            Dim s = TryCast(value, String)
+            If s Is Nothing Then Return value
+            If s.Trim() = "" AndAlso {"tinyint", "smallint", "mediumint", "int", "bigint", "float", "double", "bit"}.Contains(type) Then Return 0
+            Return If(size > 0 AndAlso s.Length > size, s.Substring(0, CInt(size)), s)
+        End Function
 
         Private Shared Function Matches(caller As String, param As String) As Boolean
             Dim n = caller.TrimStart("@"c)
