@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Windows.Forms
 Imports Renvalio
 
 ' db/ groups A and B (issues 15, 16) against scripts/services.sh: each screen's procedures called as
@@ -20,7 +21,7 @@ Public Class DatabaseABTests
     Private Shared Sub Limpiar()
         Q("Delete From saldos Where bodega Between 9800 And 9899; Delete From movimientos Where bodega Between 9800 And 9899;
            Delete From inventario_mod Where bodega Between 9800 And 9899; Delete From tras_descriptor Where codigo Like '%-000981-%';
-           Delete From modulo Where bodega Between 9800 And 9899; Delete From recintos Where codigo = '98';
+           Delete From modulo Where bodega Between 9800 And 9899 Or bodega = 98; Delete From recintos Where codigo = '98';
            Delete From zetadet Where numint Between 980000 And 980099; Delete From zetabultos Where numint Between 980000 And 980099;
            Delete From zetacont Where numint Between 980000 And 980099; Delete From zetaorg Where numint Between 980000 And 980099;
            Delete From zetaadj Where numint Between 980000 And 980099; Delete From enviados Where numint Between 980000 And 980099;
@@ -232,19 +233,43 @@ Public Class DatabaseABTests
 
     <Fact>
     Public Sub ProveedorSeAgregaModificaYElimina()
-        ' frmProve: agrepro3 adds, Buspro loads (into its country combo of paises), modpro1 updates, eliminapro deletes.
-        Dim grabar = Sub(proc As String, nombre As String) Sp(proc, "@mcod", "9801", "@nom", nombre, "@mdir", "AV. UNO 100",
-                         "@mfon", "5557", "@mciu", "", "@mpai", 997, "@mmail", "p@x.cl", "@mfec", #5/6/2022#, "@mrut", "7654321",
-                         "@dv", "K", "@id", 0)
-        grabar("agrepro3", "PRUEBA AB PROVEEDOR")
-        Assert.Throws(Of SqlException)(Sub() grabar("agrepro3", "PRUEBA AB PROVEEDOR"))
-        grabar("modpro1", "PRUEBA AB PROVEEDOR DOS")
+        ' frmProve: its country combo gives and shows the country's name; agrepro3 adds, Buspro loads the supplier
+        ' when Txtcodigo is left, modpro1 updates, eliminapro deletes.
+        Using f As New frmProve
+            f.Show()
+            For Each nombre In {"PRUEBA AB PROVEEDOR", "PRUEBA AB PROVEEDOR DOS"}
+                f.Txtcodigo.Text = "9801" : Validar(f.Txtcodigo)
+                f.Txtnombre.Text = nombre : f.Txtdireccion.Text = "AV. UNO 100" : f.Cbopais.SelectedValue = "CHILE"
+                OtherScreensTests.Clic(AddressOf f.Btograbar.PerformClick, Sub(m) m.Close())
+            Next
+            f.Txtcodigo.Text = "9801" : Validar(f.Txtcodigo)
+            Assert.Equal("PRUEBA AB PROVEEDOR DOS", f.Txtnombre.Text) : Assert.Equal("CHILE", f.Cbopais.Text)
+        End Using
         Dim buscar = Function() Sp("Buspro", P("@mcod", SqlDbType.Int, "9801"))
-        Dim r = buscar().Rows(0)
-        Assert.Equal("PRUEBA AB PROVEEDOR DOS", r("descrip")) : Assert.Equal(7654321, r("rut")) : Assert.Equal(#5/6/2022#, r("fechaing"))
-        Assert.Equal(Sp("paises").Select("codigo = 997").Single()("codigo"), r("pais"))
+        Assert.Equal("CHILE", buscar().Rows(0)("pais"))
         Sp("eliminapro", P("@mcod", SqlDbType.Int, "9801"))
         Assert.Empty(buscar().Rows)
+    End Sub
+
+    Private Shared Sub Validar(c As Control)
+        GetType(Control).GetMethod("OnValidating", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance) _
+            .Invoke(c, {New System.ComponentModel.CancelEventArgs})
+    End Sub
+
+    <Fact>
+    Public Sub ClienteSeBuscaPorSuRut()
+        ' frmManClientes' search (frmBuscarPartnumber) by Código filters cliente's rut as text.
+        Q("Insert Into clientes (nombres, rut, direccion) Values ('PRUEBA AB BUSCADO', 98198198, 'CALLE UNO')")
+        Using f As New frmManClientes
+            f.Show()
+            OtherScreensTests.Clic(AddressOf f.Btobuscar.PerformClick,
+                 Sub(b)
+                     Dim s = CType(b, frmBuscarPartnumber)
+                     s.Rbcodigo.Checked = True : s.Txtbuscar.Text = "981981"
+                     OtherScreensTests.DobleClic(s.Dgvproveedores, 0)
+                 End Sub)
+            Assert.Equal(Q("Select codigo From clientes Where rut = 98198198").Rows(0)(0).ToString, f.txtcodcliente.Text)
+        End Using
     End Sub
 
     <Fact>
@@ -340,8 +365,33 @@ Public Class DatabaseABTests
         Assert.Equal(300D, CDec(d(1)("fobite"))) : Assert.Equal("U", d(1)("unimed")) : Assert.Equal("84713000", d(1)("codara"))
         Assert.Throws(Of SqlException)(Sub() Item(980001, "TAB-NO-EXISTE", 1D, 1D))
         Dim z = Sp("buscazeta", Num("@xbusq", 980001)).Rows(0)
-        Assert.Equal(101, CInt(z("tipdoc"))) : Assert.Equal("PENDIENTE", z("estado")) : Assert.Equal("PRUEBA AB BODEGA 9802", z("bod"))
+        Assert.Equal(101, CInt(z("tipdoc"))) : Assert.Equal("PENDIENTE", z("estado")) : Assert.Equal("9802", z("bod"))
         Assert.Equal(2, Sp("busca_detalle_zeta", Num("@numint", 980001)).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DeclaracionSeImprime()
+        ' frmImprimir_DocIngreso: its search (tiposal 101) picks a visaed declaration, ClImprimir fills DocuentoIngreso's
+        ' cabecera from buscazeta: the guarantee type's letter, the warehouse's number, its manzana in 2 and galpon in 5.
+        Q("Insert Ignore Into indicadores (anio, mes, UTM, daduana) Values (@a, @m, 65000, 900)", "@a", Now.Year, "@m", Now.Month)
+        Q("Insert Into modulo (bodega, descrip, codubimall, codubisecm, codubimod) Values (98, 'PRUEBA AB BODEGA 98', '03', 'MZA', '1234567');
+           Insert Into zeta (numint, fecha, rutusu, boddes) Values (980050, NOW(), 76123456, 98);
+           Insert Into enviados (numint, tipodoc, estado) Values (980050, 101, 'VISADO')")
+        Dim c As DataRow = Nothing
+        Using f As New frmImprimir_DocIngreso
+            f.Show()
+            OtherScreensTests.Clic(AddressOf f.Button3.PerformClick,
+                 Sub(b)
+                     Dim g = CType(b, frmBuscaImpresion).Dataprueba
+                     OtherScreensTests.DobleClic(g, OtherScreensTests.Fila(g, "numint", 980050))
+                 End Sub)
+            OtherScreensTests.Clic(AddressOf f.Btoimprimir.PerformClick,
+                 Sub(v)
+                     c = CType(v, frmImprimirVista).ReportVista.ReportSource.Data.Tables("cabecera").Rows(0)
+                     v.Close()
+                 End Sub)
+        End Using
+        Assert.Equal("G", c("tipogaran")) : Assert.Equal("98", c("bod")) : Assert.Equal("MZ", c("codubisecm")) : Assert.Equal("12345", c("codubimod"))
     End Sub
 
     <Fact>
