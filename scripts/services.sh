@@ -4,7 +4,8 @@
 # (scripts/sve.sh). Re-runnable.
 #   scripts/services.sh [start]   start (or reload db/ if already running)
 #   scripts/services.sh stop      stop both
-# Settings: RENVALIO_DATA (default /tmp/renvalio-data), MARIADB_PORT (3306), SQLSERVER_PORT (1433).
+# Settings: RENVALIO_DATA (default /tmp/renvalio-data), MARIADB_PORT (3306), SQLSERVER_PORT (1433);
+# RENVALIO_FRESH=1 makes the database anew from db/ (scripts/test.sh sets it).
 set -u
 ROOT=$(cd "$(dirname "$0")/.." && pwd)
 DATA=${RENVALIO_DATA:-/tmp/renvalio-data}
@@ -51,6 +52,7 @@ if ! alive "$DATA/mariadb.pid"; then
 fi
 mariadb-admin --defaults-file="$CNF" ping > /dev/null 2>&1 || { tail -20 "$DATA/mariadb.log"; exit 1; }
 
+[ -n "${RENVALIO_FRESH:-}" ] && { sql -e "DROP DATABASE IF EXISTS \`$DB\`" || exit 1; }
 sql -e "CREATE DATABASE IF NOT EXISTS \`$DB\`;
   CREATE USER IF NOT EXISTS 'renvalio'@'127.0.0.1' IDENTIFIED BY 'renvalio';
   CREATE USER IF NOT EXISTS 'renvalio'@'localhost' IDENTIFIED BY 'renvalio';

@@ -3,8 +3,8 @@
 # the xunit tests under Mono and Xvfb. Prints "N passed, N failed, N skipped" at the end.
 set -uo pipefail
 cd "$(dirname "$0")/.."
-# The tests get their own database, apart from the one the program works on.
-export SQLSERVER_PORT=${SQLSERVER_PORT:-14330} MARIADB_PORT=${MARIADB_PORT:-33060} RENVALIO_DATA=${RENVALIO_DATA:-/tmp/renvalio-test}
+# The tests get their own database, made anew from db/, apart from the one the program works on.
+export RENVALIO_FRESH=1 SQLSERVER_PORT=${SQLSERVER_PORT:-14330} MARIADB_PORT=${MARIADB_PORT:-33060} RENVALIO_DATA=${RENVALIO_DATA:-/tmp/renvalio-test}
 bash scripts/services.sh || exit 1
 bash scripts/cert.sh || exit 1
 dotnet build tests/Tests.vbproj -v q -nologo -clp:ErrorsOnly || exit 1
