@@ -70,7 +70,8 @@ Partial Public Class frmDcSalidaModulo
 
     ''' <summary>
     ''' Shows the product and the oldest zeta that still holds it in the origin warehouse, with its
-    ''' unit CIF.
+    ''' unit CIF. Where Load lists no origin (the sales kinds), the user picks the zeta in
+    ''' frmsaldos, and the line takes its goods from that zeta's own warehouse (mbode).
     ''' </summary>
     Private Sub TxtCodigo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtCodigo.LostFocus
         If TxtCodigo.Text.Trim = "" Then Exit Sub
@@ -83,7 +84,17 @@ Partial Public Class frmDcSalidaModulo
         TxtUnidad.Text = p.Rows(0)("desunidad").ToString.Trim
         Txtuniset.Text = p.Rows(0)("uporset")
         xpart = p.Rows(0)("npart").ToString.Trim
-        Dim z As DataTable = funciones.consulta("codigo_saldos", "@bod", TxtCodigo.Text.Trim.ToUpper, "@xbodega", If(CboOrigen.SelectedValue, 0))
+        Dim z As DataTable
+        If CboOrigen.DataSource Is Nothing Then
+            codproducto = TxtCodigo.Text.Trim.ToUpper
+            tipobodega = 1
+            Dim m As New frmsaldos
+            m.ShowDialog()
+            m.Dispose()
+            z = funciones.consulta("buscar_zeta", "@xzeta", mzeta, "@bodega", mbode)
+        Else
+            z = funciones.consulta("codigo_saldos", "@bod", TxtCodigo.Text.Trim.ToUpper, "@xbodega", If(CboOrigen.SelectedValue, 0))
+        End If
         If z.Rows.Count = 0 Then
             txtzeta.Text = ""
             txtcif.Text = 0
@@ -122,9 +133,10 @@ Partial Public Class frmDcSalidaModulo
 
     ''' <summary>
     ''' Saves the header of the exit document (a new one takes the next number) and opens its items.
+    ''' An origin and a destination are asked for only where Load gives their lists rows.
     ''' </summary>
     Private Sub Btograbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btograbar.Click
-        If CboOrigen.SelectedValue Is Nothing Or Cborecintos.Visible And Cborecintos.SelectedValue Is Nothing Then
+        If CboOrigen.Items.Count > 0 And CboOrigen.SelectedValue Is Nothing Or Cborecintos.Visible And Cborecintos.Items.Count > 0 And Cborecintos.SelectedValue Is Nothing Then
             MsgBox("Debe Seleccionar Ubicación Origen y Destino", MsgBoxStyle.Exclamation, lbtitulo.Text)
             Exit Sub
         End If
@@ -143,8 +155,8 @@ Partial Public Class frmDcSalidaModulo
                 sql = "Update nota Set " & String.Join(",", c.Select(Function(x, i) x & "=@p" & i)) & " Where numint=@p" & c.Length
             End If
             funciones.consulta(sql, tiposal, tipodoc, impuestos, DateFactura.Value, If(cboProcedencias.SelectedValue, ""), If(CboDestino.SelectedValue, ""), If(Cboformasdepagos.SelectedValue, 0), If(CboMoneda.SelectedValue, 13),
-                     funciones.numero(txtdolar), CboOrigen.SelectedValue, If(Cborecintos.SelectedValue, 0), Txtrecinto.Text, Txtmanzana.Text, Txtgalpon.Text, Txtglosa.Text, Val(Txtrut.Text), Txtdigito.Text, Txtnombreemp.Text, Txtdiremp.Text,
-                     If(Cbopaisdestino.SelectedValue, 0), If(CboAduana.SelectedValue, 0), If(CboAvanzadas.SelectedValue, 0), If(Cbotransporte.SelectedValue, 0), If(Cboregion.SelectedValue, ""), If(Cbootraszonas.SelectedValue, 0), If(Cbozonafranca.SelectedValue, 0), Val(Txtfactura.Text))
+                     funciones.numero(txtdolar), If(CboOrigen.SelectedValue, 0), If(Cborecintos.SelectedValue, 0), Txtrecinto.Text, Txtmanzana.Text, Txtgalpon.Text, Txtglosa.Text, Val(Txtrut.Text), Txtdigito.Text, Txtnombreemp.Text, Txtdiremp.Text,
+                     If(Cbopaisdestino.SelectedValue, 0), If(CboAduana.SelectedValue, 0), If(CboAvanzadas.SelectedValue, 0), If(Cbotransporte.SelectedValue, 0), If(Cboregion.SelectedValue, 0), If(Cbootraszonas.SelectedValue, 0), If(Cbozonafranca.SelectedValue, 0), Val(Txtfactura.Text))
             tbpagina2.Enabled = True
             BtoVisar.Enabled = True
             PaginaCabecera.SelectedTab = tbpagina2
@@ -154,8 +166,8 @@ Partial Public Class frmDcSalidaModulo
     End Sub
 
     ''' <summary>
-    ''' Adds a line: a quantity of the product taken from its zeta in the origin warehouse, no more
-    ''' than the zeta still holds there.
+    ''' Adds a line: a quantity of the product taken from its zeta in the origin warehouse (or, with
+    ''' no origin list, in the zeta's own warehouse), no more than the zeta still holds there.
     ''' </summary>
     Private Sub Btograbaitem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btograbaitem.Click
         If TxtCodigo.Text.Trim = "" Or txtzeta.Text.Trim = "" Or funciones.numero(txtcant) <= 0 Then
@@ -164,7 +176,7 @@ Partial Public Class frmDcSalidaModulo
             Exit Sub
         End If
         Try
-            Dim s As DataTable = funciones.consulta("Select * From saldos Where zeta = @p0 And bodega = @p1", txtzeta.Text.Trim, CboOrigen.SelectedValue)
+            Dim s As DataTable = funciones.consulta("Select * From saldos Where zeta = @p0 And bodega = @p1", txtzeta.Text.Trim, If(CboOrigen.SelectedValue, mbode))
             If s.Rows.Count = 0 OrElse s.Rows(0)("saldodoc") < funciones.numero(txtcant) Then
                 MsgBox("Cantidad Mayor al Saldo de la Zeta", MsgBoxStyle.Exclamation, lbtitulo.Text)
                 txtcant.Focus()
@@ -177,7 +189,8 @@ Partial Public Class frmDcSalidaModulo
             funciones.consulta("Insert Into detnota (numint, numite, codigo, npart, descrip, umed, uset, cantidad, cifuni, vtauni, vtatot, zeta, tipdocing, anodocing, numdocing, itedocing, nrovis, fechavis, ano, item, bodega, boddes, codara) " &
                      "Values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15, @p16, @p17, @p18, @p19, @p20, @p21, @p22)",
                      Val(Txtfactura.Text), item, TxtCodigo.Text.Trim.ToUpper, xpart, Txtdescripcion.Text, TxtUnidad.Text, funciones.numero(Txtuniset), cant, r("cifuni"), precio, Math.Round(cant * precio, 2), r("zeta"),
-                     r("tipdoc"), Strings.Right(r("ano").ToString, 2), r("nrovis"), r("item"), r("nrovis"), r("fechavis"), r("ano"), r("item"), CboOrigen.SelectedValue, If(Cborecintos.SelectedValue, 0), r("codara"))
+                     r("tipdoc"), Strings.Right(r("ano").ToString, 2), r("nrovis"), r("item"), r("nrovis"), r("fechavis"), r("ano"), r("item"), r("bodega"), If(Cborecintos.SelectedValue, 0), r("codara"))
+
             TxtCodigo.Text = ""
             txtzeta.Text = ""
             txtcant.Text = 0

@@ -441,8 +441,8 @@ Partial Public Class frmFacturas
 
 
     ''' <summary>
-    ''' The packages of the note in Txtfactura for the document type of the note, with the name of
-    ''' each package type.
+    ''' The packages of the note in Txtfactura for the document type of the note (its own, not the
+    ''' global tiposal that buscarfactura sets only later), with the name of each package type.
     ''' </summary>
     Public Sub detallebul()
         Dim cnn As SqlConnection = getConnection()
@@ -450,7 +450,7 @@ Partial Public Class frmFacturas
         Dim cmd As New SqlCommand("Select b.id, t.descrip As nombul, b.idbultos, b.cantidad, b.peso, b.descrip, b.tipodoc, b.numint " &
             "From notabultos b Left Join tipo_bulto t On t.codigo = b.idbultos Where b.numint = @numint And b.tipodoc = @tipodoc Order By b.id", cnn)
         cmd.Parameters.AddWithValue("@numint", Val(Txtfactura.Text))
-        cmd.Parameters.AddWithValue("@tipodoc", tiposal)
+        cmd.Parameters.AddWithValue("@tipodoc", tipoNota())
         dtbultos.Load(cmd.ExecuteReader())
         Databultos.DataSource = dtbultos
         cnn.Close()
@@ -463,11 +463,18 @@ Partial Public Class frmFacturas
         Dim cmd As New SqlCommand("notadetallecont", cnn)
         cmd.CommandType = CommandType.StoredProcedure
         cmd.Parameters.Add("@numint", SqlDbType.Int).Value = Val(Txtfactura.Text)
-        cmd.Parameters.Add("@tipodoc", SqlDbType.Int).Value = tiposal
+        cmd.Parameters.Add("@tipodoc", SqlDbType.Int).Value = tipoNota()
         dtcont.Load(cmd.ExecuteReader())
         Datacont.DataSource = dtcont
         cnn.Close()
     End Sub
+
+    ''' <summary>The document type (nota.tipdoc) of the note in Txtfactura; tiposal while there is none.</summary>
+    Private Function tipoNota() As Integer
+        Dim t As DataTable = funciones.consulta("Select tipdoc From nota Where numint = @p0", Val(Txtfactura.Text))
+        Return If(t.Rows.Count > 0, t.Rows(0)(0), tiposal)
+    End Function
+
 
     ''' <summary>A double click takes the package to the boxes above the grid, to be changed or deleted.</summary>
     Private Sub Databultos_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Databultos.CellContentDoubleClick

@@ -120,9 +120,10 @@ Public Class DatabaseCDTests
         Next
     End Sub
 
-    ' Note n (SVE type tipo, tipodoc.doc doc, to the rest of the country) of cant of that product at 5 a unit.
+    ' Note n (SVE type tipo, tipodoc.doc doc, to the rest of the country) of cant of that product at 5 a unit (taken from
+    ' the balance when its invoice is made).
     Private Shared Sub Nota(n As Integer, cant As Decimal, Optional tipo As Integer = 201, Optional doc As Integer = 8)
-        Saldo(n, cant)
+        Saldo(n, 0)
         Uno("INSERT INTO nota (numint, fecha, tipdoc, doc, impuesto, nombre, iso, procedencia, destino, dolar, bodega, boddes) " &
             "VALUES (@n, '2077-03-10', @t, @d, 1, 'CLIENTE CD', 'CD', 'EXT', 'RDP', 800, 7701, 7701)", "@n", n, "@t", tipo, "@d", doc)
         Uno("INSERT INTO detnota (numint, numite, codigo, descrip, umed, cantidad, cifuni, costo, vtauni, vtatot, zeta, bodega, nrovis, fechavis, ano, item) " &

@@ -2,7 +2,8 @@ DELIMITER //
 CREATE OR REPLACE PROCEDURE crea_factura_nota(IN p_num INT, IN p_folio INT, IN p_estado VARCHAR(30), IN p_fecha DATETIME,
   IN p_rutusu INT, IN p_digusu CHAR(1), IN p_ley DECIMAL(10,2), IN p_doc INT, IN p_iva DECIMAL(10,2))
 BEGIN
-  -- invoice p_folio made of sales note p_num: its header, its lines, and the totals and taxes
+  -- invoice p_folio made of sales note p_num: its header (the U.T.M of its month from indicadores), its lines, whose
+  -- goods it takes from the documentary balance of their zetas, and the totals and taxes
   INSERT INTO factura (numdoc, numint, fecha, fechadoc, estado, doc, tipdoc, impuesto, vendedor, rutusu, digver,
     procedencia, destino, idcliente, iso, rutadq, digveradq, pasaporte, nombre, direccion, venta, modven, monorigen, dolar,
     codadu, codava, codpaides, codvia, codplacum, puntoControl, otrazonas, zonaextencion, codregion, restopais,
@@ -14,7 +15,8 @@ BEGIN
     n.forpag,
     n.monven, n.monorigen, n.dolar, n.aduana, n.avanzada, n.paides, n.viatra, n.placum, n.puntoControl, n.otrazonas,
     n.zonaextension, n.codregion, n.restopais, n.codubirecc, n.codubimanc, n.codubigalc, n.boddes, n.resol_sii,
-    n.fecha_sii, n.resol_adu, n.reshas, n.valor_utm, n.total_utm, n.ordcom, n.ordven, n.numsrf, LEFT(n.Glosa, 40),
+    n.fecha_sii, n.resol_adu, n.reshas, IFNULL((SELECT i.UTM FROM indicadores i WHERE i.anio = YEAR(IFNULL(p_fecha, NOW()))
+    AND i.mes = MONTH(IFNULL(p_fecha, NOW()))), n.valor_utm), n.total_utm, n.ordcom, n.ordven, n.numsrf, LEFT(n.Glosa, 40),
     IFNULL(LEFT(n.observacion, 50), ''), IFNULL(p_ley, 0), IFNULL(p_iva, 0)
   FROM nota n WHERE n.numint = p_num;
   INSERT INTO detfactura (numdoc, numite, numint, cliitem, codigo, npart, descrip, umed, cumed, uset, cantidad, cifuni,
@@ -24,6 +26,12 @@ BEGIN
     vtatot, valfob, valfle, valseg, zeta, tipdocing, anodocing, numdocing, itedocing, nrovis, fechavis, ano, item, moneda,
     bodega, codara, mercon, vehiculo, iso, consumo, gal, manz, ubic, pais_proc, tipoproducto, numerolegal
   FROM detnota WHERE numint = p_num;
+  SELECT p_folio, CONCAT(doc, '-', p_folio) INTO @mov_folio, @mov_doc FROM factura WHERE numdoc = p_folio;
+  UPDATE saldos s JOIN (SELECT zeta, bodega, SUM(cantidad) AS cantidad FROM detfactura WHERE numdoc = p_folio
+    GROUP BY zeta, bodega) d ON d.zeta = s.zeta AND d.bodega = s.bodega
+  SET s.saldodoc = s.saldodoc - d.cantidad;
+  SET @mov_folio = NULL, @mov_doc = NULL;
   CALL factura_totales(p_folio);
+
 END //
 DELIMITER ;
