@@ -3,9 +3,10 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports Renvalio
 
-' Through frmFacturas' own code against stubs/SqlServer and MariaDB with db/ loaded (scripts/services.sh first).
+' Through frmFacturas' and frmDcSalidaModulo's own code against stubs/SqlServer and MariaDB with db/ loaded (scripts/services.sh first).
 <Collection("WinForms")>
 Public Class FacturasTests
+    Implements IDisposable
     Public Sub New()
         Conexion.Preparar()
     End Sub
@@ -44,14 +45,7 @@ Public Class FacturasTests
         Dim ley As Decimal = Valor("Select impley From datos_emp")
 
         Dim f As New frmFacturas
-        Dim avisos As New List(Of String)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                   avisos.Add(d.Text) : d.Close()
-                               Next
-                           End Sub
-        t.Start()
+        reloj.Start()
         Try
             f.Show()
             Dim control = Function(n As String) f.Controls.Find(n, True)(0)
@@ -72,8 +66,127 @@ Public Class FacturasTests
             Assert.Equal(2, CType(control("Datadetalle"), DataGridView).Rows.Count)
             Assert.True(control("BtoVisar").Enabled)
         Finally
-            t.Stop()
             f.Close()
         End Try
+    End Sub
+
+    ' Goods FT-A and FT-B entered into warehouse 9401 (zetas of 100 and 50), with their SVE descriptors; a sales
+    ' module 9402; a package and a container type; the month's UTM; then a document of that type from abroad, as
+    ' frmDocumentos leaves it for frmDcSalidaModulo.
+    Private Sub Existencias(tipo As Integer, doc As Integer, impuesto As Integer, destino As String)
+        For Each sql In {"Delete From detnota Where numint Not In (Select numint From nota)", "Delete From saldos Where codigo In ('FT-A', 'FT-B')", "Delete From productos Where codigo In ('FT-A', 'FT-B')",
+                         "Insert Into productos (codigo, descrip, umed, codara) Values ('FT-A', 'PRODUCTO A', 10, '85171200'), ('FT-B', 'PRODUCTO B', 10, '85171200')",
+                         "Delete From prod_descriptor Where codigo In ('FT-A', 'FT-B')",
+                         "Insert Into prod_descriptor (codigo, descriptor, descrip) Values ('FT-A', 1, 'A'), ('FT-A', 4, 'MARCA'), ('FT-B', 1, 'B'), ('FT-B', 4, 'MARCA')",
+                         "Insert Ignore Into modulo (bodega, descrip, codubimall, codubisecm, codubimod, tipo) Values (9401, 'BODEGA FT', 'R94', 'M9', 'G94', 1), (9402, 'MODULO FT', 'R94', 'M8', 'G95', 2)",
+                         "Insert Into saldos (zeta, bodega, nroint, nrovis, fechavis, tipdoc, ano, item, codigo, descrip, umed, saldoini, saldodoc, saldofis, cifuni) " &
+                         "Values ('101-26-009401-001', 9401, 9401, 9401, '2026-01-05', 101, 2026, 1, 'FT-A', 'PRODUCTO A', 'U', 100, 100, 100, 2), " &
+                         "('101-26-009401-002', 9401, 9401, 9401, '2026-01-05', 101, 2026, 2, 'FT-B', 'PRODUCTO B', 'U', 50, 50, 50, 3)",
+                         "Insert Ignore Into tipo_bulto (codigo, descrip) Values (91, 'CAJAS')", "Insert Ignore Into contenedores (idcontenedor, numbre) Values ('TC40', 'CONTENEDOR 40')",
+                         "Insert Ignore Into indicadores (anio, mes, UTM, daduana) Values (Year(Now()), Month(Now()), 65000, 900)"}
+            Valor(sql)
+        Next
+        variables.mdolar = 950
+        variables.tiposal = tipo : variables.tipodoc = doc : variables.impuestos = impuesto
+        variables.mprocedencia = "EXT" : variables.mdestino = destino
+        reloj.Start()
+    End Sub
+
+    ' Closes each modal window the screens open and keeps its title; in frmsaldos it first picks, as a user, the
+    ' first zeta of warehouse 9401.
+    Private ReadOnly avisos As New List(Of String)
+    Private WithEvents reloj As New Timer With {.Interval = 100}
+
+    Private Sub reloj_Tick(sender As Object, e As EventArgs) Handles reloj.Tick
+        For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+            If TypeOf d Is frmsaldos Then
+                Dim s = CType(d, frmsaldos)
+                s.CboBodega.SelectedValue = 9401
+                s.cargarSaldos()
+                GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(s.Datasaldos, {New DataGridViewCellEventArgs(0, 0)})
+            Else
+                avisos.Add(d.Text) : d.Close()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        reloj.Dispose()
+    End Sub
+
+    ' A sales note to the rest of the country (no origin list) saved with a line of each zeta picked in frmsaldos; its
+    ' invoice takes the goods and the month's UTM, shows its package and container when reopened in a new session,
+    ' makes its SVE exit file, and its annulment gives back just what it took.
+    <Fact>
+    Public Sub NotaDeVentaSeFacturaYSeAnula()
+        Existencias(201, 8, 1, "RDP")
+        Dim nota As Integer
+        Using f As New frmDcSalidaModulo
+            f.Show()
+            Evento(f.Btograbar, "OnClick")
+            nota = CInt(f.Txtfactura.Text)
+            For Each l In {"FT-A", "FT-B"}
+                f.TxtCodigo.Text = l
+                Evento(f.TxtCodigo, "OnLostFocus")
+                f.txtcant.Text = If(l = "FT-A", "2", "3")
+                f.txtprecio.Text = "10"
+                Evento(f.Btograbaitem, "OnClick")
+            Next
+        End Using
+        Assert.Equal(2L, Valor("Select count(*) From detnota Where numint = @p0 And bodega = 9401", nota))
+        Dim folio As Integer = Valor("Select coalesce(max(numdoc), 0) + 1 From factura")
+        Dim saldos = Function() String.Join(" ", funciones.consulta("Select saldodoc From saldos Where bodega = 9401 Order By zeta").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0")))
+        Using f As New frmFacturas
+            f.Show()
+            f.Txtfactura.Text = nota
+            Evento(f.Txtfactura, "OnLostFocus")
+            f.Txtfolio.Text = folio
+            Evento(f.Btograbar, "OnClick")
+            Dim utm As Decimal = Valor("Select UTM From indicadores Where anio = @p0 And mes = @p1", Now.Year, Now.Month)
+            Assert.Equal(utm, CDec(f.Txtutm.Text))
+            Assert.Equal(Math.Round(50D * 950D / utm, 2), CDec(f.TxttotalUtm.Text))
+            Assert.Equal(CDec(f.TxttotalUtm.Text), CDec(Valor("Select total_utm From factura Where numdoc = @p0", folio)))
+            f.cbotiposBultos.SelectedValue = 91 : f.Txtcantidadbul.Text = "5" : f.Txtpeso.Text = "10"
+            Evento(f.BtoGrabarBul, "OnClick")
+            f.cbotipocontenedor.SelectedValue = "TC40" : f.Txtnumerocontenedor.Text = "MSCU1234567"
+            Evento(f.btograbarcont, "OnClick")
+        End Using
+        Assert.Equal("98 47", saldos())
+        variables.tiposal = 0
+        Using f As New frmFacturas
+            f.Show()
+            f.Txtfolio.Text = folio
+            f.Txtfactura.Text = nota
+            f.buscarfactura()
+            Assert.Equal(1, CType(f.Databultos.DataSource, DataTable).Rows.Count)
+            Assert.Equal(1, CType(f.Datacont.DataSource, DataTable).Rows.Count)
+        End Using
+        Call New CrearDocumentoXML().create201XML_adu(folio)
+        Assert.True(New IO.FileInfo("C:/XML/DocSalida_adu_" & folio & ".xml").Length > 0)
+        Using f As New frmAnulaciones
+            f.Show()
+            f.Txtfolio.Text = folio
+            f.TxtAuxiliar.Text = nota
+            variables.tipodoc = 8
+            f.anular()
+        End Using
+        Assert.Equal("100 50", saldos())
+        Assert.Equal({"Creación Factura", "Anulación Facturas"}, avisos)
+    End Sub
+
+    ' A change of location (301) saved with no region picked, out of warehouse 9401 into module 9402.
+    <Fact>
+    Public Sub CambioDeUbicacionSeGraba()
+        Existencias(301, 7, 0, "ZFE")
+        Using f As New frmDcSalidaModulo
+            f.Show()
+            f.CboOrigen.SelectedValue = 9401
+            f.Cborecintos.SelectedValue = 9402
+            Evento(f.Cborecintos, "OnLostFocus")
+            Evento(f.Btograbar, "OnClick")
+            Assert.Equal("M8", Valor("Select codubimanc From nota Where numint = @p0 And tipdoc = 301 And codregion = 0 And bodega = 9401", CInt(f.Txtfactura.Text)))
+            Assert.True(f.tbpagina2.Enabled)
+        End Using
+        Assert.Empty(avisos)
     End Sub
 End Class
