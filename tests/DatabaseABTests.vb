@@ -372,9 +372,9 @@ Public Class DatabaseABTests
     <Fact>
     Public Sub DeclaracionSeImprime()
         ' frmImprimir_DocIngreso: its search (tiposal 101) picks a visaed declaration, ClImprimir fills DocuentoIngreso's
-        ' cabecera from buscazeta: the guarantee type's letter, the warehouse's number, its manzana in 2 and galpon in 5.
+        ' cabecera from buscazeta: the guarantee type's letter, the warehouse's number and its galpon in 5.
         Q("Insert Ignore Into indicadores (anio, mes, UTM, daduana) Values (@a, @m, 65000, 900)", "@a", Now.Year, "@m", Now.Month)
-        Q("Insert Into modulo (bodega, descrip, codubimall, codubisecm, codubimod) Values (98, 'PRUEBA AB BODEGA 98', '03', 'MZA', '1234567');
+        Q("Insert Into modulo (bodega, descrip, codubimall, codubisecm, codubimod) Values (98, 'PRUEBA AB BODEGA 98', '03', 'MZ', '1234567');
            Insert Into zeta (numint, fecha, rutusu, boddes) Values (980050, NOW(), 76123456, 98);
            Insert Into enviados (numint, tipodoc, estado) Values (980050, 101, 'VISADO')")
         Dim c As DataRow = Nothing
