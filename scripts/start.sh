@@ -8,6 +8,8 @@ bash scripts/services.sh
 bash scripts/cert.sh
 dotnet build src/App.vbproj -v q -nologo -clp:ErrorsOnly
 mkdir -p run/C:/XML/firmados
+# frmEmisionDcto opens its PDF with AcroRd32.exe from the working folder: the stand-in (stubs/AcroRd32).
+dotnet build stubs/AcroRd32/AcroRd32.vbproj -v q -nologo -clp:ErrorsOnly -o run
 ln -sfn C: run/c: && ln -sfn XML run/C:/xml
 cd run
 export MONO_IOMAP=all

@@ -8,6 +8,7 @@ export SQLSERVER_PORT=${SQLSERVER_PORT:-14330} MARIADB_PORT=${MARIADB_PORT:-3306
 bash scripts/services.sh || exit 1
 bash scripts/cert.sh || exit 1
 dotnet build tests/Tests.vbproj -v q -nologo -clp:ErrorsOnly || exit 1
+dotnet build stubs/AcroRd32/AcroRd32.vbproj -v q -nologo -clp:ErrorsOnly -o tests/bin/Debug || exit 1
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export MONO_IOMAP=all
 cd tests/bin/Debug

@@ -24,14 +24,14 @@ Public Class frmConsultaBandejas
 
 
     ''' <summary>
-    ''' Writes C:\XML\DocRegistra&lt;ndocumento&gt;.xml with the code in Txtcod as the only
+    ''' Writes C:/XML/DocRegistra&lt;ndocumento&gt;.xml with the code in Txtcod as the only
     ''' document. The folder must already exist, and a file with the same name is overwritten.
     ''' Errors are shown here and not passed to the caller.
     ''' </summary>
     Sub crear()
         Try
             Dim ruta As String = ""
-            ruta = "C:\XML\DocRegistra" + ndocumento + ".xml"
+            ruta = "C:/XML/DocRegistra" + ndocumento + ".xml"
 
 
             Dim xtw As New XmlTextWriter(ruta, System.Text.Encoding.UTF8)
@@ -102,12 +102,9 @@ Public Class frmConsultaBandejas
 
             ' Reads the current cell's row, not the row index from the event arguments.
             fila = datapendiente.CurrentCellAddress.Y
-            ' Cells are read by position. Indexes 5, 16 and 17 follow the order in
-            ' Columns.AddRange, so reordering the designer columns changes what lands in these
-            ' fields.
-            Txtcod.Text = datapendiente.Item(5, fila).Value
-            TxtNumAt.Text = datapendiente.Item(16, fila).Value
-            ndocumento = datapendiente.Item(17, fila).Value
+            Txtcod.Text = datapendiente.Item("CODIGO", fila).Value
+            TxtNumAt.Text = datapendiente.Item("NRO_ATENCION", fila).Value
+            ndocumento = datapendiente.Item("NRO_COMERCIAL", fila).Value
 
 
         Catch ex As Exception
@@ -150,7 +147,7 @@ Public Class frmConsultaBandejas
             Dim mrut As Long = 0
             Dim mrutsp As Long = 0
             ' This path must match the one built in crear, or the file is reported as not found.
-            myfile = "C:\XML\DocRegistra" + ndocumento + ".xml"
+            myfile = "C:/XML/DocRegistra" + ndocumento + ".xml"
             If System.IO.File.Exists(myfile) = True Then
                 Dim reader As StreamReader = New StreamReader(myfile)
                 mdocumento = reader.ReadToEnd()

@@ -34,11 +34,11 @@ Public Class frmEmisionDcto
             If (respuesta.respuesta.resCodigo = "0") Then
                 Dim strPath As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
                 ' FileMode.Create replaces documento.pdf next to the executable on every issue.
-                Dim bw As System.IO.BinaryWriter = New System.IO.BinaryWriter(System.IO.File.Open(strPath + "\documento.pdf", System.IO.FileMode.Create))
+                Dim bw As System.IO.BinaryWriter = New System.IO.BinaryWriter(System.IO.File.Open(strPath + "/documento.pdf", System.IO.FileMode.Create))
                 bw.Write(respuesta.emisionDocumentoResponse.return)
                 bw.Close()
                 bw = Nothing
-                Process.Start("AcroRd32.exe", strPath + "\documento.pdf")
+                Process.Start("AcroRd32.exe", strPath + "/documento.pdf")
             Else
                 MsgBox(respuesta.respuesta.resMensaje)
             End If

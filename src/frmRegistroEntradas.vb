@@ -60,7 +60,7 @@ Public Class frmRegistroEntradas
             Dim int2 As Long = 0
 
 
-            myfile = "C:\XML\DocRegistra" & DecIDGlobal.Text & ".xml"
+            myfile = "C:/XML/DocRegistra" & DecIDGlobal.Text & ".xml"
 
             If System.IO.File.Exists(myfile) = True Then
 
@@ -221,18 +221,13 @@ Public Class frmRegistroEntradas
 
     End Sub
 
-    ''' <summary>
-    ''' The indexes are grid positions, not names. The designer columns take 0–4, and columns of the
-    ''' result set that have no matching designer column are appended after them. Reordering either
-    ''' the designer columns or the procedure's result changes what is read here.
-    ''' </summary>
     Private Sub Dataenvios_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Dataenvios.CellDoubleClick
         Dim punt As Integer
         punt = Dataenvios.CurrentCellAddress.Y
-        variables.mnumint = Dataenvios.Item(2, punt).Value
-        variables.mnumatencion = Dataenvios.Item(3, punt).Value
-        variables.mnunprovisorio = Dataenvios.Item(4, punt).Value
-        variables.codaduanero = Dataenvios.Item(6, punt).Value
+        variables.mnumint = Dataenvios.Item("numint", punt).Value
+        variables.mnumatencion = Dataenvios.Item("numeroat", punt).Value
+        variables.mnunprovisorio = Dataenvios.Item("numeropr", punt).Value
+        variables.codaduanero = Dataenvios.Item("doc", punt).Value
         DecIDGlobal.Text = variables.mnumint
         Txtcod.Text = variables.codaduanero
         TxtNumAt.Text = variables.mnumatencion
@@ -241,7 +236,7 @@ Public Class frmRegistroEntradas
     Public Sub crear()
         Try
             Dim myfile As String = ""
-            myfile = "C:\XML\DocRegistra" & DecIDGlobal.Text & ".xml"
+            myfile = "C:/XML/DocRegistra" & DecIDGlobal.Text & ".xml"
             Dim writer As New XmlTextWriter(myfile, System.Text.Encoding.UTF8)
             Dim docxml As New CIRegistro.xml
             Dim doc As New CIRegistro.documentos

@@ -125,7 +125,7 @@ Public Class frmRegsitroSalidas
         Dim flagxml As String = ""
         ' The file name carries the invoice number, so a second send for the same invoice
         ' overwrites the earlier file. The C:\XML folder must already exist.
-        textvar = "C:\XML\DocRegistraSalida" & Me.DecIDGlobal.Text & ".xml"
+        textvar = "C:/XML/DocRegistraSalida" & Me.DecIDGlobal.Text & ".xml"
         Dim XTW As XmlTextWriter = New XmlTextWriter(textvar, System.Text.Encoding.UTF8)
         Dim raiz As New Renvalio.CIRegistroSalida.xml
         Dim dato As New Renvalio.CIRegistroSalida.salida
@@ -372,7 +372,7 @@ Public Class frmRegsitroSalidas
                     Dim ite As Integer = DataCarga.Item("numite", i).Value
                     Dim noon As Integer = DataCarga.Item("numvis", i).Value
                     Dim fech As Integer = DataCarga.Item("fechavis", i).Value
-                    Dim marcado As Boolean = DataCarga.Item("seleccion", i).Value
+                    Dim marcado As Boolean = DataCarga.Item("Seleccion", i).Value
                     Dim cn As SqlClient.SqlConnection = getConnection()
                     Dim paramete As SqlClient.SqlParameter
                     Dim cmdgua As New SqlClient.SqlCommand("SpIngresoDetalleSalidas", cn)
@@ -437,14 +437,14 @@ Public Class frmRegsitroSalidas
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim marcado As Boolean = True
         For i = 0 To DataCarga.Rows.Count - 1
-            DataCarga.Item("seleccion", i).Value = marcado
+            DataCarga.Item("Seleccion", i).Value = marcado
         Next
     End Sub
 
     Private Sub BtoNoselecion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtoNoselecion.Click
         Dim marcado As Boolean = False
         For i = 0 To DataCarga.Rows.Count - 1
-            DataCarga.Item("seleccion", i).Value = marcado
+            DataCarga.Item("Seleccion", i).Value = marcado
         Next
     End Sub
 
