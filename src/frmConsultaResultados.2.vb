@@ -376,18 +376,18 @@ Partial Public Class frmConsultaResultados
     End Sub
 
     ''' <summary>
-    ''' Cells are read by position: 0 invoice, 1 attention number, 2 provisional number, 3 state, 6
-    ''' type. The printing buttons are only ever switched on here, never off.
+    ''' Cells are read by the designer's column names. The printing buttons are only ever switched on
+    ''' here, never off.
     ''' </summary>
     Private Sub Dataprueba_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Dataprueba.CellClick
         Try
             Dim lst As Integer
             lst = Dataprueba.CurrentCellAddress.Y
-            Txtfactura.Text = Dataprueba.Item(0, lst).Value
-            Txtnumeroat.Text = Dataprueba.Item(1, lst).Value
-            Txtnumeropr.Text = Dataprueba.Item(2, lst).Value
-            estados = CStr(Dataprueba.Item(3, lst).Value.ToString.Trim)
-            tiposal = CInt(Dataprueba.Item(6, lst).Value)
+            Txtfactura.Text = Dataprueba.Item("numint", lst).Value
+            Txtnumeroat.Text = Dataprueba.Item("numeroat", lst).Value
+            Txtnumeropr.Text = Dataprueba.Item("numeropr", lst).Value
+            estados = CStr(Dataprueba.Item("estado", lst).Value.ToString.Trim)
+            tiposal = CInt(Dataprueba.Item("tipodoc", lst).Value)
             ' Only rejected or errored submissions may be deleted or have their rejection reasons
             ' shown.
             If estados = "RECHAZADO" Or estados = "ERROR EXCEPTION" Then
@@ -531,9 +531,9 @@ Partial Public Class frmConsultaResultados
         lst = Dataprueba.CurrentCellAddress.Y
         If (e.RowIndex <> -1) Then
             Select Case e.ColumnIndex
-                ' Column 10 is the "salida" button column. A warehouse exit can be recorded only
-                ' while it reads "No".
-                Case 10
+                ' The "salida" button column. A warehouse exit can be recorded only while it
+                ' reads "No".
+                Case Dataprueba.Columns("salida").Index
 
                     If Dataprueba.Item("salida", lst).Value = "No" Then
                         lst = Dataprueba.CurrentCellAddress.Y

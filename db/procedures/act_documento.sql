@@ -6,7 +6,8 @@ CREATE OR REPLACE PROCEDURE act_documento(IN p_xfechacum DATETIME, IN p_x_dolar 
   IN p_fcontrato VARCHAR(30), IN p_rutusuario INT)
 BEGIN
   -- records SVE's result of the approval of a document sent (state, visa number and date, customs code, legal number,
-  -- buyer's signer) on the sending and on the document itself
+  -- buyer's signer) on the sending and on the document itself; a sending SVE has still to decide (PENDIENTE DE
+  -- VISACION) stays PENDIENTE, which frmConsultaResultados asks about again
   DECLARE v_tipo INT;
   DECLARE v_vis INT DEFAULT CAST(NULLIF(REGEXP_REPLACE(IFNULL(p_xnrovis, ''), '[^0-9]', ''), '') AS INT);
   DECLARE v_cod VARCHAR(30) DEFAULT IF(IFNULL(p_codaduanero, '0') IN ('', '0'), NULL, p_codaduanero);
@@ -16,7 +17,7 @@ BEGIN
   IF v_tipo IS NULL THEN
     SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Documento no ha sido enviado';
   END IF;
-  UPDATE enviados SET estado = IFNULL(p_estado, estado), numerovis = IFNULL(v_vis, 0),
+  UPDATE enviados SET estado = IF(p_estado LIKE 'PENDIENTE DE VISACI%', 'PENDIENTE', IFNULL(p_estado, estado)), numerovis = IFNULL(v_vis, 0),
     fechavis = IFNULL(p_xfechacum, '1900-01-01'), doc = IFNULL(v_cod, doc), numlegal = IFNULL(NULLIF(p_nrolegal, ''), numlegal),
     dolar = IFNULL(p_x_dolar, dolar), procedencia = IFNULL(NULLIF(p_procedencia, ''), procedencia),
     rutfirma = IFNULL(p_rutfirma, rutfirma), digfirma = IFNULL(p_digfirma, digfirma),

@@ -11,8 +11,8 @@
 ' - obtenerCausalesRechazo lists those causes; obtenerDocumentosControlados lists the kept documents,
 '   obtenerDocumentosPendientesVisacion those still PENDIENTE DE VISACIÓN, obtenerVentasPendientes
 '   those of them of a sales type (201, 202);
-'   every query filters on what it asks (empty, 0, 1900-01-01 and 0001-01-01 ask nothing;
-'   ...Desde/...Hasta bound a range);
+'   every query filters on what it asks (empty, 0, 1900-01-01 and 0001-01-01 ask nothing, but an
+'   attention or provisional number 0, never handed out, finds nothing; ...Desde/...Hasta bound a range);
 ' - registering an entry moves each VISADO document that it names to TERMINADO; an exit is kept per
 '   origin and item, and the same one is refused a second time;
 ' - exportarDocumento returns the kept document as SVE lays it out (encabezado with SVE's numbers,
@@ -111,6 +111,9 @@ Namespace Sve
 
         ''' <summary>The types of sales documents: note or invoice (201) and sales declaration (202).</summary>
         Private ReadOnly Ventas As String() = {"201", "202"}
+
+        ''' <summary>The numbers that SVE hands out from 1: asking for 0 asks for one never handed out.</summary>
+        Private ReadOnly Entregados As String() = {"numeroAtencion", "numeroProvisorio"}
 
         ''' <summary>Query parameters and the row column each one filters.</summary>
         Private ReadOnly Filtros As New Dictionary(Of String, String) From {
@@ -335,7 +338,7 @@ Namespace Sve
         Private Function Cumple(d As Documento, p As XElement) As Boolean
             Dim nombre = p.Name.LocalName, rango = "", col As String = Nothing
             If nombre.EndsWith("Desde") OrElse nombre.EndsWith("Hasta") Then rango = nombre.Substring(nombre.Length - 5) : nombre = nombre.Substring(0, nombre.Length - 5)
-            Dim pedidos = If(p.HasElements, p.Elements(), {p}).Select(Function(x) x.Value.Trim()).Where(Function(x) x <> "" AndAlso x <> "0" AndAlso Not x.StartsWith("1900-01-01") AndAlso Not x.StartsWith("0001-01-01")).ToList()
+            Dim pedidos = If(p.HasElements, p.Elements(), {p}).Select(Function(x) x.Value.Trim()).Where(Function(x) x <> "" AndAlso (x <> "0" OrElse Entregados.Contains(nombre)) AndAlso Not x.StartsWith("1900-01-01") AndAlso Not x.StartsWith("0001-01-01")).ToList()
             If Not Filtros.TryGetValue(nombre, col) OrElse pedidos.Count = 0 Then Return True
             Dim v = d.Col(col)
             If rango = "" Then Return pedidos.Any(Function(x) Comparar(v, x) = 0)
