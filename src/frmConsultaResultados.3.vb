@@ -35,8 +35,9 @@ Partial Public Class frmConsultaResultados
 
         Dim salidauxiliar As String = ""
         ' The path depends only on the document number, so each send for the same invoice replaces
-        ' the previous file, and enviarRegistro later reads the file back from this path.
-        textvar = "C:\XML\DocRegistraSalida" & NumeroDocumento & ".xml" 'Nombre de Fichero. Ojo si existe lo reescribe.
+        ' the previous file, and enviarRegistro later reads the file back from this path (written
+        ' C:/XML/, which File.Exists finds under Mono too).
+        textvar = "C:/XML/DocRegistraSalida" & NumeroDocumento & ".xml" 'Nombre de Fichero. Ojo si existe lo reescribe.
         Dim NewXml As New XmlTextWriter(textvar, System.Text.Encoding.UTF8)
         Dim DocXml As New CIRegistroSalida.xml 'Clases de Objetos Serializados
         Dim SalidaBase As New CIRegistroSalida.salida

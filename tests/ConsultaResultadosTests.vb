@@ -20,41 +20,65 @@ Public Class ConsultaResultadosTests
         GetType(Configuration.ConfigurationManager).GetMethod("ChangeConfigurationSystem", privado).Invoke(Nothing, {propia})
     End Sub
 
-    ' A sent change note (301) reaches VISADO over repeated queries; an entry declaration waiting for signature (POR
-    ' FIRMAR, attention number 0) stays as it is; a row click fills N° Atención from the row's attention number.
+    ' Raises the grid's event at a cell, as a user's click does.
+    Private Shared Sub Evento(g As DataGridView, nombre As String, fila As Integer, columna As Integer)
+        GetType(DataGridView).GetMethod(nombre, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g, {New DataGridViewCellEventArgs(columna, fila)})
+    End Sub
+
+    ' A sent consumption note (402) reaches VISADO over repeated queries, while an entry declaration waiting for
+    ' signature (POR FIRMAR, attention number 0) stays as it is; a click on its row fills N° Atención, one on its
+    ' Salida Bodega registers its exit with SVE and the note is TERMINADO; then Mantenciones/Recupera Números de
+    ' Legalización (Form2) finds it and gives it its legalisation number.
     <Fact>
-    Public Sub ConsultasLlevanElEnvioAVisado()
-        OtherScreensTests.Sql("DELETE FROM enviados WHERE numint IN (880301, 880101)")
+    Public Sub ConsultasLlevanElEnvioAVisadoYSuSalidaATerminado()
+        For Each t In {"DELETE FROM enviados WHERE numint IN (880402, 880101)", "DELETE FROM detregistrosalida WHERE numdoc = 880402",
+                       "DELETE FROM registrosalida WHERE numdoc = 880402", "DELETE FROM detnota WHERE numint = 880402",
+                       "DELETE FROM nota WHERE numint = 880402", "INSERT INTO nota (numint, tipdoc, bodega) VALUES (880402, 402, 8804)",
+                       "INSERT INTO detnota (numint, numite, codigo, cantidad, bodega) VALUES (880402, 1, 'CR-1', 2, 8804)",
+                       "INSERT IGNORE INTO modulo (bodega, descrip, codubimall, codubisecm, codubimod) VALUES (8804, 'MODULO CR', '8804', 'A', '01')"}
+            OtherScreensTests.Sql(t)
+        Next
         OtherScreensTests.Sql("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (@p0, @p1, 65000, 900)", Now.Year, Now.Month)
         variables.musuario = "PRUEBA" : variables.rutusuario = 76123456 : variables.digusuario = "K"
-        File.WriteAllText("C:/xml/DocCambio880301.xml", "<Document Type=""301""><sve><documento><cabecera><numero_interno_usuario>880301" &
+        File.WriteAllText("C:/xml/DocConsumo880402.xml", "<Document Type=""402""><sve><documento><cabecera><numero_interno_usuario>880402" &
                           "</numero_interno_usuario><usuario_rut_numero>76123456</usuario_rut_numero></cabecera><detalle><item>" &
                           "<nro_item>1</nro_item></item></detalle></documento></sve></Document>")
         Dim envio As New Cl_EnviarVisar
-        envio.EnviarDocumento("880301", 301, 0)
+        envio.EnviarDocumento("880402", 402, 0)
         Call New Cl_EnviarVisar().Enviar_A_Firmar("880101", 101, 3)
-        OtherScreensTests.Sql("UPDATE enviados SET fechaenv = '2031-03-03' WHERE numint IN (880301, 880101)")
+        OtherScreensTests.Sql("UPDATE enviados SET fechaenv = '2031-03-03' WHERE numint IN (880402, 880101)")
         Dim mensajes As New List(Of String)
+        Dim responder = Sub(d As Form)
+                            mensajes.Add(CStr(d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(d)))
+                            d.BeginInvoke(New Action(AddressOf d.Close))
+                        End Sub
         Using f As New frmConsultaResultados
             f.Show()
             f.DateEnvio.Value = #3/3/2031# : f.DateHasta.Value = #3/3/2031#
             f.listar()
             For i = 1 To 3
-                OtherScreensTests.Clic(AddressOf f.Btoconsultas.PerformClick,
-                    Sub(d)
-                        mensajes.Add(CStr(d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(d)))
-                        d.BeginInvoke(New Action(AddressOf d.Close))
-                    End Sub)
+                OtherScreensTests.Clic(AddressOf f.Btoconsultas.PerformClick, responder)
             Next
-            Dim fila = OtherScreensTests.Fila(f.Dataprueba, "numint", 880301)
+            Assert.Empty(mensajes)
+            Dim fila = OtherScreensTests.Fila(f.Dataprueba, "numint", 880402), salida = f.Dataprueba.Columns("salida").Index
             Assert.Equal("VISADO", f.Dataprueba.Item("estado", fila).Value)
-            Assert.Matches("^301-\d\d-\d{6}$", f.Dataprueba.Item("doc", fila).Value)
-            f.Dataprueba.CurrentCell = f.Dataprueba.Rows(fila).Cells(0)
-            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.Dataprueba, {New DataGridViewCellEventArgs(0, fila)})
+            f.Dataprueba.CurrentCell = f.Dataprueba.Rows(fila).Cells(salida)
+            Evento(f.Dataprueba, "OnCellClick", fila, salida)
             Assert.Equal(envio.ValorNumeroAtencion().ToString(), f.Txtnumeroat.Text)
-            Assert.True(f.Btoimp.Enabled)
+            Evento(f.Dataprueba, "OnCellContentClick", fila, salida)
+            Assert.True(f.DatosSalida.Visible)
+            f.Txtcantidadbul.Text = "2" : f.Txtpeso.Text = "10"
+            OtherScreensTests.Clic(AddressOf f.Button6.PerformClick, responder)
         End Using
-        Assert.Empty(mensajes)
+        Assert.Equal("TERMINADO", Buscadatos.VerificaEnvios(880402, 402).Rows(0)("estado"))
         Assert.Equal("POR FIRMAR", Buscadatos.VerificaEnvios(880101, 101).Rows(0)("estado"))
+        OtherScreensTests.Sql("UPDATE enviados SET numlegal = '' WHERE numint = 880402")
+        Using l As New Form2
+            l.Show()
+            l.DateEnvio.Value = #3/3/2031# : l.DateHasta.Value = #3/3/2031#
+            l.Button2.PerformClick()
+            l.Button1.PerformClick()
+            Assert.NotEqual("", l.Dataprueba.Item("nrolegal", OtherScreensTests.Fila(l.Dataprueba, "numint", 880402)).Value)
+        End Using
     End Sub
 End Class
