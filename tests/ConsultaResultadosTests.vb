@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports Renvalio
@@ -33,25 +32,25 @@ Public Class ConsultaResultadosTests
     Public Sub ConsultasLlevanElEnvioAVisadoYSuSalidaATerminado()
         For Each t In {"DELETE FROM enviados WHERE numint IN (880402, 880101)", "DELETE FROM detregistrosalida WHERE numdoc = 880402",
                        "DELETE FROM registrosalida WHERE numdoc = 880402", "DELETE FROM detnota WHERE numint = 880402",
-                       "DELETE FROM nota WHERE numint = 880402", "INSERT INTO nota (numint, tipdoc, bodega) VALUES (880402, 402, 8804)",
-                       "INSERT INTO detnota (numint, numite, codigo, cantidad, bodega) VALUES (880402, 1, 'CR-1', 2, 8804)",
+                       "DELETE FROM nota WHERE numint = 880402",
+                       "INSERT INTO nota (numint, fecha, tipdoc, procedencia, destino, bodega, boddes) VALUES (880402, NOW(), 402, 'EXT', 'RDP', 8804, 8804)",
+                       "INSERT INTO detnota (numint, numite, codigo, cantidad, zeta, bodega) VALUES (880402, 1, 'CR-1', 2, '101-26-000001', 8804)",
                        "INSERT IGNORE INTO modulo (bodega, descrip, codubimall, codubisecm, codubimod) VALUES (8804, 'MODULO CR', '8804', 'A', '01')"}
             OtherScreensTests.Sql(t)
         Next
         OtherScreensTests.Sql("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (@p0, @p1, 65000, 900)", Now.Year, Now.Month)
         variables.musuario = "PRUEBA" : variables.rutusuario = 76123456 : variables.digusuario = "K"
-        File.WriteAllText("C:/xml/DocConsumo880402.xml", "<Document Type=""402""><sve><documento><cabecera><numero_interno_usuario>880402" &
-                          "</numero_interno_usuario><usuario_rut_numero>76123456</usuario_rut_numero></cabecera><detalle><item>" &
-                          "<nro_item>1</nro_item></item></detalle></documento></sve></Document>")
-        Dim envio As New Cl_EnviarVisar
-        envio.EnviarDocumento("880402", 402, 0)
-        Call New Cl_EnviarVisar().Enviar_A_Firmar("880101", 101, 3)
-        OtherScreensTests.Sql("UPDATE enviados SET fechaenv = '2031-03-03' WHERE numint IN (880402, 880101)")
         Dim mensajes As New List(Of String)
         Dim responder = Sub(d As Form)
                             mensajes.Add(CStr(d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(d)))
                             d.BeginInvoke(New Action(AddressOf d.Close))
                         End Sub
+        ' As Envio Documentos a Visar (Enviodocumentos.Btogenerar) sends it.
+        OtherScreensTests.Clic(Sub() Call New CrearDocumentoXML().CrearXML(402, 880402), responder)
+        Dim envio As New Cl_EnviarVisar
+        envio.EnviarDocumento("880402", 402, 0)
+        Call New Cl_EnviarVisar().Enviar_A_Firmar("880101", 101, 3)
+        OtherScreensTests.Sql("UPDATE enviados SET fechaenv = '2031-03-03' WHERE numint IN (880402, 880101)")
         Using f As New frmConsultaResultados
             f.Show()
             f.DateEnvio.Value = #3/3/2031# : f.DateHasta.Value = #3/3/2031#
@@ -59,7 +58,7 @@ Public Class ConsultaResultadosTests
             For i = 1 To 3
                 OtherScreensTests.Clic(AddressOf f.Btoconsultas.PerformClick, responder)
             Next
-            Assert.Empty(mensajes)
+            Assert.Equal({"Documento Generado Correctamente : 880402"}, mensajes)
             Dim fila = OtherScreensTests.Fila(f.Dataprueba, "numint", 880402), salida = f.Dataprueba.Columns("salida").Index
             Assert.Equal("VISADO", f.Dataprueba.Item("estado", fila).Value)
             f.Dataprueba.CurrentCell = f.Dataprueba.Rows(fila).Cells(salida)

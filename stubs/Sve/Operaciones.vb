@@ -265,7 +265,9 @@ Namespace Sve
             Return Exito(Convert.ToBase64String(contenido(d)))
         End Function
 
-        ''' <summary>The document as exported: encabezado (SVE's numbers, then the cabecera's fields), firmantes (the company, and the buyer when the cabecera names one), then what followed the cabecera.</summary>
+        Private ReadOnly Nil As XName = XName.Get("nil", "http://www.w3.org/2001/XMLSchema-instance")
+
+        ''' <summary>The document as exported: encabezado (SVE's numbers, then the cabecera's fields that hold a value or are empty, not nil), firmantes (the company, and the buyer when the cabecera names one), then what followed the cabecera.</summary>
         Private Function Exportacion(d As Documento) As XElement
             Dim cab = d.Cabecera
             Dim encabezado = <encabezado>
@@ -278,7 +280,7 @@ Namespace Sve
                                  <numero_provisorio><%= d.Col("NRO_PROVISORIO") %></numero_provisorio>
                                  <fecha_visacion><%= Date.ParseExact(d.Col("FECHA_VISACION"), "dd/MM/yyyy HH:mm:ss", CultureInfo.InvariantCulture).ToString("yyyy-MM-dd") %></fecha_visacion>
                                  <estado_nombre><%= d.Col("ESTADO_ACTUAL") %></estado_nombre>
-                                 <%= cab.Elements().Where(Function(e) Not e.HasElements).Select(AddressOf SinNs) %>
+                                 <%= cab.Elements().Where(Function(e) Not e.HasElements AndAlso e.Attribute(Nil) Is Nothing).Select(AddressOf SinNs) %>
                              </encabezado>
             For Each n In {"contrato_deposito_numero", "contrato_deposito_fecha"}.Where(Function(x) encabezado.Element(x) Is Nothing)
                 encabezado.Add(New XElement(n))
