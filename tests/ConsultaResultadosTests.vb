@@ -1,0 +1,83 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Renvalio
+
+' Procesos/Consulta Resultados de Visación (frmConsultaResultados) through its own handlers, on the database of
+' scripts/services.sh and the SVE stand-in; the documents are sent and left to be signed by Cl_EnviarVisar.
+<Collection("WinForms")>
+Public Class ConsultaResultadosTests
+    Public Sub New()
+        Conexion.Preparar()
+        ' The screen asks through the ASMX client WsResultadosVisacion, at the address of app.config (which a test run
+        ' does not read for settings), and its first call puts System.Web's configuration (the running program's
+        ' .config: here the runner's) in place of Mono's; it is put in place now and the tests' own put back, as a
+        ' program has them both in one file.
+        Global.My.MySettings.Default("Renvalio_WsResultadosVisacion_ConsultasResultadosVisacionService") = "http://127.0.0.1:8089/sveConsultasWSN/ConsultasResultadosVisacion"
+        Dim privado = BindingFlags.Static Or BindingFlags.NonPublic
+        Dim propia = GetType(Configuration.ConfigurationManager).GetField("configSystem", privado).GetValue(Nothing)
+        Type.GetType("System.Web.Configuration.WebConfigurationManager, System.Web, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a").GetMethod("Init", privado).Invoke(Nothing, Nothing)
+        GetType(Configuration.ConfigurationManager).GetMethod("ChangeConfigurationSystem", privado).Invoke(Nothing, {propia})
+    End Sub
+
+    ' Raises the grid's event at a cell, as a user's click does.
+    Private Shared Sub Evento(g As DataGridView, nombre As String, fila As Integer, columna As Integer)
+        GetType(DataGridView).GetMethod(nombre, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g, {New DataGridViewCellEventArgs(columna, fila)})
+    End Sub
+
+    ' A sent consumption note (402) reaches VISADO over repeated queries, while an entry declaration waiting for
+    ' signature (POR FIRMAR, attention number 0) stays as it is; a click on its row fills N° Atención, one on its
+    ' Salida Bodega registers its exit with SVE and the note is TERMINADO; then Mantenciones/Recupera Números de
+    ' Legalización (Form2) finds it and gives it its legalisation number.
+    <Fact>
+    Public Sub ConsultasLlevanElEnvioAVisadoYSuSalidaATerminado()
+        For Each t In {"DELETE FROM enviados WHERE numint IN (880402, 880101)", "DELETE FROM detregistrosalida WHERE numdoc = 880402",
+                       "DELETE FROM registrosalida WHERE numdoc = 880402", "DELETE FROM detnota WHERE numint = 880402",
+                       "DELETE FROM nota WHERE numint = 880402",
+                       "INSERT INTO nota (numint, fecha, tipdoc, procedencia, destino, bodega, boddes) VALUES (880402, NOW(), 402, 'EXT', 'RDP', 8804, 8804)",
+                       "INSERT INTO detnota (numint, numite, codigo, cantidad, zeta, bodega) VALUES (880402, 1, 'CR-1', 2, '101-26-000001', 8804)",
+                       "INSERT IGNORE INTO modulo (bodega, descrip, codubimall, codubisecm, codubimod) VALUES (8804, 'MODULO CR', '8804', 'A', '01')"}
+            OtherScreensTests.Sql(t)
+        Next
+        OtherScreensTests.Sql("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (@p0, @p1, 65000, 900)", Now.Year, Now.Month)
+        variables.musuario = "PRUEBA" : variables.rutusuario = 76123456 : variables.digusuario = "K"
+        Dim mensajes As New List(Of String)
+        Dim responder = Sub(d As Form)
+                            mensajes.Add(CStr(d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(d)))
+                            d.BeginInvoke(New Action(AddressOf d.Close))
+                        End Sub
+        ' As Envio Documentos a Visar (Enviodocumentos.Btogenerar) sends it.
+        OtherScreensTests.Clic(Sub() Call New CrearDocumentoXML().CrearXML(402, 880402), responder)
+        Dim envio As New Cl_EnviarVisar
+        envio.EnviarDocumento("880402", 402, 0)
+        Call New Cl_EnviarVisar().Enviar_A_Firmar("880101", 101, 3)
+        OtherScreensTests.Sql("UPDATE enviados SET fechaenv = '2031-03-03' WHERE numint IN (880402, 880101)")
+        Using f As New frmConsultaResultados
+            f.Show()
+            f.DateEnvio.Value = #3/3/2031# : f.DateHasta.Value = #3/3/2031#
+            f.listar()
+            For i = 1 To 3
+                OtherScreensTests.Clic(AddressOf f.Btoconsultas.PerformClick, responder)
+            Next
+            Assert.Equal({"Documento Generado Correctamente : 880402"}, mensajes)
+            Dim fila = OtherScreensTests.Fila(f.Dataprueba, "numint", 880402), salida = f.Dataprueba.Columns("salida").Index
+            Assert.Equal("VISADO", f.Dataprueba.Item("estado", fila).Value)
+            f.Dataprueba.CurrentCell = f.Dataprueba.Rows(fila).Cells(salida)
+            Evento(f.Dataprueba, "OnCellClick", fila, salida)
+            Assert.Equal(envio.ValorNumeroAtencion().ToString(), f.Txtnumeroat.Text)
+            Evento(f.Dataprueba, "OnCellContentClick", fila, salida)
+            Assert.True(f.DatosSalida.Visible)
+            f.Txtcantidadbul.Text = "2" : f.Txtpeso.Text = "10"
+            OtherScreensTests.Clic(AddressOf f.Button6.PerformClick, responder)
+        End Using
+        Assert.Equal("TERMINADO", Buscadatos.VerificaEnvios(880402, 402).Rows(0)("estado"))
+        Assert.Equal("POR FIRMAR", Buscadatos.VerificaEnvios(880101, 101).Rows(0)("estado"))
+        OtherScreensTests.Sql("UPDATE enviados SET numlegal = '' WHERE numint = 880402")
+        Using l As New Form2
+            l.Show()
+            l.DateEnvio.Value = #3/3/2031# : l.DateHasta.Value = #3/3/2031#
+            l.Button2.PerformClick()
+            l.Button1.PerformClick()
+            Assert.NotEqual("", l.Dataprueba.Item("nrolegal", OtherScreensTests.Fila(l.Dataprueba, "numint", 880402)).Value)
+        End Using
+    End Sub
+End Class
