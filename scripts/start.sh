@@ -6,6 +6,7 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 bash scripts/services.sh
 bash scripts/cert.sh
+bash scripts/printer.sh
 dotnet build src/App.vbproj -v q -nologo -clp:ErrorsOnly
 mkdir -p run/C:/XML/firmados
 ln -sfn C: run/c: && ln -sfn XML run/C:/xml

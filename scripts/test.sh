@@ -7,6 +7,7 @@ cd "$(dirname "$0")/.."
 export SQLSERVER_PORT=${SQLSERVER_PORT:-14330} MARIADB_PORT=${MARIADB_PORT:-33060} RENVALIO_DATA=${RENVALIO_DATA:-/tmp/renvalio-test}
 bash scripts/services.sh || exit 1
 bash scripts/cert.sh || exit 1
+bash scripts/printer.sh || exit 1
 dotnet build tests/Tests.vbproj -v q -nologo -clp:ErrorsOnly || exit 1
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export MONO_IOMAP=all

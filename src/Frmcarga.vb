@@ -307,9 +307,8 @@ End Function
                 p = cmd.Parameters.AddWithValue("@xUmed", Trim(row.Cells("unmedida_sigla").Value))
                 p = cmd.Parameters.AddWithValue("@xDescrip", Trim(row.Cells("des").Value))
                 p = cmd.Parameters.AddWithValue("@xBodega", CDbl(row.Cells("bodega").Value))
-                ' Str puts a leading space before non-negative numbers, so Str(1234) gives "
-                ' 1234", not "1234".
-                p = cmd.Parameters.AddWithValue("@xCodara", Str(row.Cells("arancel_codigo").Value))
+                ' Str puts a leading space before non-negative numbers; Trim removes it.
+                p = cmd.Parameters.AddWithValue("@xCodara", Trim(Str(row.Cells("arancel_codigo").Value)))
                 ' The same value goes with every row, read from variables.mdolar when the row is
                 ' sent.
                 p = cmd.Parameters.AddWithValue("@xdolar", variables.mdolar)

@@ -90,6 +90,7 @@ Public Class frmConsultaNotas
                         mnumint = CInt(Me.Dataprueba.Item(1, fila).Value)
                         ' The document type comes from the same row as the invoice number.
                         tiposal = CInt(Me.Dataprueba.Item(7, fila).Value)
+                        funciones.buscarDolarAduanero()
                         Dim objimp As ClImprimir = New ClImprimir()
                         With objimp
                             .ImprimirDoc(mnumint, tiposal, mdolar_aduana, 1)

@@ -670,6 +670,10 @@ Partial Class frmConsultaSaldos
         Me.Datadetalle.Size = New System.Drawing.Size(1072, 427)
         Me.Datadetalle.TabIndex = 0
         '
+        'BindingDetalle
+        '
+        Me.BindingDetalle.DataSource = GetType(Clkardex)
+        '
         'fecha
         '
         Me.fecha.DataPropertyName = "fecha"

@@ -208,6 +208,7 @@ Public Class frmMenu
         nfrm.Dispose()
     End Sub
     Private Sub ImprimirDocumentosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImprimirDocumentosToolStripMenuItem.Click
+        tiposal = 201
         Dim nfrm As Form = New frmImprimirDoc
         nfrm.ShowDialog()
         nfrm.Dispose()
@@ -219,6 +220,7 @@ Public Class frmMenu
     End Sub
 
     Private Sub ImprimirDocumentosDeIngresoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImprimirDocumentosDeIngresoToolStripMenuItem.Click
+        tiposal = 101
         Dim nfrm As Form = New frmImprimir_DocIngreso
         nfrm.ShowDialog()
         nfrm.Dispose()
@@ -384,6 +386,7 @@ Public Class frmMenu
     End Sub
 
     Private Sub ImprimirInformeProducciónToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImprimirInformeProducciónToolStripMenuItem.Click
+        tiposal = 104
         Dim nfrm As Form = New frmImprimeInformeProd
         nfrm.ShowDialog()
         nfrm.Dispose()

@@ -30,7 +30,7 @@ Public Class frmimprimirBoleta
         Dim dts As New DataTable
         sentenciaSQL.Connection = cn
         sentenciaSQL.CommandText = "SELECT * FROM MOD_DETALLEDOCVTA WHERE ID_DOC = @ID_DOC"
-        sentenciaSQL.Parameters.AddWithValue("@ID_DOC", 3)
+        sentenciaSQL.Parameters.AddWithValue("@ID_DOC", TextBox1.Text)
         dts.Load(sentenciaSQL.ExecuteReader)
         For Each ln As Object In dts.Rows
             e.Graphics.DrawString(Format(ln("cantidad_detalle"), "#,##0.00"), p10TNR, Brushes.Black, mLeft + 100, mTop + lin)

@@ -2,8 +2,8 @@ Imports System.Data.SqlClient
 Namespace Renvalio
 ''' <summary>
 ''' The zetas with stock of codproducto in the warehouses of type tipobodega (codigo_saldos). A
-''' double-click leaves the zeta in mzeta and its warehouse in mbode; closing without one leaves
-''' mzeta empty.
+''' double-click leaves the zeta in mzeta, its warehouse in mbode and its physical balance in
+''' mcansalida; closing without one leaves mzeta empty.
 ''' </summary>
 Public Class frmsaldos
 
@@ -44,6 +44,7 @@ Public Class frmsaldos
         If e.RowIndex < 0 Then Exit Sub
         mzeta = Datasaldos.Rows(e.RowIndex).Cells("zeta").Value
         mbode = CboBodega.SelectedValue
+        mcansalida = Datasaldos.Rows(e.RowIndex).Cells("saldofis").Value
         Me.Close()
     End Sub
 End Class
