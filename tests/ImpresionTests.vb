@@ -48,11 +48,14 @@ Public Class ImpresionTests
                 variables.tiposal = 0
                 Assert.IsType(item.Item2, Reporte(AddressOf item.Item1.PerformClick,
                     Sub(f)
-                        f.Controls.Find("Txtfactura", True)(0).Text = "1"
+                        f.Controls.Find("Txtfactura", True)(0).Text = "99999"
                         Dim imprimir = CType(If(f.Controls.Find("Btoimprimir", True).FirstOrDefault(), f.Controls.Find("Button1", True)(0)), Button)
                         f.BeginInvoke(Sub()
-                                          imprimir.PerformClick()
-                                          f.Close()
+                                          Try
+                                              imprimir.PerformClick()
+                                          Finally
+                                              f.Close()
+                                          End Try
                                       End Sub)
                     End Sub))
             Next
