@@ -24,3 +24,5 @@ INSERT IGNORE INTO pais (codigo, descrip) VALUES (997, 'CHILE');
 INSERT IGNORE INTO aduanas (codigo, descrip) VALUES (7, 'IQUIQUE');
 INSERT IGNORE INTO descriptor (codigo, descrip, tipo) VALUES
  (1, 'NOMBRE', 'M'), (2, 'MODELO', 'M'), (3, 'TIPO', 'M'), (4, 'MARCA', 'M'), (23, 'COD.PROD', 'M'), (24, 'INF.ADIC.', 'M');
+-- the free zone's precincts, which no screen keeps and a warehouse (Mantenciones/Bodegas) needs
+INSERT IGNORE INTO recintos (codigo, descrip) VALUES ('01', 'RECINTO AMURALLADO'), ('02', 'BARRIO INDUSTRIAL');
