@@ -190,7 +190,6 @@ Partial Public Class frmDcSalidaModulo
                      "Values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15, @p16, @p17, @p18, @p19, @p20, @p21, @p22)",
                      Val(Txtfactura.Text), item, TxtCodigo.Text.Trim.ToUpper, xpart, Txtdescripcion.Text, TxtUnidad.Text, funciones.numero(Txtuniset), cant, r("cifuni"), precio, Math.Round(cant * precio, 2), r("zeta"),
                      r("tipdoc"), Strings.Right(r("ano").ToString, 2), r("nrovis"), r("item"), r("nrovis"), r("fechavis"), r("ano"), r("item"), r("bodega"), If(Cborecintos.SelectedValue, 0), r("codara"))
-
             TxtCodigo.Text = ""
             txtzeta.Text = ""
             txtcant.Text = 0

@@ -19,11 +19,6 @@ Public Class ConsultaResultadosTests
         GetType(Configuration.ConfigurationManager).GetMethod("ChangeConfigurationSystem", privado).Invoke(Nothing, {propia})
     End Sub
 
-    ' Raises the grid's event at a cell, as a user's click does.
-    Private Shared Sub Evento(g As DataGridView, nombre As String, fila As Integer, columna As Integer)
-        GetType(DataGridView).GetMethod(nombre, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g, {New DataGridViewCellEventArgs(columna, fila)})
-    End Sub
-
     ' A sent consumption note (402) reaches VISADO over repeated queries, while an entry declaration waiting for
     ' signature (POR FIRMAR, attention number 0) stays as it is; a click on its row fills N° Atención, one on its
     ' Salida Bodega registers its exit with SVE and the note is TERMINADO; then Mantenciones/Recupera Números de
@@ -62,9 +57,9 @@ Public Class ConsultaResultadosTests
             Dim fila = OtherScreensTests.Fila(f.Dataprueba, "numint", 880402), salida = f.Dataprueba.Columns("salida").Index
             Assert.Equal("VISADO", f.Dataprueba.Item("estado", fila).Value)
             f.Dataprueba.CurrentCell = f.Dataprueba.Rows(fila).Cells(salida)
-            Evento(f.Dataprueba, "OnCellClick", fila, salida)
+            DocumentosIngresoTests.Evento(f.Dataprueba, "CellClick", New DataGridViewCellEventArgs(salida, fila))
             Assert.Equal(envio.ValorNumeroAtencion().ToString(), f.Txtnumeroat.Text)
-            Evento(f.Dataprueba, "OnCellContentClick", fila, salida)
+            DocumentosIngresoTests.Evento(f.Dataprueba, "CellContentClick", New DataGridViewCellEventArgs(salida, fila))
             Assert.True(f.DatosSalida.Visible)
             f.Txtcantidadbul.Text = "2" : f.Txtpeso.Text = "10"
             OtherScreensTests.Clic(AddressOf f.Button6.PerformClick, responder)

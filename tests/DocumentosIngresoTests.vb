@@ -22,8 +22,10 @@ Public Class DocumentosIngresoTests
         reloj.Dispose()
     End Sub
 
-    Private Shared Sub Evento(c As Control, nombre As String, Optional e As EventArgs = Nothing)
-        GetType(Control).GetMethod("On" & nombre, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(e, EventArgs.Empty)})
+    ' Raises the control's event (Click, LostFocus, CellClick...), so that it reaches the form's handler as the form joins it.
+    Friend Shared Sub Evento(c As Control, nombre As String, Optional e As EventArgs = Nothing)
+        e = If(e, EventArgs.Empty)
+        c.GetType.GetMethod("On" & nombre, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType}, Nothing).Invoke(c, {e})
     End Sub
 
     ' A warehouse, two products, a package type and a container type; a saved header.

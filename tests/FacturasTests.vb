@@ -11,7 +11,7 @@ Public Class FacturasTests
         Conexion.Preparar()
     End Sub
 
-    Private Shared Function Valor(sql As String, ParamArray p() As Object) As Object
+    Friend Shared Function Valor(sql As String, ParamArray p() As Object) As Object
         Using cn = Module1.getConnection()
             Dim cmd As New SqlCommand(sql, cn)
             For i = 0 To p.Length - 1
@@ -20,11 +20,6 @@ Public Class FacturasTests
             Return cmd.ExecuteScalar()
         End Using
     End Function
-
-    ' Raises the control's event, so that it reaches the form's handler as the form joins it.
-    Private Shared Sub Evento(c As Control, metodo As String)
-        GetType(Control).GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
 
     ' A note of two lines (ley 18211, impuesto 1) found, given a folio and saved: the invoice holds the
     ' note's lines, and the form shows the CIF total, the sale and the tax rounded line by line.
@@ -50,7 +45,7 @@ Public Class FacturasTests
             f.Show()
             Dim control = Function(n As String) f.Controls.Find(n, True)(0)
             control("Txtfactura").Text = nota
-            Evento(control("Txtfactura"), "OnLostFocus")
+            DocumentosIngresoTests.Evento(control("Txtfactura"), "LostFocus")
             control("Txtfolio").Text = folio
             CType(control("Btograbar"), Button).PerformClick()
 
@@ -123,14 +118,14 @@ Public Class FacturasTests
         Dim nota As Integer
         Using f As New frmDcSalidaModulo
             f.Show()
-            Evento(f.Btograbar, "OnClick")
+            DocumentosIngresoTests.Evento(f.Btograbar, "Click")
             nota = CInt(f.Txtfactura.Text)
             For Each l In {"FT-A", "FT-B"}
                 f.TxtCodigo.Text = l
-                Evento(f.TxtCodigo, "OnLostFocus")
+                DocumentosIngresoTests.Evento(f.TxtCodigo, "LostFocus")
                 f.txtcant.Text = If(l = "FT-A", "2", "3")
                 f.txtprecio.Text = "10"
-                Evento(f.Btograbaitem, "OnClick")
+                DocumentosIngresoTests.Evento(f.Btograbaitem, "Click")
             Next
         End Using
         Assert.Equal(2L, Valor("Select count(*) From detnota Where numint = @p0 And bodega = 9401", nota))
@@ -139,17 +134,17 @@ Public Class FacturasTests
         Using f As New frmFacturas
             f.Show()
             f.Txtfactura.Text = nota
-            Evento(f.Txtfactura, "OnLostFocus")
+            DocumentosIngresoTests.Evento(f.Txtfactura, "LostFocus")
             f.Txtfolio.Text = folio
-            Evento(f.Btograbar, "OnClick")
+            DocumentosIngresoTests.Evento(f.Btograbar, "Click")
             Dim utm As Decimal = Valor("Select UTM From indicadores Where anio = @p0 And mes = @p1", Now.Year, Now.Month)
             Assert.Equal(utm, CDec(f.Txtutm.Text))
             Assert.Equal(Math.Round(50D * 950D / utm, 2), CDec(f.TxttotalUtm.Text))
             Assert.Equal(CDec(f.TxttotalUtm.Text), CDec(Valor("Select total_utm From factura Where numdoc = @p0", folio)))
             f.cbotiposBultos.SelectedValue = 91 : f.Txtcantidadbul.Text = "5" : f.Txtpeso.Text = "10"
-            Evento(f.BtoGrabarBul, "OnClick")
+            DocumentosIngresoTests.Evento(f.BtoGrabarBul, "Click")
             f.cbotipocontenedor.SelectedValue = "TC40" : f.Txtnumerocontenedor.Text = "MSCU1234567"
-            Evento(f.btograbarcont, "OnClick")
+            DocumentosIngresoTests.Evento(f.btograbarcont, "Click")
         End Using
         Assert.Equal("98 47", saldos())
         variables.tiposal = 0
@@ -182,8 +177,8 @@ Public Class FacturasTests
             f.Show()
             f.CboOrigen.SelectedValue = 9401
             f.Cborecintos.SelectedValue = 9402
-            Evento(f.Cborecintos, "OnLostFocus")
-            Evento(f.Btograbar, "OnClick")
+            DocumentosIngresoTests.Evento(f.Cborecintos, "LostFocus")
+            DocumentosIngresoTests.Evento(f.Btograbar, "Click")
             Assert.Equal("M8", Valor("Select codubimanc From nota Where numint = @p0 And tipdoc = 301 And codregion = 0 And bodega = 9401", CInt(f.Txtfactura.Text)))
             Assert.True(f.tbpagina2.Enabled)
         End Using

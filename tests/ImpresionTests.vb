@@ -14,9 +14,6 @@ Public Class ImpresionTests
         OtherScreensTests.Sql("INSERT INTO indicadores (anio, mes, UTM, daduana) VALUES (@p0, @p1, 65000, 900) ON DUPLICATE KEY UPDATE id = id", Now.Year, Now.Month)
     End Sub
 
-    Private Shared Sub Evento(c As Control, nombre As String, e As EventArgs)
-        GetType(Control).GetMethod("On" & nombre, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
 
     Private Shared Function Aviso(f As Form) As String
         Return CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f))
@@ -113,7 +110,7 @@ Public Class ImpresionTests
         Using f As New frmInformeProduccion
             f.Show()
             f.TxtCodigoInsumo.Text = "PANT-03"
-            OtherScreensTests.Clic(Sub() Evento(f.TxtCodigoInsumo, "LostFocus", EventArgs.Empty),
+            OtherScreensTests.Clic(Sub() DocumentosIngresoTests.Evento(f.TxtCodigoInsumo, "LostFocus"),
                 Sub(d)
                     Dim s = CType(d, frmsaldos)
                     s.CboBodega.SelectedValue = 953
@@ -121,7 +118,7 @@ Public Class ImpresionTests
                     OtherScreensTests.DobleClic(s.Datasaldos, 0)
                 End Sub)
             f.txtcant.Text = "5"
-            OtherScreensTests.Clic(Sub() Evento(f.txtcant, "Validating", New CancelEventArgs),
+            OtherScreensTests.Clic(Sub() DocumentosIngresoTests.Evento(f.txtcant, "Validating", New CancelEventArgs),
                 Sub(d)
                     avisos.Add(Aviso(d))
                     d.Close()
@@ -160,7 +157,7 @@ Public Class ImpresionTests
             f.Show()
             f.CboDestino.SelectedValue = 954
             f.Txtcodigo.Text = "PANT-K1"
-            OtherScreensTests.Clic(Sub() Evento(f.Txtcodigo, "LostFocus", EventArgs.Empty), Sub(d) d.Close())
+            OtherScreensTests.Clic(Sub() DocumentosIngresoTests.Evento(f.Txtcodigo, "LostFocus"), Sub(d) d.Close())
             Dim fila = f.Datadetalle.Rows(0)
             Assert.Equal("PANT-K1", fila.Cells("cod").Value)
             Assert.Equal(7D, CDec(fila.Cells("can").Value))

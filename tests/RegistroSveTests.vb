@@ -26,16 +26,6 @@ Public Class RegistroSveTests
         Return fila
     End Function
 
-    Private Shared Function Valor(sql As String) As Object
-        Using cn = Module1.getConnection(), cmd As New SqlClient.SqlCommand(sql, cn)
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    Private Shared Sub Evento(c As Control, nombre As String, Optional argumento As EventArgs = Nothing)
-        argumento = If(argumento, EventArgs.Empty)
-        c.GetType.GetMethod(nombre, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {argumento.GetType}, Nothing).Invoke(c, {argumento})
-    End Sub
 
     ' Does accion, closing each message box it shows; their texts. A frmConsultaEnvios it opens is answered with the row of numint.
     Private Shared Function Avisos(accion As Action, Optional numint As Integer = 0) As List(Of String)
@@ -61,7 +51,7 @@ Public Class RegistroSveTests
             Assert.Equal({"Archivo  Creado : C:/XML/DocRegistra9401.xml", "Documento N° 9401 TERMINADO"}, Avisos(AddressOf frm.Btoregistrar.PerformClick))
         End Using
         Assert.Equal("TERMINADO", SveTests.Resultado(sve("NRO_ATENCION"))("ESTADO_ACTUAL"))
-        Assert.Equal("TERMINADO", Valor("SELECT estado FROM zeta WHERE numint = 9401"))
+        Assert.Equal("TERMINADO", FacturasTests.Valor("SELECT estado FROM zeta WHERE numint = 9401"))
     End Sub
 
     ' Bandejas Controlados: the row double-clicked in SVE's tray gives the code that Registra Entrada registers.
@@ -91,21 +81,21 @@ Public Class RegistroSveTests
             frm.Show()
             frm.cbodocumentos.SelectedValue = 301
             Dim textos = Avisos(Sub()
-                                    Evento(frm.Button1, "OnClick")
+                                    DocumentosIngresoTests.Evento(frm.Button1, "Click")
                                     ' Leaving the number box loads the document's warehouses.
                                     frm.Txtcantidadbul.Focus()
                                     frm.Txtcantidadbul.Text = "2"
                                     frm.Txtpeso.Text = "10.5"
                                     For Each b In {frm.Button6, frm.BtoDetalle, frm.Button7, frm.BtoAgregar, frm.Button2}
-                                        Evento(b, "OnClick")
+                                        DocumentosIngresoTests.Evento(b, "Click")
                                     Next
                                 End Sub, 9411)
             Assert.StartsWith("Registro N°", textos(0))
             Assert.Equal({"Carga Completada", "Archivo  Creado : C:/XML/DocRegistraSalida9411.xml", "Operación realizada", "Salida del documento N° 9411 registrada"}, textos.Skip(1))
         End Using
-        Assert.Equal(2L, Valor("SELECT count(*) FROM detregistrosalida WHERE numdoc = 9411"))
-        Assert.Equal("Si", Valor("SELECT salida FROM enviados WHERE numint = 9411 AND tipodoc = 301"))
-        Assert.Equal("TERMINADO", Valor("SELECT estado FROM nota WHERE numint = 9411"))
+        Assert.Equal(2L, FacturasTests.Valor("SELECT count(*) FROM detregistrosalida WHERE numdoc = 9411"))
+        Assert.Equal("Si", FacturasTests.Valor("SELECT salida FROM enviados WHERE numint = 9411 AND tipodoc = 301"))
+        Assert.Equal("TERMINADO", FacturasTests.Valor("SELECT estado FROM nota WHERE numint = 9411"))
     End Sub
 
     ' Emisión Documentos SVE: SVE's PDF of the document picked is written beside the program and opened with AcroRd32.exe.
@@ -116,10 +106,10 @@ Public Class RegistroSveTests
         Using frm As New frmEmisionDcto
             frm.Show()
             frm.cbodocumentos.SelectedValue = 101
-            Evento(frm.cbodocumentos, "OnLostFocus")
+            DocumentosIngresoTests.Evento(frm.cbodocumentos, "LostFocus")
             Dim fila = OtherScreensTests.Fila(frm.Dataprueba, "doc", sve("CODIGO"))
             frm.Dataprueba.CurrentCell = frm.Dataprueba.Rows(fila).Cells(0)
-            Evento(frm.Dataprueba, "OnCellClick", New DataGridViewCellEventArgs(0, fila))
+            DocumentosIngresoTests.Evento(frm.Dataprueba, "CellClick", New DataGridViewCellEventArgs(0, fila))
             frm.Rcheck1.Checked = True
             Assert.Empty(Avisos(AddressOf frm.BtoEmision.PerformClick))
         End Using

@@ -26,12 +26,12 @@ BEGIN
     vtatot, valfob, valfle, valseg, zeta, tipdocing, anodocing, numdocing, itedocing, nrovis, fechavis, ano, item, moneda,
     bodega, codara, mercon, vehiculo, iso, consumo, gal, manz, ubic, pais_proc, tipoproducto, numerolegal
   FROM detnota WHERE numint = p_num;
-  SELECT p_folio, CONCAT(doc, '-', p_folio) INTO @mov_folio, @mov_doc FROM factura WHERE numdoc = p_folio;
+  SET @mov_tipo = 'RESERVA', @mov_folio = p_folio, @mov_doc = (SELECT CONCAT(doc, '-', p_folio) FROM factura WHERE numdoc = p_folio),
+    @mov_descrip = NULL;
   UPDATE saldos s JOIN (SELECT zeta, bodega, SUM(cantidad) AS cantidad FROM detfactura WHERE numdoc = p_folio
     GROUP BY zeta, bodega) d ON d.zeta = s.zeta AND d.bodega = s.bodega
   SET s.saldodoc = s.saldodoc - d.cantidad;
-  SET @mov_folio = NULL, @mov_doc = NULL;
+  SET @mov_tipo = NULL, @mov_folio = NULL, @mov_doc = NULL;
   CALL factura_totales(p_folio);
-
 END //
 DELIMITER ;

@@ -3,7 +3,6 @@ CREATE OR REPLACE PROCEDURE devuelve_saldo1(IN p_mnum INT, IN p_factura INT, IN 
 BEGIN
   -- annuls invoice p_factura of sales note p_mnum and gives its goods back to the balances: the documentary
   -- balance that making it took (crea_factura_nota), the physical one too when its exit had been registered
-
   DECLARE v_estado VARCHAR(30);
   DECLARE v_doc INT;
   DECLARE v_comp INT;

@@ -1,10 +1,11 @@
 DELIMITER //
 CREATE OR REPLACE PROCEDURE imprimir_factura(IN p_x_factura INT)
 BEGIN
-  -- an invoice's header as it is printed and sent to SVE: with its buyer's data and the names of its codes
+  -- an invoice's header as it is printed and sent to SVE: with its buyer's data (defaults where it names no client)
+  -- and the names of its codes
   SELECT f.*, IFNULL(cl.sub, 0) AS tipocomprador, IFNULL(cl.pasaporte, f.pasaporte) AS clipasaporte, IFNULL(cl.numero, '') AS numero,
-    IFNULL(cl.comuna, 0) AS clicomuna, IFNULL(cl.pais, 0) AS clipais, f.modven AS moneda,
- f.totvta + f.valiva AS totvtamasi, f.total_utm AS totutm,
+    IFNULL(cl.comuna, 0) AS clicomuna, IFNULL(cl.pais, 0) AS clipais, f.modven AS moneda, f.totvta + f.valiva AS totvtamasi,
+    f.total_utm AS totutm,
     DAY(f.fechadoc) AS diaven, MONTH(f.fechadoc) AS mesven, YEAR(f.fechadoc) AS anoven,
     DAY(f.fecha_resol) AS diares, MONTH(f.fecha_resol) AS mesres, YEAR(f.fecha_resol) AS anores,
     DATE_FORMAT(f.fecha_resol, '%d/%m/%Y') AS fecha_resol1, e.rutr1, e.digr1, e.rutr2, e.digr2, e.codubirec, LEFT(e.codubiman, 2) AS codubiman,
