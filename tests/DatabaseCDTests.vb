@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Reflection
+Imports System.Windows.Forms
 Imports Renvalio
 
 ' Groups C and D of db/ (sales notes, invoices, approval, exits; books, reports, production) through the calls of the
@@ -650,5 +651,30 @@ Public Class DatabaseCDTests
         Assert.Single(ds.Tables("datos_empresa").Rows)
         Uno("UPDATE nota SET tipdoc = 201 WHERE numint = 770023")
         Assert.Empty(Tabla(Cmd("Sp_CabCambios", "@numint", 770023)).Rows)
+    End Sub
+
+    ' frmExportaSalida.Btogenerar: exit 770024 (301) enters its line of 4 into module 7702; exported again it gets the
+    ' screen's error message and adds nothing, while exit 770025 of the same zeta adds its 2.
+    <Fact>
+    Public Sub SalidaSeExportaAlModuloUnaVez()
+        Nota(770024, 4, 301, 7)
+        Nota(770025, 2, 301, 7)
+        Uno("UPDATE detnota SET codigo = @c, zeta = @z, boddes = 7702 WHERE numint IN (770024, 770025)", "@c", Cod(770024), "@z", Zeta(770024))
+        Dim avisos As New List(Of String)
+        Using reloj As New Timer With {.Interval = 50}, frm As New frmExportaSalida
+            AddHandler reloj.Tick, Sub()
+                                       For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                           avisos.Add(d.Text) : d.Close()
+                                       Next
+                                   End Sub
+            reloj.Start()
+            frm.Show()
+            For Each salida In {"770024", "770024", "770025"}
+                frm.TxtSalida.Text = salida
+                DocumentosIngresoTests.Evento(frm.Btogenerar, "Click")
+            Next
+        End Using
+        Igual({"Renvalio-SVE", "Error", "Renvalio-SVE", "Renvalio-SVE"}, avisos)
+        Igual(6D, Uno("SELECT saldofis FROM saldos WHERE zeta = @z AND bodega = 7702", "@z", Zeta(770024)))
     End Sub
 End Class
