@@ -17,6 +17,7 @@ Public Class ClImprimir
         Select Case tipo
             Case 101
                 ds = New DocuentoIngreso
+                ds.EnforceConstraints = False
                 Llenar(ds, "cabecera", "buscazeta", "@xbusq", numint)
                 Llenar(ds, "detalle", "busca_detalle_zeta", "@numint", numint)
                 Llenar(ds, "Adjuntos", "adjuntos", "@num", numint)

@@ -230,6 +230,7 @@ Partial Public Class frmFacturas
                 End If
                 DateFactura.Value = dr.Item("fechadoc")
                 tipodoc = dr.Item("tipdoc")
+                cabimp = dr.Item("impuesto")
                 codcli = dr.Item("idcliente")
                 txtrutAdq.Text = dr.Item("rutadq")
                 Txtdigadq.Text = dr.Item("digveradq")

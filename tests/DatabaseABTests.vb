@@ -372,7 +372,7 @@ Public Class DatabaseABTests
     <Fact>
     Public Sub DeclaracionSeImprime()
         ' frmImprimir_DocIngreso: its search (tiposal 101) picks a visaed declaration, ClImprimir fills DocuentoIngreso's
-        ' cabecera from buscazeta: the guarantee type's letter, the warehouse's number and its galpon in 5.
+        ' cabecera from buscazeta: the guarantee type's letter, the warehouse's number and its galpon whole.
         Q("Insert Ignore Into indicadores (anio, mes, UTM, daduana) Values (@a, @m, 65000, 900)", "@a", Now.Year, "@m", Now.Month)
         Q("Insert Into modulo (bodega, descrip, codubimall, codubisecm, codubimod) Values (98, 'PRUEBA AB BODEGA 98', '03', 'MZ', '1234567');
            Insert Into zeta (numint, fecha, rutusu, boddes) Values (980050, NOW(), 76123456, 98);
@@ -391,7 +391,7 @@ Public Class DatabaseABTests
                      v.Close()
                  End Sub)
         End Using
-        Assert.Equal("G", c("tipogaran")) : Assert.Equal("98", c("bod")) : Assert.Equal("MZ", c("codubisecm")) : Assert.Equal("12345", c("codubimod"))
+        Assert.Equal("G", c("tipogaran")) : Assert.Equal("98", c("bod")) : Assert.Equal("MZ", c("codubisecm")) : Assert.Equal("1234567", c("codubimod"))
     End Sub
 
     <Fact>

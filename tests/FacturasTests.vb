@@ -65,6 +65,21 @@ Public Class FacturasTests
         End Try
     End Sub
 
+    ' An invoice with ley 18211 (impuesto 1) reopened with Buscar Factura in a new screen shows its own tax.
+    <Fact>
+    Public Sub FacturaBuscadaMuestraSuLey18211()
+        Dim folio As Integer = Valor("Select coalesce(max(numdoc), 0) + 1 From factura")
+        Valor("Insert Into factura (numdoc, numint, doc, tipdoc, impuesto) Values (@p0, @p0, 201, 8, 1)", folio)
+        Valor("Insert Into detfactura (numdoc, numite, cantidad, cifuni) Values (@p0, 1, 4, 70)", folio)
+        variables.mnumerofactura = folio : variables.mnumint = folio
+        reloj.Start()
+        Using f As New frmFacturas
+            f.Show()
+            DocumentosIngresoTests.Evento(f.Button3, "Click")
+            Assert.Equal(Math.Round(280D * CDec(Valor("Select impley From datos_emp")) / 100, 2), CDec(f.Txtley.Text))
+        End Using
+    End Sub
+
     ' Goods FT-A and FT-B entered into warehouse 9401 (zetas of 100 and 50), with their SVE descriptors; a sales
     ' module 9402; a package and a container type; the month's UTM; then a document of that type from abroad, as
     ' frmDocumentos leaves it for frmDcSalidaModulo.

@@ -3,7 +3,7 @@ CREATE OR REPLACE PROCEDURE buscazeta(IN p_xbusq INT)
 BEGIN
   -- header of an entry declaration with the names of its codes (for its XML and its print); its
   -- approval state and numbers come from enviados once it was sent. The print's DataSet (DocuentoIngreso)
-  -- holds the guarantee type's letter, the warehouse's number as bod and its galpon in 5
+  -- holds the guarantee type's letter and the warehouse's number as bod
   SELECT z.numint, z.tipdoc, z.tipdoc AS tipodoc, z.doc, z.fecha, IFNULL(e.estado, z.estado) AS estado, z.origen, z.glosa,
     z.adicional, z.region_codigo, z.comuna, z.paisprocedencia, z.paisor, z.pueemb, z.rutusu, z.digver, z.rutr2, z.tipotram,
     z.codubirec, z.codubiman, z.codubigal, z.boddes, z.codmon, z.codvia, z.tipcla, z.tipcla AS clausula, z.valfob, z.valfle,
@@ -15,7 +15,7 @@ BEGIN
     IFNULL(z.numlegal, IFNULL(e.numlegal, '')) AS numlegal, IFNULL(z.codaduanero, NULLIF(e.doc, '')) AS codaduanero,
     IFNULL(z.numatencion, NULLIF(e.numeroat, 0)) AS numatencion, IFNULL(pv.descrip, '') AS proveedor,
     IFNULL(t.descrip, '') AS descrip, CAST(z.boddes AS CHAR) AS bod, m.codubimall, m.codubisecm,
-    LEFT(m.codubimod, 5) AS codubimod, m.ndeposito,
+    m.codubimod, m.ndeposito,
     m.fdeposito, CONCAT(z.codubirec, '-', z.codubiman, '-', z.codubigal) AS ubicacion, IFNULL(mo.descrip, '') AS moneda,
     IFNULL(pp.descrip, '') AS paisproce, IFNULL(po.descrip, '') AS paisorigen, IFNULL(v.descrip, '') AS trasporte,
     IFNULL(pr.Nombre, '') AS procedes, IFNULL(tr.descrip, '') AS Tramite, IFNULL(pu.descrip, '') AS Npuerto,
