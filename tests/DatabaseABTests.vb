@@ -372,10 +372,11 @@ Public Class DatabaseABTests
     <Fact>
     Public Sub DeclaracionSeImprime()
         ' frmImprimir_DocIngreso: its search (tiposal 101) picks a visaed declaration, ClImprimir fills DocuentoIngreso's
-        ' cabecera from buscazeta: the guarantee type's letter, the warehouse's number and its galpon whole.
+        ' cabecera from buscazeta: the guarantee type's letter, the warehouse's number (over the typed DataSet's 2) and its
+        ' galpon whole, and a glosa over its 40.
         Q("Insert Ignore Into indicadores (anio, mes, UTM, daduana) Values (@a, @m, 65000, 900)", "@a", Now.Year, "@m", Now.Month)
-        Q("Insert Into modulo (bodega, descrip, codubimall, codubisecm, codubimod) Values (98, 'PRUEBA AB BODEGA 98', '03', 'MZ', '1234567');
-           Insert Into zeta (numint, fecha, rutusu, boddes) Values (980050, NOW(), 76123456, 98);
+        Q("Insert Into modulo (bodega, descrip, codubimall, codubisecm, codubimod) Values (9898, 'PRUEBA AB BODEGA 9898', '03', 'MZ', '1234567');
+           Insert Into zeta (numint, fecha, rutusu, boddes, glosa) Values (980050, NOW(), 76123456, 9898, REPEAT('GLOSA ', 9));
            Insert Into enviados (numint, tipodoc, estado) Values (980050, 101, 'VISADO')")
         Dim c As DataRow = Nothing
         Using f As New frmImprimir_DocIngreso
@@ -391,7 +392,7 @@ Public Class DatabaseABTests
                      v.Close()
                  End Sub)
         End Using
-        Assert.Equal("G", c("tipogaran")) : Assert.Equal("98", c("bod")) : Assert.Equal("MZ", c("codubisecm")) : Assert.Equal("1234567", c("codubimod"))
+        Assert.Equal("G", c("tipogaran")) : Assert.Equal("9898", c("bod")) : Assert.Equal(54, c("glosa").ToString.Length) : Assert.Equal("MZ", c("codubisecm")) : Assert.Equal("1234567", c("codubimod"))
     End Sub
 
     <Fact>

@@ -59,22 +59,6 @@ Public Class ImpresionTests
         End Using
     End Sub
 
-    ' Imprimir Documentos de Ingreso: a declaration into warehouse 8102 with a glosa of more than 40
-    ' characters prints with its warehouse, glosa and galpon whole.
-    <Fact>
-    Public Sub DocumentoDeIngresoImprimeBodegaYGlosaEnteras()
-        Dim glosa = "MERCADERIA GENERAL SEGUN FACTURA COMERCIAL N 4711"
-        OtherScreensTests.Sql("DELETE FROM zeta WHERE numint = 9810; DELETE FROM modulo WHERE bodega = 8102")
-        OtherScreensTests.Sql("INSERT INTO modulo (bodega, codubimall, codubisecm, codubimod) VALUES (8102, '02', '81', 'G810201'); INSERT INTO zeta (numint, glosa, boddes) VALUES (9810, @p0, 8102)", glosa)
-        variables.tiposal = 101
-        Using f As New frmImprimir_DocIngreso
-            f.Show()
-            f.Txtfactura.Text = "9810"
-            Dim cabecera = Reporte(AddressOf f.Btoimprimir.PerformClick, Sub(d) d.Close()).Data.Tables("cabecera").Rows(0)
-            Assert.Equal({"8102", glosa, "G810201"}, {cabecera("bod"), cabecera("glosa"), cabecera("codubimod")})
-        End Using
-    End Sub
-
     ' Consultas Notas de Ventas: an invoice printed from a note's row carries the month's customs dollar.
     <Fact>
     Public Sub NotaImprimeSuFacturaConElDolarAduanero()
