@@ -26,3 +26,24 @@ INSERT IGNORE INTO descriptor (codigo, descrip, tipo) VALUES
  (1, 'NOMBRE', 'M'), (2, 'MODELO', 'M'), (3, 'TIPO', 'M'), (4, 'MARCA', 'M'), (23, 'COD.PROD', 'M'), (24, 'INF.ADIC.', 'M');
 -- the free zone's precincts, which no screen keeps and a warehouse (Mantenciones/Bodegas) needs
 INSERT IGNORE INTO recintos (codigo, descrip) VALUES ('01', 'RECINTO AMURALLADO'), ('02', 'BARRIO INDUSTRIAL');
+-- the lists of the sales note and the entry declaration that no screen keeps: Chile's regions by number,
+-- payment forms, the free zone's extension zone (its XML writes ZFE & code), customs' transport modes,
+-- the Tarapaca region's communes by territorial code, container types (ISO size-type, and TCON_CAMI, a
+-- truck, where the entry declaration's XML stops listing containers) and procedure types
+INSERT IGNORE INTO regiones (idregion, Nombre) VALUES
+ (1, 'I TARAPACA'), (2, 'II ANTOFAGASTA'), (3, 'III ATACAMA'), (4, 'IV COQUIMBO'), (5, 'V VALPARAISO'),
+ (6, 'VI LIBERTADOR GENERAL BERNARDO O''HIGGINS'), (7, 'VII MAULE'), (8, 'VIII BIOBIO'), (9, 'IX ARAUCANIA'),
+ (10, 'X LOS LAGOS'), (11, 'XI AYSEN'), (12, 'XII MAGALLANES Y ANTARTICA CHILENA'), (13, 'XIII METROPOLITANA'),
+ (14, 'XIV LOS RIOS'), (15, 'XV ARICA Y PARINACOTA'), (16, 'XVI NUBLE');
+INSERT IGNORE INTO forma_pago (codigo, descrip) VALUES (1, 'CONTADO'), (2, 'CREDITO'), (3, 'SIN COSTO');
+INSERT IGNORE INTO zonas_extension (idzonaextension, nombre) VALUES (81, 'ZONA FRANCA DE EXTENSION IQUIQUE');
+INSERT IGNORE INTO via_transporte (codigo, descrip) VALUES
+ (1, 'MARITIMA, FLUVIAL Y LACUSTRE'), (4, 'AEREO'), (5, 'POSTAL'), (6, 'FERROVIARIO'), (7, 'CARRETERO/TERRESTRE'),
+ (8, 'OLEODUCTOS, GASODUCTOS'), (9, 'TENDIDO ELECTRICO'), (10, 'OTRA'), (11, 'COURIER/AEREO');
+INSERT IGNORE INTO comunas (codigo, descrip) VALUES
+ (1101, 'IQUIQUE'), (1107, 'ALTO HOSPICIO'), (1401, 'POZO ALMONTE'), (1402, 'CAMINA'), (1403, 'COLCHANE'),
+ (1404, 'HUARA'), (1405, 'PICA');
+INSERT IGNORE INTO contenedores (idcontenedor, numbre) VALUES
+ ('22G1', 'CONTENEDOR 20 PIES'), ('42G1', 'CONTENEDOR 40 PIES'), ('45G1', 'CONTENEDOR 40 PIES HIGH CUBE'),
+ ('22R1', 'CONTENEDOR 20 PIES REFRIGERADO'), ('45R1', 'CONTENEDOR 40 PIES REFRIGERADO'), ('TCON_CAMI', 'CAMION');
+INSERT IGNORE INTO tramites (codigo, descrip) VALUES ('1', 'NORMAL'), ('2', 'ANTICIPADO');
