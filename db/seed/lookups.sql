@@ -28,8 +28,8 @@ INSERT IGNORE INTO descriptor (codigo, descrip, tipo) VALUES
 INSERT IGNORE INTO recintos (codigo, descrip) VALUES ('01', 'RECINTO AMURALLADO'), ('02', 'BARRIO INDUSTRIAL');
 -- the lists of the sales note and the entry declaration that no screen keeps: Chile's regions by number,
 -- payment forms, the free zone's extension zone (its XML writes ZFE & code), customs' transport modes,
--- the Tarapaca region's communes by territorial code, container types (ISO size-type, and TCON_CAMI, a
--- truck, where the entry declaration's XML stops listing containers) and procedure types
+-- the Tarapaca region's communes by territorial code, container types (named TCON_ as TCON_CAMI, a truck,
+-- where the entry declaration's XML stops listing containers) and procedure types
 INSERT IGNORE INTO regiones (idregion, Nombre) VALUES
  (1, 'I TARAPACA'), (2, 'II ANTOFAGASTA'), (3, 'III ATACAMA'), (4, 'IV COQUIMBO'), (5, 'V VALPARAISO'),
  (6, 'VI LIBERTADOR GENERAL BERNARDO O''HIGGINS'), (7, 'VII MAULE'), (8, 'VIII BIOBIO'), (9, 'IX ARAUCANIA'),
@@ -44,6 +44,5 @@ INSERT IGNORE INTO comunas (codigo, descrip) VALUES
  (1101, 'IQUIQUE'), (1107, 'ALTO HOSPICIO'), (1401, 'POZO ALMONTE'), (1402, 'CAMINA'), (1403, 'COLCHANE'),
  (1404, 'HUARA'), (1405, 'PICA');
 INSERT IGNORE INTO contenedores (idcontenedor, numbre) VALUES
- ('22G1', 'CONTENEDOR 20 PIES'), ('42G1', 'CONTENEDOR 40 PIES'), ('45G1', 'CONTENEDOR 40 PIES HIGH CUBE'),
- ('22R1', 'CONTENEDOR 20 PIES REFRIGERADO'), ('45R1', 'CONTENEDOR 40 PIES REFRIGERADO'), ('TCON_CAMI', 'CAMION');
+ ('TCON_20', 'CONTENEDOR 20 PIES'), ('TCON_40', 'CONTENEDOR 40 PIES'), ('TCON_CAMI', 'CAMION');
 INSERT IGNORE INTO tramites (codigo, descrip) VALUES ('1', 'NORMAL'), ('2', 'ANTICIPADO');
