@@ -266,13 +266,13 @@ Partial Public Class frmDocumentosIngreso
         ' Cifunitario.
         Dim sConn As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & SLibro & ";Extended Properties=""Excel 8.0;HDR=YES"""
         Try
-            Dim dt As New System.Data.OleDb.OleDbConnection(sConn)
+            Dim dt As New OleDbConnection(sConn)
             ' Exit Try leaves sTemp False, so a missing file returns False without any fill.
             If Not System.IO.File.Exists(SLibro) Then
                 MsgBox("No se encontró el Libro: " & SLibro, MsgBoxStyle.Critical, "Ruta inválida")
                 Exit Try
             End If
-            Dim da As New System.Data.OleDb.OleDbDataAdapter("Select * From [" & sHoja & "$]", sConn)
+            Dim da As New OleDbDataAdapter("Select * From [" & sHoja & "$]", sConn)
             da.Fill(dsfile)
             With Me.DataCarga
                 .DataSource = dsfile.Tables(0)
