@@ -117,6 +117,7 @@ Public Function CargarDatosArchivo(ByVal SLibro As String, ByVal sHoja As String
                 ' With this format, 1234567.5 shows as 1,234,567.50. It applies only when the cell
                 ' holds a number.
                 dgvdatos.Columns(11).DefaultCellStyle.Format = "###,###,##0.00"
+                .DataSource = Nothing : .DataSource = dsfile.Tables(0) ' Mono binds a column to its DataPropertyName only when the source is set
 
             End With
 
@@ -247,6 +248,7 @@ Public Function CargarDatosArchivo1(ByVal SLibro As String, ByVal sHoja As Strin
                 dginventario.Columns(16).Width = 100
 
                 dginventario.Columns(16).DefaultCellStyle.Format = "###,###,##0.00"
+                .DataSource = Nothing : .DataSource = dsNuevo.Tables(0) ' Mono binds a column to its DataPropertyName only when the source is set
 
             End With
             bRetorno = True

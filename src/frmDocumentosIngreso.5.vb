@@ -302,6 +302,7 @@ Partial Public Class frmDocumentosIngreso
                 Me.DataCarga.Columns(3).DefaultCellStyle.Format = "###,###,##0.00"
                 ' Unit CIF shows four decimals to match the rounding used when items are saved.
                 Me.DataCarga.Columns(4).DefaultCellStyle.Format = "###,###,##0.0000"
+                .DataSource = Nothing : .DataSource = dsfile.Tables(0) ' Mono binds a column to its DataPropertyName only when the source is set
             End With
             sTemp = True
         Catch ex As Exception

@@ -101,6 +101,7 @@ Public Class frmProductos
                 dgvDatos.Columns.Item(11).Width = 80
                 dgvDatos.Columns.Item(12).Width = 50
                 dgvDatos.Columns.Item(13).Width = 100
+                .DataSource = Nothing : .DataSource = dsfile.Tables(0) ' Mono binds a column to its DataPropertyName only when the source is set
             End With
             CargarDatosArchivoXLS = True
         Catch ex As Exception
