@@ -1,6 +1,5 @@
 Imports System.Data.SqlClient
 Imports System.Reflection
-Imports System.Windows.Forms
 Imports Renvalio
 
 ' Groups C and D of db/ (sales notes, invoices, approval, exits; books, reports, production) through the calls of the
@@ -661,17 +660,15 @@ Public Class DatabaseCDTests
         Nota(770025, 2, 301, 7)
         Uno("UPDATE detnota SET codigo = @c, zeta = @z, boddes = 7702 WHERE numint IN (770024, 770025)", "@c", Cod(770024), "@z", Zeta(770024))
         Dim avisos As New List(Of String)
-        Using reloj As New Timer With {.Interval = 50}, frm As New frmExportaSalida
-            AddHandler reloj.Tick, Sub()
-                                       For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           avisos.Add(d.Text) : d.Close()
-                                       Next
-                                   End Sub
-            reloj.Start()
+        Using frm As New frmExportaSalida
             frm.Show()
             For Each salida In {"770024", "770024", "770025"}
                 frm.TxtSalida.Text = salida
-                DocumentosIngresoTests.Evento(frm.Btogenerar, "Click")
+                OtherScreensTests.Clic(Sub() DocumentosIngresoTests.Evento(frm.Btogenerar, "Click"),
+                                       Sub(d)
+                                           avisos.Add(d.Text)
+                                           d.Close()
+                                       End Sub)
             Next
         End Using
         Igual({"Renvalio-SVE", "Error", "Renvalio-SVE", "Renvalio-SVE"}, avisos)
