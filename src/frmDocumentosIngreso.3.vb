@@ -176,7 +176,7 @@ Namespace Renvalio
                 Txtglosadoc.Text = r("glosa").ToString
                 txtadicional.Text = r("adicional").ToString
                 Txtdescripcion.Text = r("ubic_zonaprimaria").ToString
-                Cboregion.SelectedValue = r("region_codigo")
+                Cboregion.SelectedValue = CInt(Val(r("region_codigo").ToString))
                 Cbocomuna.SelectedValue = r("comuna")
                 CbopaisProcedencia.SelectedValue = r("paisprocedencia")
                 cbopais.SelectedValue = r("paisor")

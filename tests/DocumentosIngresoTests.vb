@@ -45,6 +45,7 @@ Public Class DocumentosIngresoTests
         Dim frm As New frmDocumentosIngreso
         frm.Show()
         frm.CboDestino.SelectedValue = 9101
+        frm.Cboregion.SelectedValue = 13
         frm.Txtglosadoc.Text = "PRUEBA INGRESO"
         Evento(frm.Btograbar, "Click")
         Return frm
@@ -78,6 +79,7 @@ Public Class DocumentosIngresoTests
             Evento(frm.TextBox1, "LostFocus")
             Assert.Equal("PRUEBA INGRESO", frm.Txtglosadoc.Text)
             Assert.Equal("R1", frm.Txtrecinto.Text)
+            Assert.Equal("XIII METROPOLITANA", frm.Cboregion.Text)
             Dim items = CType(frm.Datadetalle.DataSource, DataTable).Rows
             Assert.Equal({"DI-A", "DI-B"}, items.Cast(Of DataRow).Select(Function(r) r("codprodint").ToString))
             Assert.Equal(15D, CDec(items(0)("cifuni")))
