@@ -11,7 +11,7 @@ bash scripts/printer.sh || exit 1
 dotnet build tests/Tests.vbproj -v q -nologo -clp:ErrorsOnly || exit 1
 dotnet build stubs/AcroRd32/AcroRd32.vbproj -v q -nologo -clp:ErrorsOnly -o tests/bin/Debug || exit 1
 # The runner sits beside the tests and runs them in its own process (-appdomains denied): Mono can hang
-# while it unloads a tests' AppDomain. That process reads the tests' .config as its own.
+# while it unloads the tests' AppDomain. That process reads the tests' .config as its own.
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48"
 export MONO_IOMAP=all
 cd tests/bin/Debug
