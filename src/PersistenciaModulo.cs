@@ -67,7 +67,8 @@ namespace Renvalio
 				using (var lector = new FileStream(nonbreDoc, FileMode.Open))
 					documentosLista = (List<DocumentoVenta>)serializador.Deserialize(lector);
 				sql.CommandText = "INSERT INTO MOD_DOCVTA (ID_DOC,ID_TIPODOC,RUT,NUMERO_DOC,FECHA_DOC,COD_VENDEDOR,INCLUYE_IVA,COMENTARIO_DOC,NETO_DOC,IVA_DOC,TOTAL_DOC,CIF_DOC,IMPUESTOCIF_DOC,NULO_DOC,CODIGO_BODEGA,IVA_DIA_DOC,NOMBRE_CLIENTE,DIRECCION_CLIENTE,USD_DOC)  " + " VALUES (@ID_DOC,@ID_TIPODOC,@RUT,@NUMERO_DOC,@FECHA_DOC,@COD_VENDEDOR,@INCLUYE_IVA,@COMENTARIO_DOC,@NETO_DOC,@IVA_DOC,@TOTAL_DOC,@CIF_DOC,@IMPUESTOCIF_DOC,@NULO_DOC,@CODIGO_BODEGA,@IVA_DIA_DOC,@NOMBRE_CLIENTE,@DIRECCION_CLIENTE,@USD_DOC)";
-				var conexion = new SqlConnection();
+				var conexion = Module1.getConnection();
+				sql.Connection = conexion;
 				SqlTransaction transaction = conexion.BeginTransaction();
 				using (transaction)
 				{
@@ -155,6 +156,7 @@ namespace Renvalio
 			try
 			{
 				var sql = new SqlCommand();
+				sql.Connection = transaction.Connection;
 				sql.Transaction = transaction;
 				sql.CommandText = "INSERT INTO MOD_DETALLEDOCVTA (ID_DOC,CODIGO_BODEGA,ID_DETALLE,CODIGO_PRODUCTO,CANTIDAD_DETALLE,PRECIO_UNI,UNIDAD_DETALLE,DESCRIPCION_DETALLE,CIF_UNI,ZETA_DETALLE,SUBTOTAL_DETALLE,SUBCIF_DETALLE) " + "VALUES (@ID_DOC,@CODIGO_BODEGA,@ID_DETALLE,@CODIGO_PRODUCTO,@CANTIDAD_DETALLE,@PRECIO_UNI,@UNIDAD_DETALLE,@DESCRIPCION_DETALLE,@CIF_UNI,@ZETA_DETALLE,@SUBTOTAL_DETALLE,@SUBCIF_DETALLE)";
 				sql.Parameters.AddWithValue("@ID_DOC", detalle.IdDoc);
