@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports CrystalDecisions.CrystalReports.Engine
 Imports Renvalio
 
-' The print jobs of issue 23 and the screens that feed them, through their own handlers, the SQL
+' The print jobs and the screens that feed them, through their own handlers, the SQL
 ' Server stand-in and the helpers of OtherScreensTests; the boleta through the CUPS PDF printer
 ' (scripts/printer.sh).
 <Collection("WinForms")>

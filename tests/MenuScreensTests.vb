@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Windows.Forms
 Imports Renvalio
 
-' The screens written for frmMenu (issue 12), on the database of scripts/services.sh.
+' The screens written for frmMenu, on the database of scripts/services.sh.
 <Collection("WinForms")>
 Public Class MenuScreensTests
     Public Sub New()

@@ -6,7 +6,7 @@ Imports System.Xml
 Imports System.Xml.Serialization
 Imports Renvalio
 
-' Issue 7: one document of each kind that a job sends, from rows made as its screen makes them, built by
+' One document of each kind that a job sends, from rows made as its screen makes them, built by
 ' CrearDocumentoXML, signed by FirmarXML with scripts/cert.sh's certificate (picked in the stand-in picker), then
 ' read from the file that the signed sending reads: each Document back into its classes, its signature checked.
 <Collection("WinForms")>
@@ -140,7 +140,7 @@ Public Class SigningTests
             sx.LoadXml(CType(firmado.SelectSingleNode("*[local-name() = 'Signature']"), XmlElement))
             Assert.True(sx.CheckSignature(cert, True), firmado.LocalName & " " & todo)
         Next
-        ' Issue 8: sent signed to the SVE stand-in, its answer recorded as the document's enviados row.
+        ' Sent signed to the SVE stand-in, its answer recorded as the document's enviados row.
         variables.musuario = "PRUEBA"
         Dim envio As New Cl_EnviarVisar
         envio.EnviarDocumento(num.ToString, tipo, 1)

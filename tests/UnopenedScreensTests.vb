@@ -1,7 +1,7 @@
 Imports Renvalio
 Imports CrystalDecisions.CrystalReports.Engine
 
-' The forms that nothing opened, where the program has a place for them (issue 13), with the
+' The forms that nothing opened, where the program has a place for them, with the
 ' helpers of OtherScreensTests.
 <Collection("WinForms")>
 Public Class UnopenedScreensTests
