@@ -36,8 +36,7 @@ Public Class XmlDocumentTests
         Dim lector As New SignedXml(ele)
         lector.LoadXml(CType(ele.SelectSingleNode("ds:Signature", ns), XmlElement))
         Assert.True(lector.CheckSignature(clave))
-        Dim leido = CType(xs.Deserialize(New XmlNodeReader(x.SelectSingleNode("//Document"))), T)
-        Return leido
+        Return CType(xs.Deserialize(New XmlNodeReader(x.SelectSingleNode("//Document"))), T)
     End Function
 
     <Fact>
