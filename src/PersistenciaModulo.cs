@@ -119,15 +119,13 @@ namespace Renvalio
 						// failing line therefore rolls back the whole file, header included.
 						foreach (DocumentoVentaDetalle detalle in documento.Detalles)
 						{
-							var persistencia = this;
-							var comando = sql;
-							var transaccionActual = comando.Transaction;
+							var transaccionActual = sql.Transaction;
 							var detalleActual = detalle;
 							// Both arguments are passed by ref, so the method can replace the
 							// transaction. It is copied back onto the shared command so later
 							// headers keep using it.
-							persistencia.GuardarDetalle(ref detalleActual, ref transaccionActual);
-							comando.Transaction = transaccionActual;
+							GuardarDetalle(ref detalleActual, ref transaccionActual);
+							sql.Transaction = transaccionActual;
 						}
 					}
 					// Commit happens only once every document and all its lines are inserted. An
