@@ -7,14 +7,14 @@ Public Class ClValidacion
         ''' Solo deja pasar digitos y la tecla de borrar.
         ''' </summary>
         Public Sub NumeroEnt(ByVal e As System.Windows.Forms.KeyPressEventArgs, ByVal caja As System.Windows.Forms.TextBox)
-            e.Handled = Not (Char.IsDigit(e.KeyChar) OrElse e.KeyChar = ChrW(8))
+            e.Handled = Not (Char.IsDigit(e.KeyChar) OrElse e.KeyChar = ChrW(Keys.Back))
         End Sub
 
         ''' <summary>
         ''' Deja pasar digitos, un solo punto decimal y a lo mas la cantidad de decimales dada.
         ''' </summary>
         Public Sub NumeroDec(ByVal e As System.Windows.Forms.KeyPressEventArgs, ByVal caja As System.Windows.Forms.TextBox, ByVal decimales As Integer)
-            If e.KeyChar = ChrW(8) Then
+            If e.KeyChar = ChrW(Keys.Back) Then
                 e.Handled = False
             ElseIf e.KeyChar = "."c Then
                 e.Handled = caja.Text.Contains(".")
