@@ -2,11 +2,12 @@ Imports System.Data.SqlClient
 Imports System.Windows.Forms
 Imports Renvalio
 
-' db/ groups A and B against scripts/services.sh: each screen's procedures called as
-' its code calls them (names, parameter names and types), on rows made here and removed before and
-' after each test: codes 98xx and 981, numint 9800xx, products TAB-*, names PRUEBA AB*.
+' The procedures of db/ behind the master tables, entries and stock, against scripts/services.sh:
+' each screen's procedures called as its code calls them (names, parameter names and types), on rows
+' made here and removed before and after each test: codes 98xx and 981, numint 9800xx, products
+' TAB-*, names PRUEBA AB*.
 <Collection("WinForms")>
-Public Class DatabaseABTests
+Public Class DatabaseMaestrosEIngresosTests
     Implements IDisposable
 
     Public Sub New()

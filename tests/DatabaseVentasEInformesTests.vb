@@ -2,10 +2,10 @@ Imports System.Data.SqlClient
 Imports System.Reflection
 Imports Renvalio
 
-' Groups C and D of db/ (sales notes, invoices, approval, exits; books, reports, production) through the calls of the
+' The procedures of db/ (sales notes, invoices, approval, exits; books, reports, production) through the calls of the
 ' screens that use them, with their names and parameter types, on rows made here: warehouse 7701, products CD77-n,
 ' notes n (77xxxx) and their invoices n + 100000, n + 200000 ..., dates in 2077.
-Public Class DatabaseCDTests
+Public Class DatabaseVentasEInformesTests
     Public Sub New()
         Conexion.Preparar()
     End Sub
