@@ -17,18 +17,18 @@ Public Class CrearMetodo
         Return comando
     End Function
     Public Shared Function EjecutarComandoSelect(ByVal comando As SqlClient.SqlCommand) As DataTable
-        Dim tablallll As DataTable
-        tablallll = New DataTable
+        Dim tabla As DataTable
+        tabla = New DataTable
 
         Try
             Dim adaptador As New SqlClient.SqlDataAdapter
             adaptador.SelectCommand = comando
-            adaptador.Fill(tablallll)
+            adaptador.Fill(tabla)
         Catch ex As Exception
         Finally
             comando.Connection.Close()
         End Try
-        Return tablallll
+        Return tabla
     End Function
     Public Shared Function EjecutarComandoSelectAdapter(ByVal comando As SqlClient.SqlCommand) As SqlClient.SqlDataAdapter
         Dim adaptador As New SqlClient.SqlDataAdapter
