@@ -272,7 +272,7 @@ Namespace SqlServerStandIn
             Select Case t.Code
                 Case TdsType.INTN
                     U8(t.Size)
-                    Dim n = If(TypeOf v Is UInt64, CLng(CULng(v) And Long.MaxValue), Convert.ToInt64(v, ci))
+                    Dim n = If(TypeOf v Is UInt64, CULng(v) And Long.MaxValue, Convert.ToInt64(v, ci))
                     For i = 0 To t.Size - 1 : U8(CInt((n >> (8 * i)) And &HFF)) : Next
                 Case TdsType.BITN : U8(1) : U8(If(Convert.ToBoolean(v, ci), 1, 0))
                 Case TdsType.FLTN
