@@ -44,9 +44,9 @@ Namespace Renvalio.CIRegistroSalida
         Item9
 
         ''' <summary>
-        ''' With no XmlEnum, this writes lowercase "k", and an uppercase "K" on input fails to
-        ''' deserialize.
+        ''' XmlEnum maps this member onto the uppercase text "K", for both writing and reading.
         ''' </summary>
+        <System.Xml.Serialization.XmlEnumAttribute("K")> _
         k
     End Enum
 End Namespace
