@@ -18,6 +18,7 @@ Partial Public Class CrearDocumentoXML
     '401 Solicitud de Destruccion de Mercancias
     '402 Informe de Mercancias Consumidas
     Public Sub CrearXML(ByVal tiposal As Integer, ByVal Numdocumento As Integer)
+        Dim tw As XmlTextWriter = Nothing
 
         'Funcion que me va a crear un documento de ingreso a zeta
         If tiposal = 101 Then
@@ -104,7 +105,7 @@ Partial Public Class CrearDocumentoXML
                 ' The XmlTextWriter creates the file or overwrites it, with a UTF-8 byte-order
                 ' mark. If C:\xml does not exist it throws, and control goes to the Catch with no
                 ' file written. Re-running for the same number replaces the earlier file.
-                Dim tw As New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
+                tw = New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
                 Dim doc As New CIDocIngreso.Document
                 Dim cont As New CIDocIngreso.Content
                 Dim dec As New CIDocIngreso.documento
@@ -329,24 +330,21 @@ Partial Public Class CrearDocumentoXML
                         End If
                         det.cantidadSpecified = True
                         det.cantidad = Format(Val(dr3("cant")), "###,###,##0.00")
-                        ' The flag is set for every item, but unidades_set gets a value only for
-                        ' unit code 33. For any other unit the field goes out with whatever it
-                        ' holds unassigned.
-                        det.unidades_setSpecified = True
+                        ' The flag is set and unidades_set gets a value only for unit code 33.
+                        ' For any other unit the field is left out.
                         det.unidad_medida_codigo = Val(dr3("umed"))
                         If det.unidad_medida_codigo = 33 Then
+                            det.unidades_setSpecified = True
                             det.unidades_set = Val(dr3("uporset"))
                         End If
 
-                        ' Both totals are flagged. EXT fills only total_valor_cif and other
-                        ' origins fill only total_valor_ingreso, so the other one is emitted
-                        ' unassigned.
-                        det.total_valor_ingresoSpecified = True
-
-                        det.total_valor_cifSpecified = True
+                        ' EXT flags and fills only total_valor_cif and other origins flag and
+                        ' fill only total_valor_ingreso, so the other one is left out.
                         If row101("origen") = "EXT" Then
+                            det.total_valor_cifSpecified = True
                             det.total_valor_cif = Format(Val(dr3("ciftot")), "###,###,##0.00")
                         Else
+                            det.total_valor_ingresoSpecified = True
                             det.total_valor_ingreso = Val(dr3("ciftot"))
                         End If
 
@@ -427,7 +425,7 @@ Partial Public Class CrearDocumentoXML
                         ' this method.
                         .CanonicalizationMethod.Algorithm = "http://www.w3.org/TR/2001/REC-xml-c14n-20010315"
                         .SignatureMethod = siM
-                        .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#sha1"
+                        .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#rsa-sha1"
                         .Reference = Ref
                         .Reference.URI = "#Documento101"
                         .Reference.DigestMethod = DM
@@ -498,7 +496,7 @@ Partial Public Class CrearDocumentoXML
                     'Nombre de XML Generado
                     Dim XmlName As String = ""
                     XmlName = "C:\XML\DocSalida_sve_" & Numdocumento & ".xml"
-                    Dim tw As New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
+                    tw = New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
 
                     Dim doc As New CIDocSalida.Document
                     Dim cont As New CIDocSalida.Content
@@ -667,7 +665,7 @@ Partial Public Class CrearDocumentoXML
                             .CanonicalizationMethod = Can
                             .CanonicalizationMethod.Algorithm = "http://www.w3.org/TR/2001/REC-xml-c14n-20010315"
                             .SignatureMethod = siM
-                            .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#sha1"
+                            .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#rsa-sha1"
                             .Reference = Ref
                             .Reference.URI = "#Documento201"
                             .Reference.DigestMethod = DM
@@ -746,7 +744,7 @@ Partial Public Class CrearDocumentoXML
                 'Nombre de XML Generado
                 Dim XmlName As String = ""
                 XmlName = "C:\XML\DocTraspaso" & Numdocumento & ".xml"
-                Dim tw As New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
+                tw = New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
 
                 Dim doc As New CIDocTraspaso.Document
                 Dim cont As New CIDocTraspaso.Content
@@ -853,7 +851,7 @@ Partial Public Class CrearDocumentoXML
                         .CanonicalizationMethod = Can
                         .CanonicalizationMethod.Algorithm = "http://www.w3.org/TR/2001/REC-xml-c14n-20010315"
                         .SignatureMethod = siM
-                        .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#sha1"
+                        .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#rsa-sha1"
                         .Reference = Ref
                         .Reference.URI = "#Documento203"
                         .Reference.DigestMethod = DM
@@ -927,7 +925,7 @@ Partial Public Class CrearDocumentoXML
                 'Nombre de XML Generado
                 Dim XmlName As String = ""
                 XmlName = "C:\XML\DocActaDes" & Numdocumento & ".xml"
-                Dim tw As New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
+                tw = New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
 
                 Dim doc As New CIActaDestruccion.Document
                 Dim cont As New CIActaDestruccion.Content
@@ -1008,7 +1006,7 @@ Partial Public Class CrearDocumentoXML
                         .CanonicalizationMethod = Can
                         .CanonicalizationMethod.Algorithm = "http://www.w3.org/TR/2001/REC-xml-c14n-20010315"
                         .SignatureMethod = siM
-                        .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#sha1"
+                        .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#rsa-sha1"
                         .Reference = Ref
                         .Reference.URI = "#Documento401"
                         .Reference.DigestMethod = DM
@@ -1078,7 +1076,7 @@ Partial Public Class CrearDocumentoXML
                 'Nombre de XML Generado
                 Dim XmlName As String = ""
                 XmlName = "C:\XML\DocConsumo" & Numdocumento & ".xml"
-                Dim tw As New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
+                tw = New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
 
                 Dim doc As New CIDocConsumo.Document
                 Dim cont As New CIDocConsumo.Content
@@ -1157,7 +1155,7 @@ Partial Public Class CrearDocumentoXML
                         .CanonicalizationMethod = Can
                         .CanonicalizationMethod.Algorithm = "http://www.w3.org/TR/2001/REC-xml-c14n-20010315"
                         .SignatureMethod = siM
-                        .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#sha1"
+                        .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#rsa-sha1"
                         .Reference = Ref
                         .Reference.URI = "#Documento402"
                         .Reference.DigestMethod = DM
@@ -1228,7 +1226,7 @@ Partial Public Class CrearDocumentoXML
                 'Nombre de XML Generado
                 Dim XmlName As String = ""
                 XmlName = "C:\XML\DocCambio" & Numdocumento & ".xml"
-                Dim tw As New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
+                tw = New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
 
                 Dim doc As New CIDocCambioUbicacion.Document
                 Dim cont As New CIDocCambioUbicacion.Content
@@ -1307,7 +1305,7 @@ Partial Public Class CrearDocumentoXML
                         .CanonicalizationMethod = Can
                         .CanonicalizationMethod.Algorithm = "http://www.w3.org/TR/2001/REC-xml-c14n-20010315"
                         .SignatureMethod = siM
-                        .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#sha1"
+                        .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#rsa-sha1"
                         .Reference = Ref
                         .Reference.URI = "#Documento301"
                         .Reference.DigestMethod = DM
@@ -1404,7 +1402,7 @@ Partial Public Class CrearDocumentoXML
 
                 Dim XmlName As String = ""
                 XmlName = "C:\XML\DocInforme" & Numdocumento & ".xml"
-                Dim tw As New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
+                tw = New XmlTextWriter(XmlName, System.Text.Encoding.UTF8)
                 Dim xsi As New System.Xml.Serialization.XmlSerializer(GetType(CIDocinformeproduccion.Document))
                 Dim xi_cont As Integer = 0
 
@@ -1445,10 +1443,12 @@ Partial Public Class CrearDocumentoXML
 
                     xi_cont = 0
                     Dim det_produ(ds.Tables("Items").Rows.Count) As CIDocinformeproduccion.productos_terminados
-                    ' One productos_terminados entry is built per Items row. For each entry, every
-                    ' Items row with the same Item value is gathered into it, so two rows that
-                    ' share an Item produce two entries with the same products.
+                    ' One productos_terminados entry is built per distinct Item value. For each
+                    ' entry, every Items row with the same Item value is gathered into it.
+                    Dim grupos_vistos As New System.Collections.Generic.List(Of String)
                     For Each jdr As Object In ds.Tables("Items").Rows
+                        If grupos_vistos.Contains(CStr(jdr("Item"))) Then Continue For
+                        grupos_vistos.Add(CStr(jdr("Item")))
                         Dim xdet_prodt As New CIDocinformeproduccion.productos_terminados
                         xdet_prodt.grupo = jdr("Item")
                         xicont = 0
@@ -1462,10 +1462,10 @@ Partial Public Class CrearDocumentoXML
                             det_x_prod.nro_item = CStr(r2("Item"))
                             det_x_prod.codigo_arancelario = CStr(r2("codara"))
                             det_x_prod.unidad_medida_codigo = r2("umed")
-                            det_x_prod.unidades_setSpecified = True
                             ' For unit code 33 a null units-per-set is sent as 0. Other units
-                            ' leave unidades_set unassigned while its flag is still True.
+                            ' leave unidades_set out.
                             If r2("umed") = 33 Then
+                                det_x_prod.unidades_setSpecified = True
                                 If Not IsDBNull(r2("uporset")) Then
                                     det_x_prod.unidades_set = Val(r2("uporset"))
                                 Else
@@ -1550,7 +1550,7 @@ Partial Public Class CrearDocumentoXML
                         .CanonicalizationMethod = Can
                         .CanonicalizationMethod.Algorithm = "http://www.w3.org/TR/2001/REC-xml-c14n-20010315"
                         .SignatureMethod = siM
-                        .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#sha1"
+                        .SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#rsa-sha1"
                         .Reference = Ref
                         .Reference.URI = "#Documento104"
                         .Reference.DigestMethod = DM
@@ -1587,6 +1587,7 @@ Partial Public Class CrearDocumentoXML
             End Try
         End If
 salto:
+        If tw IsNot Nothing Then tw.Close()
     End Sub
 
 End Class

@@ -148,4 +148,19 @@ Public Class SigningTests
         Assert.Equal({"ENVIADO", envio.ValorNumeroAtencion.ToString, envio.ValorNumeroProvisorio.ToString}, {fila(0), fila(1).ToString, fila(2).ToString})
         Assert.Equal(Format(num, "000000"), SveTests.Resultado(envio.ValorNumeroAtencion)("NRO_COMERCIAL"))
     End Sub
+
+    ' Entry 730100 of origin EXT, its item in unit 10 (not 33): its sve and adu documents hold the item's CIF total
+    ' and leave out the units per set and the entry value, which do not apply.
+    <Fact>
+    Public Sub IngresoDejaFueraLosValoresQueNoAplican()
+        Dim num = Documento(101)
+        variables.tiposal = 101 : variables.envio = 0 : variables.rutusuario = 76123456 : variables.digusuario = "0"
+        Avisos(Sub() Call New CrearDocumentoXML().CrearXML(101, num))
+        For Each archivo In {"C:\XML\DocIngreso_sve_", "C:\XML\DocIngreso_adu_"}
+            Dim x As New XmlDocument
+            x.Load(archivo & num & ".xml")
+            Assert.Equal({1, 0, 0}, {"total_valor_cif", "total_valor_ingreso", "unidades_set"}.Select(Function(e) x.GetElementsByTagName(e).Count))
+        Next
+    End Sub
+
 End Class
