@@ -10,6 +10,8 @@ Partial Public Class CrearDocumentoXML
     ''' and swallowed, so callers never see it.
     ''' </summary>
     Public Sub create101XML_adu(ByVal Numdocumento As Integer)
+        Dim t As XmlTextWriter = Nothing
+        Dim cual As String = ""
         Try
             Dim Conn As SqlConnection
             Conn = getConnection()
@@ -106,14 +108,12 @@ Partial Public Class CrearDocumentoXML
 
             adpt_empresa.Fill(dtsDocIngreso, "empresa")
 
-            Dim cual As String
-
             cual = ""
             '/*  .::: De aqui ya se puede llamar a la funcion de serializar creando el documento XML :::.  */
             'Primero le pasamos el objeto y la ruta donde generaremos el XML
             cual = "C:\xml\DocIngreso_adu_" & Numdocumento & ".xml"
             'Lo Primero que hacemos es declarar y asignar un objeto de tipo XmlTextWriter a nuestro proceso
-            Dim t As New XmlTextWriter(cual, System.Text.Encoding.UTF8)
+            t = New XmlTextWriter(cual, System.Text.Encoding.UTF8)
 
             'Declaramos el objeto Documento
             Dim Documento As New CIaduDocIngreso.Document
@@ -354,22 +354,21 @@ Partial Public Class CrearDocumentoXML
                     End If
                     todo.cantidad = Format(Val(rowdet!cant), "###,###,##0.00")
 
-                    todo.unidades_setSpecified = True
                     todo.unidad_medida_codigo = Val(rowdet!umed)
 
-                    ' unidades_set is filled only for unit code 33.
+                    ' unidades_set is flagged and filled only for unit code 33.
                     If todo.unidad_medida_codigo = 33.0 Then
+                        todo.unidades_setSpecified = True
                         todo.unidades_set = Val(rowdet!uporset)
                     End If
 
-                    todo.total_valor_ingresoSpecified = True
-
-                    todo.total_valor_cifSpecified = True
-                    ' Both Specified flags are true, but EXT items fill only total_valor_cif.
-                    ' Other items fill only total_valor_ingreso, as a raw number.
+                    ' EXT items flag and fill only total_valor_cif. Other items flag and fill only
+                    ' total_valor_ingreso, as a raw number.
                     If rowCab!origen = "EXT" Then
+                        todo.total_valor_cifSpecified = True
                         todo.total_valor_cif = Format(Val(rowdet!ciftot), "###,###,##0.00")
                     Else
+                        todo.total_valor_ingresoSpecified = True
                         todo.total_valor_ingreso = Val(rowdet!ciftot)
                     End If
 
@@ -444,7 +443,7 @@ Partial Public Class CrearDocumentoXML
                 infoFirma.CanonicalizationMethod.Algorithm = "http://www.w3.org/TR/2001/REC-xml-c14n-20010315"
 
                 infoFirma.SignatureMethod = metodoFirma
-                infoFirma.SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#sha1"
+                infoFirma.SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#rsa-sha1"
                 infoFirma.Reference = referencia
                 infoFirma.Reference.DigestMethod = metodoDigest
                 infoFirma.Reference.DigestMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#sha1"
@@ -469,6 +468,10 @@ Partial Public Class CrearDocumentoXML
 
 finpro:
         Catch ex As Exception
+            If t IsNot Nothing Then
+                t.Close()
+                System.IO.File.Delete(cual)
+            End If
             MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Zona Franca")
         End Try
     End Sub
