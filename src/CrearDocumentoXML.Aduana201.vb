@@ -11,6 +11,7 @@ Partial Public Class CrearDocumentoXML
     Public Sub create201XML_adu(ByVal Numdocumento As Integer)
 
         Dim CnRENVALIO As SqlClient.SqlConnection = getConnection()
+        Dim ArchivoCreado201 As XmlTextWriter = Nothing
 
         Try
 
@@ -104,7 +105,7 @@ Partial Public Class CrearDocumentoXML
 
             ' This creates or overwrites the target file, and the C:\XML folder must already
             ' exist. From here on, an exit through the descriptor check leaves a file behind.
-            Dim ArchivoCreado201 As New XmlTextWriter(ArchivoXML201, System.Text.Encoding.UTF8)
+            ArchivoCreado201 = New XmlTextWriter(ArchivoXML201, System.Text.Encoding.UTF8)
 
             Dim doc_Salida201 As New Renvalio.clsDocSalidaSva.Document()
             Dim ds_ContenidoDoc_201 As New Renvalio.clsDocSalidaSva.Content()
@@ -401,7 +402,9 @@ Partial Public Class CrearDocumentoXML
                     ContadorBulto201 = ContadorBulto201 + 1
                 Next
                 '******************************************************************************
-                .Content.ds.documento.informacion_adicional = DtCabDoc201("obser")
+                If (IsDBNull(DtCabDoc201("obser")) = False) AndAlso String.IsNullOrEmpty(.Content.ds.documento.informacion_adicional) Then
+                    .Content.ds.documento.informacion_adicional = DtCabDoc201("obser")
+                End If
 
                 ' This counter is only the array position for items; the item number itself comes
                 ' from numite.
@@ -540,7 +543,7 @@ Partial Public Class CrearDocumentoXML
                 Dt_FirmainTemp201.CanonicalizationMethod = Dt_canonicalization201
                 Dt_FirmainTemp201.CanonicalizationMethod.Algorithm = "http://www.w3.org/TR/2001/REC-xml-c14n-20010315"
                 Dt_FirmainTemp201.SignatureMethod = Dt_Signalmethod201
-                Dt_FirmainTemp201.SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#sha1"
+                Dt_FirmainTemp201.SignatureMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#rsa-sha1"
                 Dt_FirmainTemp201.Reference = Dt_Reference201
                 Dt_FirmainTemp201.Reference.DigestMethod = Dt_DigestMethod201
                 Dt_FirmainTemp201.Reference.DigestMethod.Algorithm = "http://www.w3.org/2000/09/xmldsig#sha1"
@@ -565,6 +568,7 @@ Partial Public Class CrearDocumentoXML
             '**********************************************************************************************
             DocumentoZf.Clear()
         Catch ex As Exception
+            If ArchivoCreado201 IsNot Nothing Then ArchivoCreado201.Close()
             ' Any failure is only reported in a message box and nothing is rethrown. That includes
             ' a missing column, a DBNull conversion, an absent folder or a tax procedure with no
             ' rows.

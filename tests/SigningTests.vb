@@ -163,4 +163,15 @@ Public Class SigningTests
         Next
     End Sub
 
+    ' Invoice 830201 of note 730201, whose glosa is PRUEBA FIRMA and whose observation is empty: its adu document
+    ' carries the glosa.
+    <Fact>
+    Public Sub SalidaAduConservaLaGlosa()
+        Dim num = Documento(201)
+        variables.tiposal = 201 : variables.envio = 0 : variables.rutusuario = 76123456 : variables.digusuario = "0"
+        Avisos(Sub() Call New CrearDocumentoXML().CrearXML(201, num))
+        Dim x As New XmlDocument
+        x.Load("C:\XML\DocSalida_adu_" & num & ".xml")
+        Assert.Equal("PRUEBA FIRMA", x.GetElementsByTagName("informacion_adicional")(0).InnerText)
+    End Sub
 End Class
