@@ -27,7 +27,7 @@ Public Class Enviodocumentos
 
         ' The text is converted to a number for this comparison, so "0" and "0.0" are both
         ' rejected.
-        If DecIDGlobal.Text = 0 Then
+        If Val(DecIDGlobal.Text) = 0 Then
             MsgBox("N° Factura no puede ser 0", MsgBoxStyle.Exclamation, "Error de Datos")
             DecIDGlobal.Focus()
         Else
@@ -121,6 +121,10 @@ Public Class Enviodocumentos
 
     Private Sub Btofirmar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btofirmar.Click
 
+        If BwPrecarga.IsBusy Then
+            Exit Sub
+        End If
+
         Try
             Dim o_documento As New CrearDocumentoXML
             Dim Enviovisar As New Cl_EnviarVisar
@@ -131,6 +135,12 @@ Public Class Enviodocumentos
                 .CrearXML(tiposal, DecIDGlobal.Text)
 
             End With
+
+            If envio = 1 Then
+                MsgBox("Accción Cancelada, N° Factura no encontrada", MsgBoxStyle.Exclamation, "Crear XML")
+                envio = 0
+                Exit Sub
+            End If
 
             With firma
                 .Buscar_Firma(DecIDGlobal.Text)
@@ -156,7 +166,11 @@ Public Class Enviodocumentos
 
     Private Sub bwPrecarga_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BwPrecarga.RunWorkerCompleted
         wfPrecarga.Dispose()
-        MsgBox("Documento Enviado : ", MsgBoxStyle.Information, "Sistema SVE")
+        If e.Error IsNot Nothing Then
+            MsgBox("Error : " + e.Error.Message, MsgBoxStyle.Information, "Sistema SVE")
+        Else
+            MsgBox("Documento Enviado : ", MsgBoxStyle.Information, "Sistema SVE")
+        End If
 
     End Sub
 
@@ -169,8 +183,7 @@ Public Class Enviodocumentos
             End With
 
         Catch ex As Exception
-            wfPrecarga.Dispose()
-            MsgBox("Error : " + ex.Message, MsgBoxStyle.Information, "Sistema SVE")
+            Throw
         End Try
 
     End Sub

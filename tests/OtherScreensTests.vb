@@ -134,6 +134,24 @@ Public Class OtherScreensTests
         Assert.Equal(9201, variables.mnumint)
     End Sub
 
+    ' Envio Documentos a Visar (Enviodocumentos): an invoice number of only a dot is refused as 0.
+    <Fact>
+    Public Sub EnvioDocumentosRechazaUnNumeroDeSoloUnPunto()
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Dim avisos As New List(Of String)
+        Using frm As New Enviodocumentos
+            frm.Show()
+            frm.DecIDGlobal.Text = "."
+            Clic(AddressOf frm.Btogenerar.PerformClick,
+                 Sub(f)
+                     avisos.Add(f.Text)
+                     f.Close()
+                 End Sub)
+        End Using
+        Threading.Thread.CurrentThread.CurrentCulture = cultura
+        Assert.Equal({"Error de Datos"}, avisos)
+    End Sub
+
     <Fact>
     Public Sub VentasGalponGuardaLasVentasDelArchivo()
         Sql("DELETE FROM MOD_DETALLEDOCVTA WHERE ID_DOC = 9301; DELETE FROM MOD_DOCVTA WHERE ID_DOC = 9301")
