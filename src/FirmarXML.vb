@@ -65,10 +65,10 @@ Namespace Renvalio
                 store.Open(OpenFlags.OpenExistingOnly)
                 Dim Certificados As X509Certificate2Collection = store.Certificates
                 Dim Certificadosvalidos As X509Certificate2Collection = Certificados.Find(X509FindType.FindByTimeValid, Date.Now, False)
+                store.Close()
 
-                ' The picker offers only certificates with the DigitalSignature key usage. The
-                ' time-valid list above is not what the user chooses from.
-                Dim CertificadosConFirma As X509Certificate2Collection = Certificados.Find(X509FindType.FindByKeyUsage, X509KeyUsageFlags.DigitalSignature, False)
+                ' The picker offers only time-valid certificates with the DigitalSignature key usage.
+                Dim CertificadosConFirma As X509Certificate2Collection = Certificadosvalidos.Find(X509FindType.FindByKeyUsage, X509KeyUsageFlags.DigitalSignature, False)
 
                 Dim Certificados_validos As X509Certificate2Collection
                 Certificados_validos = X509Certificate2UI.SelectFromCollection(CertificadosConFirma, _
@@ -156,10 +156,10 @@ Namespace Renvalio
             nsMgr.AddNamespace("cl", "cl.garsaro.sve")
             nsMgr.AddNamespace("wsn", "http://cl/garsaro/sve/prd/wsn")
             nsMgr.AddNamespace("test", "http://www.w3.org/2000/09/xmldsig#")
-            Dim SignatureNode As XmlNode = Doc.SelectSingleNode("//test:Signature", nsMgr)
+            Dim SignatureNode As XmlNode = Ele.SelectSingleNode("test:Signature", nsMgr)
 
             ' ReplaceChild needs the placeholder to be a direct child of Ele. The lookup above
-            ' searches the whole document and takes the first ds:Signature it finds, so the
+            ' takes the first ds:Signature that is a direct child of Ele, so the
             ' unsigned template must already hold that placeholder inside the signed element.
             Ele.ReplaceChild(MyXMLDigitalSignature, SignatureNode)
 
@@ -167,6 +167,7 @@ Namespace Renvalio
 
             'Grabar archivo firmado
             Dim myXmlTextWriter As New XmlTextWriter(SignedFileName, New System.Text.UTF8Encoding(False))
+            Try
             ' Only types 101 and 201 set ArchivoUnido, which is why only they take the merge
             ' branch. The other types write the whole document, indented, to SignedFileName.
             If tiposal <> 101 And tiposal <> 201 Then
@@ -182,8 +183,10 @@ Namespace Renvalio
 
             End If
 
-            ' cerrando el archivo
-            myXmlTextWriter.Close()
+            Finally
+                ' cerrando el archivo
+                myXmlTextWriter.Close()
+            End Try
 
             'espera que acabe os processos pendentes
             Application.DoEvents()
@@ -245,8 +248,9 @@ Namespace Renvalio
                 store.Open(OpenFlags.OpenExistingOnly)
                 Dim Certificados As X509Certificate2Collection = store.Certificates
                 Dim Certificadosvalidos As X509Certificate2Collection = Certificados.Find(X509FindType.FindByTimeValid, Date.Now, False)
+                store.Close()
 
-                Dim CertificadosConFirma As X509Certificate2Collection = Certificados.Find(X509FindType.FindByKeyUsage, X509KeyUsageFlags.DigitalSignature, False)
+                Dim CertificadosConFirma As X509Certificate2Collection = Certificadosvalidos.Find(X509FindType.FindByKeyUsage, X509KeyUsageFlags.DigitalSignature, False)
 
                 Dim Certificados_validos As X509Certificate2Collection
                 Certificados_validos = X509Certificate2UI.SelectFromCollection(CertificadosConFirma, _
@@ -335,7 +339,7 @@ Namespace Renvalio
             nsMgr.AddNamespace("cl", "cl.garsaro.sve")
             nsMgr.AddNamespace("wsn", "http://cl/garsaro/sve/prd/wsn")
             nsMgr.AddNamespace("test", "http://www.w3.org/2000/09/xmldsig#")
-            Dim SignatureNode As XmlNode = Doc.SelectSingleNode("//test:Signature", nsMgr)
+            Dim SignatureNode As XmlNode = Ele.SelectSingleNode("test:Signature", nsMgr)
 
             Ele.ReplaceChild(MyXMLDigitalSignature, SignatureNode)
 
@@ -343,14 +347,17 @@ Namespace Renvalio
 
             'Grabar archivo firmado
             Dim myXmlTextWriter As New XmlTextWriter(SignedFileName, New System.Text.UTF8Encoding(False))
+            Try
             Doc.PreserveWhitespace = True
             Dim objUnir As New Unir
             ' ArchivoUnido is only assigned for types 101 and 201, the only types that reach this
             ' method.
             objUnir.UnirXML(Doc, ArchivoUnido)
 
-            ' cerrando el archivo
-            myXmlTextWriter.Close()
+            Finally
+                ' cerrando el archivo
+                myXmlTextWriter.Close()
+            End Try
 
             'espera que acabe os processos pendentes
             Application.DoEvents()
