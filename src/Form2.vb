@@ -25,6 +25,7 @@ Public Class Form2
         Dim cmd As SqlCommand
 
         c = getConnection()
+        Try
         funciones.BuscarNumeroLegalizacion(CInt(tdoc), CStr(cod_aduanero))
         cmd = New SqlCommand("SpNumlegal", c)
         ' The procedure runs only when the lookup left a number in numeroLegal; otherwise this
@@ -39,6 +40,9 @@ Public Class Form2
             End With
             cmd.ExecuteScalar()
         End If
+        Finally
+            c.Close()
+        End Try
 
     End Sub
 
@@ -53,6 +57,7 @@ Public Class Form2
         Dim cm As SqlCommand
         Dim adap As SqlDataAdapter
         c = getConnection()
+        Try
 
         cm = New SqlCommand("vista_enviados1", c)
         cm.Parameters.Add("@xfechaenv", SqlDbType.DateTime)
@@ -79,6 +84,9 @@ Public Class Form2
         Catch ex As Exception
             Throw New ApplicationException(ex.Message.ToString)
         End Try
+        Finally
+            c.Close()
+        End Try
     End Sub
 
 
@@ -92,6 +100,7 @@ Public Class Form2
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim contador As Integer = 0
+        If dsdoc.Tables("envios") Is Nothing Then Exit Sub
         barra.Visible = True
         ' The bar moves one step per row, so it ends full when the last row is done.
         barra.Maximum = dsdoc.Tables("envios").Rows.Count

@@ -75,4 +75,14 @@ Public Class ConsultaResultadosTests
             Assert.NotEqual("", l.Dataprueba.Item("nrolegal", OtherScreensTests.Fila(l.Dataprueba, "numint", 880402)).Value)
         End Using
     End Sub
+
+    ' Recupera Números de Legalización (Form2): Actualizar clicked before any listing does nothing.
+    <Fact>
+    Public Sub LegalizacionSinListarNoHaceNada()
+        Using l As New Form2
+            l.Show()
+            l.Button1.PerformClick()
+            Assert.False(l.barra.Visible)
+        End Using
+    End Sub
 End Class
