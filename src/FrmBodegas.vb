@@ -71,6 +71,7 @@ Public Class frmBodegas
     Private Sub frmBodegas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Txtnumbodega.Text = 0
         Me.TxtnunContrato.Text = 0
+        Me.CboTipobodega.SelectedIndex = 0
         cargar()
         Dim mconx As SqlConnection
         mconx = getConnection()
@@ -242,6 +243,7 @@ Public Class frmBodegas
     ''' </summary>
     Private Sub Datadatos_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Datadatos.CellDoubleClick
         Try
+            If e.RowIndex < 0 Then Exit Sub
             Dim i As Integer = Datadatos.CurrentCellAddress.Y
             Txtnumbodega.Text = Datadatos(0, i).Value
             TxtDireccion.Text = Datadatos(1, i).Value
@@ -302,6 +304,8 @@ Public Class frmBodegas
             If rs.Read = True Then
                 mrecintos = rs("descrip").ToString.Trim
             End If
+            rs.Close()
+            mconx.Close()
         Catch ex As System.Exception
             MsgBox("Debe seleccionar Recinto ", MsgBoxStyle.Exclamation, "Ingreso bodegas")
         End Try
