@@ -34,7 +34,7 @@ Public Class frmConsultaBandejas
             ruta = "C:/XML/DocRegistra" + ndocumento + ".xml"
 
 
-            Dim xtw As New XmlTextWriter(ruta, System.Text.Encoding.UTF8)
+            Using xtw As New XmlTextWriter(ruta, System.Text.Encoding.UTF8)
 
             Dim cod_retiro As New CIRegistro.xml
             Dim prodocumentos As New CIRegistro.documentos
@@ -87,6 +87,7 @@ Public Class frmConsultaBandejas
             serializador.Serialize(xtw, cod_retiro)
 
             xtw.Close()
+            End Using
 
             MsgBox("Archivo  Creado : " + ruta, MsgBoxStyle.Information, "Sistema SVE ")
 
@@ -142,6 +143,8 @@ Public Class frmConsultaBandejas
                 ' give "76123456-K".
                 mrutusu = CStr(r.Item("rut")).ToString.Trim + "-" + r.Item("digv").ToString.Trim
             End If
+            r.Close()
+            cn.Close()
             Dim mdocumento As String = ""
             Dim mesop As Integer = 0
             Dim mrut As Long = 0
@@ -150,6 +153,7 @@ Public Class frmConsultaBandejas
             myfile = "C:/XML/DocRegistra" + ndocumento + ".xml"
             If System.IO.File.Exists(myfile) = True Then
                 Dim reader As StreamReader = New StreamReader(myfile)
+                Try
                 mdocumento = reader.ReadToEnd()
 
                 Dim ws As New WsregistrarEntradas.importarRegistracionEntradaEnUbicacion
@@ -157,6 +161,7 @@ Public Class frmConsultaBandejas
                 Dim peticRegEntUbi As New WsregistrarEntradas.importarRegistracionEntradaEnUbicacionRequest
                 Dim respRegEntUbi As New WsregistrarEntradas.importarRegistracionEntradaEnUbicacionResponse
                 Dim req As New WsregistrarEntradas.OperacionesDocumentosClient
+                Try
                 ws.documentoXML = mdocumento
                 ' A token is requested only when none is cached. Otherwise the cached one is
                 ' reused.
@@ -171,10 +176,11 @@ Public Class frmConsultaBandejas
 
                 rpt = req.importarRegistracionEntradaEnUbicacion(peticRegEntUbi.token, ws, respRegEntUbi)
 
-                ' These overwrite the values picked from the grid. A second click without picking
-                ' a row again sends the service's reply code as the document code.
+                ' These overwrite the values picked from the grid, so the button stays disabled
+                ' until a row is picked again.
                 Txtcod.Text = rpt.resCodigo
                 Txtmensaje.Text = rpt.resMensaje
+                BtoRegistro.Enabled = False
 
                 Dim Mreporte As WsregistrarEntradas.RespuestaRegistroEntradaUbicacionEO() = respRegEntUbi.[return]
 
@@ -190,9 +196,13 @@ Public Class frmConsultaBandejas
                 End If
 
 
-                req.Close()
+                Finally
+                If req.State = System.ServiceModel.CommunicationState.Faulted Then req.Abort() Else req.Close()
+                End Try
 
+                Finally
                 reader.Close()
+                End Try
             Else
                 MsgBox("ERROR, Archivo no encontrado : " + myfile, MsgBoxStyle.Information, "Sistema SVE ")
             End If
@@ -258,6 +268,7 @@ Public Class frmConsultaBandejas
                 .token = mtoken
             End With
 
+            Try
             pdocControl = rebnd.obtenerDocumentosControlados(PmDocControl)
 
             If pdocControl.respuesta.resCodigo = "0" Then
@@ -278,7 +289,9 @@ Public Class frmConsultaBandejas
                 If wfPrecarga IsNot Nothing Then wfPrecarga.Dispose()
                 MsgBox(pdocControl.respuesta.resMensaje)
             End If
-            rebnd.Close()
+            Finally
+            If rebnd.State = System.ServiceModel.CommunicationState.Faulted Then rebnd.Abort() Else rebnd.Close()
+            End Try
 
         Catch ex As Exception
             If wfPrecarga IsNot Nothing Then wfPrecarga.Dispose()
