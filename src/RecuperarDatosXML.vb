@@ -17,7 +17,7 @@ Module RecuperarDatosXML
     Public digfirmante As String
     Public digcomprador As String
     ''' <summary>
-    ''' Assigned only by type 203, from row 1 of the firmante table.
+    ''' Assigned only by type 203, from row 1 of the firmante table, or cleared when that call fails.
     ''' </summary>
     Public nombrefirmantecomprador As String
     ''' <summary>
@@ -67,7 +67,15 @@ Module RecuperarDatosXML
                 archivo = ""
                 ' A transport error or service fault is not caught here and goes to the caller. No
                 ' shared field has been changed for this case at that point.
-                PrefacturasResp = proxy.exportarDocumento(PrefacturasRe)
+                Try
+                    PrefacturasResp = proxy.exportarDocumento(PrefacturasRe)
+                Finally
+                    If proxy.State = System.ServiceModel.CommunicationState.Faulted Then
+                        proxy.Abort()
+                    Else
+                        proxy.Close()
+                    End If
+                End Try
 
                 ' Success is only the string "0". Any other code shows resMensaje and skips the
                 ' file write.
@@ -97,6 +105,7 @@ Module RecuperarDatosXML
                     ' file.
                     wk = New System.IO.StreamReader(archivosalida)
                     archivo = wk.ReadToEnd()
+                    wk.Close()
                     Dim sreader As System.IO.StringReader = New System.IO.StringReader(archivo)
                     ' ReadXml builds the tables from the nesting of the returned XML. Tables(1)
                     ' and Tables(3) are positions in that inferred schema, so a change in the
@@ -143,6 +152,7 @@ Module RecuperarDatosXML
 
                 archivo = ""
                 PrefacturasResp = proxy.exportarDocumento(PrefacturasRe)
+                proxy.Close()
 
                 If PrefacturasResp.respuesta.resCodigo = "0" Then
                     Dim miFichero As System.IO.BinaryWriter
@@ -164,6 +174,7 @@ Module RecuperarDatosXML
 
                     wk = New System.IO.StreamReader(archivosalida)
                     archivo = wk.ReadToEnd()
+                    wk.Close()
                     Dim sreader As System.IO.StringReader = New System.IO.StringReader(archivo)
                     dstmp2.ReadXml(sreader)
 
@@ -192,6 +203,13 @@ Module RecuperarDatosXML
                     End If
                     wk.Close()
 
+                Else
+                    MsgBox(PrefacturasResp.respuesta.resMensaje)
+                    rutcomprador = 0
+                    digcomprador = ""
+                    nombrefirmantecomprador = ""
+                    comprador_contrato_numero = ""
+                    comprador_contrato_fecha = ""
                 End If
 
 
@@ -223,6 +241,7 @@ Module RecuperarDatosXML
 
                 archivo = ""
                 Resp = proxy.exportarDocumento(Req)
+                proxy.Close()
 
                 If Resp.respuesta.resCodigo = "0" Then
                     Dim miFichero As System.IO.BinaryWriter
@@ -273,6 +292,7 @@ Module RecuperarDatosXML
 
                 archivo = ""
                 Resp = proxy.exportarDocumento(Req)
+                proxy.Close()
 
                 If Resp.respuesta.resCodigo = "0" Then
                     Dim miFichero As System.IO.BinaryWriter
@@ -314,6 +334,7 @@ Module RecuperarDatosXML
 
                 archivo = ""
                 Resp = proxy.exportarDocumento(Req)
+                proxy.Close()
 
                 If Resp.respuesta.resCodigo = "0" Then
                     Dim miFichero As System.IO.BinaryWriter
@@ -360,6 +381,7 @@ Module RecuperarDatosXML
 
                 archivo = ""
                 PrefacturasResp = proxy.exportarDocumento(PrefacturasRe)
+                proxy.Close()
 
                 If PrefacturasResp.respuesta.resCodigo = "0" Then
                     Dim miFichero As System.IO.BinaryWriter
@@ -426,6 +448,7 @@ Module RecuperarDatosXML
 
                 archivo = ""
                 PrefacturasResp = proxy.exportarDocumento(PrefacturasRe)
+                proxy.Close()
 
                 If PrefacturasResp.respuesta.resCodigo = "0" Then
                     Dim miFichero As System.IO.BinaryWriter
@@ -489,6 +512,7 @@ Module RecuperarDatosXML
 
                 archivo = ""
                 PrefacturasResp = proxy.exportarDocumento(PrefacturasRe)
+                proxy.Close()
 
                 If PrefacturasResp.respuesta.resCodigo = "0" Then
                     Dim miFichero As System.IO.BinaryWriter
@@ -523,6 +547,8 @@ Module RecuperarDatosXML
                         comprador_contrato_numero = ""
                         comprador_contrato_fecha = ""
                     End If
+                    comprador_contrato_numero = ""
+                    comprador_contrato_fecha = ""
                     wk.Close()
                 Else
                     MsgBox(PrefacturasResp.respuesta.resMensaje)

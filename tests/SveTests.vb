@@ -81,6 +81,24 @@ Public Class SveTests
         Assert.Equal("TERMINADO", Resultado(r.NumeroAtencion)("ESTADO_ACTUAL"))
     End Sub
 
+    ' RecuperarDatosXML.RDatosDocSalida: an exit authorisation (203) gives its buyer; one that SVE does not hand over
+    ' leaves none of it.
+    <Fact>
+    Public Sub AutorizacionNoExportadaNoDejaElCompradorAnterior()
+        funciones.obtenerToken("PRUEBA", 76123456, "K", "clave")
+        variables.musuario = "PRUEBA" : variables.rutusuario = 76123456 : variables.digusuario = "K"
+        Dim r = Enviar("<Document Type=""203""><cabecera><numero_interno_usuario>000044</numero_interno_usuario><usuario_rut_numero>76123456</usuario_rut_numero>" &
+                       "<comprador_rut_numero>9876543</comprador_rut_numero><comprador_rut_dv>3</comprador_rut_dv><comprador_nombre>COMPRADOR</comprador_nombre></cabecera>" &
+                       "<detalle><item><nro_item>1</nro_item></item></detalle></Document>")
+        Resultado(r.NumeroAtencion)
+        Dim codigo = CStr(Resultado(r.NumeroAtencion)("CODIGO"))
+        OtherScreensTests.Clic(Sub() RecuperarDatosXML.RDatosDocSalida(203, codigo), Sub(d) d.Close())
+        Assert.Equal(9876543, RecuperarDatosXML.rutcomprador)
+        OtherScreensTests.Clic(Sub() RecuperarDatosXML.RDatosDocSalida(203, "203-00-000000"), Sub(d) d.Close())
+        Assert.Equal(0, RecuperarDatosXML.rutcomprador)
+        Assert.Equal("", RecuperarDatosXML.nombrefirmantecomprador)
+    End Sub
+
     <Fact>
     Public Sub RechazoConCausalesYTokenInvalido()
         funciones.obtenerToken("PRUEBA", 76123456, "K", "clave")
