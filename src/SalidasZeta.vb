@@ -23,6 +23,7 @@ Public Class Unir
 
         Catch ex As Exception
             MsgBox("Error, no existe archivo creado")
+            Exit Sub
         End Try
         ' The node belongs to another XmlDocument and must be imported before it can be appended;
         ' True copies all descendants.
