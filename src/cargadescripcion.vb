@@ -38,7 +38,6 @@ Public Class cargadescripcion
         descripcion = ""
         etiquetan = ""
         valor = ""
-        txttexto.Text = "NOMBRE:  SUJETADOR CON DROP PARA HI-HAT,  MODELO:  DWSM505,  MARCA:  DW,  COD.PROD:  DW.SM505,  INF.ADIC.:  P/MUSICA"
         ' Each comma-separated part holds one pair; "NOMBRE:  SUJETADOR CON DROP PARA HI-HAT"
         ' yields label NOMBRE and value SUJETADOR CON DROP PARA HI-HAT. A value containing a comma
         ' is cut in two.
@@ -53,50 +52,50 @@ Public Class cargadescripcion
                 auxa = aux(i).Split(":")
                 etiquetan = Trim(auxa(0))
                 valor = Trim(auxa(1))
-                descripcion = descripcion + "Cod.Prod: " + codigo + ";"
+                descripcion = descripcion + "Cod.Prod: " + valor + ";"
             End If
             If aux(i).IndexOf("Nombre") <> -1 Or aux(i).IndexOf("NOMBRE") <> -1 Then
                 auxa = aux(i).Split(":")
                 etiquetan = Trim(auxa(0))
                 valor = Trim(auxa(1))
-                descripcion = descripcion + "Nombre: " + nombre + ";"
+                descripcion = descripcion + "Nombre: " + valor + ";"
             End If
             If aux(i).IndexOf("Marca") <> -1 Or aux(i).IndexOf("MARCA") <> -1 Then
                 auxa = aux(i).Split(":")
                 etiquetan = Trim(auxa(0))
                 valor = Trim(auxa(1))
-                descripcion = descripcion + "Marca: " + marca + ";"
+                descripcion = descripcion + "Marca: " + valor + ";"
             End If
             If aux(i).IndexOf("Modelo") <> -1 Or aux(i).IndexOf("MODELO") <> -1 Then
                 auxa = aux(i).Split(":")
                 etiquetan = Trim(auxa(0))
                 valor = Trim(auxa(1))
-                descripcion = descripcion + "Modelo: " + modelo + ";"
+                descripcion = descripcion + "Modelo: " + valor + ";"
             End If
             If aux(i).IndexOf("T.Prod") <> -1 Or aux(i).IndexOf("T.PROD") <> -1 Then
                 auxa = aux(i).Split(":")
                 etiquetan = Trim(auxa(0))
-                tipo = Trim(auxa(1))
-                descripcion = descripcion + "T.Prod: " + tipo + ";"
+                valor = Trim(auxa(1))
+                descripcion = descripcion + "T.Prod: " + valor + ";"
 
             End If
             If aux(i).IndexOf("Inf.Adic.") <> -1 Or aux(i).IndexOf("INF.ADIC.") <> -1 Then
                 auxa = aux(i).Split(":")
                 etiquetan = Trim(auxa(0))
                 valor = Trim(auxa(1))
-                descripcion = descripcion + "Inf.Adic.: " + info + ";"
+                descripcion = descripcion + "Inf.Adic.: " + valor + ";"
             End If
             If aux(i).IndexOf("T.Item") <> -1 Or aux(i).IndexOf("T.ITEM") <> -1 Then
                 auxa = aux(i).Split(":")
                 etiquetan = Trim(auxa(0))
                 valor = Trim(auxa(1))
-                descripcion = descripcion + "T.Item: " + tItem + ";"
+                descripcion = descripcion + "T.Item: " + valor + ";"
             End If
             If aux(i).IndexOf("Tipo") <> -1 Or aux(i).IndexOf("TIPO") <> -1 Then
                 auxa = aux(i).Split(":")
                 etiquetan = Trim(auxa(0))
                 valor = Trim(auxa(1))
-                descripcion = descripcion + "T.Item: " + tItem + ";"
+                descripcion = descripcion + "Tipo: " + valor + ";"
             End If
 
             ' Runs once per part, even when the part matched no label.
