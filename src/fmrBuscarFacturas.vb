@@ -14,8 +14,10 @@ Public Class fmrBuscarFacturas
         Comando.CommandType = CommandType.StoredProcedure
         tabla.TableName = "detallefactura"
         tabladetalle.TableName = "deitem"
-        tabla.Load(Comando.ExecuteReader)
-        tabladetalle.Load(Comando.ExecuteReader)
+        Using lector As SqlDataReader = Comando.ExecuteReader
+            tabla.Load(lector)
+            tabladetalle.Load(lector)
+        End Using
 
 
         Try
