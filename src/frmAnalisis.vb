@@ -59,6 +59,9 @@ Public Class frmAnalisis
         rpt.SetParameterValue("hasta", DateHasta.Value.Date)
         frmImprimirVista.ReportVista.ReportSource = rpt
         frmImprimirVista.ShowDialog()
+        frmImprimirVista.ReportVista.ReportSource = Nothing
+        rpt.Close()
+        rpt.Dispose()
     End Sub
 
     Private Sub btosalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btosalir.Click

@@ -76,6 +76,10 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Public Sub ExportToDisk(formatType As ExportFormatType, fileName As String)
             File.WriteAllText(fileName, ToText(), Encoding.UTF8)
         End Sub
+
+        ''' <summary>Unloads the report. No .rpt is loaded here, so nothing is held to let go.</summary>
+        Public Sub Close()
+        End Sub
     End Class
 
     ''' <summary>A report compiled into the program; the names of its .rpt are kept, never read.</summary>
