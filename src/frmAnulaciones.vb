@@ -72,7 +72,7 @@ Public Class frmAnulaciones
 
     Sub anular()
         Try
-            Dim cn As SqlClient.SqlConnection = getConnection()
+            Using cn As SqlClient.SqlConnection = getConnection()
             Dim cmd4 As New SqlClient.SqlCommand("devuelve_saldo1", cn)
             cmd4.CommandType = CommandType.StoredProcedure
             cmd4.Connection = cn
@@ -82,14 +82,15 @@ Public Class frmAnulaciones
             pmnum = cmd4.Parameters.AddWithValue("@ma", 3)
             cmd4.ExecuteScalar()
             MsgBox("Documento Anulado ", vbExclamation, "Anulación Facturas")
+            End Using
         Catch ex As Exception
             MsgBox("Error al Anular Factura", MsgBoxStyle.Critical, "Anulación de Facturas")
         End Try
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' An empty box is set to "0" first, because CDbl would throw on an empty string.
-        If TxtNfactura.Text = Nothing Then
+        ' An empty box, or one holding only a point, is set to "0" first, because CDbl would throw on it.
+        If TxtNfactura.Text = Nothing OrElse TxtNfactura.Text = "." Then
             TxtNfactura.Text = 0
         End If
         If CDbl(TxtNfactura.Text) = 0 Then
@@ -126,7 +127,7 @@ Public Class frmAnulaciones
     ' procedimiento que crea una factura nueva y trapasa saldo a esta nueva con un folio digitado por el usuario julio 2017
     Sub CrearFactura()
         Try
-            Dim cn As SqlClient.SqlConnection = getConnection()
+            Using cn As SqlClient.SqlConnection = getConnection()
             Dim cmd4 As New SqlClient.SqlCommand("SpCreaFolio", cn)
             cmd4.CommandType = CommandType.StoredProcedure
             Dim pmnum As SqlClient.SqlParameter = cmd4.Parameters.AddWithValue("@num", TxtAuxiliar.Text)
@@ -149,6 +150,7 @@ Public Class frmAnulaciones
             ' The form closes only after the procedure succeeds. If it fails, the form stays open
             ' with the data still entered.
             Me.Close()
+            End Using
         Catch ex As Exception
             MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Error")
         End Try
@@ -184,7 +186,7 @@ Public Class frmAnulaciones
 
     Private Sub Txtfolio_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txtfolio.TextChanged
         ' The Anular button stays disabled until an invoice number is filled in.
-        If Txtfolio.Text <> Nothing Then
+        If Txtfolio.Text <> Nothing AndAlso Txtfolio.Text <> "0" Then
             Button1.Enabled = True
         Else
             Button1.Enabled = False
