@@ -19,14 +19,15 @@ Public Class frmBuscaImpresion
         cmd.Connection = cn
         cmd.CommandType = CommandType.StoredProcedure
         dt.TableName = "envios"
-        dt.Load(cmd.ExecuteReader)
         Try
+            dt.Load(cmd.ExecuteReader)
             da = New SqlDataAdapter(cmd)
             Dataprueba.DataSource = dt
             da.Fill(ds, "envios")
-            cn.Close()
         Catch ex As Exception
             Throw New ApplicationException(ex.Message.ToString)
+        Finally
+            cn.Close()
         End Try
     End Sub
 
