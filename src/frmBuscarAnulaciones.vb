@@ -33,6 +33,8 @@ Public Class frmBuscarAnulaciones
         Catch ex As Exception
             ' On failure the form stays open with an empty grid.
             MsgBox("Ha ocurrido un Error de datos verifique ", MsgBoxStyle.Information, "SVE")
+        Finally
+            cn.Close()
         End Try
     End Sub
 
