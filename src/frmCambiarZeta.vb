@@ -10,8 +10,12 @@ Public Class frmCambiarZeta
         Dim param As SqlParameter = comm.Parameters.AddWithValue("@zeta", Txtzeta.Text)
         ' @tipo gets the chosen list entry, a string such as "103", not a number.
         param = comm.Parameters.AddWithValue("@tipo", Cbotipotraspaso.SelectedItem)
-        comm.ExecuteScalar()
-        comm.Dispose()
+        Try
+            comm.ExecuteScalar()
+        Finally
+            comm.Dispose()
+            conn.Close()
+        End Try
         MsgBox("Cambio Realizado", MsgBoxStyle.Information, "Renvalio-SVE")
     End Sub
 
