@@ -11,6 +11,7 @@ Public Class frmCambioEmpresa
         cm.Connection = cn
         dtsempresa.TableName = "Datos_empresa"
         dtsempresa.Load(cm.ExecuteReader)
+        cn.Close()
 
         With CboEmpresa
             .DataSource = dtsempresa ' origen de datos 
@@ -52,7 +53,7 @@ Public Class frmCambioEmpresa
         cm.CommandType = CommandType.StoredProcedure
         cm.Parameters.Add("@codigo", SqlDbType.Int)
 
-        cm.Parameters("@codigo").Value = cboUsuarios.SelectedValue
+        cm.Parameters("@codigo").Value = If(cboUsuarios.SelectedValue, DBNull.Value)
         Dim dataAdapt As New SqlClient.SqlDataAdapter(cm)
         dataAdapt.Fill(dataset, "claves")
         cn.Close()
@@ -98,6 +99,7 @@ Public Class frmCambioEmpresa
         ca.CommandText = Sql
         ca.Parameters.AddWithValue("@rut", CboEmpresa.SelectedValue)
         dtaa = ca.ExecuteReader
+        Try
         If dtaa.Read Then
             nombreEmpresa = dtaa("nombre").ToString.Trim
             rutusuario = dtaa("rut").ToString.Trim
@@ -108,7 +110,7 @@ Public Class frmCambioEmpresa
             variables.digusuario = dtaa("digv").ToString.Trim
 
 
-            variables.usuario = dtaa("nombre")
+            variables.usuario = usuario
             variables.direccion = dtaa("direccion").ToString.Trim.ToUpper 'empresa direccion
             variables.email = dtaa("descripr")
             variables.numcontrato = dtaa("numcon") 'numero de contrato servicio
@@ -120,8 +122,10 @@ Public Class frmCambioEmpresa
 
 
         End If
-        cnn.Close()
-        dtaa.Close()
+        Finally
+            dtaa.Close()
+            cnn.Close()
+        End Try
         frmMenu.Text = "Sistema Facturacion Renvalio-SVE" + "   " + "Usuario: " + variables.usuario + "Empresa: " + variables.nombreEmpresa + "  Rut Empresa: " _
                      + Str(variables.rutusuario) + "-" + variables.digusuario
 
