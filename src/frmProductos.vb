@@ -50,6 +50,7 @@ Public Class frmProductos
             ' Jet names a worksheet as "name$" in brackets, so sHoja is the sheet name without the
             ' dollar sign.
             Dim Da As New OleDbDataAdapter("Select * From [" & sHoja & "$]", str)
+            dsfile.Reset()
             Da.Fill(dsfile)
             With Me.dgvDatos
                 .DataSource = dsfile.Tables(0)

@@ -57,6 +57,19 @@ Public Class ExcelTests
         Assert.Equal("MONITOR", FacturasTests.Valor("SELECT descrip FROM prod_descriptor WHERE codigo = 'XL-B' AND descriptor = 1"))
     End Sub
 
+    ' Productos Nuevos: the sheet loaded a second time shows its rows once.
+    <Fact>
+    Public Sub ProductosNuevosDelLibroCargadoDosVecesNoSeRepiten()
+        Dim ruta = Libro("Inventario", {"codigo", "codara", "umed", "uporset", "descrip", "modelo", "codigo_marca", "precio", "categoria", "subcategoria", "tipo", "cod_prod_proveedor", "cod_proveedor", "informacion_adicional"},
+                         {"xl-a", 84713000, 10, 1, "NOTEBOOK", "N14", 1, 500, 1, 1, "PORTATIL", "P-1", 1, "GRIS"})
+        Using frm As New frmProductos
+            frm.Show()
+            Assert.True(frm.CargarDatosArchivoXLS(ruta, "Inventario"))
+            Assert.True(frm.CargarDatosArchivoXLS(ruta, "Inventario"))
+            Assert.Equal({"xl-a"}, frm.dgvDatos.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("codigo").Value)))
+        End Using
+    End Sub
+
     ' Carga Inventario Inicial: Hoja1 loads into both grids, and Btocarga puts its stock into saldos.
     <Fact>
     Public Sub InventarioInicialDelLibroEntraEnSaldos()
