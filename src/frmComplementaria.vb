@@ -44,6 +44,7 @@ Public Class frmComplementaria
         Label4.Text = "A N° Factura Complementaria"
         Button2.Text = "Crear "
         Txtcomision.Enabled = True
+        cambio = 0
         Dim eresp As MsgBoxResult = MsgBox("Desea Crear Factura Complementaria ? " & Txtfolio.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Facturas Complementarias")
         If eresp = MsgBoxResult.Yes Then
             eresp = MsgBox("Datos correctos?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Facturas Complementarias")
@@ -87,7 +88,7 @@ Public Class frmComplementaria
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' cambio picks the action. 0 creates a complementary invoice, and 1, set by BtoFolio,
-        ' changes the folio. It returns to 0 only after a pass that reaches the end.
+        ' changes the folio. Button1 sets it back to 0, as does a pass that reaches the end.
         If cambio = 0 Then
             ' In VB an empty string equals Nothing. Writing 0 makes the numeric check below treat
             ' a blank box as missing.
@@ -134,10 +135,11 @@ Public Class frmComplementaria
     End Sub
 
     Sub cambioFolio()
+        Dim cn As SqlConnection = Nothing
         Try
             ' ExecuteScalar needs an open connection, so getConnection must hand one back already
             ' opened.
-            Dim cn As SqlConnection = Module1.getConnection()
+            cn = Module1.getConnection()
             Dim Micmd As New SqlCommand("SpCambioFolio", cn)
 
             Micmd.CommandType = CommandType.StoredProcedure
@@ -163,6 +165,8 @@ Public Class frmComplementaria
 
         Catch ex As Exception
             MsgBox("Error de Aplicación : " & ex.Message, vbInformation, "Error")
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
     End Sub
@@ -193,8 +197,9 @@ Public Class frmComplementaria
 
     End Sub
     Sub CrearFactura()
+        Dim cn As SqlConnection = Nothing
         Try
-            Dim cn As SqlConnection = Module1.getConnection()
+            cn = Module1.getConnection()
             Dim Micmd As New SqlCommand("SpCreaFacturaComplementaria", cn)
 
             Micmd.CommandType = CommandType.StoredProcedure
@@ -224,6 +229,8 @@ Public Class frmComplementaria
             Me.Close()
         Catch ex As Exception
             MsgBox("Error de Aplicación : " & ex.Message, vbInformation, "Error")
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
     End Sub
