@@ -22,16 +22,20 @@ Public Class frmConsultaEnvios
         OCommand.Connection = conn
         OCommand.CommandType = CommandType.StoredProcedure
 
-        tblenvio.TableName = "envios"
-        tblenvio.Load(OCommand.ExecuteReader())
-
         Try
-            Dim ODataAdapter As New SqlDataAdapter(OCommand)
-            Dataenvios.DataSource = tblenvio
-            ODataAdapter.Fill(tblenvios, "envios")
+            tblenvio.TableName = "envios"
+            tblenvio.Load(OCommand.ExecuteReader())
+
+            Try
+                Dim ODataAdapter As New SqlDataAdapter(OCommand)
+                Dataenvios.DataSource = tblenvio
+                ODataAdapter.Fill(tblenvios, "envios")
+                conn.Close()
+            Catch Err As Exception
+                Throw New ApplicationException(Err.Message.ToString)
+            End Try
+        Finally
             conn.Close()
-        Catch Err As Exception
-            Throw New ApplicationException(Err.Message.ToString)
         End Try
 
     End Sub
