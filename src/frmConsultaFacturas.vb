@@ -48,7 +48,7 @@ Public Class frmConsultaFacturas
 
         conn.Close()
 
-        ' Printing stays disabled until a query returns rows or a row is clicked.
+        ' Printing stays disabled until a row is clicked.
         btoimprimir.Enabled = False
     End Sub
 
@@ -68,7 +68,7 @@ Public Class frmConsultaFacturas
             Dim ds As New SqlDataAdapter(ccms)
 
             If dt.Rows.Count > 0 Then
-                btoimprimir.Enabled = True
+                btoimprimir.Enabled = False
                 Dataprueba.DataSource = dt
             Else
                 btoimprimir.Enabled = False
@@ -83,6 +83,7 @@ Public Class frmConsultaFacturas
             MsgBox("Ha ocurrido un Error de datos verifique ", MsgBoxStyle.Information, "Almacenes Demo")
         Finally
             MessageBox.Show("in Finally block")
+            cnn.Close()
         End Try
 
     End Sub

@@ -333,6 +333,25 @@ Public Class DatabaseVentasEInformesTests
         Assert.Throws(Of SqlException)(Sub() Resultado(879999, 201, "VISADO"))
     End Sub
 
+    ' frmConsultaFacturas: a query that finds a visaed invoice leaves Imprimir off until a row is picked, so a document
+    ' picked before is not printed.
+    <Fact>
+    Public Sub ConsultaFacturasImprimeSoloLaFilaElegida()
+        Nota(770026, 1)
+        Enviar(770026, 870026)
+        Enviado(870026, 201)
+        Resultado(870026, 201, "VISADO")
+        Uno("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (YEAR(NOW()), MONTH(NOW()), 65000, 900)")
+        Using f As New frmConsultaFacturas
+            f.Show()
+            f.cbodocumentos.SelectedValue = 201
+            f.DateDesde.Value = #4/1/2077# : f.DateHasta.Value = #4/1/2077#
+            OtherScreensTests.Clic(AddressOf f.Btoconsultar.PerformClick, Sub(d) d.Close())
+            Assert.Single(Filas(CType(f.Dataprueba.DataSource, DataTable), "numint", 870026))
+            Assert.False(f.btoimprimir.Enabled)
+        End Using
+    End Sub
+
     ' frmConsultaResultados.Btoeliminar: a rejected sending is withdrawn and the invoice can be sent again.
     <Fact>
     Public Sub EnvioRechazadoSeElimina()
