@@ -29,6 +29,8 @@ Public Class frmConsultaNotas
             cn.Close()
         Catch ex As Exception
             MsgBox("Ha ocurrido un Error de datos verifique ", MsgBoxStyle.Information, "Empresa Demo")
+        Finally
+            cn.Close()
         End Try
     End Sub
     ''' <summary>
@@ -53,8 +55,12 @@ Public Class frmConsultaNotas
         Dim ds As DataSet = New DataSet()
         ' Both queries use the same note number, so the header and detail rows belong to one
         ' document.
-        sdacabFac.Fill(ds, "cabecera")
-        sdadetFac.Fill(ds, "detalle")
+        Try
+            sdacabFac.Fill(ds, "cabecera")
+            sdadetFac.Fill(ds, "detalle")
+        Finally
+            cn.Close()
+        End Try
 
         Dim objimprimir As Imprimir_Auxiliar = New Imprimir_Auxiliar()
         objimprimir.SetDataSource(ds)
