@@ -8,11 +8,12 @@ Public Class frmConsultaProveedor
     Public Sub proveedores()
         'aqui buscamos los proveedores
         Dim taux As New DataTable
-        Dim cn As SqlConnection = getConnection()
+        Using cn As SqlConnection = getConnection()
         Dim cm As New SqlCommand("SpProveedores", cn)
         cm.CommandType = CommandType.StoredProcedure
         taux.TableName = "Proveedor"
         taux.Load(cm.ExecuteReader)
+        End Using
         With CboProveedor
             .DataSource = taux
             .DisplayMember = "descrip"
@@ -33,6 +34,7 @@ Public Class frmConsultaProveedor
         Dim cn As SqlConnection
         Dim cm As SqlCommand
         cn = getConnection()
+        Try
         cm = New SqlCommand("SpConsultaProductosProvee", cn)
         cm.Parameters.Add("@codproveedor", SqlDbType.Int)
         cm.Parameters.Add("@sinsaldos", SqlDbType.Int)
@@ -63,7 +65,9 @@ Public Class frmConsultaProveedor
         End If
         ' This runs even when no rows came back, so an empty result clears the grid.
         ClConsultaSaldosProveedorBindingSource.DataSource = saldos
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
     End Sub
     Private Sub CboProveedor_Invalidated(sender As Object, e As InvalidateEventArgs) Handles CboProveedor.Invalidated
         tindex = 1
@@ -105,7 +109,11 @@ Public Class frmConsultaProveedor
         cm.CommandType = CommandType.StoredProcedure
         Dim da As SqlDataAdapter = New SqlDataAdapter(cm)
         Dim ds As DataSet = New DataSet
-        da.Fill(ds, "ConsultaProvee")
+        Try
+            da.Fill(ds, "ConsultaProvee")
+        Finally
+            cn.Close()
+        End Try
         Dim r As New ProductosProveedor
         r.SetDataSource(ds)
         ' The report shows the supplier name from the combo through its "prove" parameter.
