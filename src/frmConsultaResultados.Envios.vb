@@ -35,6 +35,8 @@ Partial Public Class frmConsultaResultados
         Else
             MsgBox("No existe Valor Dolar Aduanero del Mes en Curso, debe Ingresar", MsgBoxStyle.Critical, "Sistema")
             Me.Close()
+            dareader.Close()
+            Exit Sub
         End If
         dareader.Close()
         Me.Btoconsultas.Enabled = False
@@ -45,6 +47,7 @@ Partial Public Class frmConsultaResultados
         cmd.CommandType = CommandType.StoredProcedure
         tresult.TableName = "tiposbultos"
         tresult.Load(cmd.ExecuteReader())
+        cdn.Close()
         With Me.cbotiposBultos
             .DataSource = tresult
             .DisplayMember = "descrip"
@@ -195,6 +198,13 @@ Partial Public Class frmConsultaResultados
                                 codaduanero = 0
                                 mtipdoc = tdocumento
                                 numeroLegal = ""
+                                RecuperarDatosXML.nombrefirmantecomprador = ""
+                                RecuperarDatosXML.rutcomprador = 0
+                                RecuperarDatosXML.digcomprador = ""
+                                RecuperarDatosXML.rutfirmante = 0
+                                RecuperarDatosXML.digfirmante = ""
+                                RecuperarDatosXML.comprador_contrato_numero = ""
+                                RecuperarDatosXML.comprador_contrato_fecha = ""
                                 If estados = "PENDIENTE DE VISACIÓN" Then
                                     mtipdoc = tdocumento
                                 End If
@@ -254,7 +264,7 @@ Partial Public Class frmConsultaResultados
                                 cmd.Parameters.AddWithValue("@rutcomprador", RecuperarDatosXML.rutcomprador)
                             Else
                                 ' RecuperarDatosXML fields are shared and keep their values
-                                ' between loop iterations. Only the PENDIENTE branch above clears
+                                ' between loop iterations. The states without a visa above clear
                                 ' the buyer fields.
                                 RecuperarDatosXML.rutcomprador = 0
                                 cmd.Parameters.AddWithValue("@rutcomprador", RecuperarDatosXML.rutcomprador)
@@ -285,6 +295,7 @@ Partial Public Class frmConsultaResultados
                             cmd.Parameters.AddWithValue("@rutusuario", rutusuario)
                             cmd.ExecuteScalar()
                             cmd.Dispose()
+                            cdn.Close()
                             cnx = getConnection()
                             ' For a finished production report (type 104), the inventory update
                             ' runs after the document row is updated, with the same internal
@@ -295,8 +306,10 @@ Partial Public Class frmConsultaResultados
                                 cmd9.Parameters.AddWithValue("@numint", facturaActualizar)
                                 cmd9.Parameters.AddWithValue("@dolar", mdolar)
                                 cmd9.ExecuteScalar()
+                                cmd9.Dispose()
                                 MsgBox("Informe Producción Visado e Ingresado a Inventario", MsgBoxStyle.Exclamation, "Visación Innforme Producción")
                             End If
+                            cnx.Close()
                             numeroLegal = ""
                             If mtipdoc = 301 And Not nrovisacion = "0" Then
 
@@ -309,13 +322,13 @@ Partial Public Class frmConsultaResultados
                             ' ToUpper turns this into "ERROR EXCEPTION", the value CellClick
                             ' checks to allow deleting and viewing reasons.
                             estados = "Error Exception"
+                            mtipdoc = tdocumento
                             cnx = getConnection()
                             cmd = New SqlCommand("act_documento", cnx)
                             cmd.CommandType = CommandType.StoredProcedure
                             cmd.CommandType = CommandType.StoredProcedure
-                            ' The date is read from the fifth table of the reply. If that table or
-                            ' its rows are not there, the exception ends the whole batch.
-                            cmd.Parameters.AddWithValue("@xfechacum", dataSet.Tables(4).Rows(0)("FECHA_VISACION"))
+                            ' In this branch the date is the fechavisacion set above.
+                            cmd.Parameters.AddWithValue("@xfechacum", fechavisacion)
                             cmd.Parameters.AddWithValue("@x_dolar", mdolar)
                             cmd.Parameters.AddWithValue("@xnroint", facturaActualizar)
                             cmd.Parameters.AddWithValue("@xnrovis", nrovisacion)
@@ -325,8 +338,12 @@ Partial Public Class frmConsultaResultados
                             cmd.Parameters.AddWithValue("@codaduanero", codaduanero)
                             cmd.Parameters.AddWithValue("@rutusuario", rutusuario)
                             cmd.Parameters.AddWithValue("@nrolegal", numeroLegal)
-                            cmd.ExecuteScalar()
-                            cmd.Dispose()
+                            Try
+                                cmd.ExecuteScalar()
+                            Finally
+                                cmd.Dispose()
+                                cnx.Close()
+                            End Try
 
                             If mtipdoc = 301 And Not nrovisacion = "0" Then
 
@@ -376,8 +393,8 @@ Partial Public Class frmConsultaResultados
     End Sub
 
     ''' <summary>
-    ''' Cells are read by the designer's column names. The printing buttons are only ever switched on
-    ''' here, never off.
+    ''' Cells are read by the designer's column names. The printing buttons are switched off on every
+    ''' click and on again only for a visaed or finished row.
     ''' </summary>
     Private Sub Dataprueba_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Dataprueba.CellClick
         Try
@@ -388,6 +405,8 @@ Partial Public Class frmConsultaResultados
             Txtnumeropr.Text = Dataprueba.Item("numeropr", lst).Value
             estados = CStr(Dataprueba.Item("estado", lst).Value.ToString.Trim)
             tiposal = CInt(Dataprueba.Item("tipodoc", lst).Value)
+            Me.Btoimp.Enabled = False
+            Me.Button3.Enabled = False
             ' Only rejected or errored submissions may be deleted or have their rejection reasons
             ' shown.
             If estados = "RECHAZADO" Or estados = "ERROR EXCEPTION" Then
@@ -469,6 +488,9 @@ Partial Public Class frmConsultaResultados
                 Lmsg.Text = ""
                 Me.gCausales.Visible = True
             Catch ex As Exception
+                If clientecausales IsNot Nothing Then
+                    clientecausales.Abort()
+                End If
                 MsgBox("Error de Aplicación : " + ex.Message, MsgBoxStyle.Information, "Zona Franca")
             End Try
         End If
@@ -498,6 +520,7 @@ Partial Public Class frmConsultaResultados
             cmd.Parameters("@tipodoc").Value = tiposal
             cmd.ExecuteScalar()
             cmd.Dispose()
+            cdn.Close()
             Me.Btoactualizar.Enabled = False
             listar()
         Catch ex As Exception

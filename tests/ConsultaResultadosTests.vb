@@ -76,6 +76,52 @@ Public Class ConsultaResultadosTests
         End Using
     End Sub
 
+    ' A note that SVE still has pending (PENDIENTE DE VISACIÓN), queried right after a visaed one in the same
+    ' Consultas, is stored without the visaed note's signer.
+    <Fact>
+    Public Sub PendienteTrasUnVisadoNoTomaSuFirmante()
+        For Each t In {"DELETE FROM enviados WHERE numint IN (880403, 880404)", "DELETE FROM detnota WHERE numint IN (880403, 880404)",
+                       "DELETE FROM nota WHERE numint IN (880403, 880404)",
+                       "INSERT INTO nota (numint, fecha, tipdoc, procedencia, destino, bodega, boddes) VALUES (880403, NOW(), 402, 'EXT', 'RDP', 8804, 8804), (880404, NOW(), 402, 'EXT', 'RDP', 8804, 8804)",
+                       "INSERT INTO detnota (numint, numite, codigo, cantidad, zeta, bodega) VALUES (880403, 1, 'CR-1', 2, '101-26-000001', 8804), (880404, 1, 'CR-1', 2, '101-26-000001', 8804)",
+                       "INSERT IGNORE INTO modulo (bodega, descrip, codubimall, codubisecm, codubimod) VALUES (8804, 'MODULO CR', '8804', 'A', '01')"}
+            OtherScreensTests.Sql(t)
+        Next
+        OtherScreensTests.Sql("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (@p0, @p1, 65000, 900)", Now.Year, Now.Month)
+        variables.musuario = "PRUEBA" : variables.rutusuario = 76123456 : variables.digusuario = "K"
+        Dim responder = Sub(d As Form) d.BeginInvoke(New Action(AddressOf d.Close))
+        Dim enviar = Sub(numint As Integer, hora As String)
+                         OtherScreensTests.Clic(Sub() Call New CrearDocumentoXML().CrearXML(402, numint), responder)
+                         Call New Cl_EnviarVisar().EnviarDocumento(numint.ToString(), 402, 0)
+                         OtherScreensTests.Sql("UPDATE enviados SET fechaenv = @p0 WHERE numint = @p1", "2031-04-04 " & hora, numint)
+                     End Sub
+        Using f As New frmConsultaResultados
+            f.Show()
+            f.DateEnvio.Value = #4/4/2031# : f.DateHasta.Value = #4/4/2031#
+            enviar(880403, "08:00")
+            f.listar()
+            OtherScreensTests.Clic(AddressOf f.Btoconsultas.PerformClick, responder)
+            enviar(880404, "09:00")
+            f.listar()
+            OtherScreensTests.Clic(AddressOf f.Btoconsultas.PerformClick, responder)
+        End Using
+        Dim visado = Buscadatos.VerificaEnvios(880403, 402).Rows(0), pendiente = Buscadatos.VerificaEnvios(880404, 402).Rows(0)
+        Assert.Equal({"VISADO", "76123456"}, {visado("estado"), visado("rutfirma").ToString()})
+        Assert.Equal({"PENDIENTE", "0"}, {pendiente("estado"), pendiente("rutfirma").ToString()})
+    End Sub
+        Using f As New frmConsultaResultados
+            f.Show()
+            f.DateEnvio.Value = #5/5/2031# : f.DateHasta.Value = #5/5/2031#
+            f.listar()
+            Dim fila = OtherScreensTests.Fila(f.Dataprueba, "numint", 880405), salida = f.Dataprueba.Columns("salida").Index
+            f.Dataprueba.CurrentCell = f.Dataprueba.Rows(fila).Cells(salida)
+            DocumentosIngresoTests.Evento(f.Dataprueba, "CellContentClick", New DataGridViewCellEventArgs(salida, fila))
+            f.Txtcantidadbul.Text = "" : f.Txtpeso.Text = "10"
+            OtherScreensTests.Clic(AddressOf f.Button6.PerformClick, responder)
+        End Using
+        Assert.Equal({"Debe Indicar Cantidad de Bultos "}, mensajes)
+    End Sub
+
     ' Recupera Números de Legalización (Form2): Actualizar clicked before any listing does nothing.
     <Fact>
     Public Sub LegalizacionSinListarNoHaceNada()
