@@ -20,6 +20,9 @@ Partial Public Class frmConsultaResultados
         Cmd_salida.Parameters("@tipodoc").Value = mtipdoc
         Cmd_salida.CommandType = CommandType.StoredProcedure
         DA_salida = New SqlDataAdapter(Cmd_salida)
+        If dS.Tables.Contains("Salidas") Then
+            dS.Tables("Salidas").Clear()
+        End If
         DA_salida.Fill(dS, "Salidas")
         With CboUbicaciones
             .DataSource = dS.Tables("Salidas")
@@ -39,6 +42,7 @@ Partial Public Class frmConsultaResultados
         ' C:/XML/, which File.Exists finds under Mono too).
         textvar = "C:/XML/DocRegistraSalida" & NumeroDocumento & ".xml" 'Nombre de Fichero. Ojo si existe lo reescribe.
         Dim NewXml As New XmlTextWriter(textvar, System.Text.Encoding.UTF8)
+        Try
         Dim DocXml As New CIRegistroSalida.xml 'Clases de Objetos Serializados
         Dim SalidaBase As New CIRegistroSalida.salida
         Dim BultoBase As New bulto
@@ -132,7 +136,9 @@ Partial Public Class frmConsultaResultados
         NewXml.Formatting = Formatting.Indented
         NewXml.Indentation = 2
         Serial.Serialize(NewXml, DocXml)
-        NewXml.Close()
+        Finally
+            NewXml.Close()
+        End Try
         MsgBox("Archivo  Creado : " & textvar, 64, "Sistema SVE ")
         ' Fill appends rows to a table that already exists. These tables are dropped so the next
         ' BucarUbicaciones or cargardatos call starts from empty tables instead of duplicating
@@ -148,6 +154,7 @@ Partial Public Class frmConsultaResultados
 
     Public Sub enviarRegistro()
         Dim DBbuscarconnection = getConnection()
+        Dim proxy As WsregistrarEntradas.OperacionesDocumentosClient = Nothing
         Try
             ' If the file is missing, the method returns without a message.
             If Not File.Exists(textvar) Then
@@ -161,7 +168,7 @@ Partial Public Class frmConsultaResultados
             Dim Result As New WsregistrarEntradas.Respuesta
             Dim Request As New WsregistrarEntradas.importarRegistracionSalidaDeUbicacionRequest
             Dim OptRespuesta = New WsregistrarEntradas.importarRegistracionSalidaDeUbicacionResponse
-            Dim proxy = New WsregistrarEntradas.OperacionesDocumentosClient()
+            proxy = New WsregistrarEntradas.OperacionesDocumentosClient()
             archivo.documentoXML = variablexml
             ' A new token is requested only when none is held. Otherwise the current one is
             ' reused.
@@ -177,9 +184,9 @@ Partial Public Class frmConsultaResultados
             Dim arrayResp As WsregistrarEntradas.RespuestaRegistroSalidaUbicacionEO() = OptRespuesta.return
             Dim mgs = Result.resMensaje
             MsgBox(mgs, 48, "Sistema Sve")
-            ' With no response array the method returns here, so the proxy is not closed and the
-            ' panel stays visible.
+            ' With no response array the method returns here, so the panel stays visible.
             If IsNothing(arrayResp) Then
+                proxy.Close()
                 Exit Sub
             End If
             ' Only the first response entry is checked. "0" is treated as acceptance, and only on
@@ -201,6 +208,9 @@ Partial Public Class frmConsultaResultados
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If proxy IsNot Nothing Then
+                proxy.Abort()
+            End If
             If DBbuscarconnection.State = ConnectionState.Open Then
                 DBbuscarconnection.Close()
                 DBbuscarconnection.Dispose()
@@ -253,7 +263,7 @@ Partial Public Class frmConsultaResultados
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
         Dim comando As SqlCommand
-        Dim DBconnection As SqlConnection
+        Dim DBconnection As SqlConnection = Nothing
         Dim Para As SqlParameter
         ' SelectedValue is Nothing when the invoice has no locations loaded.
         If CboUbicaciones.SelectedValue = Nothing Then
@@ -261,16 +271,16 @@ Partial Public Class frmConsultaResultados
             Exit Sub
         End If
 
-        ' The text is converted to a number for this comparison. Empty or non-numeric text throws
-        ' here, outside the Try block.
-        If Txtcantidadbul.Text = 0 Then
+        ' The text is converted to a number for this comparison. Empty or non-numeric text counts
+        ' as 0.
+        If Val(Txtcantidadbul.Text) = 0 Then
             MsgBox("Debe Indicar Cantidad de Bultos ", MsgBoxStyle.Information, "Sistema SVE")
 
             Txtcantidadbul.Focus()
             Exit Sub
         End If
 
-        If Txtpeso.Text = 0 Then
+        If Val(Txtpeso.Text) = 0 Then
             MsgBox("Debe Indicar Peso Bultos ", MsgBoxStyle.Information, "Sistema SVE")
 
             Txtpeso.Focus()
@@ -313,7 +323,11 @@ Partial Public Class frmConsultaResultados
 
 
         Catch ex As Exception
-
+            MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Sistema SVE")
+        Finally
+            If DBconnection IsNot Nothing Then
+                DBconnection.Close()
+            End If
         End Try
 
     End Sub
@@ -333,13 +347,14 @@ Partial Public Class frmConsultaResultados
             Dim fecha As Integer
             Dim numerovisa As Integer
             Dim itemvisa As Integer
+            Dim DBconnection As SqlConnection = Nothing
             Try
                 For Each Dr As DataRow In datos.Rows
                     tipodoc = mtipdoc
                     itemvisa = CInt(Dr.Item("numite"))
                     numerovisa = CInt(Dr.Item("numvis"))
                     fecha = CInt(Dr.Item("fechavis"))
-                    Dim DBconnection = getConnection()
+                    DBconnection = getConnection()
 
                     Dim comando As New SqlCommand("SpIngresoDetalleSalidas", DBconnection)
 
@@ -370,12 +385,16 @@ Partial Public Class frmConsultaResultados
 
 
             Catch ex As Exception
+                If DBconnection IsNot Nothing Then
+                    DBconnection.Close()
+                End If
                 MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Sistema Control Renvalio-SVE")
+                Exit Sub
 
             End Try
         End If
 
-        ' The XML is built and sent even when no detail rows were found or an insert failed.
+        ' The XML is built and sent even when no detail rows were found.
         MsgBox("Carga Completada", MsgBoxStyle.Exclamation)
         CrearRegistro()
         ' The fields are reset to 0 so that the next save starts a new record and passes the
@@ -386,8 +405,9 @@ Partial Public Class frmConsultaResultados
     End Sub
 
     Public Sub finalizadocto()
+        Dim DBconnection As SqlConnection = Nothing
         Try
-            Dim DBconnection = getConnection()
+            DBconnection = getConnection()
 
             Dim comando As New SqlCommand("Act_ventas", DBconnection)
 
@@ -410,6 +430,10 @@ Partial Public Class frmConsultaResultados
 
             MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Sistema SVE")
 
+        Finally
+            If DBconnection IsNot Nothing Then
+                DBconnection.Close()
+            End If
         End Try
 
     End Sub

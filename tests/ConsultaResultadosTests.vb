@@ -109,6 +109,24 @@ Public Class ConsultaResultadosTests
         Assert.Equal({"VISADO", "76123456"}, {visado("estado"), visado("rutfirma").ToString()})
         Assert.Equal({"PENDIENTE", "0"}, {pendiente("estado"), pendiente("rutfirma").ToString()})
     End Sub
+
+    ' Salida Bodega of a visaed note with the N° of packages box cleared asks for the packages.
+    <Fact>
+    Public Sub SalidaSinCantidadDeBultosLaPide()
+        For Each t In {"DELETE FROM enviados WHERE numint = 880405", "DELETE FROM detnota WHERE numint = 880405",
+                       "DELETE FROM nota WHERE numint = 880405",
+                       "INSERT INTO nota (numint, fecha, tipdoc, procedencia, destino, bodega, boddes) VALUES (880405, NOW(), 402, 'EXT', 'RDP', 8804, 8804)",
+                       "INSERT INTO detnota (numint, numite, codigo, cantidad, zeta, bodega) VALUES (880405, 1, 'CR-1', 2, '101-26-000001', 8804)",
+                       "INSERT IGNORE INTO modulo (bodega, descrip, codubimall, codubisecm, codubimod) VALUES (8804, 'MODULO CR', '8804', 'A', '01')",
+                       "INSERT INTO enviados (numint, tipodoc, estado, numeroat, fechaenv) VALUES (880405, 402, 'VISADO', 99, '2031-05-05')"}
+            OtherScreensTests.Sql(t)
+        Next
+        OtherScreensTests.Sql("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (@p0, @p1, 65000, 900)", Now.Year, Now.Month)
+        Dim mensajes As New List(Of String)
+        Dim responder = Sub(d As Form)
+                            mensajes.Add(CStr(d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(d)))
+                            d.BeginInvoke(New Action(AddressOf d.Close))
+                        End Sub
         Using f As New frmConsultaResultados
             f.Show()
             f.DateEnvio.Value = #5/5/2031# : f.DateHasta.Value = #5/5/2031#
