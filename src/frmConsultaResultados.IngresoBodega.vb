@@ -31,8 +31,13 @@ Partial Public Class frmConsultaResultados
         Dim daSalCab As New SqlClient.SqlDataAdapter(SalCab)
 
         ' Both tables are read before the loop, so the inserts below work from this snapshot.
-        daSalCab.Fill(ds, "Cabecera")
-        da.Fill(ds, "Detalle")
+        Try
+            daSalCab.Fill(ds, "Cabecera")
+            da.Fill(ds, "Detalle")
+        Catch
+            conn.Close()
+            Throw
+        End Try
 
         'INGRESAMOS DATOS AL MOVIMIENTO DE STOCK DIARIO**
         Dim cmd_Kar_Dia As New SqlClient.SqlCommand("ingreso_zeta_modulos", conn)
@@ -119,13 +124,12 @@ Partial Public Class frmConsultaResultados
                         cmd_Kar_Dia.Parameters("@xSaldoini").Value = cantfin
                         cmd_Kar_Dia.Parameters("@xSaldodoc").Value = cantfin
                         cmd_Kar_Dia.Parameters("@xSaldofis").Value = cantfin
-                        ' If the converted quantity rounds to 0, this division throws. The Catch
-                        ' then stops the loop, and the remaining lines are not recorded.
-                        cmd_Kar_Dia.Parameters("@xCifuni").Value = Math.Round(cifofin / cantfin, 4)
-                        cmd_Kar_Dia.Parameters("@xCosto").Value = Math.Round(costofin / cantfin, 2)
+                        ' If the converted quantity rounds to 0, the per-unit values are sent as zero.
+                        cmd_Kar_Dia.Parameters("@xCifuni").Value = If(cantfin = 0, 0D, Math.Round(cifofin / cantfin, 4))
+                        cmd_Kar_Dia.Parameters("@xCosto").Value = If(cantfin = 0, 0D, Math.Round(costofin / cantfin, 2))
                         ' @xCifpesos is Int, so the unit CIF times variables.mdolar is rounded to
                         ' a whole number. For example, 2.5 × 800 gives 2000.
-                        Dim cifuncla As Decimal = Math.Round(CDbl(cifofin / cantfin) * CDbl(variables.mdolar), 0)
+                        Dim cifuncla As Decimal = If(cantfin = 0, 0, Math.Round(CDbl(cifofin / cantfin) * CDbl(variables.mdolar), 0))
                         cmd_Kar_Dia.Parameters("@xCifpesos").Value = cifuncla
                         cmd_Kar_Dia.Parameters("@xUmed").Value = "U"
                     Else
@@ -137,9 +141,9 @@ Partial Public Class frmConsultaResultados
                             cmd_Kar_Dia.Parameters("@xSaldoini").Value = cantfin
                             cmd_Kar_Dia.Parameters("@xSaldodoc").Value = cantfin
                             cmd_Kar_Dia.Parameters("@xSaldofis").Value = cantfin
-                            cmd_Kar_Dia.Parameters("@xCifuni").Value = Math.Round(cifofin / cantfin, 4)
-                            cmd_Kar_Dia.Parameters("@xCosto").Value = Math.Round(costofin / cantfin, 2)
-                            Dim cifuncla As Decimal = Math.Round(CDbl(cifofin / cantfin) * CDbl(variables.mdolar), 0)
+                            cmd_Kar_Dia.Parameters("@xCifuni").Value = If(cantfin = 0, 0D, Math.Round(cifofin / cantfin, 4))
+                            cmd_Kar_Dia.Parameters("@xCosto").Value = If(cantfin = 0, 0D, Math.Round(costofin / cantfin, 2))
+                            Dim cifuncla As Decimal = If(cantfin = 0, 0, Math.Round(CDbl(cifofin / cantfin) * CDbl(variables.mdolar), 0))
                             cmd_Kar_Dia.Parameters("@xCifpesos").Value = cifuncla
                             cmd_Kar_Dia.Parameters("@xUmed").Value = "U"
                         Else
@@ -155,6 +159,12 @@ Partial Public Class frmConsultaResultados
                     End If
                 Else
                     If dr("cumed") <> dr("medmod") And dr("uset") > 0 Then
+                        cmd_Kar_Dia.Parameters("@xSaldoini").Value = dr("cantidad")
+                        cmd_Kar_Dia.Parameters("@xSaldodoc").Value = dr("cantidad")
+                        cmd_Kar_Dia.Parameters("@xSaldofis").Value = dr("cantidad")
+                        cmd_Kar_Dia.Parameters("@xCifuni").Value = dr("cifuni")
+                        cmd_Kar_Dia.Parameters("@xCosto").Value = dr("costo")
+                        cmd_Kar_Dia.Parameters("@xUmed").Value = dr("umed")
                     Else
                         cmd_Kar_Dia.Parameters("@xSaldoini").Value = dr("cantidad")
                         cmd_Kar_Dia.Parameters("@xSaldodoc").Value = dr("cantidad")

@@ -140,6 +140,42 @@ Public Class ConsultaResultadosTests
         Assert.Equal({"Debe Indicar Cantidad de Bultos "}, mensajes)
     End Sub
 
+    ' Salida Bodega of a visaed change of location (301) enters its line into the destination module with the line's
+    ' quantity, also when the line is counted in other units than the module's.
+    <Fact>
+    Public Sub TraspasoIngresaAlModuloLaCantidadDeSuLinea()
+        For Each t In {"DELETE FROM enviados WHERE numint = 880301", "DELETE FROM detregistrosalida WHERE numdoc = 880301",
+                       "DELETE FROM registrosalida WHERE numdoc = 880301", "DELETE FROM detnota WHERE numint = 880301",
+                       "DELETE FROM nota WHERE numint = 880301", "DELETE FROM saldos WHERE zeta = '101-26-880301'",
+                       "DELETE FROM movimientos WHERE zeta = '101-26-880301'",
+                       "INSERT INTO nota (numint, fecha, tipdoc, doc, procedencia, destino, bodega, boddes) VALUES (880301, NOW(), 301, 3, 'EXT', 'RDP', 8804, 8805)",
+                       "INSERT INTO detnota (numint, numite, codigo, cantidad, cifuni, costo, umed, cumed, medmod, uset, zeta, bodega, boddes) VALUES (880301, 1, 'CR-301', 4, 2.5, 3, 'CJ', 33, 6, 12, '101-26-880301', 8804, 8805)",
+                       "INSERT IGNORE INTO modulo (bodega, descrip, codubimall, codubisecm, codubimod) VALUES (8804, 'MODULO CR', '8804', 'A', '01')"}
+            OtherScreensTests.Sql(t)
+        Next
+        OtherScreensTests.Sql("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (@p0, @p1, 65000, 900)", Now.Year, Now.Month)
+        variables.musuario = "PRUEBA" : variables.rutusuario = 76123456 : variables.digusuario = "K"
+        Dim responder = Sub(d As Form) d.BeginInvoke(New Action(AddressOf d.Close))
+        OtherScreensTests.Clic(Sub() Call New CrearDocumentoXML().CrearXML(301, 880301), responder)
+        Call New Cl_EnviarVisar().EnviarDocumento("880301", 301, 0)
+        OtherScreensTests.Sql("UPDATE enviados SET fechaenv = '2031-06-06' WHERE numint = 880301")
+        Using f As New frmConsultaResultados
+            f.Show()
+            f.DateEnvio.Value = #6/6/2031# : f.DateHasta.Value = #6/6/2031#
+            f.listar()
+            OtherScreensTests.Clic(AddressOf f.Btoconsultas.PerformClick, responder)
+            OtherScreensTests.Clic(AddressOf f.Btoconsultas.PerformClick, responder)
+            Dim fila = OtherScreensTests.Fila(f.Dataprueba, "numint", 880301), salida = f.Dataprueba.Columns("salida").Index
+            f.Dataprueba.CurrentCell = f.Dataprueba.Rows(fila).Cells(salida)
+            DocumentosIngresoTests.Evento(f.Dataprueba, "CellClick", New DataGridViewCellEventArgs(salida, fila))
+            DocumentosIngresoTests.Evento(f.Dataprueba, "CellContentClick", New DataGridViewCellEventArgs(salida, fila))
+            f.Txtcantidadbul.Text = "1" : f.Txtpeso.Text = "10"
+            OtherScreensTests.Clic(AddressOf f.Button6.PerformClick, responder)
+        End Using
+        Assert.Equal("TERMINADO", Buscadatos.VerificaEnvios(880301, 301).Rows(0)("estado"))
+        Assert.Equal(4D, CDec(FacturasTests.Valor("SELECT saldofis FROM saldos WHERE zeta = '101-26-880301' AND bodega = 8805")))
+    End Sub
+
     ' Recupera Números de Legalización (Form2): Actualizar clicked before any listing does nothing.
     <Fact>
     Public Sub LegalizacionSinListarNoHaceNada()
