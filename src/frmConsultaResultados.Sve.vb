@@ -69,6 +69,13 @@ Partial Public Class frmConsultaResultados
                                 variables.nrovisacion = 0
                                 codaduanero = 0
                                 variables.mtipdoc = tdocumento
+                                RecuperarDatosXML.nombrefirmantecomprador = ""
+                                RecuperarDatosXML.rutcomprador = 0
+                                RecuperarDatosXML.digcomprador = ""
+                                RecuperarDatosXML.rutfirmante = 0
+                                RecuperarDatosXML.digfirmante = ""
+                                RecuperarDatosXML.comprador_contrato_numero = ""
+                                RecuperarDatosXML.comprador_contrato_fecha = ""
                                 If estados = "PENDIENTE DE VISACIÓN" Then
                                     variables.mtipdoc = tdocumento
                                 End If
@@ -77,9 +84,7 @@ Partial Public Class frmConsultaResultados
                                     variables.fechavisacion = DateTime.Parse("1/1/1900")
                                     variables.nrovisacion = 0
                                     codaduanero = 0
-                                    ' Only PENDIENTE clears the buyer fields. For RECHAZADO and
-                                    ' PENDIENTE DE VISACIÓN, whatever RecuperarDatosXML still
-                                    ' holds from an earlier row is sent to act_documento.
+                                    ' The buyer fields are cleared again for PENDIENTE.
                                     RecuperarDatosXML.nombrefirmantecomprador = ""
                                     RecuperarDatosXML.rutcomprador = 0
                                     RecuperarDatosXML.digcomprador = ""
@@ -157,6 +162,7 @@ Partial Public Class frmConsultaResultados
                             consulta.Parameters.AddWithValue("@rutusuario", variables.rutusuario)
                             consulta.ExecuteScalar()
                             consulta.Dispose()
+                            conn1.Close()
                             Dim mconninventario As SqlConnection
                             mconninventario = getConnection()
 
@@ -171,9 +177,11 @@ Partial Public Class frmConsultaResultados
                                 prm = cinventario.Parameters.AddWithValue("@numint", facturaActualizar)
                                 prm = cinventario.Parameters.AddWithValue("@dolar", variables.mdolar)
                                 cinventario.ExecuteScalar()
+                                cinventario.Dispose()
                                 MsgBox("Informe Producción Visado e Ingresado a Inventario", MsgBoxStyle.Exclamation, "Visación Innforme Producción")
 
                             End If
+                            mconninventario.Close()
 
                         Else
                             ' A reply without ESTADO_ACTUAL is recorded with zeroed approval data
@@ -183,6 +191,7 @@ Partial Public Class frmConsultaResultados
                             variables.nrovisacion = 0
                             codaduanero = 0
                             estados = "Error Exception"
+                            variables.mtipdoc = tdocumento
 
                             Dim consulta As SqlCommand
 
@@ -195,9 +204,8 @@ Partial Public Class frmConsultaResultados
                             consulta.CommandType = CommandType.StoredProcedure
 
                             Dim parm As SqlParameter
-                            ' In this branch the date comes from the fifth table of the reply, not
-                            ' from fechavisacion set above.
-                            parm = consulta.Parameters.AddWithValue("@xfechacum", newdoc.Tables(4).Rows(0)("FECHA_VISACION"))
+                            ' In this branch the date is the fechavisacion set above.
+                            parm = consulta.Parameters.AddWithValue("@xfechacum", variables.fechavisacion)
                             parm = consulta.Parameters.AddWithValue("@x_dolar", variables.mdolar)
                             parm = consulta.Parameters.AddWithValue("@xnroint", facturaActualizar)
                             parm = consulta.Parameters.AddWithValue("@xnrovis", variables.nrovisacion)
@@ -206,8 +214,12 @@ Partial Public Class frmConsultaResultados
                             parm = consulta.Parameters.AddWithValue("@estado", estados.ToUpper.Trim())
                             parm = consulta.Parameters.AddWithValue("@codaduanero", codaduanero)
                             parm = consulta.Parameters.AddWithValue("@rutusuario", variables.rutusuario)
-                            consulta.ExecuteScalar()
-                            consulta.Dispose()
+                            Try
+                                consulta.ExecuteScalar()
+                            Finally
+                                consulta.Dispose()
+                                conn1.Close()
+                            End Try
 
                         End If
 
