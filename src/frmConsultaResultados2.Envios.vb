@@ -42,6 +42,7 @@ Partial Public Class frmConsultaResultados2
         cmtipos.CommandType = CommandType.StoredProcedure
         dttipos.TableName = "tiposbultos"
         dttipos.Load(cmtipos.ExecuteReader)
+        cn.Close()
 
         With cbotiposBultos
             .DataSource = dttipos
@@ -184,6 +185,13 @@ Partial Public Class frmConsultaResultados2
                                 variables.nrovisacion = 0
                                 codaduanero = ""
                                 variables.numeroLegal = ""
+                                RecuperarDatosXML.nombrefirmantecomprador = ""
+                                RecuperarDatosXML.rutcomprador = 0
+                                RecuperarDatosXML.digcomprador = ""
+                                RecuperarDatosXML.rutfirmante = 0
+                                RecuperarDatosXML.digfirmante = ""
+                                RecuperarDatosXML.comprador_contrato_numero = ""
+                                RecuperarDatosXML.comprador_contrato_fecha = ""
 
                                 variables.mtipdoc = tdocumento
 
@@ -243,8 +251,8 @@ Partial Public Class frmConsultaResultados2
                             ' AddWithValue with a value of Nothing leaves the parameter unsent,
                             ' and the procedure then fails for lack of it, so each optional buyer
                             ' and signer field is turned into "" or 0 first. These shared fields
-                            ' are reset only in the PENDIENTE branch, so other states send
-                            ' whatever RDatosDocSalida last stored.
+                            ' are reset for the states without a final visa, so only visaed
+                            ' states send what RDatosDocSalida stored.
                             If RecuperarDatosXML.nombrefirmantecomprador = Nothing Then
                                 RecuperarDatosXML.nombrefirmantecomprador = ""
                                 parameter = cm.Parameters.AddWithValue("@nombreFcomprador", RecuperarDatosXML.nombrefirmantecomprador)
@@ -281,6 +289,7 @@ Partial Public Class frmConsultaResultados2
                             parameter = cm.Parameters.AddWithValue("@rutusuario", variables.rutusuario)
                             cm.ExecuteScalar()
                             cm.Dispose()
+                            cn.Close()
 
                             Dim cn2 As SqlConnection = getConnection()
 
@@ -296,6 +305,7 @@ Partial Public Class frmConsultaResultados2
 
                                 MsgBox("Informe Producción Visado e Ingresado a Inventario", MsgBoxStyle.Exclamation, "Visación Innforme Producción")
                             End If
+                            cn2.Close()
 
                         Else
 
@@ -307,6 +317,7 @@ Partial Public Class frmConsultaResultados2
                             variables.nrovisacion = 0
                             codaduanero = 0
                             estados = "Error Exception"
+                            variables.mtipdoc = tdocumento
 
                             Dim cn As SqlConnection = getConnection()
                             Dim cm As New SqlCommand("act_documento", cn)
@@ -314,7 +325,7 @@ Partial Public Class frmConsultaResultados2
                             Dim parameter As SqlParameter
                             cm.CommandType = CommandType.StoredProcedure
 
-                            parameter = cm.Parameters.AddWithValue("@xfechacum", ds.Tables(4).Rows(0).Item("FECHA_VISACION"))
+                            parameter = cm.Parameters.AddWithValue("@xfechacum", variables.fechavisacion)
 
                             parameter = cm.Parameters.AddWithValue("@x_dolar", variables.mdolar)
                             parameter = cm.Parameters.AddWithValue("@xnroint", facturaActualizar)
@@ -328,6 +339,7 @@ Partial Public Class frmConsultaResultados2
 
                             cm.ExecuteScalar()
                             cm.Dispose()
+                            cn.Close()
 
                         End If
 
@@ -373,6 +385,7 @@ Partial Public Class frmConsultaResultados2
 
             cm.ExecuteScalar()
             cm.Dispose()
+            cn.Close()
 
         Catch ex As Exception
             MsgBox("Error de Aplicación : " & ex.Message, 0 + 64 + 0, "Zona Franca")
@@ -394,14 +407,15 @@ Partial Public Class frmConsultaResultados2
             ' overwrites it with the last processed row's state.
             estados = Dataprueba(3, selectedRowIndex).Value.ToString.Trim
             variables.tiposal = CInt(Dataprueba(6, selectedRowIndex).Value)
+            Btoimp.Enabled = False
             If estados = "RECHAZADO" Or estados = "ERROR EXCEPTION" Then
                 Btoactualizar.Enabled = True
                 Btorechazos.Enabled = True
             Else
                 Btoactualizar.Enabled = False
                 Btorechazos.Enabled = False
-                ' Btoimp is not disabled here for other states; it is turned off only after a
-                ' print.
+                ' Btoimp is disabled on every click above and enabled here only for these
+                ' states.
                 If estados = "VISADO" Or estados = "TERMINADO" Then
                     Btoimp.Enabled = True
                 End If
@@ -427,10 +441,11 @@ Partial Public Class frmConsultaResultados2
 
             Lmsg.Text = "Consultado Causales de Rechazos Espere......."
             Lmsg.Refresh()
+            Dim soapClient As WebResultadoVisacion.ConsultasResultadosVisacionClient = Nothing
 
 
             Try
-                Dim soapClient As New WebResultadoVisacion.ConsultasResultadosVisacionClient
+                soapClient = New WebResultadoVisacion.ConsultasResultadosVisacionClient
 
                 Dim objcausalRechazo As New WebResultadoVisacion.obtenerCausalesRechazo
                 Dim array_objcausalRechazo(0) As WebResultadoVisacion.obtenerCausalesRechazo 'declaro el array de un elemento
@@ -482,6 +497,7 @@ Partial Public Class frmConsultaResultados2
                 Lmsg.Text = ""
                 gCausales.Visible = True
             Catch ex As Exception
+                If soapClient IsNot Nothing Then soapClient.Abort()
                 MsgBox("Error de Aplicación : " & ex.Message, 0 + 64 + 0, "Zona Franca")
             End Try
 
@@ -518,6 +534,7 @@ Partial Public Class frmConsultaResultados2
 
             cm.ExecuteScalar()
             cm.Dispose()
+            cn.Close()
 
             Btoactualizar.Enabled = False
 
