@@ -77,6 +77,9 @@ Partial Public Class frmConsultaResultados2
         cmdd.CommandType = CommandType.StoredProcedure
 
         da = New SqlDataAdapter(cmdd)
+        If dS.Tables.Contains("Salidas") Then
+            dS.Tables("Salidas").Clear()
+        End If
         da.Fill(dS, "Salidas")
 
         With CboUbicaciones
@@ -96,6 +99,8 @@ Partial Public Class frmConsultaResultados2
     ''' </summary>
     Public Sub CrearRegistro()
 
+        Dim textWriter As XmlTextWriter = Nothing
+        Try
         cargardatos()
 
         Dim Doc As New CIRegistroSalida.xml
@@ -122,7 +127,7 @@ Partial Public Class frmConsultaResultados2
 
         ' The file name depends only on the document number, so sending the same document again
         ' overwrites its earlier XML.
-        Dim textWriter As XmlTextWriter = New XmlTextWriter(textvar, Encoding.UTF8)
+        textWriter = New XmlTextWriter(textvar, Encoding.UTF8)
         Dim xmlSerializer1 As XmlSerializer = New XmlSerializer(GetType(CIRegistroSalida.xml))
 
         'cargando datos del usuario
@@ -241,12 +246,15 @@ Partial Public Class frmConsultaResultados2
         textWriter.Close()
         MsgBox("Archivo  Creado : " & textvar, MsgBoxStyle.Information, "Sistema SVE ")
 
+        Finally
+        If textWriter IsNot Nothing Then textWriter.Close()
         ' The tables are dropped so the next document's Fill builds fresh tables instead of
         ' appending rows to these; DataSet lookups ignore case here, so "salidas" finds the table
         ' filled as "Salidas".
-        dS.Tables.Remove("Detasalidas")
-        dS.Tables.Remove("Registro")
-        dS.Tables.Remove("salidas")
+        If dS.Tables.Contains("Detasalidas") Then dS.Tables.Remove("Detasalidas")
+        If dS.Tables.Contains("Registro") Then dS.Tables.Remove("Registro")
+        If dS.Tables.Contains("salidas") Then dS.Tables.Remove("salidas")
+        End Try
 
 
         ' Must run after textWriter.Close, because enviarRegistro reads the finished file back
@@ -258,6 +266,7 @@ Partial Public Class frmConsultaResultados2
     Public Sub enviarRegistro()
 
         Dim connection As SqlConnection = getConnection()
+        Dim Operaciones As WsregistrarEntradas.OperacionesDocumentosClient = Nothing
 
         Try
 
@@ -277,7 +286,7 @@ Partial Public Class frmConsultaResultados2
             Dim resultados As New WsregistrarEntradas.Respuesta
             Dim requestregistro As New WsregistrarEntradas.importarRegistracionSalidaDeUbicacionRequest
             Dim responseregistro As New WsregistrarEntradas.importarRegistracionSalidaDeUbicacionResponse
-            Dim Operaciones As New WsregistrarEntradas.OperacionesDocumentosClient
+            Operaciones = New WsregistrarEntradas.OperacionesDocumentosClient
 
             datos.documentoXML = str
 
@@ -338,6 +347,10 @@ Partial Public Class frmConsultaResultados2
 
         Finally
 
+            If Operaciones IsNot Nothing Then
+                Operaciones.Abort()
+            End If
+
             If connection.State = ConnectionState.Open Then
                 connection.Close()
                 connection.Dispose()
@@ -390,20 +403,21 @@ Partial Public Class frmConsultaResultados2
         End If
 
         ' Text is compared to 0 numerically through VB conversion.
-        If Txtcantidadbul.Text = 0 Then
+        If Not IsNumeric(Txtcantidadbul.Text) OrElse CDbl(Txtcantidadbul.Text) = 0 Then
             MsgBox("Debe Indicar Cantidad de Bultos ", MsgBoxStyle.Information, "Sistema SVE")
             Txtcantidadbul.Focus()
             Exit Sub
         End If
 
-        If Txtpeso.Text = 0 Then
+        If Not IsNumeric(Txtpeso.Text) OrElse CDbl(Txtpeso.Text) = 0 Then
             MsgBox("Debe Indicar Peso Bultos ", MsgBoxStyle.Information, "Sistema SVE")
             Txtpeso.Focus()
             Exit Sub
         End If
 
+        Dim connection As SqlConnection = Nothing
         Try
-            Dim connection As SqlConnection = getConnection()
+            connection = getConnection()
 
             Dim comm As New SqlCommand("SPIngresoRegistroSalidas", connection)
 
@@ -437,7 +451,11 @@ Partial Public Class frmConsultaResultados2
             carga_grupo()
 
         Catch ex As Exception
-
+            MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Sistema SVE")
+        Finally
+            If connection IsNot Nothing Then
+                connection.Close()
+            End If
         End Try
 
     End Sub
@@ -455,7 +473,9 @@ Partial Public Class frmConsultaResultados2
 
         If dtGrupo.Rows.Count > 0 Then
 
+            Dim connection As SqlConnection = Nothing
             Try
+                connection = getConnection()
                 For Each row As DataRow In dtGrupo.Rows
 
                     ' codigo comes from the document type, not from the row.
@@ -464,8 +484,6 @@ Partial Public Class frmConsultaResultados2
                     numite = row("numite")
                     numvis = row("numvis")
                     fechavis = row("fechavis")
-
-                    Dim connection As SqlConnection = getConnection()
 
                     Dim comm As New SqlCommand("SpIngresoDetalleSalidas", connection)
 
@@ -486,7 +504,6 @@ Partial Public Class frmConsultaResultados2
                     param.Direction = ParameterDirection.Output
                     param.Size = 200
                     comm.ExecuteScalar()
-                    connection.Close()
 
 
                     Button2.Enabled = True
@@ -495,6 +512,11 @@ Partial Public Class frmConsultaResultados2
 
             Catch ex As Exception
                 MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Sistema Control Renvalio-SVE")
+                Exit Sub
+            Finally
+                If connection IsNot Nothing Then
+                    connection.Close()
+                End If
             End Try
         Else
 
@@ -517,10 +539,11 @@ Partial Public Class frmConsultaResultados2
 
     Sub finalizadocto()
 
+        Dim connection As SqlConnection = Nothing
         Try
             Dim estado As String
 
-            Dim connection As SqlConnection = getConnection()
+            connection = getConnection()
 
             Dim comm As New SqlCommand("Act_ventas", connection)
 
@@ -541,6 +564,10 @@ Partial Public Class frmConsultaResultados2
         Catch ex As Exception
 
             MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Sistema SVE")
+        Finally
+            If connection IsNot Nothing Then
+                connection.Close()
+            End If
         End Try
 
     End Sub
