@@ -39,9 +39,14 @@ Partial Public Class frmConsultaResultados2
         cmddet.CommandType = CommandType.StoredProcedure
         Dim da = New SqlDataAdapter(cmddet)
 
-        da2.Fill(zc2, "Cabecera")
+        Try
+            da2.Fill(zc2, "Cabecera")
 
-        da.Fill(zc2, "Detalle")
+            da.Fill(zc2, "Detalle")
+        Catch
+            cnx.Close()
+            Throw
+        End Try
 
 
         cmdbod = New SqlCommand("ingreso_zeta_modulos", cnx)
@@ -144,13 +149,12 @@ Partial Public Class frmConsultaResultados2
                         cmdbod.Parameters("@xSaldoini").Value = saldo_aux
                         cmdbod.Parameters("@xSaldodoc").Value = saldo_aux
                         cmdbod.Parameters("@xSaldofis").Value = saldo_aux
-                        ' If saldo_aux rounds to zero, the decimal division throws, and the Catch
-                        ' below ends the whole loop.
-                        cmdbod.Parameters("@xCifuni").Value = Math.Round(Ciftotaltemp / saldo_aux, 4)
-                        cmdbod.Parameters("@xCosto").Value = Math.Round(((CostoTotal / saldo_aux)), 2)
+                        ' If saldo_aux rounds to zero, the per-unit values are sent as zero.
+                        cmdbod.Parameters("@xCifuni").Value = If(saldo_aux = 0, 0D, Math.Round(Ciftotaltemp / saldo_aux, 4))
+                        cmdbod.Parameters("@xCosto").Value = If(saldo_aux = 0, 0D, Math.Round(((CostoTotal / saldo_aux)), 2))
                         ' Local-currency CIF per unit, rounded to whole units for the Int
                         ' parameter. For example, 0.2917 * mdolar 800 = 233.36, which becomes 233.
-                        Dim Cifpes As Decimal = Math.Round((CDbl(Ciftotaltemp / saldo_aux) * CDbl(mdolar)), 0)
+                        Dim Cifpes As Decimal = If(saldo_aux = 0, 0, Math.Round((CDbl(Ciftotaltemp / saldo_aux) * CDbl(mdolar)), 0))
                         cmdbod.Parameters("@xCifpesos").Value = Cifpes
                         cmdbod.Parameters("@xUmed").Value = "U"
 
@@ -171,9 +175,9 @@ Partial Public Class frmConsultaResultados2
                                 cmdbod.Parameters("@xSaldoini").Value = saldo_aux
                                 cmdbod.Parameters("@xSaldodoc").Value = saldo_aux
                                 cmdbod.Parameters("@xSaldofis").Value = saldo_aux
-                                cmdbod.Parameters("@xCifuni").Value = Math.Round(Ciftotaltemp / saldo_aux, 4)
-                                cmdbod.Parameters("@xCosto").Value = Math.Round(((CostoTotal / saldo_aux)), 2)
-                                Dim Cifpes As Decimal = Math.Round((CDbl(Ciftotaltemp / saldo_aux) * CDbl(mdolar)), 0)
+                                cmdbod.Parameters("@xCifuni").Value = If(saldo_aux = 0, 0D, Math.Round(Ciftotaltemp / saldo_aux, 4))
+                                cmdbod.Parameters("@xCosto").Value = If(saldo_aux = 0, 0D, Math.Round(((CostoTotal / saldo_aux)), 2))
+                                Dim Cifpes As Decimal = If(saldo_aux = 0, 0, Math.Round((CDbl(Ciftotaltemp / saldo_aux) * CDbl(mdolar)), 0))
                                 cmdbod.Parameters("@xCifpesos").Value = Cifpes
                                 cmdbod.Parameters("@xUmed").Value = "U"
 
@@ -195,8 +199,12 @@ Partial Public Class frmConsultaResultados2
 
                 Else
                     If fila.Item("cumed") <> fila.Item("medmod") And fila.Item("uset") > 0 Then
-
-
+                        cmdbod.Parameters("@xSaldoini").Value = fila.Item("cantidad")
+                        cmdbod.Parameters("@xSaldodoc").Value = fila.Item("cantidad")
+                        cmdbod.Parameters("@xSaldofis").Value = fila.Item("cantidad")
+                        cmdbod.Parameters("@xCifuni").Value = fila.Item("cifuni")
+                        cmdbod.Parameters("@xCosto").Value = fila.Item("costo")
+                        cmdbod.Parameters("@xUmed").Value = fila.Item("umed")
                     Else
                         cmdbod.Parameters("@xSaldoini").Value = fila.Item("cantidad")
                         cmdbod.Parameters("@xSaldodoc").Value = fila.Item("cantidad")
@@ -291,19 +299,21 @@ Partial Public Class frmConsultaResultados2
 
 
 
-        Comando_ingreso.ExecuteScalar()
-
-        ConexionBD.Close()
+        Try
+            Comando_ingreso.ExecuteScalar()
+        Finally
+            ConexionBD.Close()
+        End Try
     End Sub
 
     Private Sub Recuperadocto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Dim tipoDoc As String
 
-        ' Y is the current row index. With no current cell it is -1, and reading the grid then
-        ' throws outside the Try.
+        ' Y is the current row index. With no current cell it is -1, and the click does nothing.
         Dim i As Point = Dataprueba.CurrentCellAddress
         Dim nroFila = i.Y
+        If nroFila < 0 Then Exit Sub
         tipoDoc = Dataprueba.Item("doc", nroFila).Value
 
         Dim _solDoc As New WSEmisionDoctosADU.emisionDocumento
