@@ -92,12 +92,20 @@ Partial Public Class frmConsultaResultados2
 
                             ' Rejected or pending documents are saved with date 1/1/1900 and
                             ' visación number and customs code 0, so no approval is recorded.
-                            ' Buyer fields are cleared only for PENDIENTE. The other two states
-                            ' keep whatever RecuperarDatosXML already holds.
+                            ' Buyer, signer and contract fields are cleared for all three
+                            ' states.
                             If estados = "RECHAZADO" Or estados = "PENDIENTE DE VISACIÓN" Or estados = "PENDIENTE" Then
                                 variables.fechavisacion = CDate(Date.Parse("1/1/1900"))
                                 variables.nrovisacion = 0
                                 codaduanero = 0
+
+                                RecuperarDatosXML.nombrefirmantecomprador = ""
+                                RecuperarDatosXML.rutcomprador = 0
+                                RecuperarDatosXML.digcomprador = ""
+                                RecuperarDatosXML.rutfirmante = 0
+                                RecuperarDatosXML.digfirmante = ""
+                                RecuperarDatosXML.comprador_contrato_numero = ""
+                                RecuperarDatosXML.comprador_contrato_fecha = ""
 
                                 variables.mtipdoc = CInt(tdocumento)
 
@@ -202,6 +210,7 @@ Partial Public Class frmConsultaResultados2
 
                             Oact.ExecuteScalar()
                             Oact.Dispose()
+                            cnr.Close()
 
                             Dim cnx2 As SqlClient.SqlConnection
                             cnx2 = getConnection()
@@ -218,6 +227,7 @@ Partial Public Class frmConsultaResultados2
 
                                 MsgBox("Informe Producción Visado e Ingresado a Inventario", MsgBoxStyle.Exclamation, "Visación Innforme Producción")
                             End If
+                            cnx2.Close()
 
                             If variables.mtipdoc = 301 And variables.nrovisacion <> "0" Then
 
@@ -227,14 +237,13 @@ Partial Public Class frmConsultaResultados2
                         Else
 
                             ' The response had no result columns. The state is saved as "Error
-                            ' Exception" with number and code 0. The date is read from the fifth
-                            ' table of the response. If that table is absent, the Catch ends the
-                            ' loop.
+                            ' Exception" with date 1/1/1900 and number and code 0.
                             variables.Hora_visacion = 0
                             variables.fechavisacion = CDate(Date.Parse("1/1/1900"))
                             variables.nrovisacion = 0
                             codaduanero = 0
                             estados = "Error Exception"
+                            variables.mtipdoc = CInt(tdocumento)
 
                             Dim cnx11 As SqlClient.SqlConnection
                             cnx11 = getConnection()
@@ -242,7 +251,7 @@ Partial Public Class frmConsultaResultados2
                             Dim Oact As New SqlClient.SqlCommand("act_documento", cnx11)
                             Oact.CommandType = CommandType.StoredProcedure
                             Oact.CommandType = CommandType.StoredProcedure
-                            Oact.Parameters.AddWithValue("@xfechacum", dataresult.Tables(4).Rows(0).Item("FECHA_VISACION"))
+                            Oact.Parameters.AddWithValue("@xfechacum", CDate(variables.fechavisacion))
                             Oact.Parameters.AddWithValue("@x_dolar", variables.mdolar)
                             Oact.Parameters.AddWithValue("@xnroint", facturaActualizar)
                             Oact.Parameters.AddWithValue("@xnrovis", variables.nrovisacion)
@@ -253,6 +262,7 @@ Partial Public Class frmConsultaResultados2
                             Oact.Parameters.AddWithValue("@rutusuario", variables.rutusuario)
                             Oact.ExecuteScalar()
                             Oact.Dispose()
+                            cnx11.Close()
 
                             If variables.mtipdoc = 301 And variables.nrovisacion <> "0" Then
 
