@@ -177,6 +177,7 @@ Public Class frmConsultaSaldos
             End Try
 
         End If
+        con.Close()
     End Sub
     ''' <summary>
     ''' This holds the same Clkardex objects as the bound grid list. Button1 prints it.
@@ -197,6 +198,7 @@ Public Class frmConsultaSaldos
         cmd.Parameters("@bodega").Value = Me.CboDestino.SelectedValue
         cmd.CommandType = CommandType.StoredProcedure
         Dim dr As SqlDataReader
+        Try
         dr = cmd.ExecuteReader()
         If dr.HasRows Then
 
@@ -222,7 +224,9 @@ Public Class frmConsultaSaldos
         End If
         ' A new list is bound even when there are no rows, so the grid is cleared.
         Me.BindingDetalle.DataSource = lista
+        Finally
         con.Close()
+        End Try
     End Sub
     Sub BuscarPendientes()
         Dim tabla As New DataTable()
@@ -236,6 +240,7 @@ Public Class frmConsultaSaldos
         comando.CommandType = CommandType.StoredProcedure
         tabla.TableName = "pendientes"
         tabla.Load(comando.ExecuteReader())
+        con.Close()
         Try
             Me.DataPendientes.DataSource = tabla
         Catch ex As Exception
@@ -287,6 +292,7 @@ Public Class frmConsultaSaldos
                 Dim da As New SqlClient.SqlDataAdapter(comando)
                 Dim ds As New DataSet
                 da.Fill(ds, "SaldosMovimientos")
+                con.Close()
                 Dim rv As New reportKardex
                 rv.SetDataSource(ds)
                 frmImprimirVista.ReportVista.ReportSource = rv
@@ -349,6 +355,7 @@ Public Class frmConsultaSaldos
             End If
         End If
         dr.Close()
+        con.Close()
         ' The Double is narrowed to Integer with banker's rounding: 2.5 gives 2 and 3.5 gives 4.
         verificarsaldos = sCsaldos
     End Function
@@ -382,6 +389,7 @@ Public Class frmConsultaSaldos
         Dim da As New SqlClient.SqlDataAdapter(comando)
         Dim ds As New DataSet
         da.Fill(ds, "productos")
+        conx.Close()
         ' dvw is replaced, so any earlier RowFilter is dropped. EnlazarDatos must rebind the grid.
         dvw = ds.Tables(0).DefaultView
 
@@ -389,6 +397,17 @@ Public Class frmConsultaSaldos
     Private Sub EnlazarDatos()
         Dgvpartidas.DataSource = dvw
     End Sub
+    Private Shared Function EscaparLike(ByVal texto As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In texto
+            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
+                sb.Append("[").Append(c).Append("]")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
     ''' <summary>
     ''' RdModelo is not handled here, so switching to it keeps the current text.
     ''' </summary>
@@ -397,7 +416,7 @@ Public Class frmConsultaSaldos
         Txtbuscar.Focus()
     End Sub
     Private Sub txtBuscar_TextChanged(sender As Object, e As EventArgs) Handles Txtbuscar.TextChanged
-        If Txtbuscar.Text <> "" Or dvw.Count > 0 Then
+        If Txtbuscar.Text <> "" Or dvw.RowFilter <> "" Then
             ' The three radio buttons share a container and exclude each other, so at most one
             ' filter applies.
             If RdModelo.Checked = True Then
@@ -409,7 +428,7 @@ Public Class frmConsultaSaldos
                 End If
                 ' Modelo and código filters match a prefix. The descripción filter matches
                 ' anywhere in the text.
-                dvw.RowFilter = "modelo Like '" & Txtbuscar.Text.Replace("'", "''") & "%'"
+                dvw.RowFilter = "modelo Like '" & EscaparLike(Txtbuscar.Text.Replace("'", "''")) & "%'"
             End If
             If Rbpartida.Checked = True Then
 
@@ -417,13 +436,13 @@ Public Class frmConsultaSaldos
                     MsgBox("Caracter no Valido", MsgBoxStyle.Critical, "Dato no Valido")
                     Exit Sub
                 End If
-                dvw.RowFilter = "codigo Like '" & Txtbuscar.Text.Replace("'", "''") & "%'"
+                dvw.RowFilter = "codigo Like '" & EscaparLike(Txtbuscar.Text.Replace("'", "''")) & "%'"
             ElseIf Rbnombre.Checked = True Then
                 If Txtbuscar.Text.Trim = "'" Then
                     MsgBox("Caracter no Valido", MsgBoxStyle.Critical, "Dato no Valido")
                     Exit Sub
                 End If
-                dvw.RowFilter = "descripcion Like '%" & Txtbuscar.Text.Replace("'", "''") & "%'"
+                dvw.RowFilter = "descripcion Like '%" & EscaparLike(Txtbuscar.Text.Replace("'", "''")) & "%'"
 
             End If
             Dgvpartidas.DataSource = dvw

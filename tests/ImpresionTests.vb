@@ -165,4 +165,23 @@ Public Class ImpresionTests
         End Using
         Threading.Thread.CurrentThread.CurrentCulture = cultura
     End Sub
+
+    ' Saldos por Código, tab Partidas: a search that finds nothing, once cleared, shows the warehouse's list again.
+    <Fact>
+    Public Sub PartidasVuelvenAlBorrarLaBusqueda()
+        OtherScreensTests.Sql("DELETE FROM saldos WHERE zeta = 'ZPANT5'; DELETE FROM modulo WHERE bodega = 955")
+        OtherScreensTests.Sql("INSERT INTO modulo (bodega, descrip, tipo) VALUES (955, 'RECINTO PARTIDAS', 1); INSERT INTO saldos (zeta, bodega, codigo, descrip, saldofis) VALUES ('ZPANT5', 955, 'PANT-P5', 'PARTIDA PANTALLAS', 3)")
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Using f As New frmConsultaSaldos
+            f.Show()
+            f.Cboubicaciones.SelectedValue = 955
+            DocumentosIngresoTests.Evento(f.Cboubicaciones, "LostFocus")
+            Dim filas = Function() CType(f.Dgvpartidas.DataSource, DataView).Count
+            f.Txtbuscar.Text = "NINGUNA"
+            Assert.Equal(0, filas())
+            f.Txtbuscar.Text = ""
+            Assert.Equal(1, filas())
+        End Using
+        Threading.Thread.CurrentThread.CurrentCulture = cultura
+    End Sub
 End Class
