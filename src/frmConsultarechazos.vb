@@ -21,8 +21,9 @@ Public Class frmConsultaRechazos
     End Sub
 
     Private Sub Btoresultados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btoresultados.Click
+        Dim documentoconsulta As WebResultadoVisacion.ConsultasResultadosVisacionClient = Nothing
         Try
-            Dim documentoconsulta As New WebResultadoVisacion.ConsultasResultadosVisacionClient
+            documentoconsulta = New WebResultadoVisacion.ConsultasResultadosVisacionClient
             Dim xx As New WebResultadoVisacion.obtenerCausalesRechazo
             Dim yy() As WebResultadoVisacion.obtenerCausalesRechazo
             ReDim yy(0)
@@ -62,6 +63,7 @@ Public Class frmConsultaRechazos
 
 
         Catch ex As Exception
+            If documentoconsulta IsNot Nothing Then documentoconsulta.Abort()
             MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Zona Franca")
 
         End Try
