@@ -106,8 +106,14 @@ Public Class frmConsultasPendientes
         'adaptador
         ds = New DataSet
         ' The report receives the data set with these two table names, cabecera and detalle.
-        dadapterr3.Fill(ds, "cabecera")
-        dadapter.Fill(ds, "detalle")
+        Try
+            dadapterr3.Fill(ds, "cabecera")
+            dadapter.Fill(ds, "detalle")
+        Catch ex As Exception
+            cn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Auxiliares Pendientes")
+            Exit Sub
+        End Try
 
         ' The filled rows stay in the data set, so the report needs no open connection.
         cn.Close()
