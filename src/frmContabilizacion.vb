@@ -38,6 +38,8 @@ Public Class frmContabilizacion
                     .DataSource = dst.Tables("contabiliza")
                 End With
             Else
+                BtoEnviadbs.Enabled = False
+                Dataconta.DataSource = Nothing
                 MsgBox("No Existen datos a Contabilizar...", MsgBoxStyle.Exclamation, "Contabilización IAS")
             End If
         Catch ex As Exception
@@ -48,9 +50,9 @@ Public Class frmContabilizacion
     Private Sub BtoEnviadbs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtoEnviadbs.Click
         Dim dr As DataRow
         Try
-            ' If one row fails, the loop stops with the earlier rows already sent and the table
-            ' kept, so retrying resends them all.
-            For Each dr In dst.Tables("contabiliza").Rows
+            ' If one row fails, the loop stops; each row is removed from the table once sent,
+            ' so retrying sends only the rows still pending.
+            For Each dr In dst.Tables("contabiliza").Select()
                 Dim conectar As SqlConnection = getConnection()
                 Dim cmd As New SqlCommand("Sp_ContabiliazarDBS", conectar)
                 cmd.CommandType = CommandType.StoredProcedure
@@ -68,6 +70,7 @@ Public Class frmContabilizacion
                 paramold = cmd.Parameters.AddWithValue("@vFechaVenta", dr("iFecha"))
                 paramold = cmd.Parameters.AddWithValue("@xnumdoc", dr("docu"))
                 cmd.ExecuteScalar()
+                dst.Tables("contabiliza").Rows.Remove(dr)
                 cmd.Dispose()
             Next
             MsgBox("Contabilización Terminada...", MsgBoxStyle.Exclamation, "Contabilización IAS")
