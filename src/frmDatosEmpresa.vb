@@ -26,6 +26,7 @@ Public Class frmDatosEmpresa
         cmd_recinto.CommandType = CommandType.StoredProcedure
         dt_r.TableName = "recinto"
         dt_r.Load(cmd_recinto.ExecuteReader)
+        cnn_recinto.Close()
         With Cborecintos
             .DataSource = dt_r
             .DisplayMember = "descrip"
@@ -72,6 +73,8 @@ Public Class frmDatosEmpresa
             End If
 
         End If
+        dr.Close()
+        cnn.Close()
 
 
     End Sub
@@ -254,12 +257,15 @@ Public Class frmDatosEmpresa
     End Sub
 
     ''' <summary>
-    ''' Rebuilds the address on every focus, replacing typed text when Txtmanzana has a value.
+    ''' Rebuilds the address on every focus, replacing typed text when Txtmanzana has a value;
+    ''' without one, only an empty address is filled.
     ''' Example: manzana "A", galpon "12", recinto "X" gives "MANZANA A  GALPON 12 X".
     ''' </summary>
     Private Sub TxtDireccion_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtDireccion.GotFocus
         If Txtmanzana.Text <> Nothing Then
             TxtDireccion.Text = " MANZANA " & Txtmanzana.Text.Trim & " "
+        ElseIf TxtDireccion.Text <> Nothing Then
+            Exit Sub
         End If
         If Txtgalpon.Text <> Nothing Then
             TxtDireccion.Text = TxtDireccion.Text.Trim & "  GALPON " & Txtgalpon.Text.Trim
@@ -272,8 +278,8 @@ Public Class frmDatosEmpresa
     ''' TxtDireccion_GotFocus uses the current recinto.
     ''' </summary>
     Private Sub Cborecintos_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cborecintos.GotFocus
+        Dim cnn_recinto As SqlClient.SqlConnection = Nothing
         Try
-            Dim cnn_recinto As SqlClient.SqlConnection
             cnn_recinto = getConnection()
             Dim Cmd_rec As New SqlClient.SqlCommand("Buscar_recintos", cnn_recinto)
             Dim dr_rec As SqlDataReader
@@ -288,12 +294,14 @@ Public Class frmDatosEmpresa
         Catch ex As Exception
             ' Any failure, not only a missing selection, shows this message.
             MsgBox("Debe seleccionar Recinto ", vbExclamation, "Datos Empresa")
+        Finally
+            If cnn_recinto IsNot Nothing Then cnn_recinto.Close()
         End Try
     End Sub
 
     Private Sub Cborecintos_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cborecintos.LostFocus
+        Dim cnn_recinto As SqlClient.SqlConnection = Nothing
         Try
-            Dim cnn_recinto As SqlClient.SqlConnection
             cnn_recinto = getConnection()
             Dim Cmd_rec As New SqlClient.SqlCommand("Buscar_recintos", cnn_recinto)
             Dim dr_rec As SqlDataReader
@@ -307,6 +315,8 @@ Public Class frmDatosEmpresa
             End If
         Catch ex As Exception
             MsgBox("Debe seleccionar Recinto ", vbExclamation, "Datos Empresa")
+        Finally
+            If cnn_recinto IsNot Nothing Then cnn_recinto.Close()
         End Try
     End Sub
 
@@ -391,6 +401,9 @@ Public Class frmDatosEmpresa
                
             Catch ex As Exception
                 MsgBox("Error al Actualizar datos ", vbExclamation, "Modificación Datos Empresa")
+            Finally
+                cmd.Dispose()
+                cnn.Close()
             End Try
         End If
     End Sub
