@@ -346,6 +346,7 @@ Partial Public Class frmDcSalidaModulo
                 .SelectedIndex = -1
             End With
         End If
+        cmndxx.Close()
         ' Exit type 201 is the only type whose visibility depends on the origin and destination
         ' pair. The other exit types each set a fixed layout further down.
         If tiposal = 201 Then
