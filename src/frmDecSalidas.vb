@@ -14,15 +14,16 @@ Public Class frmDecSalidas
         cms.Connection = conx
         cms.CommandType = CommandType.StoredProcedure
         tabla.TableName = "visar"
-        tabla.Load(cms.ExecuteReader())
         Try
+            tabla.Load(cms.ExecuteReader())
             adp = New SqlDataAdapter(cms)
             Datafacturas.DataSource = tabla
             adp.Fill(dsrecepcion, "visar")
-            conx.Close()
         Catch ex As Exception
             ' Only the message survives; the original exception type and stack trace are dropped.
             Throw New ApplicationException(ex.Message.ToString)
+        Finally
+            conx.Close()
         End Try
     End Sub
 
