@@ -162,8 +162,9 @@ Public Class frmDocumentosFirmar
                     End If
                 Next
             Catch ex As Exception
-                wfPrecarga.Dispose()
+                If wfPrecarga IsNot Nothing Then wfPrecarga.Dispose()
                 MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Error")
+                Return
             End Try
 
         End If
@@ -205,8 +206,12 @@ Public Class frmDocumentosFirmar
 
     Private Sub bwPrecarga_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwPrecarga.RunWorkerCompleted
         wfPrecarga.Dispose()
-        MsgBox("Envios Completados", MsgBoxStyle.Exclamation)
-        BtoFirmar.Enabled = False
+        If e.Error IsNot Nothing Then
+            MsgBox("Error de Aplicación : " & e.Error.Message, MsgBoxStyle.Information, "Error")
+        Else
+            MsgBox("Envios Completados", MsgBoxStyle.Exclamation)
+            BtoFirmar.Enabled = False
+        End If
         ' Runs on the UI thread after sending, and reloads the grid so sent documents drop out.
         listar()
         Me.Lmsg.Text = ""
@@ -232,11 +237,7 @@ Public Class frmDocumentosFirmar
                     End If
                 Next
             Catch ex As Exception
-
-                Me.bwPrecarga.CancelAsync()
-                wfPrecarga.Dispose()
-
-                MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Error")
+                Throw
             End Try
         End If
 
@@ -247,14 +248,20 @@ Public Class frmDocumentosFirmar
         Dim docx As Integer
         If Datafirma.Rows.Count > 0 Then
             Try
+                Dim docsRechazo As New System.Collections.Generic.List(Of Integer)
+                Dim tiposRechazo As New System.Collections.Generic.List(Of Object)
                 For Each row As DataGridViewRow In Datafirma.Rows
                     If (row.Cells("sel").Value = True) Then
-                        docx = CInt(row.Cells("doc").Value)
-                        tiposal = row.Cells("tipdoc").Value
+                        docsRechazo.Add(CInt(row.Cells("doc").Value))
+                        tiposRechazo.Add(row.Cells("tipdoc").Value)
+                    End If
+                Next
+                For i As Integer = 0 To docsRechazo.Count - 1
+                        docx = docsRechazo(i)
+                        tiposal = tiposRechazo(i)
                         ' RechazaDocumento reloads the list after every rejection.
                         Me.RechazaDocumento(docx, tiposal)
                         Me.Lmensaje.Text = "Documento N° " & Str(docx) & " Rechazado...."
-                    End If
                 Next
             Catch ex As Exception
                 MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Error")

@@ -312,6 +312,25 @@ Public Class DatabaseVentasEInformesTests
         Assert.Throws(Of SqlException)(rechazar)
     End Sub
 
+    ' frmDocumentosFirmar.BtonRechazar: both invoices ticked in the day's batch go back to invoicing.
+    <Fact>
+    Public Sub RechazoDeVariosDocumentosPorFirmar()
+        For Each n In {770026, 770027}
+            Nota(n, 1)
+            Enviar(n, n + 100000)
+            Call New Cl_EnviarVisar().Enviar_A_Firmar(CStr(n + 100000), 201, 3)
+        Next
+        Uno("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (@a, @m, 65000, 900)", "@a", Now.Year, "@m", Now.Month)
+        Using frm As New frmDocumentosFirmar
+            frm.Show()
+            For Each n In {870026, 870027}
+                frm.Datafirma.Item("sel", OtherScreensTests.Fila(frm.Datafirma, "doc", n)).Value = True
+            Next
+            OtherScreensTests.Clic(AddressOf frm.BtonRechazar.PerformClick, Sub(d) d.Close())
+        End Using
+        Igual({"EN FACTURACION", "EN FACTURACION"}, Tabla(Cmd("SELECT estado FROM factura WHERE numdoc IN (870026, 870027)")).Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+    End Sub
+
     ' frmConsultaResultados (vista_enviados, act_documento), frmEmisionDcto, frmConsultaFacturas and frmConsultaEnvios:
     ' a sent invoice is visaed, its note invoiced; a visaed sending cannot be withdrawn, an unsent one has no result.
     <Fact>
