@@ -101,8 +101,8 @@ Partial Public Class frmDocumentosIngreso
                         sqlcomd.Connection = sqlcon
 
                         ' Each row is written as soon as it is processed. An exception stops the
-                        ' remaining rows, but rows already executed stay stored, and only the
-                        ' generic message is shown.
+                        ' remaining rows, but rows already executed stay stored, and the error
+                        ' message is shown.
                         sqlcomd.ExecuteScalar()
                         sqlcomd.Dispose()
                         i = i + 1
@@ -114,7 +114,7 @@ Partial Public Class frmDocumentosIngreso
             Lpor.Visible = False
             ms.Text = ""
         Catch ex As Exception
-            MsgBox("Error en los datos enviados...Verifique ", MsgBoxStyle.Exclamation, "Datos no Existen")
+            MsgBox("Error en los datos enviados...Verifique " & ex.Message, MsgBoxStyle.Exclamation, "Datos no Existen")
         End Try
     End Sub
     Public Sub verifica()
@@ -164,14 +164,16 @@ Partial Public Class frmDocumentosIngreso
                                     fpro.ShowDialog()
                                     fpro.Dispose()
                                     variables.partnumber = ""
-                                    ' The file table is emptied before the check is rerun after
-                                    ' the product form closes.
-                                    dsfile.Tables(0).Clear()
+                                    ' The check is rerun from the start after the product form
+                                    ' closes.
+                                    sqldr.Close()
                                     verifica()
+                                    Exit Sub
                                 Else
                                     ' procesa set to 1 records that the user declined to add the
                                     ' product, and the check stops at this row.
                                     procesa = 1
+                                    sqldr.Close()
                                     Exit Sub
                                 End If
                             End If
@@ -186,10 +188,12 @@ Partial Public Class frmDocumentosIngreso
                                 fpro.ShowDialog()
                                 fpro.Dispose()
                                 variables.partnumber = ""
-                                dsfile.Tables(0).Clear()
+                                sqldr.Close()
                                 verifica()
+                                Exit Sub
                             Else
                                 procesa = 1
+                                sqldr.Close()
                                 Exit Sub
                             End If
                         End If
@@ -201,6 +205,8 @@ Partial Public Class frmDocumentosIngreso
             End If
         Catch ex As Exception
             MsgBox("Error en los datos enviados...Verifique ", MsgBoxStyle.Exclamation, "Datos no Existen")
+        Finally
+            If sqlcon IsNot Nothing Then sqlcon.Close()
         End Try
     End Sub
 
@@ -249,7 +255,7 @@ Partial Public Class frmDocumentosIngreso
 
             ' A freight of 0 means it is estimated as 5% of the stored FOB, rounded to 2 decimals.
             ' For example, 1000 gives 50.
-            If Txtflete.Text = 0 Then
+            If Txtflete.Text.Trim() = "" OrElse Txtflete.Text = 0 Then
                 flete = Math.Round(Convert.ToDouble(total) * 0.05, 2)
             Else
                 flete = CDec(Txtflete.Text)
@@ -257,7 +263,7 @@ Partial Public Class frmDocumentosIngreso
 
             ' An insurance of 0 means it is estimated as 2% of the stored FOB. For example, 1000
             ' gives 20.
-            If Txtseguro.Text = 0 Then
+            If Txtseguro.Text.Trim() = "" OrElse Txtseguro.Text = 0 Then
                 seguro = Math.Round(Convert.ToDouble(total) * 0.02, 2)
             Else
                 seguro = CDec(Txtseguro.Text)
@@ -330,7 +336,7 @@ Partial Public Class frmDocumentosIngreso
             Txttotalcif.Refresh()
             txtcif.Refresh()
         Catch ex As Exception
-            MsgBox("Error en los datos enviados...Verifique ", MsgBoxStyle.Exclamation, "Error de Carga")
+            MsgBox("Error en los datos enviados...Verifique " & ex.Message, MsgBoxStyle.Exclamation, "Error de Carga")
         End Try
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
