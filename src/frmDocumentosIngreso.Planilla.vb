@@ -189,9 +189,8 @@ Partial Public Class frmDocumentosIngreso
                 Me.Txtseguro.Text = Format(Math.Round(Me.txtfob.Text * 0.02, 2), "###,###,##0.00")
                 Me.txtcif.Text = Format(Math.Round(CDbl(Me.txtfob.Text) + CDbl(Me.Txtflete.Text) + CDbl(Me.Txtseguro.Text), 2), "###,###,##0.00")
                 ' For clause L the factor divides CIF by the invoice amount instead of FOB, and it
-                ' is formatted to two decimals before it is stored, so 1,070.00 / 1,000.00 keeps
-                ' 1.07 and drops any further digits.
-                xfactor = Format(Math.Round(Me.txtcif.Text / Me.Txtfactura.Text, 14), "###,###,##0.00")
+                ' is also kept to 14 decimals, e.g. 1,070.00 / 1,000.00 = 1.07.
+                xfactor = Math.Round(Me.txtcif.Text / Me.Txtfactura.Text, 14)
         End Select
     End Sub
 
@@ -213,7 +212,7 @@ Partial Public Class frmDocumentosIngreso
             Case "L"
                 Me.Txtseguro.Text = Format(Math.Round(Me.txtfob.Text * 0.02, 2), "###,###,##0.00")
                 Me.txtcif.Text = Format(Math.Round(CDbl(Me.txtfob.Text) + CDbl(Me.Txtflete.Text) + CDbl(Me.Txtseguro.Text), 2), "###,###,##0.00")
-                xfactor = Format(Math.Round(Me.txtcif.Text / Me.Txtfactura.Text, 14), "###,###,##0.00")
+                xfactor = Math.Round(Me.txtcif.Text / Me.Txtfactura.Text, 14)
 
         End Select
     End Sub
@@ -381,6 +380,7 @@ Partial Public Class frmDocumentosIngreso
         If fila = -1 Then
             Exit Sub
         Else
+          Try
             modcorre = Datadetalle.Rows(fila).Cells("numite").Value
 
             Dim cn As SqlConnection
@@ -388,9 +388,8 @@ Partial Public Class frmDocumentosIngreso
             Dim datos As New SqlClient.SqlCommand("modifica_item", cn)
             datos.Parameters.Add("@xnum", SqlDbType.Int)
             datos.Parameters.Add("@xitem", SqlDbType.Int)
-            ' @fob is typed Int, so the FOB is sent as a whole number while both CIF values go as
-            ' Decimal.
-            datos.Parameters.Add("@fob", SqlDbType.Int)
+            ' @fob and both CIF values are sent as Decimal.
+            datos.Parameters.Add("@fob", SqlDbType.Decimal)
             datos.Parameters.Add("@xcif", SqlDbType.Decimal)
             datos.Parameters.Add("@mcifuni", SqlDbType.Decimal)
 
@@ -406,6 +405,9 @@ Partial Public Class frmDocumentosIngreso
             datos.Connection = cn
             datos.ExecuteScalar()
             detalle()
+          Catch ex As Exception
+            MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Error")
+          End Try
         End If
     End Sub
 #End Region

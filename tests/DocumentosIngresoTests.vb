@@ -94,6 +94,17 @@ Public Class DocumentosIngresoTests
         Assert.Equal({"Documento Grabado N° " & num}, avisos)
     End Sub
 
+    ' An item's FOB corrected in the detail grid (CellEndEdit, modifica_item) is saved with its cents.
+    <Fact>
+    Public Sub FobCorregidoEnLaGrillaSeGrabaConCentavos()
+        Using frm = NuevoDocumento()
+            Item(frm, "DI-A", "10", "150")
+            frm.Datadetalle.Rows(0).Cells("foitem").Value = 140.75D
+            Evento(frm.Datadetalle, "CellEndEdit", New DataGridViewCellEventArgs(frm.Datadetalle.Columns("foitem").Index, 0))
+            Assert.Equal(140.75D, CDec(funciones.consulta("Select fobite From zetadet Where numint = @p0", CInt(frm.TextBox1.Text)).Rows(0)(0)))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ItemSinCodigoOSinCantidadSeRechaza()
         Using frm = NuevoDocumento()
