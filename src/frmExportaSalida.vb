@@ -18,7 +18,11 @@ Public Class frmExportaSalida
         ' cleared only after both calls finish.
         Call CreaEnvioModulo(TxtSalida.Text, 301)
 
-        Call ingresobodega()
+        Try
+            Call ingresobodega()
+        Catch
+            Exit Sub
+        End Try
         MsgBox("Salida Creada", MsgBoxStyle.Information, "Renvalio-SVE")
         TxtSalida.Text = 0
         TxtSalida.Focus()
@@ -45,6 +49,7 @@ Public Class frmExportaSalida
         Dim codi As String = ""
         Dim Cmdcab As SqlCommand
         Dim cnn As SqlConnection = getConnection()
+        Try
         Dim cmd As SqlCommand = New SqlCommand("imprimir_Decdetalle", cnn)
         cmd.Parameters.Add("@x_factura", SqlDbType.Int)
         cmd.Parameters("@x_factura").Value = TxtSalida.Text
@@ -172,12 +177,15 @@ Public Class frmExportaSalida
                 Catch ex As Exception
                     ' Any exception skips the remaining lines. Lines already sent are not undone
                     ' here.
-                    MsgBox("Error de Aplicación : Salida a Modulo ha sido Creada y Procesada", MsgBoxStyle.Information, "Error")
+                    MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Critical, "Error")
+                    Throw
 
                 End Try
-                cnn.Close()
             End If
         Next
+        Finally
+            cnn.Close()
+        End Try
 
     End Sub
 End Class

@@ -709,7 +709,7 @@ Public Class DatabaseVentasEInformesTests
                                        End Sub)
             Next
         End Using
-        Igual({"Renvalio-SVE", "Error", "Renvalio-SVE", "Renvalio-SVE"}, avisos)
+        Igual({"Renvalio-SVE", "Error", "Renvalio-SVE"}, avisos)
         Igual(6D, Uno("SELECT saldofis FROM saldos WHERE zeta = @z AND bodega = 7702", "@z", Zeta(770024)))
     End Sub
 End Class
