@@ -41,6 +41,7 @@ Public Class frmExportarDocumento
         End With
         xml = ""
         exportResponse = wsEmision.exportarDocumento(request)
+        wsEmision.Close()
         ' The file is written only when resCodigo is "0". Any other code only shows resMensaje and
         ' leaves the previous file in place.
         If exportResponse.respuesta.resCodigo = "0" Then
@@ -131,6 +132,7 @@ Public Class frmExportarDocumento
         End With
         xml = ""
         exportResponse = wsEmision.exportarDocumento(request)
+        wsEmision.Close()
         If exportResponse.respuesta.resCodigo = "0" Then
             ruta_actual = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
             rw = New System.IO.BinaryWriter(System.IO.File.Open("C:\xml\export\exporta.xml", IO.FileMode.Create))
@@ -148,21 +150,23 @@ Public Class frmExportarDocumento
 
             ds = New DataSet()
             flujo = New System.IO.FileStream(Xmlexporta, IO.FileMode.Open)
+            Try
             documentoSerializers = New System.Xml.Serialization.XmlSerializer(GetType(Clasetraspaso.documento))
 
             documento = New Clasetraspaso.documento()
             ' Deserialize returns Object. The assignment relies on late conversion to
             ' Clasetraspaso.documento.
             documento = documentoSerializers.Deserialize(flujo)
-            flujo.Close()
+            Finally
+                flujo.Close()
+            End Try
             documentoEncabezado = New Clasetraspaso.documentoEncabezado()
             With documento.encabezado
                 numero_visacion = .numero_visacion
                 fecha_visacion = .fecha_visacion
-                ' Keeps characters 1-2, 4-6 and 8-10 and drops positions 3 and 7, so it only fits
-                ' a 10-character dotted value: "12.345.678" gives 12345678. A shorter value gives
-                ' the wrong number or a CInt error.
-                rut = CInt(Mid(.vendedor_rut_numero, 1, 2) & Mid(.vendedor_rut_numero, 4, 3) & Mid(.vendedor_rut_numero, 8, 3))
+                ' Removes the dots between the groups: "12.345.678" gives 12345678 and
+                ' "9.876.543" gives 9876543.
+                rut = CInt(Replace(CStr(.vendedor_rut_numero), ".", ""))
                 dv = .vendedor_rut_dv
                 direccion = .vendedor_direccion
                 codigo_aduanero = .ubicacion_destino_codigo
@@ -230,6 +234,7 @@ Public Class frmExportarDocumento
         End With
         xml = ""
         exportResponse = wsEmision.exportarDocumento(request)
+        wsEmision.Close()
         If exportResponse.respuesta.resCodigo = "0" Then
             ruta_actual = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
             rw = New System.IO.BinaryWriter(System.IO.File.Open("C:\xml\export\exporta.xml", IO.FileMode.Create))
@@ -247,17 +252,20 @@ Public Class frmExportarDocumento
 
             ds = New DataSet()
             flujo = New System.IO.FileStream(Xmlexporta, IO.FileMode.Open)
+            Try
             documentoSerializer = New System.Xml.Serialization.XmlSerializer(GetType(ClaseEsalida.documento))
 
             documento = New ClaseEsalida.documento()
             documento = documentoSerializer.Deserialize(flujo)
-            flujo.Close()
+            Finally
+                flujo.Close()
+            End Try
             documentoEncabezado = New ClaseEsalida.documentoEncabezado()
             With documento.firmantes
                 rutfirmante = CInt(.firmante.firmante_rut_numero)
-                ' This replaces digusuario, which every handler passes to obtenerToken, so later
-                ' token requests use the signer's check digit.
-                digusuario = .firmante.firmante_rut_dv
+                ' The signer's check digit is kept apart from digusuario, which every handler
+                ' passes to obtenerToken.
+                digfirmante = .firmante.firmante_rut_dv
                 ' A 10-character value has a two-digit first group ("12.345.678" gives 12345678).
                 ' Any other length is read as a one-digit first group ("9.876.543" gives 9876543).
                 If Len(.firmante.firmante_rut_numero) = 10 Then
