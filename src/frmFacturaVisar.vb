@@ -9,15 +9,16 @@ Public Class frmFacturaVisar
         mcomand.CommandType = CommandType.StoredProcedure
 
         mdtable.TableName = "visar"
-        ' This runs outside the Try, so a failure here reaches the caller unwrapped.
-        mdtable.Load(mcomand.ExecuteReader)
         Try
+            ' This runs inside the Try, so a failure here still closes the connection.
+            mdtable.Load(mcomand.ExecuteReader)
             Dim rdr As New SqlClient.SqlDataAdapter(mcomand)
             Datafacturas.DataSource = mdtable
             rdr.Fill(motdset, "visar")
-            mconn.Close()
         Catch ex As Exception
-            Throw New ApplicationException(ex.Message.ToString)
+            Throw
+        Finally
+            mconn.Close()
         End Try
     End Sub
 
