@@ -63,6 +63,7 @@ Partial Public Class frmFacturas
         If mdolar_aduana = 0 Then
             MsgBox("No existe Valor Dolar Aduanero del Mes en Curso, debe Ingresar", MsgBoxStyle.Critical, "Sistema")
             Me.Close()
+            Exit Sub
         End If
 
         ' The second tab starts disabled and the premises list starts hidden.
@@ -387,6 +388,7 @@ Partial Public Class frmFacturas
             .DisplayMember = "numbre"
             .ValueMember = "idcontenedor"
         End With
+        conn.Close()
 
 
 
