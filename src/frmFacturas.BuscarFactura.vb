@@ -292,21 +292,24 @@ Partial Public Class frmFacturas
 
                 ' The first reader is closed before the next command runs on the same connection,
                 ' because a SqlConnection allows only one open reader at a time. codava is read
-                ' before the close, but the lookup itself is keyed on CboAvanzadas.SelectedValue,
-                ' so that combo must already hold the code set just above.
+                ' before the close, and the lookup is keyed on it.
                 If dr.Item("codava") > 0 Then
+                    Dim codAvanzada As Object = dr.Item("codava")
                     dr.Close()
                     Dim ecmd As New SqlCommand("avanzada", cnn)
                     Dim ddr As SqlDataReader
 
                     ecmd.Parameters.Add("@xcodigo", SqlDbType.Int)
-                    ecmd.Parameters("@xcodigo").Value = CboAvanzadas.SelectedValue
+                    ecmd.Parameters("@xcodigo").Value = codAvanzada
                     ecmd.Connection = cnn
 
                     ecmd.CommandType = CommandType.StoredProcedure
                     ddr = ecmd.ExecuteReader
                     If ddr.Read = True Then
                         txtCodplazo.Text = ddr.Item("codsalida")
+                    Else
+                        txtCodplazo.Text = ""
+                        txtPlazo.Text = ""
                     End If
 
                     ddr.Close()
@@ -324,6 +327,7 @@ Partial Public Class frmFacturas
                         txtPlazo.Text = dr2.Item("dias")
                     End If
                     dr2.Close()
+                    cnn1.Close()
                 End If
 
                 ' detalle opens its own connection. When codava is 0, dr is still open at this
@@ -339,6 +343,7 @@ Partial Public Class frmFacturas
             Else
                 MsgBox("No se ha Encontrado datos", MsgBoxStyle.Exclamation)
             End If
+            cnn.Close()
 
         End If
 
@@ -430,6 +435,8 @@ Partial Public Class frmFacturas
             ' Only the message is carried over. Callers see an ApplicationException without the
             ' original type.
             Throw New ApplicationException(ex.Message.ToString)
+        Finally
+            cnn.Close()
         End Try
         ' The Decimal totals are turned into text using the current culture's number format.
         Txttotalcif.Text = mtotalcif
@@ -437,7 +444,6 @@ Partial Public Class frmFacturas
         Txtiva.Text = mtotiva
         Txtley.Text = ley18211
 
-        cnn.Close()
     End Sub
 
 
