@@ -25,20 +25,10 @@ Partial Public Class frmFacturas
             MsgBox("Debe Ingresar N° Auxiliar ", MsgBoxStyle.Critical, "Creación Factura")
             Txtfactura.Focus()
         Else
-            ' The text must be numeric, because this comparison converts it to a number. A value
-            ' of 0 skips the lookup and only moves focus.
-            If Txtfactura.Text <> 0 Then
-                ' This test uses the document type left by the previous note or by earlier code.
-                ' The type of the note being loaded is only read later, at the assignment from
-                ' "tipdoc".
-                If variables.tiposal = 201 Then
-                    Txtfolio.Enabled = True
-                ElseIf variables.tiposal = 301 Then
-                    Txtfolio.Enabled = True
-                    ' For type 301 the folio starts as a copy of the auxiliary number.
-                    Txtfolio.Text = Txtfactura.Text
-                End If
+            ' Text that is not numeric, or a value of 0, skips the lookup and only moves focus.
+            If IsNumeric(Txtfactura.Text) AndAlso Txtfactura.Text <> 0 Then
                 con = getConnection()
+                Try
                 Comando1 = New SqlCommand("busca_nota", con)
                 Comando1.Parameters.Add("xbusq", SqlDbType.Int)
                 Comando1.Parameters("xbusq").Value = Txtfactura.Text
@@ -55,6 +45,13 @@ Partial Public Class frmFacturas
                     ' From here on tiposal holds the type of the loaded note, and later screens
                     ' see this value.
                     variables.tiposal = dr("tipdoc")
+                    If variables.tiposal = 201 Then
+                        Txtfolio.Enabled = True
+                    ElseIf variables.tiposal = 301 Then
+                        Txtfolio.Enabled = True
+                        ' For type 301 the folio starts as a copy of the auxiliary number.
+                        Txtfolio.Text = Txtfactura.Text
+                    End If
                     If variables.tiposal = 201 Then
                         ' These checks are separate Ifs, not an ElseIf chain. A
                         ' Procedencia/Destino pair that is not listed leaves every control as the
@@ -280,20 +277,23 @@ Partial Public Class frmFacturas
                     ' allows only one open reader unless MARS is enabled. "avanzada" is read from
                     ' dr before the close.
                     If dr("avanzada") > 0 Then
+                        Dim codAvanzada As Object = dr("avanzada")
                         dr.Close()
                         Dim Comando As New SqlCommand("avanzada", con)
                         Comando.Parameters.Add("@xcodigo", SqlDbType.Int)
-                        ' The parameter comes from the combo and not from the column. It relies on
-                        ' CboAvanzadas holding the value just assigned from "avanzada".
-                        Comando.Parameters("@xcodigo").Value = CboAvanzadas.SelectedValue()
+                        ' The parameter comes from the "avanzada" column read before the close.
+                        Comando.Parameters("@xcodigo").Value = codAvanzada
                         Comando.Connection = con
                         Comando.CommandType = CommandType.StoredProcedure
                         Dim dra As SqlDataReader
                         dra = Comando.ExecuteReader
                         If dra.Read() Then
-                            ' If the avanzada has no row, txtCodplazo keeps whatever text it
-                            ' already had, and that text drives the deadline lookup below.
+                            ' If the avanzada has no row, txtCodplazo and txtPlazo are cleared
+                            ' before the deadline lookup below.
                             txtCodplazo.Text = dra("codsalida")
+                        Else
+                            txtCodplazo.Text = ""
+                            txtPlazo.Text = ""
                         End If
                         dra.Close()
                         ' A separate connection is opened for the exit-deadline lookup. The code
@@ -309,6 +309,7 @@ Partial Public Class frmFacturas
                             txtPlazo.Text = dr2("dias")
                         End If
                         dr2.Close()
+                        con2.Close()
                     End If
 
                     ' detalle runs only when a note was found, after the header fields are filled.
@@ -318,6 +319,10 @@ Partial Public Class frmFacturas
                     MsgBox("No se ha Encontrado datos", MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation)
 
                 End If
+                Finally
+                    If dr IsNot Nothing Then dr.Close()
+                    con.Close()
+                End Try
             End If
             ' Focus moves to Txtfolio whether or not a note was found, and also when the number
             ' was 0.

@@ -65,6 +65,23 @@ Public Class FacturasTests
         End Try
     End Sub
 
+    ' A change of location (301) found after a sales note (201) left tiposal: its folio starts as its auxiliary number.
+    <Fact>
+    Public Sub CambioDeUbicacionTomaSuAuxiliarComoFolio()
+        Valor("Insert Ignore Into indicadores (anio, mes, UTM, daduana) Values (Year(Now()), Month(Now()), 65000, 900)")
+        Dim nota As Integer = Valor("Select coalesce(max(numint), 0) + 1 From nota")
+        Valor("Insert Into nota (numint, estado, procedencia, destino, tipdoc, doc, impuesto) Values (@p0, 'PENDIENTE', 'ZFE', 'ZFE', 301, 7, 0)", nota)
+        variables.tiposal = 201
+        reloj.Start()
+        Using f As New frmFacturas
+            f.Show()
+            f.Txtfactura.Text = nota
+            DocumentosIngresoTests.Evento(f.Txtfactura, "LostFocus")
+            Assert.Equal(CStr(nota), f.Txtfolio.Text)
+        End Using
+        Assert.Empty(avisos)
+    End Sub
+
     ' An invoice with ley 18211 (impuesto 1) reopened with Buscar Factura in a new screen shows its own tax.
     <Fact>
     Public Sub FacturaBuscadaMuestraSuLey18211()
