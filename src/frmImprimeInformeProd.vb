@@ -8,8 +8,13 @@ Public Class frmImprimeInformeProd
     Dim mdolar_aduana As Decimal
     Private Sub Btoimprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btoimprimir.Click
         With New ClImprimir
-            ' CInt throws on empty or non-numeric text.
-            .ImprimirDoc(CInt(Me.Txtfactura.Text), tiposal, mdolar_aduana, 1)
+            ' Empty or non-numeric text is not printed.
+            Dim numero As Integer
+            If Not Integer.TryParse(Me.Txtfactura.Text, numero) Then
+                MsgBox("Número inválido", MsgBoxStyle.Exclamation, "Sistema")
+                Exit Sub
+            End If
+            .ImprimirDoc(numero, tiposal, mdolar_aduana, 1)
 
         End With
 
