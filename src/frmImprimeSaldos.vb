@@ -47,6 +47,9 @@ Public Class frmImprimeSaldos
             reporte.DataDefinition.FormulaFields.Item("empresa").Text = "'empresa.JPG'"
             frmImprimirVista.ReportVista.ReportSource = reporte
             frmImprimirVista.ShowDialog()
+            frmImprimirVista.ReportVista.ReportSource = Nothing
+            reporte.Close()
+            reporte.Dispose()
         End If
         If Me.Rbocod.Checked = True Then
             Dim conn2 As SqlConnection
@@ -63,6 +66,9 @@ Public Class frmImprimeSaldos
             reporte.DataDefinition.FormulaFields.Item("empresa").Text = "'empresa.JPG'"
             frmImprimirVista.ReportVista.ReportSource = reporte
             frmImprimirVista.ShowDialog()
+            frmImprimirVista.ReportVista.ReportSource = Nothing
+            reporte.Close()
+            reporte.Dispose()
         End If
 
     End Sub
