@@ -4,10 +4,15 @@ Public Class frmImprimir_DocIngreso
     Dim mdolar_aduana As Decimal
     Private Sub Btoimprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btoimprimir.Click
 
+        Dim nfactura As Integer
+        If Not Integer.TryParse(Txtfactura.Text, nfactura) Then
+            MsgBox("Numero de documento no valido", MsgBoxStyle.Critical, "Sistema")
+            Exit Sub
+        End If
         With New ClImprimir
-            ' CInt throws if the box is empty or not numeric. The rate is the one loaded for the
+            ' The number is checked above. The rate is the one loaded for the
             ' current month.
-            .ImprimirDoc(CInt(Txtfactura.Text), tiposal, mdolar_aduana, 1)
+            .ImprimirDoc(nfactura, tiposal, mdolar_aduana, 1)
         End With
     End Sub
 

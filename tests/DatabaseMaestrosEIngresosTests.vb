@@ -397,6 +397,23 @@ Public Class DatabaseMaestrosEIngresosTests
     End Sub
 
     <Fact>
+    Public Sub DeclaracionSinNumeroNoSeImprime()
+        ' frmImprimir_DocIngreso: with the number box cleared, printing only says so.
+        Q("Insert Ignore Into indicadores (anio, mes, UTM, daduana) Values (@a, @m, 65000, 900)", "@a", Now.Year, "@m", Now.Month)
+        Dim avisos As New List(Of String)
+        Using f As New frmImprimir_DocIngreso
+            f.Show()
+            f.Txtfactura.Text = ""
+            OtherScreensTests.Clic(AddressOf f.Btoimprimir.PerformClick,
+                 Sub(d)
+                     avisos.Add(d.Text)
+                     d.Close()
+                 End Sub)
+        End Using
+        Assert.Equal({"Sistema"}, avisos)
+    End Sub
+
+    <Fact>
     Public Sub FobSeguroYFleteDanElCifDeCadaItem()
         ' frmDocumentosIngreso.calcular under clause F: SpCalculoFob's total, freight 5% and insurance 2% of it, the
         ' factor CIF/FOB stored by SpDatocabecera and spread over the items; an unknown document is refused.
