@@ -5,7 +5,7 @@ Public Class frmIncadores
     Dim modifica As Integer = 0
     Private Sub BtograbaItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtograbaItem.Click
         Try
-            Dim conn As SqlConnection = getConnection()
+            Using conn As SqlConnection = getConnection()
             Dim cmd As New SqlCommand("SpIndicadores", conn)
             cmd.CommandType = CommandType.StoredProcedure
             ' modifica is 0 unless a grid row was double-clicked, in which case it holds that
@@ -13,9 +13,10 @@ Public Class frmIncadores
             cmd.Parameters.AddWithValue("@id", modifica)
             cmd.Parameters.AddWithValue("@fecha", Dfecha.Value)
             cmd.Parameters.AddWithValue("@Valor_utm", Txtvalor_utm.Text)
-            cmd.Parameters.AddWithValue("@Valor_dolar", Txtvalor_dolar.Text)
+            cmd.Parameters.AddWithValue("@Valor_dolar", CDbl(Txtvalor_dolar.Text))
             cmd.ExecuteScalar()
             conn.Close()
+            End Using
             buscardetalle()
             limpiar()
             ' Reset so the next save does not reuse the id of the row loaded for editing.
@@ -34,8 +35,8 @@ Public Class frmIncadores
         buscardetalle()
     End Sub
     Sub buscardetalle()
-        Dim conn As SqlConnection = getConnection()
-        Dim cmd As New SqlCommand("SpbuscaIndicadores", conn)
+        Using conn As SqlConnection = getConnection()
+        Using cmd As New SqlCommand("SpbuscaIndicadores", conn)
         Dim dtb As New DataTable
 
         cmd.CommandType = CommandType.StoredProcedure
@@ -46,6 +47,8 @@ Public Class frmIncadores
         With DgIndicadores
             .DataSource = dtb
         End With
+        End Using
+        End Using
     End Sub
 
     Private Sub DgIndicadores_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DgIndicadores.DoubleClick
@@ -75,8 +78,8 @@ Public Class frmIncadores
 
     Private Sub Txtvalor_dolar_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txtvalor_dolar.LostFocus
         If IsNumeric(Txtvalor_dolar.Text) Then
-            ' For example, 1234.5 becomes "1,234.50" under comma grouping; that text is what gets
-            ' saved.
+            ' For example, 1234.5 becomes "1,234.50" under comma grouping; that text is converted
+            ' back to a number when saved.
             Txtvalor_dolar.Text = Format(CDbl(Txtvalor_dolar.Text), "###,###,##0.00")
         End If
     End Sub

@@ -288,6 +288,18 @@ Public Class DatabaseMaestrosEIngresosTests
     End Sub
 
     <Fact>
+    Public Sub IndicadoresConDolarDeMilSeGuardan()
+        ' frmIncadores: a dollar of 1000 or more, grouped when its box is left, is stored as its number.
+        Using f As New frmIncadores
+            f.Show()
+            f.Dfecha.Value = #7/15/1990# : f.Txtvalor_utm.Text = "61234" : f.Txtvalor_dolar.Text = "1234.5"
+            DocumentosIngresoTests.Evento(f.Txtvalor_dolar, "LostFocus")
+            OtherScreensTests.Clic(AddressOf f.BtograbaItem.PerformClick, Sub(m) m.Close())
+        End Using
+        Assert.Equal(1234.5D, CDec(Sp("SpbuscaIndicadores").Select("anio = 1990 And mes = 7").Single()(4)))
+    End Sub
+
+    <Fact>
     Public Sub MantenedorDeCadaTabla()
         ' frmMantenedor as each menu item opens it (mtabla, procedimiento): add, find by the typed code, modify, delete.
         For Each par In {"pais paises", "puertos puerto", "aduanas adunas", "tipo_bulto tiposbultos", "SupraFamilia SpSupraFamilias",
