@@ -62,11 +62,15 @@ Public Class frmInformeProduccion
                         Txting.Text = dr!cifpesos
                         TxtDescripcion.Text = dr!descrip.ToString.ToUpper
                     End If
+                    dr.Close()
                 Else
                     MsgBox("Código No Tiene Saldos.....Verifique", MsgBoxStyle.Exclamation, "Saldos Código")
                     TxtCodigoInsumo.Text = ""
+                    Cn.Close()
                     TxtCodigoInsumo.Focus()
+                    Exit Sub
                 End If
+                Cn.Close()
             End If
             txtcant.Focus()
         Catch ex As Exception
@@ -157,6 +161,7 @@ Public Class frmInformeProduccion
             ' Cargacabecera changes it.
             .SelectedValue = 13
         End With
+        cn.Close()
     End Sub
     ''' <summary>
     ''' Loads the customs dollar for the current month and year into mdolar_aduana, which printing
@@ -209,8 +214,10 @@ Public Class frmInformeProduccion
             Dim drst As SqlClient.SqlDataReader = sqlst.ExecuteReader
             If drst.Read Then
                 descripcion = drst!descrip
-                drst.Close()
+            Else
+                descripcion = ""
             End If
+            drst.Close()
             Txtdescrear.Text = descripcion
             Dim da As SqlClient.SqlDataAdapter
             Dim dt As DataTable
@@ -375,6 +382,7 @@ Public Class frmInformeProduccion
         cmd.Connection = Cn
         dt4.TableName = "Det_informe"
         dt4.Load(cmd.ExecuteReader)
+        Cn.Close()
         If dt4.Rows.Count > 0 Then
             TabPage2.Enabled = True
 
@@ -403,6 +411,7 @@ Public Class frmInformeProduccion
         End If
 
         dr.Close()
+        Cn.Close()
     End Sub
 
     ''' <summary>
@@ -421,6 +430,7 @@ Public Class frmInformeProduccion
         cmd.Connection = Cn
         dt.TableName = "Det_insumos"
         dt.Load(cmd.ExecuteReader)
+        Cn.Close()
         DataInsumos.DataSource = dt
         Dim dt1 As New DataTable
         dt1 = Buscadatos.BuscaCifItem(Txtnum.Text, mitem)
@@ -438,9 +448,13 @@ Public Class frmInformeProduccion
     ''' Leaving the number field loads that report's header first, then its lines.
     ''' </summary>
     Private Sub Txtnum_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txtnum.LostFocus
-        Cargacabecera()
+        Try
+            Cargacabecera()
 
-        Muestradetalle()
+            Muestradetalle()
+        Catch ex As Exception
+            MsgBox("Error de Aplicación : " + ex.Message, vbInformation, "Sistema SVE")
+        End Try
 
     End Sub
 
@@ -455,6 +469,7 @@ Public Class frmInformeProduccion
             If txtcant.Text = 0 Then
                 MsgBox("Valor Cantidad no puede ser 0, Verifique", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error de Ingreso")
                 txtcant.Focus()
+                Cn.Close()
                 Exit Sub
             End If
             Dim param1 As SqlClient.SqlParameter = _
@@ -496,6 +511,7 @@ Public Class frmInformeProduccion
             param12.Size = 200
             cmd.Connection = Cn
             cmd.ExecuteScalar()
+            Cn.Close()
             MessageBox.Show(cmd.Parameters("@msg").Value.ToString, _
                        "Registro Ingrezado", MessageBoxButtons.OK, _
                        MessageBoxIcon.Information)
@@ -745,6 +761,7 @@ Public Class frmInformeProduccion
             Catch ex As Exception
                 MsgBox("Error de Aplicación : " + ex.Message, vbInformation, "Sistema SVE")
             End Try
+            Muestradetalle()
             MuestraInsumos()
         Else
             MsgBox("Acción Cancelada", MsgBoxStyle.Critical)
@@ -779,7 +796,7 @@ Public Class frmInformeProduccion
     Private Sub txtcant_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtcant.Validating
         ' Neither check sets e.Cancel. Instead the field is reset to 0 and focus goes back to the
         ' input code.
-        If CDbl(txtcant.Text) = 0 Then
+        If txtcant.Text = "" OrElse CDbl(txtcant.Text) = 0 Then
             MsgBox("Debe Ingresar Valor mayor que 0", MsgBoxStyle.Exclamation)
             txtcant.Text = 0
             TxtCodigoInsumo.Focus()

@@ -129,6 +129,22 @@ Public Class ImpresionTests
         Assert.Empty(avisos)
     End Sub
 
+    ' Informe de Producción: a product code that is not registered shows no description, not the one of the code before it.
+    <Fact>
+    Public Sub InformeProduccionNoDejaLaDescripcionDelCodigoAnterior()
+        OtherScreensTests.Sql("DELETE FROM prod_descriptor WHERE codigo = 'PANT-D1'; DELETE FROM productos WHERE codigo IN ('PANT-D1', 'PANT-D9')")
+        OtherScreensTests.Sql("INSERT INTO productos (codigo, descrip, umed) VALUES ('PANT-D1', 'PRODUCTO PANTALLAS', 10); INSERT INTO prod_descriptor (codigo, descriptor, descrip) VALUES ('PANT-D1', 1, 'PRODUCTO')")
+        Using f As New frmInformeProduccion
+            f.Show()
+            f.TxtCodigo.Text = "PANT-D1"
+            DocumentosIngresoTests.Evento(f.TxtCodigo, "LostFocus")
+            Assert.Equal("PRODUCTO PANTALLAS", f.Txtdescrear.Text)
+            f.TxtCodigo.Text = "PANT-D9"
+            OtherScreensTests.Clic(Sub() DocumentosIngresoTests.Evento(f.TxtCodigo, "LostFocus"), Sub(d) d.Close())
+            Assert.Equal("", f.Txtdescrear.Text)
+        End Using
+    End Sub
+
     ' Carga Inventario Inicial: the tariff code of a row goes into the balances as typed.
     <Fact>
     Public Sub CargaInventarioGuardaElCodigoArancelario()
