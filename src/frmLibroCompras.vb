@@ -26,6 +26,9 @@ Public Class frmLibroCompras
 
         frmImprimirVista.ReportVista.ReportSource = rp
         frmImprimirVista.ShowDialog()
+        frmImprimirVista.ReportVista.ReportSource = Nothing
+        rp.Close()
+        rp.Dispose()
     End Sub
     Public Sub buscar()
 
@@ -99,6 +102,9 @@ Public Class frmLibroCompras
 
             frmImprimirVista.ReportVista.ReportSource = rp
             frmImprimirVista.ShowDialog()
+            frmImprimirVista.ReportVista.ReportSource = Nothing
+            rp.Close()
+            rp.Dispose()
 
         Catch ex As Exception
             MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Zona Franca")
