@@ -41,6 +41,9 @@ Public Class frmLibroVtas
             ' Assigned before ShowDialog so the viewer opens with this report.
             frmImprimirVista.ReportVista.ReportSource = crystalRpt
             frmImprimirVista.ShowDialog()
+            frmImprimirVista.ReportVista.ReportSource = Nothing
+            crystalRpt.Close()
+            crystalRpt.Dispose()
         End If
 
     End Sub
