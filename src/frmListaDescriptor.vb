@@ -37,7 +37,8 @@ Public Class frmListaDescriptor
     Private Sub Datadescriptores_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Datadescriptores.CellDoubleClick
 
         Dim i As Integer
-        i = Datadescriptores.CurrentCellAddress.Y
+        i = e.RowIndex
+        If i < 0 Then Exit Sub
         ' Column 0 is cod, bound to codigo; CInt needs that value to be numeric.
         coddescriptor = CInt(Datadescriptores(0, i).Value)
 
