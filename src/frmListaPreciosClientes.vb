@@ -20,7 +20,7 @@ Public Class frmListaPreciosClientes
             FrmBusClientes.ShowDialog()
             FrmBusClientes.Dispose()
 
-            Dim cn As SqlConnection = getConnection()
+            Using cn As SqlConnection = getConnection()
 
             ' The lookup runs only for a positive idcliente, read after the search dialog closes.
             If idcliente > 0 Then
@@ -29,7 +29,7 @@ Public Class frmListaPreciosClientes
                 cmd.Parameters("@xbus").Value = idcliente
                 cmd.Connection = cn
                 cmd.CommandType = CommandType.StoredProcedure
-                Dim loReader As SqlDataReader = cmd.ExecuteReader
+                Using loReader As SqlDataReader = cmd.ExecuteReader
                 If loReader.Read Then
                     TxtCliente.Text = loReader.Item("nombres")
                     codcli = loReader.Item("codigo")
@@ -42,8 +42,11 @@ Public Class frmListaPreciosClientes
                     buscarlistamarcas()
 
                 End If
+                End Using
             End If
+            End Using
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Sistema Renvalio")
         End Try
         ' This runs outside the Try, so it also runs when no customer was chosen or the lookup
         ' failed.
@@ -52,26 +55,31 @@ Public Class frmListaPreciosClientes
     
 
     Sub buscaPorcentajePrecio(ByVal idtipo)
-        Dim cmd As New SqlCommand("SpBuscaTiposClientes", getConnection())
+        Using cn As SqlConnection = getConnection()
+        Dim cmd As New SqlCommand("SpBuscaTiposClientes", cn)
         cmd.CommandType = CommandType.StoredProcedure
         cmd.Parameters.AddWithValue("@idtipocliente", idtipo)
-        Dim loReader As SqlDataReader = cmd.ExecuteReader
+        Using loReader As SqlDataReader = cmd.ExecuteReader
         If loReader.Read Then porcentajecliente = loReader.Item("porcentaje")
+        End Using
+        End Using
     End Sub
 
     Sub buscarlistamarcas()
-        Dim cn As SqlConnection = getConnection()
+        Using cn As SqlConnection = getConnection()
         Dim cmd As New SqlCommand("SpBuscaTiposClientes", cn)
         cmd.Parameters.Add("@idtipocliente", SqlDbType.Int)
         cmd.Parameters("@idtipocliente").Value = mIdtipoCliente
         cmd.Connection = cn
         cmd.CommandType = CommandType.StoredProcedure
-        Dim loReader As SqlDataReader = cmd.ExecuteReader
+        Using loReader As SqlDataReader = cmd.ExecuteReader
         If loReader.Read Then
             ' Only the first row is used. If no row comes back, MarcasAsociadas keeps its previous
             ' value.
             MarcasAsociadas = loReader.Item("marcaCliente")
         End If
+        End Using
+        End Using
 
 
     End Sub
@@ -97,7 +105,11 @@ Public Class frmListaPreciosClientes
 
         Dim cma As SqlDataAdapter = AdaptadorMarcas(cn)
         Dim dsMarca As New DataSet
-        cma.Fill(dsMarca, "MarcasAsociadas")
+        Try
+            cma.Fill(dsMarca, "MarcasAsociadas")
+        Finally
+            cn.Dispose()
+        End Try
         Dim rpt As New rptProductosClientes
 
         rpt.SetDataSource(dsMarca)
