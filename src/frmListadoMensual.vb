@@ -57,6 +57,9 @@ Public Class frmListadoMensual
         rpt.DataDefinition.FormulaFields("empresa").Text = "'empresa.JPG'"
         frmImprimirVista.ReportVista.ReportSource = rpt
         frmImprimirVista.ShowDialog()
+        frmImprimirVista.ReportVista.ReportSource = Nothing
+        rpt.Close()
+        rpt.Dispose()
     End Sub
 End Class
 End Namespace
