@@ -243,6 +243,7 @@ Public Class frmManClientes
         If TxtDireccion.Text = Nothing Then
             MsgBox("Debe Indicar Dirección de Cliente ", MsgBoxStyle.Exclamation, "Ingreso Clientes")
             TxtDireccion.Focus()
+            Exit Sub
         End If
 
         Dim cn As Data.SqlClient.SqlConnection = getConnection()
@@ -325,7 +326,7 @@ Public Class frmManClientes
         Dim Serie(10) As Integer
         Dim Digito As String
 
-        Rut = Txtrut.Text.Trim
+        Rut = Txtrut.Text.Trim.Replace(".", "")
         PosX = 1
         ''''''''''''''''''''''' Serie de Pesos
         For Contador = 5 To 2 Step -1
@@ -394,23 +395,23 @@ Public Class frmManClientes
             End With
             dr = cmd.ExecuteReader()
             If dr.Read() Then
-                Txtpasaporte.Text = dr("pasaporte")
-                Txtnombre.Text = dr("nombres")
-                TxtDireccion.Text = dr("direccion")
+                Txtpasaporte.Text = dr("pasaporte").ToString()
+                Txtnombre.Text = dr("nombres").ToString()
+                TxtDireccion.Text = dr("direccion").ToString()
                 CbopaisProcedencia.SelectedValue = dr("pais")
-                Txtrut.Text = dr("rut")
-                Txtdig.Text = dr("digv")
+                Txtrut.Text = dr("rut").ToString()
+                Txtdig.Text = dr("digv").ToString()
                 Cborecintos.SelectedValue = dr("recinto")
-                Txtmanzana.Text = dr("manzana")
-                Txtgalpon.Text = dr("galpon")
-                Txtmark.Text = dr("marketunit")
+                Txtmanzana.Text = dr("manzana").ToString()
+                Txtgalpon.Text = dr("galpon").ToString()
+                Txtmark.Text = IIf(IsDBNull(dr("marketunit")), "0", dr("marketunit"))
                 CboTiposclientes.SelectedValue = dr("idtipoCliente")
                 CboAduana.SelectedValue = dr("codadu")
                 CboAvanzadas.SelectedValue = dr("codava")
                 Cbotransporte.SelectedValue = dr("codvia")
                 cbocomuna.SelectedValue = dr("comuna")
-                ' A NULL numero is shown as 0. The other columns are assigned directly, without a
-                ' NULL check.
+                ' A NULL numero is shown as 0 and a NULL marketunit as "0". Other NULL text
+                ' columns are shown empty.
                 Txtnumero.Text = IIf(IsDBNull(dr("numero")), 0, dr("numero"))
                 cboTipoComprador.SelectedValue = dr("sub")
             End If
@@ -432,15 +433,15 @@ Public Class frmManClientes
             End With
             dr = cmd.ExecuteReader()
             If dr.Read() Then
-                Txtpasaporte.Text = dr("pasaporte")
-                Txtnombre.Text = dr("nombres")
-                TxtDireccion.Text = dr("direccion")
+                Txtpasaporte.Text = dr("pasaporte").ToString()
+                Txtnombre.Text = dr("nombres").ToString()
+                TxtDireccion.Text = dr("direccion").ToString()
                 CbopaisProcedencia.SelectedValue = dr("pais")
-                Txtrut.Text = dr("rut")
-                Txtdig.Text = dr("digv")
+                Txtrut.Text = dr("rut").ToString()
+                Txtdig.Text = dr("digv").ToString()
                 Cborecintos.SelectedValue = dr("recinto")
-                Txtmanzana.Text = dr("manzana")
-                Txtgalpon.Text = dr("galpon")
+                Txtmanzana.Text = dr("manzana").ToString()
+                Txtgalpon.Text = dr("galpon").ToString()
                 Txtmark.Text = IIf(IsDBNull(dr("marketunit")), "0", dr("marketunit"))
                 CboTiposclientes.SelectedValue = dr("idtipoCliente")
                 CboAduana.SelectedValue = dr("codadu")
