@@ -58,7 +58,7 @@ Public Class frmMantenedor
             ' An empty box becomes "0" so the numeric check below rejects both an empty code and a
             ' zero code; for example, "000" equals 0.
             If Txtcodigo.Text = Nothing Then Txtcodigo.Text = 0
-            If Txtcodigo.Text = 0 Then
+            If Val(Txtcodigo.Text) = 0 Then
                 MsgBox("Debe Ingresar Código", MsgBoxStyle.Exclamation, "Error")
                 Txtcodigo.Focus()
                 Exit Sub
@@ -100,6 +100,7 @@ Public Class frmMantenedor
             ' Both branches return to insert mode and reload the grid.
             modifica = 0
             Me.Button1.Text = "Grabar"
+            If mtabla <> "Familias" Then Me.Txtcodigo.Enabled = True
             cargar()
         Catch ex As Exception
             MsgBox("Datos Erroneos, verifique", MsgBoxStyle.Exclamation, "Error")
@@ -130,7 +131,7 @@ Public Class frmMantenedor
 
     ''' <summary>
     ''' Looking up an existing code switches to update mode, but the button text stays "Grabar". If
-    ''' the code is not found, the mode is left as it was.
+    ''' the code is not found, the mode returns to insert.
     ''' </summary>
     Private Sub Txtcodigo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Txtcodigo.Validating
         If Txtcodigo.Text <> Nothing Then
@@ -153,6 +154,8 @@ Public Class frmMantenedor
                     Txtdescripcion.Text = dr("descrip").ToString.Trim.ToUpper
                 Next
                 modifica = 1
+            Else
+                modifica = 0
             End If
         End If
 
@@ -175,14 +178,15 @@ Public Class frmMantenedor
     End Sub
 
     Private Sub Beliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Beliminar.Click
-        If Txtcodigo.Text = Nothing Then Txtcodigo.Text = 0
+        If Txtcodigo.Text = Nothing And mtabla <> "SupraFamilia" Then Txtcodigo.Text = 0
         If mtabla = "SupraFamilia" Then
             If Txtcodigo.Text = Nothing Then
                 MsgBox("Debe Ingresar Código", MsgBoxStyle.Exclamation, "Error")
                 Txtcodigo.Focus()
+                Exit Sub
             End If
         Else
-            If Txtcodigo.Text = 0 Then
+            If Val(Txtcodigo.Text) = 0 Then
                 MsgBox("Debe Ingresar Código", MsgBoxStyle.Exclamation, "Error")
                 Txtcodigo.Focus()
                 Exit Sub
