@@ -458,8 +458,8 @@ Public Class frmMenu
     Private Sub ImprimirActasDestrucciónToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImprimirActasDestrucciónToolStripMenuItem.Click
         ' The destruction-record item and the consumed-goods item both use tiposal 401.
         tiposal = 401
-        frmImprimirCambios.Text = "Imprime Solicitud Actas de Destrucción"
         Dim nfrm As Form = New frmImprimirCambios
+        nfrm.Text = "Imprime Solicitud Actas de Destrucción"
         nfrm.ShowDialog()
         nfrm.Dispose()
 
@@ -468,8 +468,8 @@ Public Class frmMenu
     Private Sub ImprimirMercabciasConsumidasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImprimirMercabciasConsumidasToolStripMenuItem.Click
         ' Shares tiposal 401 with the destruction-record item. Only the title text differs.
         tiposal = 401
-        frmImprimirCambios.Text = "Imprime Mercancias Consumidas"
         Dim nfrm As Form = New frmImprimirCambios
+        nfrm.Text = "Imprime Mercancias Consumidas"
         nfrm.ShowDialog()
         nfrm.Dispose()
 
