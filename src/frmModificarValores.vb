@@ -37,6 +37,7 @@ Public Class frmModificarValores
             variables.miva = dr("iva")
         End If
         dr.Close()
+        cn.Close()
     End Sub
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         Dim Fnotaspendientes As New frm_notaspendientes
@@ -104,7 +105,7 @@ Public Class frmModificarValores
         Me.Close()
     End Sub
 
-    Private Sub Txtfactura_MarginChanged(sender As Object, e As System.EventArgs) Handles Txtfactura.MarginChanged
+    Private Sub Txtfactura_MarginChanged(sender As Object, e As System.EventArgs) Handles Txtfactura.KeyPress
         clValida.NumeroEnt(e, Txtfactura)
     End Sub
 
@@ -154,6 +155,7 @@ Public Class frmModificarValores
             cmd.ExecuteScalar()
             cmd.Dispose()
         Next
+        cn.Close()
         ' Reloads so the totals reflect what was saved.
         detalle()
     End Sub
@@ -179,6 +181,7 @@ Public Class frmModificarValores
         Dim ds As New DataSet
         da.Fill(ds, "cabecera")
         das.Fill(ds, "detalle")
+        cn.Close()
         ''9no se imprime
         Dim rArti As New Imprimir_Auxiliar
         rArti.SetDataSource(ds)
@@ -195,14 +198,15 @@ Public Class frmModificarValores
 
     Private Sub BtoAceptar_Click(sender As System.Object, e As System.EventArgs) Handles BtoAceptar.Click
         ' Zero is rejected as an invoice number.
-        If Txtfac.Text = 0 Then
+        If Val(Txtfac.Text) = 0 Then
             MsgBox("Valor de ingreso No Valido", MsgBoxStyle.Exclamation, "N° Factura no Valida")
             Txtfac.Focus()
             Exit Sub
         End If
         Pfactura.Visible = False
+        Dim cn As SqlConnection = Nothing
         Try
-            Dim cn As SqlConnection = getConnection()
+            cn = getConnection()
             Dim cmd As New SqlCommand("SpEnviaAuxiliar", cn)
             Dim param As SqlParameter
             cmd.CommandType = CommandType.StoredProcedure
@@ -229,6 +233,8 @@ Public Class frmModificarValores
             Me.Close()
         Catch ex As Exception
             MsgBox("Error de Aplicación : " + ex.Message, MsgBoxStyle.Information, "Error")
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
 

@@ -187,6 +187,22 @@ Public Class DatabaseVentasEInformesTests
         Assert.Contains("no existe", Enviar(779999, 970001))
     End Sub
 
+    ' frmModificarValores.BtoAceptar: a note sent with the invoice number left empty only gets the message.
+    <Fact>
+    Public Sub NotaSinFolioSoloRecibeElAviso()
+        Dim avisos As New List(Of String)
+        Using f As New frmModificarValores
+            f.Show()
+            f.envio()
+            f.Txtfac.Text = ""
+            OtherScreensTests.Clic(AddressOf f.BtoAceptar.PerformClick, Sub(d)
+                                                                          avisos.Add(d.Text)
+                                                                          d.Close()
+                                                                      End Sub)
+        End Using
+        Assert.Equal({"N° Factura no Valida"}, avisos)
+    End Sub
+
     ' frmAnulaciones.CrearFactura and frmComplementaria.cambioFolio: an invoice passes to a new folio (the old one
     ' annulled, the goods kept) or takes another number; a folio in use or an unknown invoice only gets a message.
     <Fact>
