@@ -139,6 +139,8 @@ Public Class frmProve
                 modifica = 1
                 Btoeliminar.Enabled = True
             End If
+            reader.Close()
+            cx.Close()
         End If
 
     End Sub
@@ -164,11 +166,11 @@ Public Class frmProve
             cmd.ExecuteNonQuery()
 
             MsgBox("Proveedor Eliminado", MsgBoxStyle.Information, "Eliminar")
+            modifica = 0
             clearControls(Me)
             Txtcodigo.Focus()
         Else
             MsgBox("Acción Cancelada", MsgBoxStyle.Information, "Eliminar")
-            modifica = 0
         End If
         Btoeliminar.Enabled = False
 

@@ -252,6 +252,25 @@ Public Class DatabaseMaestrosEIngresosTests
         Assert.Empty(buscar().Rows)
     End Sub
 
+    <Fact>
+    Public Sub ProveedorNuevoTrasEliminarOtroSeAgrega()
+        ' frmProve: a supplier loaded and deleted, then a new code typed and saved, adds that supplier.
+        Using f As New frmProve
+            f.Show()
+            Dim grabar = Sub(codigo As String)
+                             f.Txtcodigo.Text = codigo : Validar(f.Txtcodigo)
+                             f.Txtnombre.Text = "PRUEBA AB PROVEEDOR " & codigo : f.Txtdireccion.Text = "AV. UNO 100" : f.Cbopais.SelectedValue = "CHILE"
+                             OtherScreensTests.Clic(AddressOf f.Btograbar.PerformClick, Sub(m) m.Close())
+                         End Sub
+            grabar("9801")
+            f.Txtcodigo.Text = "9801" : Validar(f.Txtcodigo)
+            OtherScreensTests.Clic(AddressOf f.Btoeliminar.PerformClick, Sub(m) m.DialogResult = DialogResult.OK)
+            grabar("9802")
+        End Using
+        Assert.Empty(Sp("Buspro", P("@mcod", SqlDbType.Int, "9801")).Rows)
+        Assert.Equal("PRUEBA AB PROVEEDOR 9802", Sp("Buspro", P("@mcod", SqlDbType.Int, "9802")).Rows(0)("descrip"))
+    End Sub
+
     Private Shared Sub Validar(c As Control)
         GetType(Control).GetMethod("OnValidating", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance) _
             .Invoke(c, {New System.ComponentModel.CancelEventArgs})
