@@ -14,10 +14,14 @@ Public Class frmRebajaFactura
         Txtfactura.Enabled = False
         Txtfolio.Text = mnumerofactura
         Txtfactura.Text = mnumint
-        detalle()
+        Try
+            detalle()
+        Catch ex As Exception
+            MsgBox("Error de Aplicación : " + ex.Message, MsgBoxStyle.Information, "Error")
+        End Try
     End Sub
     Sub detalle()
-        Dim VarConexion As SqlConnection = getConnection()
+        Using VarConexion As SqlConnection = getConnection()
         Dim drdetalle As DataRow
         Dim dtdetalle As New DataTable
         Dim dtdeitem As New DataTable
@@ -50,6 +54,7 @@ Public Class frmRebajaFactura
         Txttotalcif.Text = costo
         txttotal.Text = vtauni
         VarConexion.Close()
+        End Using
     End Sub
     Private Sub frmRebajaFactura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Txtfolio.Enabled = False
@@ -71,7 +76,7 @@ Public Class frmRebajaFactura
             ' The procedure receives the remaining percentage, not the discount: entering 15 sends
             ' 85, and an empty box sends 100.
             rebaja = 100 - CDbl(txtrebaja.Text)
-            Dim conn = getConnection() 'Abrir conexion
+            Using conn = getConnection() 'Abrir conexion
             Dim cmd As New SqlCommand("Sprebaja", conn)
             cmd.Parameters.Add("@num", SqlDbType.Int)
             cmd.Parameters("@num").Value = Txtfolio.Text
@@ -81,6 +86,7 @@ Public Class frmRebajaFactura
             cmd.Parameters("@rcif").Value = vrCheck
             cmd.CommandType = CommandType.StoredProcedure
             cmd.ExecuteScalar()
+            End Using
             rebaja = Nothing
             MsgBox("Porcentaje aplicado con exito", MsgBoxStyle.Information, "RenvaLio_SVE")
             ' Reload so the grid and totals reflect the applied discount.
