@@ -15,6 +15,8 @@ Public Class frmStockmin
         dt.TableName = "recintos"
         dr = cmd.ExecuteReader
         dt.Load(dr)
+        dr.Close()
+        cnn.Close()
         With CboDestino
             .DataSource = dt
             .DisplayMember = "descrip"
@@ -36,6 +38,7 @@ Public Class frmStockmin
         Dim ds As New DataSet
         ' Crystal binds DataSet tables by name, so this name must stay in step with the report.
         ad.Fill(ds, "StockCritico")
+        cnn.Close()
         Dim rpt As New reportStockMinimo
         rpt.SetDataSource(ds)
         ' The single quotes make this a Crystal string constant; without them the file name would
