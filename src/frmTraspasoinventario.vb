@@ -44,6 +44,9 @@ Public Class frmTraspasoinventario
     End Sub
 
     Private Sub Txtnumint_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txtnumint.LostFocus
+        If Txtnumint.Text = vbNullString Or Txtnumint.Text = "." Then
+            Exit Sub
+        End If
         Dim c As SqlConnection = getConnection()
         Dim cm As New SqlCommand("busca_detalle_zeta", c)
         cm.Parameters.Add("@numint", SqlDbType.Int)
@@ -62,10 +65,11 @@ Public Class frmTraspasoinventario
         daCabecera.Fill(drca, "Cabecera")
         dadetalle.Fill(drca, "Detalle")
         c.Close()
+        Txtnumerovis.Text = vbNullString
         ' DataSet table lookup ignores case, so "cabecera" finds the table filled as "Cabecera".
         For Each r As DataRow In drca.Tables("cabecera").Rows
             ' The fields are overwritten per header row, so with several rows the last one wins.
-            ' With no rows, the values from the previous lookup stay on the form.
+            ' With no rows, the visa number stays empty and the document cannot be entered.
             Txtnumerovis.Text = r("numvis")
             Datefechavis.Value = r("fechavis")
             Datedocumento.Value = r("fecha")
@@ -141,6 +145,8 @@ Public Class frmTraspasoinventario
         cmde.Parameters.Add("@CantBultos", SqlDbType.Int)
         cmde.Parameters.Add("@PesoBultos", SqlDbType.Decimal)
         cmde.Parameters.Add("@numlegal", SqlDbType.VarChar, 15)
+        Dim tr As SqlTransaction = c.BeginTransaction()
+        cmde.Transaction = tr
         Try
             ' Each detail row is a separate stored-procedure call. An empty detail table still
             ' shows the success message.
@@ -218,11 +224,15 @@ Public Class frmTraspasoinventario
                 cmde.Dispose()
             Next
 
+            tr.Commit()
             MsgBox("Documento Ingresado... ", MsgBoxStyle.Information, "Ingreso")
         Catch ex As Exception
-            MsgBox("Documento ha sido Ingresado a Inventario. ", MsgBoxStyle.Information, "Error")
+            tr.Rollback()
+            MsgBox("Error al Ingresar Documento: " & ex.Message, MsgBoxStyle.Exclamation, "Error")
             Txtnumint.Text = 0
 
+        Finally
+            c.Close()
         End Try
 
     End Sub

@@ -511,7 +511,7 @@ Public Class DatabaseMaestrosEIngresosTests
     <Fact>
     Public Sub ZetaVisadaEntraAInventarioUnaSolaVez()
         ' frmTraspasoinventario: each item of the visaed declaration enters its warehouse under its zeta code; a second
-        ' time is refused ("Documento ha sido Ingresado a Inventario").
+        ' time is refused ("Error al Ingresar Documento: Documento ya ha sido ingresado a Inventario").
         Declaracion(980005) : Visar(980005)
         Dim zetas = Inventario(980005)
         Assert.Equal({"101-90-000981-001", "101-90-000981-002"}, zetas)
