@@ -88,7 +88,7 @@ Public Class frmUsuarios
                             limpiar()
                             MsgBox("Datos Ingresados", MsgBoxStyle.Exclamation, "Ingreso Bodegas")
                         Catch y As Exception
-                            MsgBox("Error al Actualizar datos ", MsgBoxStyle.Exclamation, "Ingreso Bodegas")
+                            MsgBox("Error al Actualizar datos : " & y.Message, MsgBoxStyle.Exclamation, "Ingreso Bodegas")
                         End Try
                     End If
                 End If
