@@ -68,6 +68,7 @@ Public Class frmVentasDetalle
             .ValueMember = "codigo"
             .SelectedValue = 200
         End With
+        conexion.Close()
         recintos()
 
 
@@ -94,9 +95,11 @@ Public Class frmVentasDetalle
         comando2.CommandType = CommandType.StoredProcedure
         datos.TableName = "detallesalida"
         datos.Load(comando2.ExecuteReader())
+        TxtCantFacturas.Text = 0
+        TxtcantBoletas.Text = 0
         For Each fila In datos.Rows
-            ' Only types 1 and 2 are read. If no row comes back for a type, its box keeps its
-            ' earlier value.
+            ' Only types 1 and 2 are read. If no row comes back for a type, its box stays at
+            ' 0.
             If fila("ID_TIPODOC") = 1 Then
                 TxtCantFacturas.Text = IIf(fila("ID_TIPODOC") = 1, fila("CantDocumentos"), 0)
 
@@ -119,6 +122,7 @@ Public Class frmVentasDetalle
         comando.CommandType = CommandType.StoredProcedure
         Dim readerm As SqlDataReader
         readerm = comando.ExecuteReader()
+        itemLista = New List(Of CEnvioDetalle)
         If readerm.HasRows Then
             ' Line numbers start at 1 and follow the order the rows are returned.
             contador = 1
@@ -136,12 +140,14 @@ Public Class frmVentasDetalle
             End While
         End If
         CEnvioDetalleBindingSource.DataSource = itemLista
+        readerm.Close()
+        conexion.Close()
     End Sub
 
     Sub limpiar()
 
         funciones.clearControls(Me)
-        ' Clearing itemLista here is the only place it is emptied, so each Buscar adds to the
+        ' itemLista is also made anew at the start of each Buscar, so a search replaces the
         ' lines already held.
         itemLista.Clear()
         CEnvioDetalleBindingSource.Clear()
@@ -180,6 +186,7 @@ Public Class frmVentasDetalle
             estado = "PENDIENTE"
             Dim conexion As SqlConnection
             conexion = getConnection()
+            Try
             Dim comando As SqlCommand = New SqlCommand("SpIngCabDetalleVta", conexion)
             comando.CommandType = CommandType.StoredProcedure
             Dim param As SqlParameter
@@ -238,6 +245,9 @@ Public Class frmVentasDetalle
                 comando2.Dispose()
 
             Next
+            Finally
+                conexion.Close()
+            End Try
             ' Disabling Grabar after a save stops the same header from being inserted a second
             ' time under a new number.
             BtoVisar.Enabled = True
@@ -335,9 +345,9 @@ Public Class frmVentasDetalle
     End Sub
 
     Private Sub Txtfactura_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txtfactura.LostFocus
-        ' An empty box becomes 0 so that CDbl does not throw. With 0 the header is not read, but
-        ' the lines are still loaded and the send buttons are still enabled.
-        If Txtfactura.Text = Nothing Then
+        ' An empty or non-numeric box becomes 0 so that CDbl does not throw. With 0 the header is
+        ' not read, but the lines are still loaded and the send buttons are still enabled.
+        If Txtfactura.Text = Nothing OrElse Not IsNumeric(Txtfactura.Text) Then
             Txtfactura.Text = 0
         End If
 
@@ -368,6 +378,8 @@ Public Class frmVentasDetalle
                 Txtinformacion.Text = reader("InfAdicional")
 
             End If
+            reader.Close()
+            conexion.Close()
         End If
 
         ' These steps run whether or not a header was found.

@@ -508,6 +508,33 @@ Public Class DatabaseVentasEInformesTests
         Assert.Throws(Of SqlException)(Sub() grabar())
     End Sub
 
+    ' frmVentasDetalle: a second search, over a day with fewer zetas and no invoice, is what Grabar saves: neither the
+    ' first day's invoice count nor its lines.
+    <Fact>
+    Public Sub DeclaracionDeVentasGuardaLaUltimaBusqueda()
+        Uno("DELETE FROM detalleventas WHERE numero_interno IN (SELECT numero_interno FROM cab_detalle_vta WHERE fecha_inicio >= '2077-12-01')")
+        Uno("DELETE FROM cab_detalle_vta WHERE fecha_inicio >= '2077-12-01'")
+        Uno("DELETE FROM MOD_DETALLEDOCVTA WHERE CODIGO_BODEGA = 7703") : Uno("DELETE FROM MOD_DOCVTA WHERE CODIGO_BODEGA = 7703")
+        Uno("INSERT INTO MOD_DOCVTA (ID_DOC, CODIGO_BODEGA, ID_TIPODOC, FECHA_DOC) VALUES (7703001, 7703, 1, '2077-12-05'), (7703002, 7703, 2, '2077-12-20')")
+        Uno("INSERT INTO MOD_DETALLEDOCVTA (ID_DOC, CODIGO_BODEGA, ID_DETALLE, ZETA_DETALLE, CANTIDAD_DETALLE, SUBTOTAL_DETALLE) " &
+            "VALUES (7703001, 7703, 1, @z1, 1, 5), (7703001, 7703, 2, @z2, 1, 5), (7703002, 7703, 1, @z1, 2, 10)", "@z1", Zeta(770031), "@z2", Zeta(770032))
+        Dim num As Integer
+        Using f As New frmVentasDetalle
+            f.Show()
+            For Each dia In {#12/5/2077#, #12/20/2077#}
+                f.Pinicial.Value = dia : f.Pfinal.Value = dia
+                DocumentosIngresoTests.Evento(f.Pfinal, "Validating", New ComponentModel.CancelEventArgs)
+                f.btobuscaprod.PerformClick()
+            Next
+            Igual(1, f.Datadetalle.RowCount)
+            f.Txtglosa.Text = "VENTAS DICIEMBRE" : f.Txtinformacion.Text = "MODULO CD"
+            f.Btograbar.PerformClick()
+            num = CInt(f.Txtfactura.Text)
+        End Using
+        Igual(0, Uno("SELECT CantidadFacturas FROM cab_detalle_vta WHERE numero_interno = @n", "@n", num))
+        Igual({Zeta(770031)}, Tabla(Cmd("SELECT zeta FROM detalleventas WHERE numero_interno = @n", "@n", num)).Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+    End Sub
+
     ' frmLibroVtas: the sales book of a month shows each invoice's totals and taxes, an annulled one void.
     <Fact>
     Public Sub LibroDeVentas()
