@@ -179,6 +179,7 @@ Public Class frmZetadescriptores
                 cmd.Connection = cuu
                 cuu.Open()
                 cmd.ExecuteScalar()
+                cuu.Close()
                 MsgBox("Descriptor Eliminado ", MsgBoxStyle.Exclamation, "Sistema Calnelin")
                 llenarDatadescriptores()
             Else
