@@ -3,9 +3,9 @@ Namespace Renvalio
 Public Class frmborrarDoc
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim conn As SqlConnection = getConnection()
+        Using conn As SqlConnection = getConnection()
 
-        Dim comm As New SqlCommand("SpBorraTraspaso", conn)
+        Using comm As New SqlCommand("SpBorraTraspaso", conn)
         comm.CommandType = CommandType.StoredProcedure
         ' Sent as typed; MaxLength 13 fits the hinted form 506-17-123456 exactly.
         Dim param As SqlParameter = comm.Parameters.AddWithValue("@zeta", Txtzeta.Text)
@@ -13,6 +13,8 @@ Public Class frmborrarDoc
         ' exception.
         comm.ExecuteScalar()
         comm.Dispose()
+        End Using
+        End Using
 
         Dim mensaje As String = ""
         Dim titulo As String = "Renvalio-SVE"
