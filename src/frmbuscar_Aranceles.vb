@@ -51,9 +51,9 @@ Public Class frmbuscar_Aranceles
     End Function
 
     Private Sub txtBuscar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txtbuscar.TextChanged
-        ' An empty box with rows still showing gives Like '%', which brings back every row whose
-        ' column has a value.
-        If Txtbuscar.Text <> "" Or dvw.Count > 0 Then
+        ' An empty box with rows still showing or a filter in place gives Like '%', which brings
+        ' back every row whose column has a value.
+        If Txtbuscar.Text <> "" Or dvw.Count > 0 Or dvw.RowFilter <> "" Then
             ' If neither option is checked, typing leaves the filter unchanged.
             If Rbpartida.Checked = True Then
                 If Txtbuscar.Text.Trim = "'" Then
