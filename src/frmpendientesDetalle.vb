@@ -4,12 +4,13 @@ Namespace Renvalio
 Public Class frmpendientesDetalle
 
     Private Sub frmpendientesDetalle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim cn1 As SqlConnection = Nothing
         Try
             Dim da As SqlDataAdapter
             Dim cm As SqlCommand
             ' getConnection must return an open connection, since ExecuteReader runs without
             ' opening it.
-            Dim cn1 As SqlConnection = getConnection()
+            cn1 = getConnection()
             Dim dt1 As DataTable
             Dim dt2 As DataTable
             Dim dtnotas As New DataTable
@@ -35,6 +36,8 @@ Public Class frmpendientesDetalle
 
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation + vbOKOnly, "Auxiliares Pendientes")
+        Finally
+            If cn1 IsNot Nothing Then cn1.Close()
         End Try
     End Sub
 
