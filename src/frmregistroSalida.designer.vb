@@ -209,7 +209,7 @@ Partial Class frmregistroSalida
         'Seleccion
         '
         Me.Seleccion.DataPropertyName = "seleccion"
-        Me.Seleccion.FalseValue = "true"
+        Me.Seleccion.FalseValue = "false"
         Me.Seleccion.HeaderText = "Selección"
         Me.Seleccion.IndeterminateValue = "false"
         Me.Seleccion.Name = "Seleccion"
