@@ -6,6 +6,7 @@ Public Class frmtiposDocumentos
         Dim tt As New DataTable
         Dim con As SqlClient.SqlConnection
         con = getConnection()
+        Try
         Dim com As New SqlClient.SqlCommand
         com.Connection = con
         com.CommandText = ("select * from documentos ")
@@ -17,7 +18,9 @@ Public Class frmtiposDocumentos
             .DisplayMember = "nombre"
             .ValueMember = "documentos"
         End With
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Private Sub btocancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btocancelar.Click
