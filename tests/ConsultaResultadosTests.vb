@@ -25,16 +25,8 @@ Public Class ConsultaResultadosTests
     ' Legalización (Form2) finds it and gives it its legalisation number.
     <Fact>
     Public Sub ConsultasLlevanElEnvioAVisadoYSuSalidaATerminado()
-        For Each t In {"DELETE FROM enviados WHERE numint IN (880402, 880101)", "DELETE FROM detregistrosalida WHERE numdoc = 880402",
-                       "DELETE FROM registrosalida WHERE numdoc = 880402", "DELETE FROM detnota WHERE numint = 880402",
-                       "DELETE FROM nota WHERE numint = 880402",
-                       "INSERT INTO nota (numint, fecha, tipdoc, procedencia, destino, bodega, boddes) VALUES (880402, NOW(), 402, 'EXT', 'RDP', 8804, 8804)",
-                       "INSERT INTO detnota (numint, numite, codigo, cantidad, zeta, bodega) VALUES (880402, 1, 'CR-1', 2, '101-26-000001', 8804)",
-                       "INSERT IGNORE INTO modulo (bodega, descrip, codubimall, codubisecm, codubimod) VALUES (8804, 'MODULO CR', '8804', 'A', '01')"}
-            OtherScreensTests.Sql(t)
-        Next
-        OtherScreensTests.Sql("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (@p0, @p1, 65000, 900)", Now.Year, Now.Month)
-        variables.musuario = "PRUEBA" : variables.rutusuario = 76123456 : variables.digusuario = "K"
+        OtherScreensTests.Sql("DELETE FROM enviados WHERE numint = 880101")
+        Notas(880402)
         Dim mensajes As New List(Of String)
         Dim responder = Sub(d As Form)
                             mensajes.Add(CStr(d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(d)))
@@ -80,15 +72,7 @@ Public Class ConsultaResultadosTests
     ' Consultas, is stored without the visaed note's signer.
     <Fact>
     Public Sub PendienteTrasUnVisadoNoTomaSuFirmante()
-        For Each t In {"DELETE FROM enviados WHERE numint IN (880403, 880404)", "DELETE FROM detnota WHERE numint IN (880403, 880404)",
-                       "DELETE FROM nota WHERE numint IN (880403, 880404)",
-                       "INSERT INTO nota (numint, fecha, tipdoc, procedencia, destino, bodega, boddes) VALUES (880403, NOW(), 402, 'EXT', 'RDP', 8804, 8804), (880404, NOW(), 402, 'EXT', 'RDP', 8804, 8804)",
-                       "INSERT INTO detnota (numint, numite, codigo, cantidad, zeta, bodega) VALUES (880403, 1, 'CR-1', 2, '101-26-000001', 8804), (880404, 1, 'CR-1', 2, '101-26-000001', 8804)",
-                       "INSERT IGNORE INTO modulo (bodega, descrip, codubimall, codubisecm, codubimod) VALUES (8804, 'MODULO CR', '8804', 'A', '01')"}
-            OtherScreensTests.Sql(t)
-        Next
-        OtherScreensTests.Sql("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (@p0, @p1, 65000, 900)", Now.Year, Now.Month)
-        variables.musuario = "PRUEBA" : variables.rutusuario = 76123456 : variables.digusuario = "K"
+        Notas(880403, 880404)
         Dim responder = Sub(d As Form) d.BeginInvoke(New Action(AddressOf d.Close))
         Dim enviar = Sub(numint As Integer, hora As String)
                          OtherScreensTests.Clic(Sub() Call New CrearDocumentoXML().CrearXML(402, numint), responder)
@@ -113,15 +97,8 @@ Public Class ConsultaResultadosTests
     ' Salida Bodega of a visaed note with the N° of packages box cleared asks for the packages.
     <Fact>
     Public Sub SalidaSinCantidadDeBultosLaPide()
-        For Each t In {"DELETE FROM enviados WHERE numint = 880405", "DELETE FROM detnota WHERE numint = 880405",
-                       "DELETE FROM nota WHERE numint = 880405",
-                       "INSERT INTO nota (numint, fecha, tipdoc, procedencia, destino, bodega, boddes) VALUES (880405, NOW(), 402, 'EXT', 'RDP', 8804, 8804)",
-                       "INSERT INTO detnota (numint, numite, codigo, cantidad, zeta, bodega) VALUES (880405, 1, 'CR-1', 2, '101-26-000001', 8804)",
-                       "INSERT IGNORE INTO modulo (bodega, descrip, codubimall, codubisecm, codubimod) VALUES (8804, 'MODULO CR', '8804', 'A', '01')",
-                       "INSERT INTO enviados (numint, tipodoc, estado, numeroat, fechaenv) VALUES (880405, 402, 'VISADO', 99, '2031-05-05')"}
-            OtherScreensTests.Sql(t)
-        Next
-        OtherScreensTests.Sql("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (@p0, @p1, 65000, 900)", Now.Year, Now.Month)
+        Notas(880405)
+        OtherScreensTests.Sql("INSERT INTO enviados (numint, tipodoc, estado, numeroat, fechaenv) VALUES (880405, 402, 'VISADO', 99, '2031-05-05')")
         Dim mensajes As New List(Of String)
         Dim responder = Sub(d As Form)
                             mensajes.Add(CStr(d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(d)))
@@ -184,5 +161,22 @@ Public Class ConsultaResultadosTests
             l.Button1.PerformClick()
             Assert.False(l.barra.Visible)
         End Using
+    End Sub
+
+    ' Consumption notes (402) of one line each in module 8804, without any earlier sending or exit; the month's
+    ' customs dollar and the user who sends them.
+    Private Shared Sub Notas(ParamArray numints As Integer())
+        For Each n In numints
+            For Each t In {"DELETE FROM enviados WHERE numint = @p0", "DELETE FROM detregistrosalida WHERE numdoc = @p0",
+                           "DELETE FROM registrosalida WHERE numdoc = @p0", "DELETE FROM detnota WHERE numint = @p0",
+                           "DELETE FROM nota WHERE numint = @p0",
+                           "INSERT INTO nota (numint, fecha, tipdoc, procedencia, destino, bodega, boddes) VALUES (@p0, NOW(), 402, 'EXT', 'RDP', 8804, 8804)",
+                           "INSERT INTO detnota (numint, numite, codigo, cantidad, zeta, bodega) VALUES (@p0, 1, 'CR-1', 2, '101-26-000001', 8804)"}
+                OtherScreensTests.Sql(t, n)
+            Next
+        Next
+        OtherScreensTests.Sql("INSERT IGNORE INTO modulo (bodega, descrip, codubimall, codubisecm, codubimod) VALUES (8804, 'MODULO CR', '8804', 'A', '01')")
+        OtherScreensTests.Sql("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (@p0, @p1, 65000, 900)", Now.Year, Now.Month)
+        variables.musuario = "PRUEBA" : variables.rutusuario = 76123456 : variables.digusuario = "K"
     End Sub
 End Class
