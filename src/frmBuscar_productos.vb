@@ -35,7 +35,7 @@ Public Class frmBuscar_productos
                 Else
                     ' Doubling single quotes keeps the text inside the filter literal; the
                     ' trailing % makes this a prefix match, e.g. ab'c gives modelo Like 'ab''c%'.
-                    dvw.RowFilter = "modelo" & " Like " & "'" & EscaparLike(Txtbuscar.Text) & "%'"
+                    dvw.RowFilter = "modelo" & " Like " & "'" & EscaparFiltro(Txtbuscar.Text) & "%'"
                 End If
             End If
             If Rbpartida.Checked Then
@@ -43,7 +43,7 @@ Public Class frmBuscar_productos
                     MsgBox("Caracter no Valido", MsgBoxStyle.Critical, "Dato no Valido")
                     Exit Sub
                 Else
-                    dvw.RowFilter = "codigo" & " Like " & "'" & EscaparLike(Txtbuscar.Text) & "%'"
+                    dvw.RowFilter = "codigo" & " Like " & "'" & EscaparFiltro(Txtbuscar.Text) & "%'"
                 End If
             ElseIf Rbnombre.Checked Then
                 If Txtbuscar.Text.Trim = "'" Then
@@ -52,27 +52,12 @@ Public Class frmBuscar_productos
                 Else
                     ' The leading % makes description a contains match, unlike code and model,
                     ' which match from the start.
-                    dvw.RowFilter = "descripcion" & " Like " & "'%" & EscaparLike(Txtbuscar.Text) & "%'"
+                    dvw.RowFilter = "descripcion" & " Like " & "'%" & EscaparFiltro(Txtbuscar.Text) & "%'"
                 End If
             End If
             Dgvpartidas.DataSource = dvw
         End If
     End Sub
-
-    Private Function EscaparLike(ByVal texto As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In texto
-            Select Case c
-                Case "["c, "]"c, "*"c, "%"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
 
     Private Sub dgvPartidas_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Dgvpartidas.DoubleClick
         ' Y is -1 when there is no current cell.

@@ -397,17 +397,6 @@ Public Class frmConsultaSaldos
     Private Sub EnlazarDatos()
         Dgvpartidas.DataSource = dvw
     End Sub
-    Private Shared Function EscaparLike(ByVal texto As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In texto
-            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
-                sb.Append("[").Append(c).Append("]")
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
     ''' <summary>
     ''' RdModelo is not handled here, so switching to it keeps the current text.
     ''' </summary>
@@ -428,7 +417,7 @@ Public Class frmConsultaSaldos
                 End If
                 ' Modelo and código filters match a prefix. The descripción filter matches
                 ' anywhere in the text.
-                dvw.RowFilter = "modelo Like '" & EscaparLike(Txtbuscar.Text.Replace("'", "''")) & "%'"
+                dvw.RowFilter = "modelo Like '" & EscaparFiltro(Txtbuscar.Text) & "%'"
             End If
             If Rbpartida.Checked = True Then
 
@@ -436,13 +425,13 @@ Public Class frmConsultaSaldos
                     MsgBox("Caracter no Valido", MsgBoxStyle.Critical, "Dato no Valido")
                     Exit Sub
                 End If
-                dvw.RowFilter = "codigo Like '" & EscaparLike(Txtbuscar.Text.Replace("'", "''")) & "%'"
+                dvw.RowFilter = "codigo Like '" & EscaparFiltro(Txtbuscar.Text) & "%'"
             ElseIf Rbnombre.Checked = True Then
                 If Txtbuscar.Text.Trim = "'" Then
                     MsgBox("Caracter no Valido", MsgBoxStyle.Critical, "Dato no Valido")
                     Exit Sub
                 End If
-                dvw.RowFilter = "descripcion Like '%" & EscaparLike(Txtbuscar.Text.Replace("'", "''")) & "%'"
+                dvw.RowFilter = "descripcion Like '%" & EscaparFiltro(Txtbuscar.Text) & "%'"
 
             End If
             Dgvpartidas.DataSource = dvw

@@ -31,25 +31,6 @@ Public Class frmbuscar_Aranceles
 
     End Sub
 
-    ''' <summary>
-    ''' Makes typed text match literally inside a RowFilter LIKE: quotes are doubled and *, %, [ and
-    ''' ] are bracketed, so "a'b*" becomes "a''b[*]".
-    ''' </summary>
-    Private Function EscaparFiltro(ByVal texto As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each ch As Char In texto
-            Select Case ch
-                Case "'"c
-                    sb.Append("''")
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(ch).Append("]")
-                Case Else
-                    sb.Append(ch)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
-
     Private Sub txtBuscar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txtbuscar.TextChanged
         ' An empty box with rows still showing or a filter in place gives Like '%', which brings
         ' back every row whose column has a value.

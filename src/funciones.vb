@@ -171,5 +171,24 @@ Module funciones
     Public Function numero(ByVal caja As TextBox) As Decimal
         Return If(IsNumeric(caja.Text), CDec(caja.Text), 0D)
     End Function
+
+    ''' <summary>
+    ''' Makes typed text match literally inside a RowFilter LIKE: quotes are doubled and *, %, [ and
+    ''' ] are bracketed, so "a'b*" becomes "a''b[*]".
+    ''' </summary>
+    Public Function EscaparFiltro(ByVal texto As String) As String
+        Dim sb As New System.Text.StringBuilder
+        For Each ch As Char In texto
+            Select Case ch
+                Case "'"c
+                    sb.Append("''")
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(ch).Append("]")
+                Case Else
+                    sb.Append(ch)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 End Module
 End Namespace
