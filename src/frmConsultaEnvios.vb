@@ -22,18 +22,15 @@ Public Class frmConsultaEnvios
         OCommand.Connection = conn
         OCommand.CommandType = CommandType.StoredProcedure
 
-        Try
-            tblenvio.TableName = "envios"
-            tblenvio.Load(OCommand.ExecuteReader())
+        tblenvio.TableName = "envios"
 
-            Try
-                Dim ODataAdapter As New SqlDataAdapter(OCommand)
-                Dataenvios.DataSource = tblenvio
-                ODataAdapter.Fill(tblenvios, "envios")
-                conn.Close()
-            Catch Err As Exception
-                Throw New ApplicationException(Err.Message.ToString)
-            End Try
+        Try
+            tblenvio.Load(OCommand.ExecuteReader())
+            Dim ODataAdapter As New SqlDataAdapter(OCommand)
+            Dataenvios.DataSource = tblenvio
+            ODataAdapter.Fill(tblenvios, "envios")
+        Catch Err As Exception
+            Throw New ApplicationException(Err.Message.ToString)
         Finally
             conn.Close()
         End Try

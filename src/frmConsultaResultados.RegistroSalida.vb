@@ -186,7 +186,6 @@ Partial Public Class frmConsultaResultados
             MsgBox(mgs, 48, "Sistema Sve")
             ' With no response array the method returns here, so the panel stays visible.
             If IsNothing(arrayResp) Then
-                proxy.Close()
                 Exit Sub
             End If
             ' Only the first response entry is checked. "0" is treated as acceptance, and only on

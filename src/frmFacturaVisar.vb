@@ -15,8 +15,6 @@ Public Class frmFacturaVisar
             Dim rdr As New SqlClient.SqlDataAdapter(mcomand)
             Datafacturas.DataSource = mdtable
             rdr.Fill(motdset, "visar")
-        Catch ex As Exception
-            Throw
         Finally
             mconn.Close()
         End Try

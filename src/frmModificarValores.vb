@@ -105,7 +105,7 @@ Public Class frmModificarValores
         Me.Close()
     End Sub
 
-    Private Sub Txtfactura_MarginChanged(sender As Object, e As System.EventArgs) Handles Txtfactura.KeyPress
+    Private Sub Txtfactura_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txtfactura.KeyPress
         clValida.NumeroEnt(e, Txtfactura)
     End Sub
 

@@ -6,7 +6,7 @@ Public Class frmProductosMaximo
 
         ' This is checked again here because Validating only shows a message and lets focus leave
         ' the box.
-        If Txtmaximo.Text = "" OrElse Val(Txtmaximo.Text) <= 0 Then
+        If Val(Txtmaximo.Text) <= 0 Then
             MsgBox("Debe Ingresar Valor Mayor a 0", MsgBoxStyle.Exclamation, "Renvalio-SVe")
             Txtmaximo.Focus()
             Return
@@ -26,7 +26,8 @@ Public Class frmProductosMaximo
         ' below get only the date part.
         SqlCmd.Parameters("@d").Value = DateDesde.Value
         SqlCmd.Parameters("@h").Value = DateHasta.Value
-        ' An empty box or a value not above zero is rejected above. The text is converted to Int when the command runs.
+        ' An empty box or a value not above zero is rejected above. The text is converted to Int
+        ' when the command runs.
         SqlCmd.Parameters("@numero").Value = Txtmaximo.Text
         SqlCmd.CommandType = CommandType.StoredProcedure
 
