@@ -417,10 +417,10 @@ Partial Public Class CrearDocumentoXML
                     temporalitem.unidad_medida_venta_codigo = ItmDc201("umedcod")
                     temporalitem.cantidad = Format(ItmDc201("cantidad"), "##0.00")
 
-                    ' An item needs more than one descriptor row. With none or exactly one, the
-                    ' whole document is abandoned: the item's zeta is shown, the writer is closed,
-                    ' and the file keeps only the XML declaration written earlier.
-                    If DocumentoZf.Tables("Descriptores").Select("Item = " & ItmDc201("numite")).Length > 1 Then
+                    ' An item needs at least one descriptor row. With none, the whole document is
+                    ' abandoned: the item's zeta is shown, the writer is closed, and the file keeps
+                    ' only the XML declaration written earlier.
+                    If DocumentoZf.Tables("Descriptores").Select("Item = " & ItmDc201("numite")).Length > 0 Then
                         contador_deDesc201 = 0
                         Dim Descripcction_201(CType(DocumentoZf.Tables("Descriptores").Select("Item = " & ItmDc201("numite")).Length, Integer)) As Renvalio.clsDocSalidaSva.descriptor
                         Dim campoDescriptor() = DocumentoZf.Tables("Descriptores").Select("Item = " & ItmDc201("numite"))

@@ -201,6 +201,38 @@ Public Class FacturasTests
         Assert.Equal({"Creación Factura", "Anulación Facturas"}, avisos)
     End Sub
 
+    ' A sales note of one line whose product has a single SVE descriptor: its invoice's SVE exit file holds that
+    ' descriptor.
+    <Fact>
+    Public Sub SalidaConUnSoloDescriptor()
+        Existencias(201, 8, 1, "RDP")
+        Valor("Delete From prod_descriptor Where codigo = 'FT-A' And descriptor = 4")
+        Dim nota As Integer
+        Using f As New frmDcSalidaModulo
+            f.Show()
+            DocumentosIngresoTests.Evento(f.Btograbar, "Click")
+            nota = CInt(f.Txtfactura.Text)
+            f.TxtCodigo.Text = "FT-A"
+            DocumentosIngresoTests.Evento(f.TxtCodigo, "LostFocus")
+            f.txtcant.Text = "2"
+            f.txtprecio.Text = "10"
+            DocumentosIngresoTests.Evento(f.Btograbaitem, "Click")
+        End Using
+        Dim folio As Integer = Valor("Select coalesce(max(numdoc), 0) + 1 From factura")
+        Using f As New frmFacturas
+            f.Show()
+            f.Txtfactura.Text = nota
+            DocumentosIngresoTests.Evento(f.Txtfactura, "LostFocus")
+            f.Txtfolio.Text = folio
+            DocumentosIngresoTests.Evento(f.Btograbar, "Click")
+            f.cbotiposBultos.SelectedValue = 91 : f.Txtcantidadbul.Text = "5" : f.Txtpeso.Text = "10"
+            DocumentosIngresoTests.Evento(f.BtoGrabarBul, "Click")
+        End Using
+        Call New CrearDocumentoXML().create201XML_adu(folio)
+        Assert.Contains("<descriptor_valor>A</descriptor_valor>", IO.File.ReadAllText("C:/XML/DocSalida_adu_" & folio & ".xml"))
+        Assert.Equal({"Creación Factura"}, avisos)
+    End Sub
+
     ' A change of location (301) saved with no region picked, out of warehouse 9401 into module 9402.
     <Fact>
     Public Sub CambioDeUbicacionSeGraba()
