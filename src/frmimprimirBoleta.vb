@@ -15,15 +15,15 @@ Public Class frmimprimirBoleta
         Return FormatoChile
     End Function
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Sizes are in hundredths of an inch: 8.5 by 1.3 inches.
+        Dim Psize As New PaperSize("Boletamodulo", 850, 130)
+        ImpBoleta.DefaultPageSettings.PaperSize = Psize
         Me.ImpBoleta.Print()
     End Sub
 
     Private Sub ImpBoleta_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles ImpBoleta.PrintPage
         Dim str As String = ""
         Dim lin As Integer = 10
-        ' Sizes are in hundredths of an inch: 8.5 by 1.3 inches.
-        Dim Psize As New PaperSize("Boletamodulo", 850, 130)
-        pBoleta.DefaultPageSettings.PaperSize = Psize
         Dim p10TNR As New Font("Arial", 8, FontStyle.Regular, GraphicsUnit.Point)
         Dim cn As SqlClient.SqlConnection = getConnection()
         Dim sentenciaSQL As New SqlClient.SqlCommand

@@ -100,6 +100,20 @@ Public Class ImpresionTests
         Assert.Contains("BOLETA PANTALLAS", gs.StandardOutput.ReadToEnd())
     End Sub
 
+    ' Imprimir Boleta: the page is printed on the boleta's paper, 8.5 by 1.3 inches, not on the printer's default.
+    <Fact>
+    Public Sub BoletaSaleEnElPapelDeBoleta()
+        Dim papel As Drawing.Printing.PaperSize = Nothing
+        Using f As New frmimprimirBoleta
+            f.Show()
+            f.TextBox1.Text = "9401"
+            f.ImpBoleta.PrintController = New Drawing.Printing.PreviewPrintController
+            AddHandler f.ImpBoleta.PrintPage, Sub(s, e) papel = e.PageSettings.PaperSize
+            f.Button1.PerformClick()
+        End Using
+        Assert.Equal({850, 130}, {papel.Width, papel.Height})
+    End Sub
+
     ' Informe de Producción: an input picked in frmsaldos is accepted up to the zeta's physical balance.
     <Fact>
     Public Sub InformeProduccionAceptaElInsumoElegidoEnSaldos()
