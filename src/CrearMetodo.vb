@@ -24,7 +24,6 @@ Public Class CrearMetodo
             Dim adaptador As New SqlClient.SqlDataAdapter
             adaptador.SelectCommand = comando
             adaptador.Fill(tabla)
-        Catch ex As Exception
         Finally
             comando.Connection.Close()
         End Try

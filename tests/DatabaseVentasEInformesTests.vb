@@ -674,6 +674,13 @@ Public Class DatabaseVentasEInformesTests
         Igual(Zeta(770020), ds.Tables("Insumos").Rows(0)("zeta"))
     End Sub
 
+    ' Buscadatos.BuscaCifItem: a report number that the procedure can't take reaches the caller as the procedure's error,
+    ' not as a report without rows.
+    <Fact>
+    Public Sub BuscaCifItemDaElErrorDelProcedimiento()
+        Assert.Throws(Of SqlException)(Sub() Buscadatos.BuscaCifItem("X", 1))
+    End Sub
+
     ' frmConsultaResultados: a production report visaed (act_documento, then Actualizar_InformeProd) enters the
     ' inventory: its inputs leave their balance, its product enters as a zeta of its own at its inputs' CIF.
     <Fact>
