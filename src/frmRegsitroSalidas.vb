@@ -63,8 +63,10 @@ Public Class frmRegsitroSalidas
         sqlcmd.Parameters("@tipodoc").Value = mtipdoc
         sqlcmd.CommandType = CommandType.StoredProcedure
         adpt = New SqlClient.SqlDataAdapter(sqlcmd)
-        ' Fill adds rows to the form-level Salidas table. That table is dropped only in
-        ' Button2_Click, after the XML is written.
+        ' Fill adds rows to the form-level Salidas table, so it is emptied first: leaving the box
+        ' again, or for another invoice, lists only this invoice's warehouses. Button2_Click drops it
+        ' after the XML is written.
+        If dS.Tables.Contains("Salidas") Then dS.Tables("Salidas").Clear()
         adpt.Fill(dS, "Salidas")
         With CboUbicaciones
             .DataSource = dS.Tables("Salidas")

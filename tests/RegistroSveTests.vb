@@ -98,6 +98,30 @@ Public Class RegistroSveTests
         Assert.Equal("TERMINADO", FacturasTests.Valor("SELECT estado FROM nota WHERE numint = 9411"))
     End Sub
 
+    ' Informar Salida de Mercancías: the number box left twice lists its warehouse once, and two packages each write their own items.
+    <Fact>
+    Public Sub SalidaConDosBultosEscribeCadaUnoConSusItems()
+        OtherScreensTests.Sql("DELETE FROM detregistrosalida WHERE numdoc = 9412; DELETE FROM registrosalida WHERE numdoc = 9412; DELETE FROM detnota WHERE numint = 9412; " &
+                              "DELETE FROM nota WHERE numint = 9412; DELETE FROM modulo WHERE bodega = 9412; INSERT IGNORE INTO tipo_bulto (codigo, descrip) VALUES (91, 'CAJAS')")
+        OtherScreensTests.Sql("INSERT INTO modulo (bodega, descrip, codubimall, codubisecm, codubimod, tipo) VALUES (9412, 'MODULO SALIDA', 'R1', 'M2', 'G4', 1); " &
+                              "INSERT INTO nota (numint, tipdoc, estado) VALUES (9412, 301, 'VISADO'); " &
+                              "INSERT INTO detnota (numint, numite, codigo, descrip, cantidad, zeta, bodega) VALUES (9412, 1, 'SAL-A', 'PRODUCTO', 3, 'Z9412', 9412), (9412, 2, 'SAL-B', 'PRODUCTO', 1, 'Z9412', 9412), (9412, 3, 'SAL-C', 'PRODUCTO', 1, 'Z9412', 9412); " &
+                              "INSERT INTO registrosalida (idsalida, numdoc, tipodoc, bodega, idbulto, cantidad, peso) VALUES (94121, 9412, 301, 9412, 91, 1, 2), (94122, 9412, 301, 9412, 91, 1, 3); " &
+                              "INSERT INTO detregistrosalida (idsalida, numdoc, tipodoc, bodega, numite, codigo, numvis, fechavis) VALUES (94121, 9412, 301, 9412, 1, 301, 8, 2026), (94121, 9412, 301, 9412, 2, 301, 8, 2026), (94122, 9412, 301, 9412, 3, 301, 8, 2026)")
+        Using frm As New frmRegsitroSalidas
+            frm.Show()
+            variables.mtipdoc = 301
+            frm.DecIDGlobal.Text = "9412"
+            DocumentosIngresoTests.Evento(frm.DecIDGlobal, "LostFocus")
+            DocumentosIngresoTests.Evento(frm.DecIDGlobal, "LostFocus")
+            Assert.Equal(1, frm.CboUbicaciones.Items.Count)
+            Avisos(Sub() DocumentosIngresoTests.Evento(frm.Button2, "Click"))
+        End Using
+        Dim xml = System.Xml.Linq.XDocument.Load("C:/XML/DocRegistraSalida9412.xml")
+        Assert.Single(xml.Root.Elements("salida"))
+        Assert.Equal({"301-26-000008-001 301-26-000008-002", "301-26-000008-003"}, xml.Root.Element("salida").Elements("bulto").Select(Function(b) String.Join(" ", b.Element("items").Elements().Select(Function(i) i.Value))))
+    End Sub
+
     ' Emisión Documentos SVE: SVE's PDF of the document picked is written beside the program and opened with AcroRd32.exe.
     <Fact>
     Public Sub EmisionEscribeElPdfYLoAbre()
