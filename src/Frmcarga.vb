@@ -2,8 +2,8 @@ Imports System.Data.OleDb
 Namespace Renvalio
 Public Class frmcarga
     ''' <summary>
-    ''' Kept at form level, so every load through CargarDatosArchivo fills this same DataSet, and
-    ''' the grid always binds to Tables(0).
+    ''' Kept at form level and emptied before each load through CargarDatosArchivo, so the grid
+    ''' always binds to Tables(0), which holds the last book's rows alone.
     ''' </summary>
     Dim dsfile As New DataSet
 
@@ -44,11 +44,12 @@ Public Class frmcarga
 Public Function CargarDatosArchivo(ByVal SLibro As String, ByVal sHoja As String) As Boolean
         Dim bRetorno As Boolean = False
 
-        ' Jet 4.0 with Excel 8.0 reads .xls workbooks. HDR=YES takes the first row as field names,
-        ' and the DataPropertyName bindings below depend on that.
-        Dim sCadena As String = "Provider=Microsoft.Jet.OLEDB.4.0;" & _
+        ' Jet 4.0 with Excel 8.0 reads .xls workbooks, ACE 12.0 with Excel 12.0 Xml the .xlsx ones
+        ' that the dialog also offers. HDR=YES takes the first row as field names, and the
+        ' DataPropertyName bindings below depend on that.
+        Dim sCadena As String = "Provider=" & If(SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase), "Microsoft.ACE.OLEDB.12.0", "Microsoft.Jet.OLEDB.4.0") & ";" & _
                                 "Data Source=" & SLibro & ";" & _
-                                "Extended Properties=""Excel 8.0;HDR=YES"""
+                                "Extended Properties=""" & If(SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase), "Excel 12.0 Xml", "Excel 8.0") & ";HDR=YES"""
 
         Try
             Dim cnnNueva As New OleDbConnection(sCadena)
@@ -62,6 +63,7 @@ Public Function CargarDatosArchivo(ByVal SLibro As String, ByVal sHoja As String
             ' Jet names a worksheet with a trailing "$". The adapter opens and closes its own
             ' connection from the string.
             Dim daNueva As New OleDbDataAdapter("Select * From [" & sHoja & "$]", sCadena)
+            dsfile.Reset()
             daNueva.Fill(dsfile)
 
 
@@ -166,9 +168,9 @@ Public Function CargarDatosArchivo1(ByVal SLibro As String, ByVal sHoja As Strin
         Dim dsNuevo As New DataSet
         Dim bRetorno As Boolean = False
 
-        Dim sCadena As String = "Provider=Microsoft.Jet.OLEDB.4.0;" & _
+        Dim sCadena As String = "Provider=" & If(SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase), "Microsoft.ACE.OLEDB.12.0", "Microsoft.Jet.OLEDB.4.0") & ";" & _
                                 "Data Source=" & SLibro & ";" & _
-                                "Extended Properties=""Excel 8.0;HDR=YES"""
+                                "Extended Properties=""" & If(SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase), "Excel 12.0 Xml", "Excel 8.0") & ";HDR=YES"""
 
         Try
             Dim cnnNueva As New OleDbConnection(sCadena)

@@ -88,6 +88,19 @@ Public Class ExcelTests
         Assert.Equal(90D, CDec(FacturasTests.Valor("SELECT cifuni FROM saldos WHERE zeta = 'XL-Z2' AND codigo = 'XL-B'")))
     End Sub
 
+    ' Carga Inventario Inicial: Hoja1 loaded a second time shows its rows once.
+    <Fact>
+    Public Sub InventarioInicialDelLibroCargadoDosVecesNoSeRepite()
+        Dim ruta = Libro("Hoja1", {"Item", "nrovis", "tipo", "anio", "Item_codigo", "bodega", "des", "Codigo", "arancel_codigo", "fecha_visacion", "pais_proc_codigo", "moneda_codigo", "umedida_sigla", "Item_Cantidad", "stock_disponible", "valor_cif_unit", "valot_ing_unit"},
+                         {1, 7001, 101, 2024, "XL-Z1", 9102, "NOTEBOOK", "XL-A", 84713000, "2024-03-15", 997, 13, "U", 10, 8, 250, 0})
+        Using frm As New frmcarga
+            frm.Show()
+            Assert.True(frm.CargarDatosArchivo(ruta, "Hoja1"))
+            Assert.True(frm.CargarDatosArchivo(ruta, "Hoja1"))
+            Assert.Equal({"XL-A"}, frm.dgvdatos.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Codigo").Value)))
+        End Using
+    End Sub
+
     ' Declaración de Ingreso: Hoja1 loads into DataCarga and BtoAgregar adds its lines as items.
     <Fact>
     Public Sub DeclaracionTomaLasLineasDeLaHojaComoItems()

@@ -1,6 +1,7 @@
 ' Stands in for the Excel sheets that the program reads through Jet OLE DB (System.Data.OleDb with
-' "Microsoft.Jet.OLEDB.4.0" and "Excel 8.0"), which Mono leaves unimplemented ("OleDb is not
-' implemented."). It lives in the program's own namespace, so the program's calls find it first.
+' "Microsoft.Jet.OLEDB.4.0" and "Excel 8.0", or ACE 12.0 for an .xlsx book), which Mono leaves
+' unimplemented ("OleDb is not implemented."). It lives in the program's own namespace, so the
+' program's calls find it first.
 ' Fill reads the book that the connection string's Data Source names with ExcelDataReader, takes
 ' the sheet that "Select * From [Name$]" names, the first row as the column names (HDR=YES),
 ' numbers as Double and empty cells as DBNull, as Jet gives them.
