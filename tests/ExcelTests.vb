@@ -122,4 +122,19 @@ Public Class ExcelTests
             Assert.Equal({4D, 50D}, {items(0)("cant"), items(1)("fobite")}.Select(Function(v) CDec(v)))
         End Using
     End Sub
+
+    ' Declaración de Ingreso: Hoja1 loaded a second time shows its lines once in DataCarga.
+    <Fact>
+    Public Sub DeclaracionConLaHojaCargadaDosVecesNoRepiteLineas()
+        Dim ruta = Libro("Hoja1", {"Codigo", "Bars", "Fob_total_Item", "Cif_total_Item", "Cifunitario"}, {"XL-C", 4, 40, 48, 12})
+        variables.tiposal = 101
+        variables.tipodoc = 1
+        variables.mprocedencia = "EXT"
+        Using frm As New frmDocumentosIngreso
+            frm.Show()
+            Assert.True(frm.CargarDatosArchivo(ruta, "Hoja1"))
+            Assert.True(frm.CargarDatosArchivo(ruta, "Hoja1"))
+            Assert.Equal({"XL-C"}, frm.DataCarga.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Codigo").Value)))
+        End Using
+    End Sub
 End Class
