@@ -48,10 +48,13 @@ Public Class cargadescripcion
             ' label and value of the last match.
             If aux(i).IndexOf("Cod.Prod") <> -1 Or aux(i).IndexOf("COD.PROD") <> -1 Then
                 ' Text after a second colon is dropped; a part with no colon makes auxa(1) throw
-                ' IndexOutOfRangeException.
+                ' IndexOutOfRangeException. The value is the product's code (descriptor 23 holds it
+                ' too), which this part and the ones after it are stored under; a part before it
+                ' goes with a null code, which moddescriptor skips.
                 auxa = aux(i).Split(":")
                 etiquetan = Trim(auxa(0))
                 valor = Trim(auxa(1))
+                codigo = valor
                 descripcion = descripcion + "Cod.Prod: " + valor + ";"
             End If
             If aux(i).IndexOf("Nombre") <> -1 Or aux(i).IndexOf("NOMBRE") <> -1 Then
@@ -112,11 +115,17 @@ Public Class cargadescripcion
             Sql.Parameters.Add("@mdes", SqlDbType.Char, 100)
             Sql.Parameters.Add("@mdescrip", SqlDbType.Int)
             Sql.Parameters.Add("@npart", SqlDbType.Char, 16)
+            Sql.Parameters("@mcod").Value = If(codigo <> "", codigo, DBNull.Value)
+            Sql.Parameters("@mdes").Value = valorDescriptor
+            Sql.Parameters("@mdescrip").Value = codigoDescriptor
+            Sql.Parameters("@npart").Value = ""
             Sql.ExecuteScalar()
             Sql.Dispose()
 
-            ' Cleared so a part that matches no label does not resend the previous value.
+            ' Cleared so a part that matches no label goes under no descriptor (0) and does not
+            ' blank the value just stored for the previous label.
             valor = ""
+            etiquetan = ""
 
         Next i
 

@@ -58,4 +58,17 @@ Public Class UnopenedScreensTests
             Assert.Equal("9601", f.DecIDGlobal.Text)
         End Using
     End Sub
+
+    ' cargadescripcion: a typed description stores each label's value as that descriptor of the
+    ' product its COD.PROD part names.
+    <Fact>
+    Public Sub CargaDescripcionGuardaLosDescriptoresDelProducto()
+        OtherScreensTests.Sql("DELETE FROM prod_descriptor WHERE codigo = 'DESC-P1'")
+        Using f As New cargadescripcion
+            f.Show()
+            f.Txttexto.Text = "COD.PROD: DESC-P1, NOMBRE: SUJETADOR PARA HI-HAT"
+            f.Button1.PerformClick()
+        End Using
+        Assert.Equal("SUJETADOR PARA HI-HAT", FacturasTests.Valor("SELECT descrip FROM prod_descriptor WHERE codigo = 'DESC-P1' AND descriptor = 1"))
+    End Sub
 End Class
