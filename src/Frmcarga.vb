@@ -47,9 +47,10 @@ Public Function CargarDatosArchivo(ByVal SLibro As String, ByVal sHoja As String
         ' Jet 4.0 with Excel 8.0 reads .xls workbooks, ACE 12.0 with Excel 12.0 Xml the .xlsx ones
         ' that the dialog also offers. HDR=YES takes the first row as field names, and the
         ' DataPropertyName bindings below depend on that.
-        Dim sCadena As String = "Provider=" & If(SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase), "Microsoft.ACE.OLEDB.12.0", "Microsoft.Jet.OLEDB.4.0") & ";" & _
+        Dim bXlsx As Boolean = SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase)
+        Dim sCadena As String = "Provider=" & If(bXlsx, "Microsoft.ACE.OLEDB.12.0", "Microsoft.Jet.OLEDB.4.0") & ";" & _
                                 "Data Source=" & SLibro & ";" & _
-                                "Extended Properties=""" & If(SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase), "Excel 12.0 Xml", "Excel 8.0") & ";HDR=YES"""
+                                "Extended Properties=""" & If(bXlsx, "Excel 12.0 Xml", "Excel 8.0") & ";HDR=YES"""
 
         Try
             Dim cnnNueva As New OleDbConnection(sCadena)
@@ -168,9 +169,10 @@ Public Function CargarDatosArchivo1(ByVal SLibro As String, ByVal sHoja As Strin
         Dim dsNuevo As New DataSet
         Dim bRetorno As Boolean = False
 
-        Dim sCadena As String = "Provider=" & If(SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase), "Microsoft.ACE.OLEDB.12.0", "Microsoft.Jet.OLEDB.4.0") & ";" & _
+        Dim bXlsx As Boolean = SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase)
+        Dim sCadena As String = "Provider=" & If(bXlsx, "Microsoft.ACE.OLEDB.12.0", "Microsoft.Jet.OLEDB.4.0") & ";" & _
                                 "Data Source=" & SLibro & ";" & _
-                                "Extended Properties=""" & If(SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase), "Excel 12.0 Xml", "Excel 8.0") & ";HDR=YES"""
+                                "Extended Properties=""" & If(bXlsx, "Excel 12.0 Xml", "Excel 8.0") & ";HDR=YES"""
 
         Try
             Dim cnnNueva As New OleDbConnection(sCadena)

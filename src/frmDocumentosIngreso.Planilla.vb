@@ -263,7 +263,8 @@ Partial Public Class frmDocumentosIngreso
         ' HDR=YES makes the first sheet row the column names, and the grid below binds to them by
         ' name. The sheet needs the headers Codigo, Bars, Fob_total_Item, Cif_total_Item and
         ' Cifunitario.
-        Dim sConn As String = "Provider=" & If(SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase), "Microsoft.ACE.OLEDB.12.0", "Microsoft.Jet.OLEDB.4.0") & ";Data Source=" & SLibro & ";Extended Properties=""" & If(SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase), "Excel 12.0 Xml", "Excel 8.0") & ";HDR=YES"""
+        Dim bXlsx As Boolean = SLibro.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase)
+        Dim sConn As String = "Provider=" & If(bXlsx, "Microsoft.ACE.OLEDB.12.0", "Microsoft.Jet.OLEDB.4.0") & ";Data Source=" & SLibro & ";Extended Properties=""" & If(bXlsx, "Excel 12.0 Xml", "Excel 8.0") & ";HDR=YES"""
         Try
             Dim dt As New OleDbConnection(sConn)
             ' Exit Try leaves sTemp False, so a missing file returns False without any fill.
