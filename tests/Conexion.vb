@@ -7,4 +7,12 @@ Module Conexion
         Global.My.MySettings.Default("DB_KayserConnectionString") =
             Configuration.ConfigurationManager.ConnectionStrings("My.MySettings.DB_KayserConnectionString").ConnectionString.Replace(",1433;", "," & puerto & ";")
     End Sub
+
+    ' Connections held open to the SQL Server stand-in: a connection closed goes back to the pool and is taken
+    ' again, so a job that leaves one open holds one more each time it runs.
+    Function ConexionesAbiertas() As Integer
+        Dim puerto = CInt(If(Environment.GetEnvironmentVariable("SQLSERVER_PORT"), "1433"))
+        Return Net.NetworkInformation.IPGlobalProperties.GetIPGlobalProperties().GetActiveTcpConnections().
+            Count(Function(c) c.RemoteEndPoint.Port = puerto AndAlso c.State = Net.NetworkInformation.TcpState.Established)
+    End Function
 End Module
