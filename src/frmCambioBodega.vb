@@ -18,6 +18,7 @@ Public Class frmCambioBodega
         comm.CommandType = CommandType.StoredProcedure
         dtTable.TableName = "recintos"
         dtTable.Load(comm.ExecuteReader)
+        conn.Close()
 
         ' The result set must have a descrip column, shown to the user, and a bodega column, later
         ' sent as @bodega.
@@ -41,6 +42,7 @@ Public Class frmCambioBodega
         param = comm.Parameters.AddWithValue("@bodega", CboDestino.SelectedValue)
         comm.ExecuteScalar()
         comm.Dispose()
+        conn.Close()
 
         Dim mensaje As String = ""
         Dim titulo As String = "Renvalio-SVE"

@@ -119,6 +119,26 @@ Public Class OtherScreensTests
         Assert.Equal(951, variables.mbode)
     End Sub
 
+    ' frmCambioBodega: each opening and change of warehouse gives back its connections.
+    <Fact>
+    Public Sub CambioBodegaNoDejaConexionesAbiertas()
+        Sql("DELETE FROM saldos WHERE zeta = '101-90-000992-1'; DELETE FROM modulo WHERE bodega = 952")
+        Sql("INSERT INTO modulo (bodega, descrip, tipo) VALUES (952, 'RECINTO CAMBIO', 1); INSERT INTO saldos (zeta, bodega, codigo) VALUES ('101-90-000992-1', 1, 'PANT-04')")
+        Dim cambiar = Sub()
+                          Using frm As New frmCambioBodega
+                              frm.Show()
+                              frm.Txtzeta.Text = "101-90-000992"
+                              frm.CboDestino.SelectedValue = 952
+                              Clic(AddressOf frm.Button1.PerformClick, Sub(f) f.Close())
+                          End Using
+                      End Sub
+        cambiar()
+        Dim abiertas = Conexion.ConexionesAbiertas()
+        cambiar() : cambiar()
+        Assert.Equal(abiertas, Conexion.ConexionesAbiertas())
+        Assert.Equal(952, CInt(FacturasTests.Valor("SELECT bodega FROM saldos WHERE zeta = '101-90-000992-1'")))
+    End Sub
+
     ' Needs the procedure SpZetasaVisar in db/.
     <Fact>
     Public Sub ZetasaVisarDaUnZetaPendiente()
