@@ -8,8 +8,8 @@ Public Class frmCambiarZeta
         Dim comm As New SqlCommand("SpCambioTraspaso", conn)
         comm.CommandType = CommandType.StoredProcedure
         Dim param As SqlParameter = comm.Parameters.AddWithValue("@zeta", Txtzeta.Text)
-        ' @tipo gets the chosen list entry, a string such as "103", not a number.
-        param = comm.Parameters.AddWithValue("@tipo", Cbotipotraspaso.SelectedItem)
+        ' @tipo gets the box's text, a list entry picked or typed, a string such as "103", not a number.
+        param = comm.Parameters.AddWithValue("@tipo", Cbotipotraspaso.Text)
         Try
             comm.ExecuteScalar()
         Finally
@@ -20,7 +20,7 @@ Public Class frmCambiarZeta
     End Sub
 
     Private Sub frmCambiarZeta_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' This sets only the editable text; @tipo is taken from SelectedItem, not from this text.
+        ' This sets only the editable text (no list entry is picked); @tipo takes it unless a type is picked or typed.
         Cbotipotraspaso.SelectedText = "Seleccione"
     End Sub
 End Class

@@ -139,6 +139,23 @@ Public Class OtherScreensTests
         Assert.Equal(952, CInt(FacturasTests.Valor("SELECT bodega FROM saldos WHERE zeta = '101-90-000992-1'")))
     End Sub
 
+    ' frmCambiarZeta: a type typed in its box, not picked from the list, is the one the document takes.
+    <Fact>
+    Public Sub CambiarZetaTomaElTipoEscrito()
+        Sql("DELETE FROM saldos WHERE zeta LIKE '%-90-000991-%'; INSERT INTO saldos (zeta, bodega, codigo) VALUES ('103-90-000991-1', 1, 'PANT-03')")
+        Dim avisos As New List(Of String)
+        Using frm As New frmCambiarZeta
+            frm.Show()
+            frm.Txtzeta.Text = "103-90-000991"
+            frm.Cbotipotraspaso.SelectAll() : frm.Cbotipotraspaso.SelectedText = "506"
+            Clic(AddressOf frm.Button1.PerformClick, Sub(f)
+                                                        avisos.Add(f.Text) : f.Close()
+                                                    End Sub)
+        End Using
+        Assert.Equal({"Renvalio-SVE"}, avisos)
+        Assert.Equal("506-90-000991-1", FacturasTests.Valor("SELECT zeta FROM saldos WHERE zeta LIKE '%-90-000991-%'"))
+    End Sub
+
     ' Needs the procedure SpZetasaVisar in db/.
     <Fact>
     Public Sub ZetasaVisarDaUnZetaPendiente()
