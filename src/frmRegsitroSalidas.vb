@@ -304,6 +304,7 @@ Public Class frmRegsitroSalidas
             ' command before it reaches the server.
             vparame.Size = 200
             Cmdinsert.ExecuteScalar()
+            cbocn.Close()
             MessageBox.Show(Cmdinsert.Parameters("@msg").Value.ToString, "Registro Creado", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Sistema SVE")
@@ -354,6 +355,7 @@ Public Class frmRegsitroSalidas
             vparame.Direction = ParameterDirection.Output
             vparame.Size = 200
             Cmdinsert.ExecuteScalar()
+            cbocn.Close()
             ' The new group id is kept in Txtregistro so that BtoAgregar attaches the checked
             ' items to this group.
             Txtregistro.Text = Cmdinsert.Parameters("@id").Value.ToString
@@ -368,6 +370,7 @@ Public Class frmRegsitroSalidas
 
     Private Sub BtoAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtoAgregar.Click
         If DataCarga.Rows.Count > 0 Then
+            Dim cn As SqlClient.SqlConnection = Nothing
             Try
                 For i = 0 To DataCarga.Rows.Count - 1
                     Dim codigo As Integer = DataCarga.Item("codigo", i).Value
@@ -375,7 +378,7 @@ Public Class frmRegsitroSalidas
                     Dim noon As Integer = DataCarga.Item("numvis", i).Value
                     Dim fech As Integer = DataCarga.Item("fechavis", i).Value
                     Dim marcado As Boolean = DataCarga.Item("Seleccion", i).Value
-                    Dim cn As SqlClient.SqlConnection = getConnection()
+                    cn = getConnection()
                     Dim paramete As SqlClient.SqlParameter
                     Dim cmdgua As New SqlClient.SqlCommand("SpIngresoDetalleSalidas", cn)
                     ' Only checked rows are inserted. A connection is still obtained for every
@@ -394,12 +397,14 @@ Public Class frmRegsitroSalidas
                         paramete.Direction = ParameterDirection.Output
                         paramete.Size = 200
                         cmdgua.ExecuteScalar()
-                        cn.Close()
                         Button2.Enabled = True
                     End If
+                    cn.Close()
                 Next
             Catch ex As Exception
                 MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Sistema Control Gruas")
+            Finally
+                If cn IsNot Nothing Then cn.Close()
             End Try
         End If
 
@@ -430,6 +435,7 @@ Public Class frmRegsitroSalidas
         adapt = New SqlClient.SqlDataAdapter(cmd)
         ' Items are listed for the invoice, the document type and the selected warehouse.
         adapt.Fill(dsX, "ItemesSalidas")
+        cn.Close()
         With DataCarga
             .DataSource = dsX.Tables("ItemesSalidas")
         End With
@@ -555,6 +561,7 @@ Public Class frmRegsitroSalidas
                 vparame.Size = 200
                 Cmdinsert.Connection = cbocn
                 Cmdinsert.ExecuteScalar()
+                cbocn.Close()
                 MessageBox.Show(Cmdinsert.Parameters("@msg").Value.ToString, "Registro Eliminado", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 carga_grupo()
             Catch ex As Exception

@@ -98,6 +98,34 @@ Public Class RegistroSveTests
         Assert.Equal("TERMINADO", FacturasTests.Valor("SELECT estado FROM nota WHERE numint = 9411"))
     End Sub
 
+    ' Informar Salida de Mercancías: a group made, its items listed and none checked added, done three times, holds no more connections.
+    <Fact>
+    Public Sub GrupoSinItemsMarcadosNoRetieneConexiones()
+        OtherScreensTests.Sql("DELETE FROM registrosalida WHERE numdoc = 9457; DELETE FROM detnota WHERE numint = 9457; DELETE FROM nota WHERE numint = 9457; DELETE FROM modulo WHERE bodega = 9457; DELETE FROM enviados WHERE numint = 9457 AND tipodoc = 301")
+        OtherScreensTests.Sql("INSERT INTO modulo (bodega, descrip, codubimall, codubisecm, codubimod, tipo) VALUES (9457, 'MODULO SALIDA', 'R1', 'M2', 'G5', 1); " &
+                              "INSERT INTO nota (numint, tipdoc, estado) VALUES (9457, 301, 'VISADO'); INSERT INTO enviados (numint, tipodoc, estado, numerovis, fechavis) VALUES (9457, 301, 'VISADO', '8', NOW()); " &
+                              "INSERT INTO detnota (numint, numite, codigo, descrip, cantidad, zeta, bodega) VALUES (9457, 1, 'SAL-A', 'PRODUCTO', 3, 'Z9457', 9457), (9457, 2, 'SAL-B', 'PRODUCTO', 1, 'Z9457', 9457)")
+        Using frm As New frmRegsitroSalidas
+            frm.Show()
+            variables.mtipdoc = 301
+            frm.DecIDGlobal.Text = "9457"
+            DocumentosIngresoTests.Evento(frm.DecIDGlobal, "LostFocus")
+            Dim agregar = Function() Avisos(Sub()
+                                                frm.Txtcantidadbul.Text = "1"
+                                                frm.Txtpeso.Text = "2"
+                                                For Each b In {frm.Button6, frm.BtoDetalle, frm.BtoAgregar}
+                                                    DocumentosIngresoTests.Evento(b, "Click")
+                                                Next
+                                            End Sub)
+            Assert.Equal("Carga Completada", agregar().Last)
+            Dim abiertas = Conexion.ConexionesAbiertas()
+            agregar()
+            agregar()
+            Assert.Equal(abiertas, Conexion.ConexionesAbiertas())
+        End Using
+        Assert.Equal(3L, FacturasTests.Valor("SELECT count(*) FROM registrosalida WHERE numdoc = 9457"))
+    End Sub
+
     ' Informar Salida de Mercancías: the number box left twice lists its warehouse once, and two packages each write their own items.
     <Fact>
     Public Sub SalidaConDosBultosEscribeCadaUnoConSusItems()
