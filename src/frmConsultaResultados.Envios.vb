@@ -36,6 +36,7 @@ Partial Public Class frmConsultaResultados
             MsgBox("No existe Valor Dolar Aduanero del Mes en Curso, debe Ingresar", MsgBoxStyle.Critical, "Sistema")
             Me.Close()
             dareader.Close()
+            cdn.Close()
             Exit Sub
         End If
         dareader.Close()
@@ -384,6 +385,7 @@ Partial Public Class frmConsultaResultados
             cmd.Parameters.AddWithValue("@codaduanero", codaduanero)
             cmd.ExecuteScalar()
             cmd.Dispose()
+            cdn.Close()
             If mtipdoc = 301 And Not nrovisacion = "0" Then
 
             End If

@@ -94,6 +94,27 @@ Public Class ConsultaResultadosTests
         Assert.Equal({"PENDIENTE", "0"}, {pendiente("estado"), pendiente("rutfirma").ToString()})
     End Sub
 
+    ' Opened in a month without its customs dollar, the screen says so and closes without holding a connection.
+    <Fact>
+    Public Sub SinDolarAduaneroDelMesNoRetieneConexiones()
+        Dim abrir = Sub()
+                        Using f As New frmConsultaResultados
+                            OtherScreensTests.Clic(AddressOf f.Show, Sub(d As Form) d.BeginInvoke(New Action(AddressOf d.Close)))
+                        End Using
+                    End Sub
+        OtherScreensTests.Sql("DELETE FROM indicadores WHERE anio = @p0 AND mes = @p1", Now.Year, Now.Month)
+        Try
+            ' The pool is emptied first: a connection kept is then one more held open, not an idle one taken.
+            Data.SqlClient.SqlConnection.ClearAllPools()
+            abrir()
+            Dim abiertas = Conexion.ConexionesAbiertas()
+            abrir() : abrir()
+            Assert.Equal(abiertas, Conexion.ConexionesAbiertas())
+        Finally
+            OtherScreensTests.Sql("INSERT IGNORE INTO indicadores (anio, mes, UTM, daduana) VALUES (@p0, @p1, 65000, 900)", Now.Year, Now.Month)
+        End Try
+    End Sub
+
     ' Salida Bodega of a visaed note with the N° of packages box cleared asks for the packages.
     <Fact>
     Public Sub SalidaSinCantidadDeBultosLaPide()
