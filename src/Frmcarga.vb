@@ -341,9 +341,9 @@ End Function
             MsgBox("Traspaso Ingreso : ", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Ingreso Traspaso")
 
         Catch ex As Exception
-            ' Any exception lands here, including bad cell conversions, and the user always sees
-            ' the already-entered message.
-            MsgBox("Traspaso ya ha sido ingresado : ", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error")
+            ' Any exception lands here, including bad cell conversions, and the user sees its own
+            ' message; ingreso_zeta_saldos itself says when a zeta has already been entered.
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error")
         End Try
     End Sub
 
@@ -423,8 +423,8 @@ End Function
                 cmd.ExecuteScalar()
 
             Catch ex As Exception
-                ' Shown once for each failing row, whatever the cause.
-                MsgBox("Traspaso ya ha sido ingresado : ", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error")
+                ' The row's own error, shown once for each failing row.
+                MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error")
             End Try
             cmd.Dispose()
         Next

@@ -88,6 +88,20 @@ Public Class ExcelTests
         Assert.Equal(90D, CDec(FacturasTests.Valor("SELECT cifuni FROM saldos WHERE zeta = 'XL-Z2' AND codigo = 'XL-B'")))
     End Sub
 
+    ' Carga Inventario Inicial: a row that can't be sent shows its own error, through both transfer buttons.
+    <Fact>
+    Public Sub InventarioInicialConUnaFilaErradaMuestraSuError()
+        Dim ruta = Libro("Hoja1", {"Item", "nrovis", "tipo", "anio", "Item_codigo", "bodega", "des", "Codigo", "arancel_codigo", "fecha_visacion", "pais_proc_codigo", "moneda_codigo", "umedida_sigla", "Item_Cantidad", "stock_disponible", "valor_cif_unit", "valot_ing_unit"},
+                         {1, "X7003", 101, 2024, "XL-Z3", 9102, "NOTEBOOK", "XL-A", 84713000, "2024-03-15", 997, 13, "U", 10, 8, 250, 0})
+        Using frm As New frmcarga
+            frm.Show()
+            Assert.True(frm.CargarDatosArchivo1(ruta, "Hoja1"))
+            For Each boton In {frm.Btocarga, frm.Button2}
+                Assert.Contains("X7003", Avisos(Sub() DocumentosIngresoTests.Evento(boton, "Click"))(0))
+            Next
+        End Using
+    End Sub
+
     ' Carga Inventario Inicial: Hoja1 loaded a second time shows its rows once.
     <Fact>
     Public Sub InventarioInicialDelLibroCargadoDosVecesNoSeRepite()
