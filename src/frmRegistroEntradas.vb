@@ -35,10 +35,10 @@ Public Class frmRegistroEntradas
             Exit Sub
         End If
 
-        ' crear writes the file that is read and sent below. Both build the path from
-        ' DecIDGlobal.Text, so changing the name in one place means the send finds no file or
-        ' sends a different one.
-        Call crear()
+        ' crear writes the file that is read and sent below, and when it fails nothing is sent,
+        ' not even a file left by an earlier attempt. Both build the path from DecIDGlobal.Text,
+        ' so changing the name in one place means the send finds no file or sends a different one.
+        If Not crear() Then Exit Sub
 
 
         Try
@@ -233,7 +233,7 @@ Public Class frmRegistroEntradas
         TxtNumAt.Text = variables.mnumatencion
     End Sub
 
-    Public Sub crear()
+    Public Function crear() As Boolean
         Try
             Dim myfile As String = ""
             myfile = "C:/XML/DocRegistra" & DecIDGlobal.Text & ".xml"
@@ -292,12 +292,14 @@ Public Class frmRegistroEntradas
                 .Close()
             End With
             MsgBox("Archivo  Creado : " & myfile, MsgBoxStyle.Information, "Sistema SVE ")
+            Return True
         Catch ex As Exception
             MsgBox("Error de Aplicación : " & ex.Message, MsgBoxStyle.Information, "Sistema SVE ")
+            Return False
         End Try
 
 
-    End Sub
+    End Function
 
     Private Sub Btoconsulta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btoconsulta.Click
         variables.mestado = "VISADO"

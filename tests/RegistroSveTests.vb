@@ -54,6 +54,22 @@ Public Class RegistroSveTests
         Assert.Equal("TERMINADO", FacturasTests.Valor("SELECT estado FROM zeta WHERE numint = 9401"))
     End Sub
 
+    ' Informa Entrada a Galpón: when the XML can't be written (the earlier attempt's file is held open), nothing is sent.
+    <Fact>
+    Public Sub EntradaSinArchivoEscritoNoSeEnvia()
+        OtherScreensTests.Sql("DELETE FROM zeta WHERE numint = 9403; INSERT INTO zeta (numint, fecha) VALUES (9403, NOW())")
+        Visado(101, 9403)
+        Using frm As New frmRegistroEntradas
+            frm.Show()
+            OtherScreensTests.DobleClic(frm.Dataenvios, OtherScreensTests.Fila(frm.Dataenvios, "numint", 9403))
+            Avisos(Sub() frm.crear())
+            Using IO.File.Open("C:/XML/DocRegistra9403.xml", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
+                Assert.StartsWith("Error de Aplicación : ", Avisos(AddressOf frm.Btoregistrar.PerformClick).Single())
+            End Using
+            Assert.Equal("", frm.Txtmensaje.Text)
+        End Using
+    End Sub
+
     ' Bandejas Controlados: the row double-clicked in SVE's tray gives the code that Registra Entrada registers.
     <Fact>
     Public Sub BandejaControladosRegistraLaEntrada()
