@@ -26,9 +26,9 @@ Public Class frmConsultaBandejas
     ''' <summary>
     ''' Writes C:/XML/DocRegistra&lt;ndocumento&gt;.xml with the code in Txtcod as the only
     ''' document. The folder must already exist, and a file with the same name is overwritten.
-    ''' Errors are shown here and not passed to the caller.
+    ''' Errors are shown here; the result says whether the file was written.
     ''' </summary>
-    Sub crear()
+    Function crear() As Boolean
         Try
             Dim ruta As String = ""
             ruta = "C:/XML/DocRegistra" + ndocumento + ".xml"
@@ -90,11 +90,12 @@ Public Class frmConsultaBandejas
             End Using
 
             MsgBox("Archivo  Creado : " + ruta, MsgBoxStyle.Information, "Sistema SVE ")
-
+            Return True
         Catch ex As Exception
             MsgBox("Error de Aplicación : " + ex.Message, MsgBoxStyle.Information, "Sistema SVE ")
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub datapendiente_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles datapendiente.CellDoubleClick
         Dim fila As Integer
@@ -129,9 +130,9 @@ Public Class frmConsultaBandejas
         End If
 
 
-        ' crear handles its own errors and does not stop this handler. If a file with the same
-        ' name is left over from an earlier run, that file is sent.
-        crear() 'Crea xml para registrar
+        ' crear shows its own errors; when it fails, nothing is sent, not even a file with the same
+        ' name left over from an earlier run.
+        If Not crear() Then Exit Sub 'Crea xml para registrar
         Try
             Dim cn As SqlConnection = getConnection()
             Sql = "Select * From datos_emp"

@@ -70,7 +70,8 @@ Public Class RegistroSveTests
         End Using
     End Sub
 
-    ' Bandejas Controlados: the row double-clicked in SVE's tray gives the code that Registra Entrada registers.
+    ' Bandejas Controlados: the row double-clicked in SVE's tray gives the code that Registra Entrada registers,
+    ' once its XML is written.
     <Fact>
     Public Sub BandejaControladosRegistraLaEntrada()
         Dim sve = Visado(101, 9402)
@@ -78,6 +79,12 @@ Public Class RegistroSveTests
             frm.Show()
             Assert.Empty(Avisos(AddressOf frm.Button1.PerformClick))
             OtherScreensTests.DobleClic(frm.datapendiente, OtherScreensTests.Fila(frm.datapendiente, "NRO_ATENCION", sve("NRO_ATENCION")))
+            ' While the XML can't be written (an earlier attempt's file held open), nothing is sent.
+            IO.File.WriteAllText("C:/XML/DocRegistra9402.xml", "")
+            Using IO.File.Open("C:/XML/DocRegistra9402.xml", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
+                Assert.StartsWith("Error de Aplicación : ", Avisos(AddressOf frm.BtoRegistro.PerformClick).Single())
+            End Using
+            Assert.Equal("", frm.Txtmensaje.Text)
             Assert.Equal({"Archivo  Creado : C:/XML/DocRegistra9402.xml"}, Avisos(AddressOf frm.BtoRegistro.PerformClick))
             Assert.Equal("Entrada registrada", frm.Txtmensaje.Text)
         End Using
